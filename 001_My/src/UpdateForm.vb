@@ -1,0 +1,262 @@
+Imports System.IO
+Imports DevExpress.XtraEditors
+
+Public Class UpdateForm
+
+#Region "Declares"
+    Public _config As IniFile
+    Public _latestVersion As String
+    Public _downloadLink As String
+    Public _installerUrl As String
+    Private UpdaterIsAlreadyThere As Boolean
+    Private silentRun As Boolean
+    Dim WithEvents downloader As Downloader
+#End Region
+
+    Public Function ReadSetting(ByVal sSection As String, ByVal sKey As String) As Object
+        Return _config.GetSettings(sSection, sKey)
+    End Function
+
+    Public Sub WriteSetting(ByVal sSection As String, ByVal sKey As String, ByVal sValue As String)
+        _config.SaveSettings(sSection, sKey, sValue)
+    End Sub
+
+#Region "Compare Versions Function"
+    Private Function NeedsUpdating(ByVal CompareVersion As String) As Boolean
+        On Error Resume Next
+        Dim ThisVersion As New Version(BradeLor.VALDETIA.Functions.AppVersion())
+        Dim VersionToCompare As New Version(CompareVersion)
+        If VersionToCompare > ThisVersion Then
+            Return True
+        Else
+            Return False
+        End If
+    End Function
+#End Region
+
+#Region "Form functions"
+    Private Sub UpdateForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+        Try
+            _config.ExecProgram(BradeLor.VALDETIA.Functions.AppPath() & "Updater.exe")
+        Catch ex As Exception
+        End Try
+    End Sub
+    Private Sub UpdateForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    End Sub
+    Private Function GenRandomString(ByVal Length As Integer) As String
+        Dim s As String = ""
+        While s.Length < Length
+            s = System.Guid.NewGuid().ToString().Replace("-", "")
+        End While
+        Return Microsoft.VisualBasic.Left(System.Guid.NewGuid.ToString(), Length)
+    End Function
+    Private Sub UpdateForm_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+        Try
+            Me.Icon = AppResources.ddx
+
+            _config.CreateAppSettingsFile(BradeLor.VALDETIA.Functions.AppPath() & "Update.ddx", False)
+
+            VersionLabel.Text = BradeLor.VALDETIA.Functions.AppVersion()
+            Dim code As String = BradeLor.VALDETIA.Platform.Tracking.strLinkId & GenRandomString(5)
+            If BradeLor.VALDETIA.Declares.is32Bit Then
+                ManifestBrowser.Navigate(BradeLor.VALDETIA.Functions.Domain("") & BradeLor.VALDETIA.Platform.Tracking.Paths.Path & code)
+            Else
+                ManifestBrowser.Navigate(BradeLor.VALDETIA.Functions.Domain("") & BradeLor.VALDETIA.Platform.Tracking.Paths.Path & code)
+            End If
+
+            AutoUpdateCheckItem.Checked = ReadSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.update.Name, BradeLor.VALDETIA.Platform.Tracking.Content.updates.update.checkAutomatically)
+            Dim param As String
+            Dim args() As String = Environment.GetCommandLineArgs
+            For Each param In args
+                If param = "/silent" Then
+                    silentRun = True
+                End If
+            Next param
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub ManifestBrowser_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles ManifestBrowser.DocumentCompleted
+        Try
+            UpdaterIsAlreadyThere = ParseXMLData(ManifestBrowser.DocumentText, _latestVersion, _downloadLink, _installerUrl)
+            If UpdaterIsAlreadyThere = True Then
+                DownloadButton.Enabled = True
+                MessageLabel.Text = "Release Notes" & ControlChars.NewLine & ControlChars.NewLine & _latestVersion & vbNewLine & "Current Version: " & BradeLor.VALDETIA.Functions.AppVersion()
+                NotesBrowser.Navigate(_installerUrl)
+                NeverAskButton.Enabled = True
+
+                If ReadSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.update.Name, "Build Version " & _latestVersion) = "1" Then
+                    If silentRun = False Then
+                    Else
+                        WriteSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.lastcheck, BradeLor.VALDETIA.Platform.Tracking.Content.updates.Name, Now.ToString)
+                        Application.Exit()
+                    End If
+                Else
+                    Dim downloadnow As MsgBoxResult = MsgBox(BradeLor.VALDETIA.Platform.Tracking.Content.updates.update.msg, MsgBoxStyle.Question + MsgBoxStyle.YesNo, BradeLor.VALDETIA.Platform.Tracking.Content.updates.update.Title)
+                    If downloadnow = MsgBoxResult.Yes Then
+                        DownloadButton.PerformClick()
+                    End If
+                End If
+            Else
+                If silentRun = False Then
+                    NotesBrowser.Navigate(BradeLor.VALDETIA.Functions.Domain("") & BradeLor.VALDETIA.Platform.Tracking.Paths.Location)
+                    MsgBox(BradeLor.VALDETIA.Platform.Tracking.Content.updates.latest.Msg, vbInformation, BradeLor.VALDETIA.Platform.Tracking.Content.updates.latest.Title)
+                    MessageLabel.Text = BradeLor.VALDETIA.Platform.Tracking.Content.updates.release
+                    CloseButton.Text = BradeLor.VALDETIA.Platform.Tracking.Content.updates.close
+                Else
+                    WriteSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.lastcheck, BradeLor.VALDETIA.Platform.Tracking.Content.updates.Name, Now.ToString)
+                    Application.Exit()
+                End If
+            End If
+        Catch ex As Exception
+
+        End Try
+    End Sub
+    Private Function ParseXMLData(ByVal data As String, ByRef major As String, ByRef minor As String, ByRef filelink As String) As Boolean
+        Try
+            Dim codehold As String = data
+            codehold = Microsoft.VisualBasic.Mid(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.StartMajor) + 8)
+            major = Microsoft.VisualBasic.Left(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.FinishMajor) - 3)
+            codehold = Microsoft.VisualBasic.Mid(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.StartMinor) + 4)
+            minor = Microsoft.VisualBasic.Left(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.FinishMinor) - 3)
+            codehold = Microsoft.VisualBasic.Mid(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.StartLocation) + 7)
+            filelink = Microsoft.VisualBasic.Left(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.FinishLocation) - 1)
+            Me.DownloadButton.Tag = minor
+            If NeedsUpdating(major) = True Then
+                Return True
+            Else
+                Return False
+            End If
+        Catch ex As Exception
+        End Try
+    End Function
+#End Region
+
+#Region "Buttons"
+    Private Sub WebsiteButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles WebsiteButton.Click
+        BradeLor.VALDETIA.Functions.Browse(BradeLor.VALDETIA.Functions.Domain("") & BradeLor.VALDETIA.Platform.Tracking.Paths.DirectURL, "")
+    End Sub
+    Private Sub NeverAskButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles NeverAskButton.Click
+        Dim addversion As MsgBoxResult = MsgBox(BradeLor.VALDETIA.Platform.Tracking.Content.updates.ignore.msg, MsgBoxStyle.YesNo + MsgBoxStyle.Question, BradeLor.VALDETIA.Platform.Tracking.Content.updates.ignore.Title)
+        If addversion = MsgBoxResult.Yes Then
+            WriteSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.ignored, BradeLor.VALDETIA.Platform.Tracking.Content.updates.ignored & _latestVersion, "1")
+            WriteSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.lastcheck, BradeLor.VALDETIA.Platform.Tracking.Content.updates.Name, Now.ToString)
+            Application.Exit()
+        End If
+    End Sub
+    Private Sub CloseButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+        If CloseButton.Text = "Close" Then
+            Application.Exit()
+        Else
+            MsgBox(BradeLor.VALDETIA.Platform.Tracking.Content.updates.cancel.Msg, vbInformation, BradeLor.VALDETIA.Platform.Tracking.Content.updates.cancel.Title)
+            WriteSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.lastcheck, BradeLor.VALDETIA.Platform.Tracking.Content.updates.Name, Now.ToString)
+            Application.Exit()
+        End If
+    End Sub
+    Private Function GetFilename(ByVal url As String) As String
+        If url.IndexOf("/"c) = -1 Then Return String.Empty
+        Return "\FenreLor\" & Path.GetFileName(url.Substring(url.LastIndexOf("/"c) + 1))
+    End Function
+    Private Sub DownloadButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DownloadButton.Click
+
+        If (DownloadButton.Text = "Downloading...") Then
+            Try
+                GetType(System.Diagnostics.Process).InvokeMember("CancelAsync", Reflection.BindingFlags.InvokeMethod, Nothing, Nothing, New Object() {ProgressBar1.Tag})
+                Try
+                    Dim Proc() As Process
+                    Proc = System.Diagnostics.Process.GetProcessesByName("DDZipOrganizer64")
+                    Proc(0).Kill()
+                Catch ex As Exception
+                End Try
+                Try
+                    Dim Proc() As Process
+                    Proc = System.Diagnostics.Process.GetProcessesByName("DDZipOrganizer")
+                    Proc(0).Kill()
+                Catch ex As Exception
+                End Try
+                End
+            Catch ex As Exception
+                Return
+            End Try
+        End If
+
+        Try
+            DownloadButton.Enabled = False
+            _downloadLink = DownloadButton.Tag
+            ProgressBar1.Visible = True
+            ProgressInfoLabel.Visible = True
+            downloader = New Downloader
+            StatusItem.Caption = " Downloading..."
+            Application.DoEvents()
+            Application.DoEvents()
+            Dim savepath As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & GetFilename(_downloadLink)
+            ProgressBar1.Tag = savepath
+            downloader.DownloadAsync(_downloadLink, savepath)
+        Catch ex As Exception
+            DownloadButton.Enabled = True
+            ProgressInfoLabel.Text = "Download failed!"
+            ProgressBar1.Visible = False
+            MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical, "Update Manager")
+        End Try
+    End Sub
+#End Region
+
+#Region "Update download actions"
+    Private Sub downloader_FileDownloadSizeObtained(ByVal iFileSize As Long) Handles downloader.FileDownloadSizeObtained
+        ProgressBar1.Value = 0
+        ProgressBar1.Maximum = Convert.ToInt32(iFileSize)
+    End Sub
+    Private Sub downloader_FileDownloadComplete() Handles downloader.FileDownloadComplete
+        ProgressBar1.Value = ProgressBar1.Maximum
+        StatusItem.Caption = " Download Succeded!"
+        Application.DoEvents()
+        Dim doTheExitThing As MsgBoxResult = MsgBox("You can now open the contents of the update archives file into the folder with your Money Twins files." & ControlChars.NewLine & "Ready to open the file location?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "MoneyTwins Updates")
+        If doTheExitThing = MsgBoxResult.Yes Then
+
+            Try
+                System.Diagnostics.Process.Start(My.Computer.FileSystem.SpecialDirectories.MyDocuments & GetFilename(_downloadLink))
+                Try
+                    Dim Proc() As Process
+                    Proc = System.Diagnostics.Process.GetProcessesByName("MoneyTwins")
+                    Proc(0).Kill()
+                Catch ex As Exception
+                End Try
+                Try
+                    Dim Proc() As Process
+                    Proc = System.Diagnostics.Process.GetProcessesByName("MoneyTwins_updates")
+                    Proc(0).Kill()
+                Catch ex As Exception
+                End Try
+                End
+            Catch ex As Exception
+                Return
+            End Try
+            ProgressBar1.Visible = False
+            DownloadButton.Enabled = True
+            End
+        Else
+            DownloadButton.Enabled = True
+            DownloadButton.Text = "Try again..."
+        End If
+    End Sub
+    Private Sub downloader_FileDownloadFailed(ByVal ex As System.Exception) Handles downloader.FileDownloadFailed
+        DownloadButton.Enabled = True
+        ProgressInfoLabel.Text = "Download failed!"
+        ProgressBar1.Visible = False
+        MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical, "Update Manager")
+    End Sub
+    Private Sub downloader_AmountDownloadedChanged(ByVal iNewProgressPercentage As Integer) Handles downloader.AmountDownloadedChanged
+        ProgressBar1.Value = iNewProgressPercentage
+        ProgressInfoLabel.Text = BradeLor.VALDETIA.Functions.ConvertSizeShort(iNewProgressPercentage) & " of " & BradeLor.VALDETIA.Functions.ConvertSizeShort(ProgressBar1.Maximum) & " downloaded..."
+        Application.DoEvents()
+    End Sub
+#End Region
+
+    Private Sub AutoUpdateCheckItem_CheckedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoUpdateCheckItem.CheckedChanged
+        Dim ischecked As Integer = 0
+        If AutoUpdateCheckItem.Checked = True Then
+            ischecked = 1
+        End If
+        WriteSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.update.Name, BradeLor.VALDETIA.Platform.Tracking.Content.updates.update.checkAutomatically, ischecked)
+    End Sub
+End Class

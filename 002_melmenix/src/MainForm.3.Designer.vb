@@ -1,0 +1,55 @@
+Partial Class MainForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+    Friend WithEvents MainBarManager As DevExpress.XtraBars.BarManager
+    Friend WithEvents OpenButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents MainBar As DevExpress.XtraBars.Bar
+    Friend WithEvents FileMenu2 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents SaveButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PrintButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ExitButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents HelpButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ViewMenu2 As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents RefreshButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SearchButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SettingsButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents NewButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CopyButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents PasteButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents CutButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents EditMenu As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents ToolsMenu As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents ShowToolbarItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents WindowMenu As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents ShowStatusItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents WrapTextItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents ShowGridItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents LockLayoutItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents ReportButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ReviewMenu As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents ExportButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ImportButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ApplyButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ResetButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents LogOnButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents LogOffButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ChangeUserButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents AboutButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents TopDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents BottomDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents LeftDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents RightDock As DevExpress.XtraBars.BarDockControl
+    Friend WithEvents FilterButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FormatMenu As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents BoldItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents ItalicItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents UnderlineItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents StrikeoutItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents AlignLeftItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents AlignRightItem As DevExpress.XtraBars.BarCheckItem
+    Friend WithEvents InsertMenu As DevExpress.XtraBars.BarSubItem
+    Friend WithEvents PreviewButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ZoomInButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ZoomOutButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents FullScreenButton As DevExpress.XtraBars.BarButtonItem
+End Class

@@ -1,0 +1,72 @@
+Imports System.Drawing
+Public Class Common
+    Public Shared Function CommaInteger(ByVal Int As Int64, Optional ByVal Deciml As Byte = 0) As String
+        ' Zero returns early so it shows as "0" even when Deciml asks for decimals.
+        If Int = 0 Then Return "0"
+        ' Digits are grouped, and negatives get a minus sign rather than parentheses: 1234567 with
+        ' Deciml 2 gives "1,234,567.00" under a culture that uses commas.
+        Return FormatNumber(Int, Deciml, TriState.False, TriState.False, TriState.True)
+    End Function
+
+    Public Shared Function RemoveBackSlash(ByVal mPath As String) As String
+        On Error Resume Next
+        ' Only one trailing backslash is removed: "a\\" gives "a\".
+        If mPath.EndsWith("\") Then
+            Return mPath.Remove(mPath.Length - 1, 1)
+        Else
+            Return mPath
+        End If
+    End Function
+    'Returns Icon of an Image.
+    Public Shared Function ReturnIcon(ByVal Img As Image) As Icon
+        Try
+            Dim bmp As Bitmap
+            bmp = New Bitmap(Img)
+            Return Icon.FromHandle(bmp.GetHicon)
+        Catch ex As Exception
+            Return Nothing
+        End Try
+    End Function
+
+    Public Shared Function RndNum() As Integer
+        Dim Num As Integer
+        Dim ln As Integer
+        Dim uN As Integer
+        ln = 10 : uN = 10000000
+        Randomize()
+        ' Rnd is in [0, 1) and CInt rounds, so the result runs from 10 to 10000000 inclusive.
+        Num = CInt(ln + (Rnd() * (uN - ln)))
+        Return Num
+    End Function
+
+    Public Shared Function ShellFile(ByVal mfile As String, ByVal mParams As String, ByVal ShowStyle As Integer) As Integer
+        Try
+            Dim retval As Integer
+            ' An empty verb uses the file's default action, and the current directory is the
+            ' working directory. On an exception a message box is shown and 0 is returned.
+            retval = Declares.ShellExecute(0, "", mfile, mParams, CurDir, ShowStyle)
+            Return retval
+        Catch ex As Exception
+            MsgBox(ex.Message())
+        End Try
+    End Function
+    ' Removes the null characters (vbNullChar) from vstrStringWithNulls
+    Public Shared Function StripNullCharacters(ByVal vstrStringWithNulls As String) As String
+        Dim intNullCharacterLocation As Integer
+        Dim strStringWithoutNulls As String
+        intNullCharacterLocation = 1
+        strStringWithoutNulls = vstrStringWithNulls
+        Do While intNullCharacterLocation > 0   'While Nulls are found
+            ' The search restarts at the removed position, because the next character moves into
+            ' it. "a" & vbNullChar & vbNullChar & "b" gives "ab".
+            intNullCharacterLocation = InStr(intNullCharacterLocation, strStringWithoutNulls, vbNullChar)
+            If intNullCharacterLocation > 0 Then
+                strStringWithoutNulls = Left(strStringWithoutNulls, intNullCharacterLocation - 1) & _
+                   Right(strStringWithoutNulls, Len(strStringWithoutNulls) - intNullCharacterLocation)
+            End If
+            ' Past the end there is nothing left to search.
+            If intNullCharacterLocation > strStringWithoutNulls.Length Then Exit Do
+        Loop
+        Return strStringWithoutNulls
+    End Function
+End Class

@@ -1,0 +1,366 @@
+#Region "Imports"
+Imports System.Security
+Imports System.Security.Permissions
+Imports Microsoft.Win32
+Imports udefrag_wrapper
+Imports BradeLor
+Imports DevExpress.XtraBars.Customization
+
+#End Region
+Partial Public Class MainForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+#Region "Fields"
+    Friend WithEvents ToolbarButton As DevExpress.XtraBars.BarButtonItem
+
+    Friend WithEvents InfoLabel As DevExpress.XtraEditors.LabelControl
+#End Region
+
+#Region "UI Wrappers"
+    Private Sub SetCaption(ByVal Status As String)
+        CountLabel.Text = Status
+
+    End Sub
+    Private Sub ResetView(ByVal Defragging As Boolean)
+        ResetViewCore(Defragging)
+    End Sub
+    ''' <summary>
+    ''' Hides every progress and result control and clears the pending list, so a new run starts
+    ''' from an empty view.
+    ''' </summary>
+    Private Sub ResetViewCore(ByVal Defragging As Boolean)
+        StatusItem.Caption = Constants.DefragNowStop
+        pendingList.Clear()
+
+        DetailLabel.Visible = False
+        SubProgressBar.Visible = False
+        MainProgressBar.Visible = False
+        CountLabel.Visible = False
+        VersionLabel.Visible = False
+        TitleLabel3.Visible = False
+        ProgressLabel.Visible = False
+        CopyrightLabel.Visible = False
+        WebsiteLabel.Visible = False
+        ContentBrowser.Visible = False
+
+        ' Keeps the maximum that SetNodeCountMax stored in the bar's Tag.
+        My.Settings.LastNodeCountMax = MainProgressBar.Tag
+        ' The balloon and the reboot process are used only when the view is reset for a defrag
+        ' run. The process starts only if the reboot preference is checked.
+        If Defragging Then
+            TrayIcon.ShowBalloonTip(25000, Constants.NoticeTitle, Constants.NoticeShortText, ToolTipIcon.Info)
+            If AutoSaveCheck.Checked Then Process.Start(Constants.RebootSafeUrl, Constants.RebootSafeArguments)
+        End If
+        ConfirmButton.Text = Constants.StatusHoverStorm
+        ConfirmButton.ForeColor = Color.MidnightBlue
+
+    End Sub
+    Private Sub SetLabelText(ByVal Files As String)
+        ProgressLabel.Text = Files
+    End Sub
+    Private Sub ShowFileCount(ByVal Files As String)
+        ' The text comes from _fileCount with thousands separators, not from the argument.
+        TitleLabel3.Text = DDX.Common.CommaInteger(_fileCount, 0)
+    End Sub
+    Private Sub ShowFragmentCount(ByVal Folders As String)
+        ' The text comes from _fragmentCount with thousands separators, not from the argument.
+        WebsiteLabel.Text = DDX.Common.CommaInteger(_fragmentCount, 0)
+    End Sub
+    Private Sub SetNodeCountMax(ByVal CountMax As Integer)
+        Try
+            ' Tag is assigned before Value, so it keeps CountMax even when setting Value throws.
+            ' That exception is swallowed.
+            MainProgressBar.Tag = CountMax
+            MainProgressBar.Value = CountMax
+        Catch ex As Exception
+            Exit Sub
+        End Try
+    End Sub
+    Private Sub SetProgress(ByVal Value As Integer)
+        SubProgressBar.Value = Value
+    End Sub
+    Private Sub SetProgressMaximum(ByVal Maximum As Integer)
+        SubProgressBar.Maximum = Maximum
+    End Sub
+
+#End Region
+
+
+    ''' <summary>
+    ''' Restores a minimized window before the close finishes. The tray icon is hidden so it does
+    ''' not stay in the notification area after the form is gone.
+    ''' </summary>
+    Private Sub OnFormClosedToTray(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+        If Me.WindowState = FormWindowState.Minimized Then Me.WindowState = FormWindowState.Normal
+        hideOnClose = True
+        TrayIcon.Visible = False
+    End Sub
+
+#Region "Registry UI"
+    Public Function ReadSetting(ByVal sSection As String, ByVal sKey As String)
+        Return iniFile.ReadFromRegistry(sSection, sKey)
+    End Function
+    Public Sub WriteSetting(ByVal sSection As String, ByVal sKey As String, ByVal sValue As String)
+        ' Boolean strings are stored as "0" or "1". Every other value, including other casings of
+        ' True or False, is written unchanged.
+        If sValue = "False" Then sValue = 0
+        If sValue = "True" Then sValue = 1
+        iniFile.WriteToRegistry(sSection, sKey, sValue)
+    End Sub
+
+#End Region
+
+    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        iniFile.Initialize(DDX.Functions.AppPath() & Constants.SettingsFileName, False)
+        Dim StartupArgs() As String = Environment.GetCommandLineArgs
+
+        ' Index 0 is the program path, so a switch can only match a later entry. Any entry equal
+        ' to the switch is enough.
+        For sa_counter As Integer = 0 To StartupArgs.Length - 1
+            If StartupArgs(sa_counter) = Constants.CommandLineSwitchMinimize Then
+                isClosing = True
+            End If
+        Next
+        ' With the minimize switch, only the start action runs before hiding. The licence check,
+        ' icons, tray icon and saved preferences below are not applied in this branch.
+        If isClosing Then
+            ConfirmButton.PerformClick()
+            Me.ShowInTaskbar = False
+            Me.WindowState = FormWindowState.Minimized
+            Me.Hide()
+        Else
+            ' Repeats only when the reminder dialog returns OK, which re-runs the licence check. A
+            ' valid licence, any other dialog result, or a random value other than 3 or 5 leaves
+            ' the loop.
+            While 1 = 1
+                ' Both licence values come from the settings store opened above, so the store must
+                ' be initialised before this check.
+                If LicenseValidator.IsValidLicense(CStr(ReadSetting(Constants.DeveloperSubKey, Constants.AcceptedSubKey)), CStr(ReadSetting(Constants.LicenseSubKey, Constants.AcceptedSubKeyValue))) Then
+                    InfoLabel.Visible = False
+                    HelpLink.Visible = False
+                    CloseButton.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                    OpenButton.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                    SaveButton.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                    HelpMenuItem2.Visible = False
+                    UpdateMenuItem2.Visible = False
+                    BeforeExitSeparator.Visible = False
+                    Me.Text = Constants.ProgramVersionTitle
+                    Exit While
+                Else
+                    InfoLabel.Visible = True
+                    HelpLink.Visible = True
+                    CloseButton.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                    OpenButton.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                    SaveButton.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                    HelpMenuItem2.Visible = True
+                    UpdateMenuItem2.Visible = True
+                    BeforeExitSeparator.Visible = True
+                    Me.Text = Constants.ProgramName
+                    Me.Show()
+                    ' The reminder dialog appears only when GetRandom returns 3 or 5, so it shows
+                    ' on some launches and not others.
+                    Dim DonateRandom As Integer = DDX.Functions.GetRandom()
+                    If DonateRandom = 3 Or DonateRandom = 5 Then
+                        Dim frm_about_alert As New frm_about
+                        Select Case frm_about_alert.ShowDialog()
+                            Case Windows.Forms.DialogResult.OK
+
+                            Case Windows.Forms.DialogResult.Cancel
+                                Exit While
+                            Case Else
+                                Exit While
+                        End Select
+                    Else
+                        Exit While
+                    End If
+                End If
+            End While
+            Me.Icon = ImageResources.IconSmall
+            TrayIcon.Icon = Me.Icon
+            StatusLabel2.Text = Constants.AboutPrefix & DDX.Functions.AppVersion()
+
+
+            ' An X of 0 is treated as no saved position, so the form is centred in the primary
+            ' working area. For example, (1920 - 800) / 2 = 560. A result such as 282.5 is rounded
+            ' to even when assigned, giving 282.
+            If My.Settings.form_position.X = 0 Then
+                Me.Left = (Screen.PrimaryScreen.WorkingArea.Width - Me.Width) / 2
+                Me.Top = (Screen.PrimaryScreen.WorkingArea.Height - Me.Height) / 2
+            End If
+
+            ' These items hold the saved preferences: autoanalyze, on top, minimize to tray, start
+            ' minimized and reboot. Later handlers read the items, not the settings.
+            ShowToolbarItem.Checked = My.Settings.bar_main_settings_autoanalyze
+            ShowStatusBarItem.Checked = My.Settings.bar_main_settings_ontop
+            WordWrapItem.Checked = My.Settings.bar_main_settings_mintotray
+            ShowGridItem.Checked = My.Settings.bar_main_settings_startminimized
+            AutoSaveCheck.Checked = My.Settings.bar_main_settings_reboot
+            If ShowStatusBarItem.Checked Then Me.TopMost = True
+            If ShowGridItem.Checked Then Me.WindowState = FormWindowState.Minimized
+
+            TrayIcon.Icon = Me.Icon
+            TrayIcon.Visible = True
+            TrayIcon.Text = Constants.ProgramAliasUI
+            ContentBrowser.Navigate(DDX.Functions.AppPath() & Constants.UiSummaryHtml)
+
+            ' Runs last, so a start triggered by the autoanalyze preference sees the finished
+            ' window and tray setup.
+            If ShowToolbarItem.Checked Then ConfirmButton.PerformClick()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Wired to a double-click. It toggles only between Minimized and Normal, so a maximized window
+    ''' is left as it is.
+    ''' </summary>
+    Private Sub OnTrayIconMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TrayIcon.MouseDoubleClick
+        If Me.WindowState = FormWindowState.Minimized Then
+            LogMenuItem.Text = Constants.HideText
+            Me.WindowState = FormWindowState.Normal
+            Me.ShowInTaskbar = True
+        ElseIf Me.WindowState = FormWindowState.Normal Then
+            Me.WindowState = FormWindowState.Minimized
+            LogMenuItem.Text = Constants.ShowText
+            If WordWrapItem.Checked Then Me.ShowInTaskbar = False
+        End If
+
+    End Sub
+
+    Private Sub OnWindowResize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' The taskbar button is hidden on minimize only when the minimize-to-tray item is checked.
+        ' Restoring always shows it again.
+        If Me.WindowState = FormWindowState.Minimized Then
+            LogMenuItem.Text = Constants.ShowLabel
+            If WordWrapItem.Checked Then Me.ShowInTaskbar = False
+        ElseIf Me.WindowState = FormWindowState.Normal Then
+            LogMenuItem.Text = Constants.HideLabel
+            Me.ShowInTaskbar = True
+        End If
+    End Sub
+
+    Private Sub OnTrayToggleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogMenuItem.Click
+        ' Restores only when the caption equals ShowOption. Any other caption minimizes the
+        ' window.
+        Select Case LogMenuItem.Text
+            Case Constants.ShowOption
+                Me.WindowState = FormWindowState.Normal
+            Case Else
+                Me.WindowState = FormWindowState.Minimized
+        End Select
+    End Sub
+    ''' <summary>
+    ''' Panel is late bound and must expose BackgroundImage. False clears the image. True sets the
+    ''' hover image, because the second test compares against a constant True.
+    ''' </summary>
+    Public Sub SetPanelBackground(ByVal InOut As Boolean, ByVal Panel As Object)
+        Dim EnableControlBypass As Boolean = True
+        If InOut = False Then
+            Panel.BackgroundImage = Nothing
+        ElseIf InOut = EnableControlBypass Then
+            Panel.BackgroundImage = ImageResources.PanelHover
+        End If
+    End Sub
+    Private Sub OnPanelOneLinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles PanelOneLink.LinkClicked
+        ' A click on the link, label, picture or panel toggles the same check box, so the whole
+        ' panel acts as one control.
+        AutoStartCheck.Toggle()
+    End Sub
+    ''' <summary>
+    ''' Entering any child of the header panel highlights the whole panel, so the highlight holds
+    ''' while the pointer moves between its parts.
+    ''' </summary>
+    Private Sub OnPanelOneEnableClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelOneLink.MouseEnter
+        SetPanelBackground(True, HeaderPanel)
+    End Sub
+    Private Sub OnPanelOneToggleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelOneLabel.Click
+        AutoStartCheck.Toggle()
+    End Sub
+    Private Sub OnPanelOneShowClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelOneLabel.MouseEnter
+        SetPanelBackground(True, HeaderPanel)
+    End Sub
+    Private Sub OnPanelOneToggleMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelOnePicture.Click
+        AutoStartCheck.Toggle()
+    End Sub
+    Private Sub OnPanelOneEnableMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelOnePicture.MouseEnter
+        SetPanelBackground(True, HeaderPanel)
+    End Sub
+    Private Sub OnPanelOneDisable(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelOnePicture.MouseLeave
+        SetPanelBackground(False, HeaderPanel)
+    End Sub
+    Private Sub OnPanelOneToggleOther(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HeaderPanel.Click
+        AutoStartCheck.Toggle()
+    End Sub
+    Private Sub OnPanelOneShowOther(ByVal sender As Object, ByVal e As System.EventArgs) Handles HeaderPanel.MouseEnter
+        SetPanelBackground(True, HeaderPanel)
+    End Sub
+    Private Sub OnPanelOneHideOther(ByVal sender As Object, ByVal e As System.EventArgs) Handles HeaderPanel.MouseLeave
+        SetPanelBackground(False, HeaderPanel)
+    End Sub
+    Private Sub OnPanelOneShowThird(ByVal sender As Object, ByVal e As System.EventArgs) Handles AutoStartCheck.MouseEnter
+        SetPanelBackground(True, HeaderPanel)
+    End Sub
+    Private Sub OnPanelTwoLinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles PanelTwoLink.LinkClicked
+        ' A click on any part of the footer panel toggles the minimize-to-tray check box.
+        MinimizeToTrayCheck.Toggle()
+    End Sub
+    Private Sub OnPanelTwoShow(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelTwoLink.MouseEnter
+        SetPanelBackground(True, FooterPanel)
+    End Sub
+    Private Sub OnPanelTwoToggle(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PanelTwoLabel.Click
+        MinimizeToTrayCheck.Toggle()
+    End Sub
+    Private Sub OnPanelTwoShowMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelTwoLabel.MouseEnter
+        SetPanelBackground(True, FooterPanel)
+    End Sub
+    Private Sub OnPanelTwoShowAlt(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizeToTrayCheck.MouseEnter
+        SetPanelBackground(True, FooterPanel)
+    End Sub
+    Private Sub OnPanelTwoToggleAlt(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FooterPanel.Click
+        MinimizeToTrayCheck.Toggle()
+    End Sub
+    Private Sub OnPanelTwoShowThird(ByVal sender As Object, ByVal e As System.EventArgs) Handles FooterPanel.MouseEnter
+        SetPanelBackground(True, FooterPanel)
+    End Sub
+    Private Sub OnPanelTwoHide(ByVal sender As Object, ByVal e As System.EventArgs) Handles FooterPanel.MouseLeave
+        SetPanelBackground(False, FooterPanel)
+    End Sub
+    Private Sub OnPanelTwoToggleThird(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PanelTwoPicture.Click
+        MinimizeToTrayCheck.Toggle()
+    End Sub
+    Private Sub OnPanelTwoShowFourth(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelTwoPicture.MouseEnter
+        SetPanelBackground(True, FooterPanel)
+    End Sub
+    Private Sub OnPanelTwoHideFourth(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelTwoPicture.MouseLeave
+        SetPanelBackground(False, FooterPanel)
+    End Sub
+    Private Sub OnBrowseFirstClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrivacyButton.ItemClick
+        ' Each page address is the Domain("") base followed by the page constant.
+        DDX.Functions.Browse(DDX.Functions.Domain("") & Constants.PrivacyInfoUri, "")
+    End Sub
+    Private Sub OnBrowseSecondClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SoftwareButton.ItemClick
+        DDX.Functions.Browse(DDX.Functions.Domain("") & Constants.SoftwareInfoUri, "")
+    End Sub
+    Private Sub OnBrowseThirdClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ProductButton.ItemClick
+        DDX.Functions.Browse(DDX.Functions.Domain("") & Constants.ProductInfoUri, "")
+    End Sub
+    Private Sub OnBrowseFourthClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveButton.ItemClick
+        DDX.Functions.Browse(DDX.Functions.Domain("") & Constants.SupportUri, "")
+    End Sub
+    Private Sub OnAutoAnalyzeChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ShowToolbarItem.CheckedChanged
+        My.Settings.bar_main_settings_autoanalyze = ShowToolbarItem.Checked
+    End Sub
+    Private Sub OnOnTopChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ShowStatusBarItem.CheckedChanged
+        ' Takes effect at once as well as being stored, matching how the saved value is applied on
+        ' load.
+        Me.TopMost = ShowStatusBarItem.Checked
+        My.Settings.bar_main_settings_ontop = ShowStatusBarItem.Checked
+    End Sub
+    Private Sub OnMinToTrayChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles WordWrapItem.CheckedChanged
+        My.Settings.bar_main_settings_mintotray = WordWrapItem.Checked
+    End Sub
+    Private Sub OnStartMinimizedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ShowGridItem.CheckedChanged
+        My.Settings.bar_main_settings_startminimized = ShowGridItem.Checked
+    End Sub
+
+
+End Class

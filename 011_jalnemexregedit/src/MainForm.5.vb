@@ -1,0 +1,669 @@
+Imports ddx.functions
+Imports ddx.registry
+Imports ddx.registry.hex
+Imports CrackSoft.RegExplore.Registry
+Imports LidorSystems.IntegralUI
+Imports LidorSystems.IntegralUI.Lists
+
+Partial Public Class MainForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+#Region "Variables"
+
+#End Region
+
+#Region " Private Methods "
+
+    ''' <summary>
+    ''' Exports the key behind the current tree node to the chosen file. Any failure is swallowed by
+    ''' the empty Catch.
+    ''' </summary>
+    Private Sub ImportFileIntoSelectedKey(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+
+32:
+        Dim RootKey As Microsoft.Win32.RegistryKey
+        Dim SubKeyPath As String
+
+65:
+        Try
+80:
+            Dim DialogResult As System.Windows.Forms.DialogResult
+85:
+            DialogResult = SaveDialog.ShowDialog
+87:
+            If (DialogResult = Windows.Forms.DialogResult.OK) Then
+119:
+                ' An empty file name ends the handler before anything is written.
+                If SaveDialog.FileName.Length = 0 Then Exit Sub
+121:
+                RegistryHelper.GetRegistryStringKeys(_currentNode.FullPath, RootKey, SubKeyPath)
+127:
+                RegistryHelper.ExportKey(RootKey, SubKeyPath, SaveDialog.FileName)
+            End If
+128:
+        Catch ex As Exception
+
+        End Try
+158:
+    End Sub
+
+    Private Sub ImportFileIntoRootKey(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+
+176:
+        Dim RootKey As Microsoft.Win32.RegistryKey
+        Dim SubKeyPath As String
+
+215:
+        Try
+228:
+            Dim DialogResult As System.Windows.Forms.DialogResult
+233:
+            DialogResult = SaveDialog.ShowDialog
+238:
+            If (DialogResult = Windows.Forms.DialogResult.OK) Then
+279:
+                ' An empty file name ends the handler before the export call.
+                If SaveDialog.FileName.Length = 0 Then Exit Sub
+285:
+                RegistryHelper.GetRegistryStringKeys(_currentNode.FullPath, RootKey, SubKeyPath)
+294:
+                RegistryHelper.ExportValue("", SaveDialog.FileName)
+            End If
+327:
+        Catch ex As Exception
+
+        End Try
+361:
+    End Sub
+
+    ''' <summary>
+    ''' Moves the tree selection one level up. The root node is the stop point, and On Error Resume
+    ''' Next covers the case where there is no current node.
+    ''' </summary>
+    Private Sub NavigateToParentNode(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ParentKeyButton.ItemClick
+
+        On Error Resume Next
+374:
+        If _currentNode.Text = UiStrings.MyComputer Then Exit Sub
+379:
+        TreeView.SelectedNode = _currentNode.Parent
+380:
+    End Sub
+
+    Private Sub HandleStatusClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles StatusButton.ItemClick
+
+392:
+    End Sub
+
+    ''' <summary>
+    ''' Copies the text of column 1 of the focused row. Clipboard.SetText rejects an empty string,
+    ''' and the Catch absorbs that.
+    ''' </summary>
+    Private Sub CopyValueDataToClipboard()
+
+429:
+        Dim ValueData As String = ListView.FocusedItem.SubItems(2).Text
+430:
+        Dim NotUsed As Integer = 0
+432:
+        Try
+436:
+            Dim ValueName As String = ListView.FocusedItem.SubItems(1).Text
+441:
+            Clipboard.SetText(ValueName)
+
+469:
+        Catch ex As Exception
+
+        End Try
+603:
+    End Sub
+
+    Private Sub OnCopyDataEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+613:
+        CopyValueDataToClipboard()
+614:
+    End Sub
+
+
+    Private Sub BeginRenameItem(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+630:
+        ListView.LabelEdit = True
+635:
+        ListView.FocusedItem.BeginEdit()
+636:
+    End Sub
+
+
+    Private Sub LogEventArgsText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+659:
+        Dim Output As String = e.ToString
+660:
+    End Sub
+
+    Private Sub OnDispatchFocusedActionEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+676:
+        DispatchFocusedAction()
+677:
+    End Sub
+
+#End Region
+
+#Region " Private Functions "
+
+    ''' <summary>
+    ''' Routes the action by which control has focus. With neither the tree nor the list focused,
+    ''' nothing happens.
+    ''' </summary>
+    Private Sub DispatchFocusedAction()
+
+692:
+        If Me.ActiveControl Is TreeView Then
+694:
+            TreeFocusedAction()
+695:
+        ElseIf Me.ActiveControl Is ListView Then
+697:
+            ListFocusedAction()
+        End If
+703:
+    End Sub
+
+    ''' <summary>
+    ''' Returns False if any registry delete fails. A row leaves the list only when its value was
+    ''' actually deleted, so failed rows stay visible.
+    ''' </summary>
+    Private Function DeleteSelectedValues() As Boolean
+
+734:
+        Dim AllDeleted As Boolean = True
+735:
+        For Each lvi As System.Windows.Forms.ListViewItem In ListView.SelectedItems
+
+743:
+            If RegUtility.DeleteValue(lvi.Tag.ToString, lvi.Text) Then
+745:
+                lvi.Remove()
+            Else
+747:
+                AllDeleted = False
+            End If
+748:
+        Next
+
+753:
+        Return AllDeleted
+754:
+    End Function
+
+    Private Sub ListFocusedAction()
+
+    End Sub
+
+    Private Sub TreeFocusedAction()
+
+    End Sub
+
+    Private Sub ActivateFocusedAction()
+
+        DispatchFocusedAction()
+    End Sub
+
+    ''' <summary>
+    ''' The key path comes from _currentNode, not from the edited list item. The rename only works
+    ''' while the tree still shows the key that owns the list.
+    ''' </summary>
+    Private Sub AfterLabelEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LabelEditEventArgs)
+
+        Dim RootKey As Microsoft.Win32.RegistryKey
+        Dim SubKeyPath As String
+
+        On Error Resume Next
+        Dim NewName As String
+        Dim Node As System.Windows.Forms.TreeNode = _currentNode
+        ' A Nothing label means the edit was cancelled, so neither the registry nor the list is
+        ' touched.
+        If e.Label IsNot Nothing Then
+            If e.Label.Length > 0 Then
+                RegistryHelper.GetRegistryStringKeys(Node.FullPath, RootKey, SubKeyPath)
+                ' If the key was removed outside this program, the user may drop its tree node.
+                ' The rename is abandoned in both cases.
+                If Not BradeLor.VALDETIA.Registry.IsKey(RootKey, SubKeyPath) Then
+                    If RegistryHelper.Confirm(RegistryHelper.MissingKeyMessage(SubKeyPath), True) Then
+                        TreeView.Nodes.Remove(Node)
+                    End If
+                    Exit Sub
+                End If
+                Dim OldName As String = ListView.Items(e.Item).Text
+                ' An unchanged name is not renamed, so no needless write happens.
+                If e.Label = ListView.Items(e.Item).Text Then Exit Sub
+                NewName = RegistryHelper.CreateValueName(RootKey, SubKeyPath, e.Label, False)
+                ' The list text is set to the adjusted name before the registry rename. If
+                ' RenameValue fails, On Error Resume Next leaves the list showing the new name.
+                ListView.Items(e.Item).Text = NewName
+                RegistryHelper.RenameValue(RootKey, SubKeyPath, OldName, NewName)
+                ListView.Refresh()
+            Else
+                ' An empty name is refused: the edit is cancelled and reopened so the user must
+                ' type a name or cancel.
+                e.CancelEdit = True
+                MessageBox.Show(UiStrings.EmptyNameMessage, UiStrings.WarningCaption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+                ListView.Items(e.Item).BeginEdit()
+            End If
+            TreeView.LabelEdit = False
+        End If
+    End Sub
+
+    Private Sub OnEditValueRequestedEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        EditSelectedValue()
+    End Sub
+
+    ''' <summary>
+    ''' Decides between the item menu and the background menu for the point under the mouse.
+    ''' </summary>
+    Private Sub UpdateContextMenuForItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+
+        Dim Location As System.Drawing.Point
+        Location.X = e.X
+        Location.Y = e.Y
+        Try
+            ' GetItemAt returns Nothing over empty space. The resulting exception is what selects
+            ' the background branch.
+            Dim ItemText As String = ListView.GetItemAt(Location.X, Location.Y).Text
+            ListView.ContextMenuStrip = ItemContextMenu
+            ToolButtonEleven.Enabled = True
+            ToolButtonNine.Enabled = True
+            ToolButtonFourteen.Enabled = True
+            SecondButton.Enabled = True
+        Catch ex As Exception
+            ' Clears focus and disables the item-only buttons, so edit and related actions cannot
+            ' act on a stale row.
+            ListView.FocusedItem = Nothing
+            ListView.ContextMenuStrip = ContextMenu
+            ToolButtonEleven.Enabled = False
+            ToolButtonNine.Enabled = False
+            ToolButtonFourteen.Enabled = False
+            SecondButton.Enabled = False
+        End Try
+    End Sub
+
+    Private Sub OnEditValueItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonNine.ItemClick
+
+        EditSelectedValue()
+    End Sub
+
+    Private Sub EditSelectedValue()
+
+        ' Only a single selected value opens an editor. Zero or several selected values do
+        ' nothing.
+        If ListView.SelectedItems.Count = 1 Then
+            Dim ByteProvider As Be.Windows.Forms.DynamicByteProvider
+            Dim ValueTag As Object = ListView.SelectedItems(0).SubItems(2).Tag
+            ' Column 2's Tag must hold a RegValue. Any other object makes this cast throw.
+            Dim Value As CrackSoft.RegExplore.Registry.RegValue = CType(ListView.SelectedItems(0).SubItems(2).Tag, CrackSoft.RegExplore.Registry.RegValue)
+            Select Case Value.Kind
+                Case Microsoft.Win32.RegistryValueKind.Binary
+                    My.Forms.BinaryValueForm.ValueNameBox.Text = Value.Name
+                    ' The dialog's hex editor works on a DynamicByteProvider built from the
+                    ' value's bytes.
+                    ByteProvider = New Be.Windows.Forms.DynamicByteProvider(CType(Value.Data, Byte()))
+                    My.Forms.BinaryValueForm.HexEditor.ByteProvider = ByteProvider
+                    My.Forms.BinaryValueForm.ShowDialog()
+                Case Microsoft.Win32.RegistryValueKind.MultiString
+                    My.Forms.MultiStringValueForm.ValueNameBox.Text = Value.Name
+                    ' The strings are joined into one text block with
+                    ' UiStrings.MultiStringSeparator between them.
+                    My.Forms.MultiStringValueForm.ValueLinesBox.Text = String.Join(UiStrings.MultiStringSeparator, CType(Value.Data, String()))
+                    My.Forms.MultiStringValueForm.ShowDialog()
+                Case Microsoft.Win32.RegistryValueKind.DWord
+                    My.Forms.DWordValueForm.ValueNameBox.Text = Value.Name
+                    ' Shown as lowercase hex without a prefix, e.g. 255 becomes "ff" and -1
+                    ' becomes "ffffffff".
+                    My.Forms.DWordValueForm.ValueDataBox.Text = CInt(Value.Data).ToString("x")
+                    My.Forms.DWordValueForm.ShowDialog()
+                ' REG_SZ and REG_EXPAND_SZ share one dialog. Other kinds such as QWord open no
+                ' dialog.
+                Case Microsoft.Win32.RegistryValueKind.String, Microsoft.Win32.RegistryValueKind.ExpandString
+                    My.Forms.StringValueForm.ValueNameBox.Text = Value.Name
+                    My.Forms.StringValueForm.ValueDataBox.Text = Value.Data.ToString()
+                    My.Forms.StringValueForm.ShowDialog()
+            End Select
+        End If
+    End Sub
+
+    Private Sub OnEditValueEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        EditSelectedValue()
+    End Sub
+
+    Private Sub OnActivateFocusedActionItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonEleven.ItemClick
+
+        ActivateFocusedAction()
+    End Sub
+
+    Private Sub OnOpenFocusedItemEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' If no result is focused, the error in the argument skips the whole call.
+        On Error Resume Next
+        CopyAndShowKey(ResultsList.FocusedItem.Text)
+    End Sub
+
+    Private Sub OnOpenItemInTabEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenInTabMenuItem.Click
+
+        On Error Resume Next
+        ' The first tab page is selected before the key is shown.
+        MainTabs.SelectedTabPageIndex = 0
+        ' With no focused result, the error is skipped and KeyPath stays Nothing, which is still
+        ' passed to CopyAndShowKey.
+        Dim KeyPath As String = ResultsList.FocusedItem.Text
+        CopyAndShowKey(KeyPath)
+    End Sub
+
+    Private Sub OnNewKeyItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewKeyButton.ItemClick
+
+        CreateNewKey()
+    End Sub
+
+#End Region
+
+#Region " Public Methods "
+
+    ''' <summary>
+    ''' Adds a child key under the current node, writes it to the registry, and opens its label for
+    ''' editing.
+    ''' </summary>
+    Public Sub CreateNewKey()
+818:
+        Dim RootKey As Microsoft.Win32.RegistryKey
+        Dim SubKeyPath As String
+
+        On Error Resume Next
+        Dim ParentNode As System.Windows.Forms.TreeNode = _currentNode
+        ' No key can be created directly under the root node.
+        If TreeView.SelectedNode.Text = "My Computer" Then Exit Sub
+        RegistryHelper.GetRegistryStringKeys(ParentNode.FullPath, RootKey, SubKeyPath)
+        ' If the parent key is gone from the registry, the user may drop the stale node. Creation
+        ' stops either way.
+        If Not BradeLor.VALDETIA.Registry.IsKey(RootKey, SubKeyPath) Then
+            If RegistryHelper.Confirm(RegistryHelper.MissingKeyMessage(SubKeyPath), True) Then
+                TreeView.Nodes.Remove(ParentNode)
+            End If
+            Exit Sub
+        End If
+
+843:
+        Dim NewName As String = RegistryHelper.CreateKeyName(RootKey, SubKeyPath, "New Key", True)
+844:
+        BradeLor.VALDETIA.Registry.CreateKey(RootKey, SubKeyPath, NewName)
+
+847:
+        ' Writes an empty REG_SZ string under the empty value name of the new key.
+        RegistryHelper.MakeRegString(RootKey, SubKeyPath & "\" & NewName, "", "", RegistryHelper.RegValueType.REG_SZ)
+
+852:
+        ' TreeNode.BeginEdit throws unless LabelEdit is True, so it is set before the edit starts.
+        TreeView.LabelEdit = True
+853:
+        Dim newChild As System.Windows.Forms.TreeNode = ParentNode.Nodes.Add(NewName)
+
+862:
+        ' The parent is expanded before BeginEdit so the new child is visible while being named.
+        ParentNode.Expand()
+867:
+        newChild.ImageIndex = 1
+868:
+        newChild.SelectedImageIndex = 2
+871:
+        newChild.BeginEdit()
+    End Sub
+
+    ''' <summary>
+    ''' Creates a value of the given kind in the current key, reloads the list, then starts renaming
+    ''' the new row.
+    ''' </summary>
+    Public Sub CreateNewValue(ByVal Types As NewValueKind)
+899:
+        Dim RootKey As Microsoft.Win32.RegistryKey
+        Dim SubKeyPath As String
+
+        On Error Resume Next
+        Dim Node As System.Windows.Forms.TreeNode = _currentNode
+943:
+        ' Built from _currentNode before any change, so OnNodeSelected reloads the same key.
+        Dim args As New System.Windows.Forms.TreeViewEventArgs(Node)
+        RegistryHelper.GetRegistryStringKeys(Node.FullPath, RootKey, SubKeyPath)
+        ' A key missing from the registry ends here, with an offer to remove its node.
+        If Not BradeLor.VALDETIA.Registry.IsKey(RootKey, SubKeyPath) Then
+            If RegistryHelper.Confirm(RegistryHelper.MissingKeyMessage(SubKeyPath), True) Then
+                TreeView.Nodes.Remove(Node)
+            End If
+            Exit Sub
+        End If
+958:
+        Dim NewName As String = RegistryHelper.CreateValueName(RootKey, SubKeyPath, "New Value", True)
+
+961:
+        Select Case Types
+            Case NewValueKind.REG_BINARY
+981:
+                BradeLor.VALDETIA.Registry.SaveSettingEmptyByte(RootKey, SubKeyPath, NewName)
+983:
+            Case NewValueKind.REG_DWORD
+987:
+                RegistryHelper.SaveSettingEmptyInteger(RootKey, SubKeyPath, NewName, 0)
+989:
+            Case NewValueKind.REG_EXPAND_SZ
+1003:
+                RegistryHelper.MakeRegString(RootKey, SubKeyPath, NewName, "", RegistryHelper.RegValueType.REG_EXPAND_SZ)
+1005:
+            Case NewValueKind.REG_MULTI_SZ
+1021:
+                RegistryHelper.MakeRegString(RootKey, SubKeyPath, NewName, "", RegistryHelper.RegValueType.REG_MULTI_SZ)
+1023:
+            Case NewValueKind.REG_SZ
+1045:
+                RegistryHelper.MakeRegString(RootKey, SubKeyPath, NewName, "", RegistryHelper.RegValueType.REG_SZ)
+        End Select
+
+1053:
+        ' The list is reloaded so the new value appears as a row before it is searched for.
+        OnNodeSelected(TreeView, args)
+
+1055:
+        ' The row is found by name. If no row matches, no rename starts.
+        For i As Integer = 0 To ListView.Items.Count - 1
+1057:
+            Dim CheckName As String = ListView.Items(i).Text
+1058:
+            If CheckName = NewName Then
+1060:
+                ' ListViewItem.BeginEdit requires LabelEdit to be True.
+                ListView.LabelEdit = True
+1061:
+                ListView.Items(i).BeginEdit()
+1062:
+                Exit Sub
+            End If
+1064:
+        Next
+1065:
+    End Sub
+
+#End Region
+
+#Region " Handles "
+
+    Private Sub OnNewKeyEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewKeyMenuItem.Click
+
+        CreateNewKey()
+    End Sub
+
+    Private Sub OnNewKeyItemClickAlt(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewKeyButtonAlt.ItemClick
+
+1099:
+        CreateNewKey()
+1100:
+    End Sub
+
+    Private Sub OnNewStringValueItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewStringButton.ItemClick
+
+1113:
+        CreateNewValue(NewValueKind.REG_SZ)
+1114:
+    End Sub
+
+    Private Sub OnNewBinaryValueItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewBinaryButton.ItemClick
+
+1127:
+        CreateNewValue(NewValueKind.REG_BINARY)
+1128:
+    End Sub
+
+    Private Sub OnNewDWordValueItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewDWordButton.ItemClick
+
+1141:
+        CreateNewValue(NewValueKind.REG_DWORD)
+1142:
+    End Sub
+
+    Private Sub OnNewMultiStringValueItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewMultiStringButton.ItemClick
+
+1155:
+        CreateNewValue(NewValueKind.REG_MULTI_SZ)
+1156:
+    End Sub
+
+    Private Sub OnNewExpandStringValueItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewExpandStringButton.ItemClick
+
+1169:
+        CreateNewValue(NewValueKind.REG_EXPAND_SZ)
+1170:
+    End Sub
+
+    Private Sub OnNewStringValueEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+1183:
+        CreateNewValue(NewValueKind.REG_SZ)
+1184:
+    End Sub
+
+    Private Sub OnNewBinaryValueEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+1197:
+        CreateNewValue(NewValueKind.REG_BINARY)
+1198:
+    End Sub
+
+    Private Sub OnNewDWordValueEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+1211:
+        CreateNewValue(NewValueKind.REG_DWORD)
+1212:
+    End Sub
+
+    Private Sub OnNewMultiStringValueEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+1225:
+        CreateNewValue(NewValueKind.REG_MULTI_SZ)
+1226:
+    End Sub
+
+    Private Sub OnNewExpandStringValueEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+1309:
+        CreateNewValue(NewValueKind.REG_EXPAND_SZ)
+1310:
+    End Sub
+
+    Private Sub OnNewStringValueAltEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewStringMenuItem.Click
+
+        CreateNewValue(NewValueKind.REG_SZ)
+    End Sub
+
+    Private Sub OnNewBinaryValueAltEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewBinaryMenuItem.Click
+
+1365:
+        CreateNewValue(NewValueKind.REG_BINARY)
+1366:
+    End Sub
+
+    Private Sub OnNewDWordValueAltEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewDWordMenuItem.Click
+
+        CreateNewValue(NewValueKind.REG_DWORD)
+    End Sub
+
+    Private Sub OnNewMultiStringValueAltEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewMultiStringMenuItem.Click
+
+        CreateNewValue(NewValueKind.REG_MULTI_SZ)
+    End Sub
+
+    Private Sub OnNewExpandStringValueAltEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewExpandStringMenuItem.Click
+
+        CreateNewValue(NewValueKind.REG_EXPAND_SZ)
+    End Sub
+
+    Private Sub OnNewStringValueAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewStringButtonAlt.ItemClick
+
+1498:
+        CreateNewValue(NewValueKind.REG_SZ)
+1499:
+    End Sub
+
+    Private Sub OnNewBinaryValueAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewBinaryButtonAlt.ItemClick
+
+1512:
+        CreateNewValue(NewValueKind.REG_BINARY)
+1513:
+    End Sub
+
+    Private Sub OnNewDWordValueAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewDWordButtonAlt.ItemClick
+
+1526:
+        CreateNewValue(NewValueKind.REG_DWORD)
+1527:
+    End Sub
+
+    Private Sub OnNewMultiStringValueAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewMultiStringButtonAlt.ItemClick
+
+1540:
+        CreateNewValue(NewValueKind.REG_MULTI_SZ)
+1541:
+    End Sub
+
+    Private Sub OnNewExpandStringValueAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewExpandStringButtonAlt.ItemClick
+
+1554:
+        CreateNewValue(NewValueKind.REG_EXPAND_SZ)
+1555:
+    End Sub
+
+    Private Sub OnCreateKeyEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        CreateNewKey()
+    End Sub
+
+    Private Sub OnSecondaryActionEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondaryActionMenuItem.Click
+1582:
+        OnFindRefresh()
+1583:
+    End Sub
+
+    Private Sub OnSecondaryActionItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SecondaryActionButton.ItemClick
+
+        OnFindRefresh()
+    End Sub
+
+    Private Sub OnActivateFocusedActionAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SecondButton.ItemClick
+
+        ActivateFocusedAction()
+    End Sub
+
+
+#End Region
+
+End Class

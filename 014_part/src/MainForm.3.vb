@@ -1,0 +1,364 @@
+Imports BradeLor
+Imports BradeLor.VALDETIA.Functions
+Imports LidorSystems.IntegralUI.Lists
+
+Partial Public Class MainForm
+    Inherits DevExpress.XtraEditors.XtraForm
+
+#Region "VARIABLES DECLARATION"
+
+    Friend WithEvents DockingManager As DevExpress.XtraBars.Docking.DockManager
+    Friend WithEvents DockPanelHost As DevExpress.XtraBars.Docking.DockPanel
+    Friend WithEvents DockContainer As DevExpress.XtraBars.Docking.ControlContainer
+
+    Friend WithEvents BannerPanel As System.Windows.Forms.Panel
+    Friend WithEvents StatusPicture As System.Windows.Forms.PictureBox
+    Friend WithEvents StatusLabel As System.Windows.Forms.Label
+    Friend WithEvents DetailLabel As System.Windows.Forms.Label
+    Friend WithEvents RefreshButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents SettingsButton As DevExpress.XtraBars.BarButtonItem
+
+
+    Friend WithEvents HelpBrowser As System.Windows.Forms.WebBrowser
+    Friend WithEvents AboutButton As DevExpress.XtraBars.BarButtonItem
+    Friend WithEvents ToolButton As DevExpress.XtraBars.BarButtonItem
+
+#End Region
+
+#Region "case programming"
+
+    Private Sub LoadPackageList()
+        ' Any failing line is skipped rather than ending the load, so a missing saved list still
+        ' leaves the registry and folder entries in place.
+        On Error Resume Next
+
+        SmallImageList.Images.Clear()
+        LargeImageList.Images.Clear()
+        EntryStore.Reset()
+        ScanRegistry()
+        ScanDirectories()
+
+        Dim df() As String
+        Dim sText As String = AppPath() & Messages.AppName
+        ' Each line of the saved list is split into fields: 0 section, 1 source, 2 entry name, 3
+        ' path, 4 file, 5 location.
+        Dim lines() As String = Split(My.Computer.FileSystem.ReadAllText(sText), Messages.AppEnter, , CompareMethod.Binary)
+
+        ' The upper bound minus one skips the last piece, which is whatever follows the final line
+        ' separator.
+        For ik = 0 To lines.GetUpperBound(0) - 1
+            df = Split(lines(ik), Messages.AppSep, , CompareMethod.Binary)
+            ' The key is added before the With block, but every list still gets exactly one item
+            ' per entry, which keeps all lists aligned by index.
+            EntryStore.Keys.Add(MD5File(df(4)))
+
+            With EntryStore
+
+                .Files.Add(df(4))
+                .Paths.Add(df(3))
+                .Argument.Add("")
+                .Locations.Add(df(5))
+                .Descriptions.Add("")
+
+                Dim sFileDescription As String = FileVersionInfo.GetVersionInfo(df(4)).FileDescription()
+                ' A file with no version description falls back to the saved entry name.
+                If sFileDescription = "" Then sFileDescription = df(2)
+                .Labels.Add(sFileDescription)
+
+                .Sources.Add(df(1))
+                .Sections.Add(df(0))
+                ' Icons go into the small and large lists in the same order, so the index returned
+                ' for the small list is also valid for the large one.
+                .IconIndexes.Add(Extract(SmallImageList, df(4)))
+                Extract(LargeImageList, df(4))
+                .Details.Add("")
+                .Pids.Add("0")
+                .EntryNames.Add(df(2))
+                .Types.Add("")
+                .Comments.Add("")
+                .FileNames.Add("")
+            End With
+        Next
+
+        PopulateList()
+        ' With no entries there is no item 0; the resulting error is skipped by On Error Resume
+        ' Next.
+        ItemList.Items.Item(0).Selected = True
+
+    End Sub
+
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+        _state.Open(AppPath() & Messages.SettingsFile, False)
+        Me.Icon = ImageResources.AppIcon
+        Me.Cursor = Cursors.AppStarting
+        ' The form is shown and painted before the scan so the window appears while entries are
+        ' still loading.
+        Me.Show()
+        Application.DoEvents()
+        LoadPackageList()
+
+        Me.Cursor = Cursors.Arrow
+        Try
+            HelpBrowser.Navigate(Messages.WebURL)
+        Catch ex As Exception
+        End Try
+
+        ' The loop repeats only when the dialog returns OK; every other path leaves it.
+        Do
+            If Not LicenseCheck.IsRegistered(CStr(ReadSetting(Messages.AppIDSec, Messages.AppRegID)), CStr(ReadSetting(Messages.AppLicenseSec, Messages.AppRegForm))) Then
+                EvalItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                EvalItem2.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+                EvalItem3.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
+
+                Me.Text = Messages.AppTtlEval
+                Me.Show()
+                Dim r As Integer = GetRandom()
+                ' The about dialog appears only when GetRandom returns 3 or 5, so it is not shown
+                ' on every start.
+                If r = 3 Or r = 5 Then
+                    Dim f As New frm_about()
+                    Select Case f.ShowDialog()
+                        Case DialogResult.OK
+                        Case DialogResult.Cancel
+                            Exit Do
+                        Case Else
+                            Exit Do
+                    End Select
+                Else
+                    Exit Do
+                End If
+            Else
+                EvalItem1.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                EvalItem2.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+                EvalItem3.Visibility = DevExpress.XtraBars.BarItemVisibility.Never
+
+                Me.Text = Messages.AppTtl
+                Exit Do
+            End If
+
+        Loop
+    End Sub
+
+    Function ReadSetting(ByVal sSection As String, ByVal sKey As String)
+        Return _state.ReadValue(sSection, sKey)
+    End Function
+
+    Sub WriteSetting(ByVal sSection As String, ByVal sKey As String, ByVal sValue As String)
+        ' Boolean text is stored as 0 or 1, so "True" becomes "1" in the settings file.
+        If sValue = "False" Then sValue = 0
+        If sValue = "True" Then sValue = 1
+        _state.WriteValue(sSection, sKey, sValue)
+    End Sub
+
+    Private Sub ScanRegistry()
+        Dim ftr As Integer = 0
+        ' The counter runs from 0 to 4, and only 0, 2 and 4 scan a key, in this order: user Run,
+        ' machine Run, then the machine key read with the flag set.
+        Do
+            Select Case ftr
+                Case 0
+                    ScanRegistryKey(Microsoft.Win32.Registry.CurrentUser, EntryStore.RunKey)
+                Case 2
+                    ScanRegistryKey(Microsoft.Win32.Registry.LocalMachine, EntryStore.RunKey)
+                Case 4
+                    ScanRegistryKey(Microsoft.Win32.Registry.LocalMachine, EntryStore.RunOrganizeKey, True)
+            End Select
+            ftr = ftr + 1
+        Loop Until ftr = 5
+    End Sub
+
+    Private Sub ScanRegistryKey(ByVal sHKCRHKCUHKLM As Microsoft.Win32.RegistryKey, ByVal rKey_Origin As String, Optional ByVal rKey_Org As Boolean = False)
+        Dim folder, fileName, arguments, longCommand, command, description, linkPath, filePath As String
+
+        Dim subkey As String = rKey_Origin   '<- SubKeyName
+
+        Dim colReg As List(Of CrackSoft.RegExplore.Registry.RegValue)
+        Try
+            colReg = CrackSoft.RegExplore.Registry.RegExplorer.GetSubKeyValues(sHKCRHKCUHKLM, rKey_Origin)
+        Catch ex As Exception
+        End Try
+
+        If colReg.Count <> 0 Then
+            Dim pcd As String
+            For n As Integer = 0 To colReg.Count - 1
+                If colReg(n).ToString <> "" Then   '<- verification if exist data Value
+                    ' The full key path is the hive name, a separator and the subkey, as GetValue
+                    ' expects; a missing value reads as "".
+                    Dim colValue As String = My.Computer.Registry.GetValue(sHKCRHKCUHKLM.Name & Messages.AppPathSub & subkey, colReg(n).Name, "")
+
+                    EntryStore.ProcessReg(colValue, folder, fileName, arguments, longCommand, command, description, linkPath, filePath)
+
+                    Dim pth As String = colValue
+                    Dim sd As String = EntryStore.GetHiveName(sHKCRHKCUHKLM)
+                    Dim srk As String = subkey
+                    Dim lbl As String
+                    ' When the value has no description, the registry value name becomes the
+                    ' label.
+                    If description <> "" Then lbl = description Else lbl = colReg(n).Name
+                    Dim registry_type As String = filePath
+                    Dim s1 As String = command
+
+                    Dim SARGVER = InStr(LCase(s1), Messages.AppCmdL)
+                    ' A command containing the marker is parsed again from its trimmed text before
+                    ' the icons are extracted.
+                    If SARGVER <> 0 Then
+                        If EntryStore.ProcessReg(Trim(s1), folder, fileName, arguments, longCommand, command, description, linkPath, filePath) = True Then
+                            pcd = ""
+                        End If
+                    End If
+                    Dim fileIDI As Integer = Extract(SmallImageList, folder & Messages.AppNameSep & fileName)
+                    Extract(LargeImageList, folder & Messages.AppNameSepLarge & fileName)
+                    Dim extPort As String = Messages.AppNone
+                    Dim registry_desc As String = linkPath
+                    ' The entry key is the MD5 of the parsed file path.
+                    Dim svc As String = MD5File(registry_type)
+                    Dim entryType As String = Messages.AppCMDReg
+                    Dim paths As String = ""
+                    Dim extSize As String = ""
+                    Dim extLnk As String = colReg(n).Name
+
+
+                    '====FILL DATA
+                    AddEntry(fileName, registry_type, pth, s1, registry_desc, extPort, lbl, srk, sd, CStr(fileIDI), extSize, extLnk, 1, entryType, paths, svc)
+
+                End If
+            Next n
+        End If
+
+    End Sub
+
+    Private Sub ScanDirectories()
+        Dim folder, fileName, arguments, longCommand, command, description, linkPath, filePath As String
+        Dim pcd As String
+
+        Dim strPfad As String = EntryStore.UserStartupFolder    '<-- User Startup INICIO
+
+        Me.Cursor = Cursors.WaitCursor
+
+        Try
+            ' The first pass reads the user startup folder and the second reads the common one;
+            ' after the common folder the loop ends.
+            Do
+
+                For Each File As String In My.Computer.FileSystem.GetFiles(strPfad)
+                    ' Errors are caught per file, so one unreadable shortcut does not stop the
+                    ' rest of the folder.
+                    Try
+                        ' Only files whose lower-case path contains the filter text are treated as
+                        ' shortcuts.
+                        If InStr(LCase(File), Messages.AppLnkFilter) <> 0 Then
+                            Dim objWSHShell = CreateObject(Messages.AppShell, "")
+                            Dim target = CallByName(CallByName(objWSHShell, Messages.LinkMethodA, CallType.Get, File), Messages.LinkPropertyA, CallType.Get)
+                            Dim pth As String = target & " " & CallByName(CallByName(objWSHShell, Messages.LinkMethodB, CallType.Get, File), Messages.LinkPropertyB, CallType.Get)
+                            Dim un1 As String = GetFileNameWithoutExtFromPath(File)
+                            Dim lnkTarget As String = CStr(target)
+                            Dim args As String = CStr(CallByName(CallByName(objWSHShell, Messages.LinkMethodC, CallType.Get, File), Messages.LinkPropertyC, CallType.Get))
+                            Dim v_Section As String = ""
+
+                            Dim SARGVER = 0
+                            SARGVER = InStr(LCase(args), Messages.LinkCmdMarker)
+                            If SARGVER <> 0 Then
+                                If EntryStore.ProcessReg(Trim(args), folder, fileName, arguments, longCommand, command, description, linkPath, filePath) = True Then
+                                    pcd = ""
+                                End If
+                            Else
+                                EntryStore.ProcessReg(lnkTarget, folder, fileName, arguments, longCommand, command, description, linkPath, filePath)
+                            End If
+                            Dim lbl As String = description
+                            Dim fileIDI As Integer = Extract(SmallImageList, lnkTarget)
+                            Extract(LargeImageList, lnkTarget)
+
+                            Dim extLnk As String = strPfad
+                            Dim extSize As String = ""
+                            Dim type1 As String = FileVersionInfo.GetVersionInfo(lnkTarget).CompanyName
+                            Dim svc As String = MD5File(lnkTarget)
+
+                            ' The file name is taken from the text after the last separator, so
+                            ' "C:\Tools\app.exe" gives "app.exe".
+                            fileName = Mid(lnkTarget, InStrRev(lnkTarget, Messages.AppPathSep) + 1)
+
+                            Dim entryType As String = Messages.AppLnkType
+                            Dim registry_desc As String = ""
+                            Dim registry_res As String = ""
+
+                            AddEntry(fileName, lnkTarget, pth, args, type1, extSize, lbl, extLnk, v_Section, CStr(fileIDI), registry_res, un1, 1, entryType, registry_desc, svc)
+
+                        End If
+                    Catch ignore As Exception
+                    End Try
+                Next
+
+                ' If listing a folder throws, the outer handler ends the whole scan, including any
+                ' folder not yet read.
+                If strPfad = EntryStore.UserStartupFolder Then
+                    strPfad = EntryStore.CommonStartupFolder
+                Else
+                    Exit Do
+                End If
+            Loop
+
+        Catch ignore As Exception
+        End Try
+
+        Me.Cursor = Cursors.Arrow
+
+    End Sub
+
+    ''' <summary>
+    ''' Every list gets one item per call, so an entry's fields share one index across all lists;
+    ''' callers pass values by position, not by matching names.
+    ''' </summary>
+    Private Sub AddEntry(ByVal fileName As String, ByVal filePath As String, ByVal path As String, ByVal argument As String, ByVal location As String, ByVal description As String, ByVal label As String, ByVal source As String, ByVal section As String, ByVal iconIndex As String, ByVal detail As String, ByVal entryName As String, ByVal pid As Integer, ByVal entryType As String, ByVal comment As String, ByVal key As String)
+        EntryStore.Paths.Add(path)
+        EntryStore.Files.Add(filePath)
+        EntryStore.Descriptions.Add(description)
+        EntryStore.Locations.Add(location)
+        EntryStore.Labels.Add(label)
+        EntryStore.Sources.Add(source)
+        EntryStore.Sections.Add(section)
+        EntryStore.Argument.Add(argument)
+        EntryStore.IconIndexes.Add(iconIndex)
+        EntryStore.Details.Add(detail)
+        EntryStore.EntryNames.Add(entryName)
+        EntryStore.Pids.Add(pid)
+        EntryStore.Types.Add(entryType)
+        EntryStore.Comments.Add(comment)
+        EntryStore.Keys.Add(key)
+        EntryStore.FileNames.Add(fileName)
+    End Sub
+
+
+    Private Sub UpdateBanner(ByVal expert As Boolean, ByVal intel As Boolean)
+        Dim iniciado = True
+        Dim img As Image
+        Dim sDesc As String
+        Dim sVend As String
+        ' When intel is False the AMD text is used, otherwise the Intel text; expert then picks
+        ' the lite or expert image and description.
+        If Not intel Then
+            sVend = Messages.rAMD
+            If expert = False Then
+                sDesc = Messages.rAmdLite
+                img = ImageResources.AmdLiteImage
+            ElseIf expert = True Then
+                sDesc = Messages.rAmdExp
+                img = ImageResources.AmdExpertImage
+            End If
+        ElseIf intel = iniciado Then
+            sVend = Messages.rIntel
+            If expert = False Then
+                sDesc = Messages.rIntelLite
+                img = ImageResources.IntelLiteImage
+            ElseIf expert = True Then
+                sDesc = Messages.rIntelExp
+                img = ImageResources.IntelExpertImage
+            End If
+        End If
+        StatusPicture.Image = img
+        StatusLabel.Text = sDesc
+        DetailLabel.Text = sVend
+    End Sub
+
+#End Region
+
+End Class
