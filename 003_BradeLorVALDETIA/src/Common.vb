@@ -1,5 +1,45 @@
 Imports System.Drawing
 Public Class Common
+    ' The older call forms (Common.Domain, MD5, FileExists, GetWinDir, ...) reach Functions' members.
+    Inherits Functions
+
+    Public Shared Function SevenFixRegistry(ByVal FullPath As Boolean) As String
+        Return Registry.SevenFixRegistry(FullPath)
+    End Function
+
+    ''' <summary>
+    ''' The size in the unit convertTo names, with two decimals, and the unit's name when ShowUnit is
+    ''' set: 1572864 bytes in MB gives "1.50 MB".
+    ''' </summary>
+    Public Overloads Shared Function ConvertBytes(ByVal bytes As Long, ByVal convertTo As convTo, ByVal ShowUnit As Boolean) As String
+        ConvertBytes = Format(ConvertBytes(bytes, convertTo), "#,##0.00")
+        If ShowUnit Then ConvertBytes &= " " & convertTo.ToString
+    End Function
+
+    Public Shared Sub BrowseTo(ByVal myTargetURL As String, ByVal DisplayURL As String, ByVal NewWindow As Boolean)
+        Browse(myTargetURL, DisplayURL)
+    End Sub
+
+    ''' <summary>
+    ''' Loads an image file that ships next to the program; a name without an extension is a .png.
+    ''' A missing or unreadable file gives Nothing.
+    ''' </summary>
+    Public Shared Function GetFileImage(ByVal FileName As String) As Image
+        If Not IO.Path.HasExtension(FileName) Then FileName &= ".png"
+        Try
+            Return Image.FromFile(IO.Path.Combine(My.Application.Info.DirectoryPath, FileName))
+        Catch ex As Exception
+            Return Nothing
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Opens the user guide that ships next to the program.
+    ''' </summary>
+    Public Shared Sub LaunchHelpfile()
+        Browse(IO.Path.Combine(My.Application.Info.DirectoryPath, "userguide.html"))
+    End Sub
+
     Public Shared Function CommaInteger(ByVal Int As Int64, Optional ByVal Deciml As Byte = 0) As String
         ' Zero returns early so it shows as "0" even when Deciml asks for decimals.
         If Int = 0 Then Return "0"

@@ -45,10 +45,26 @@ Public Class Functions
                 ExeFile = "SysRestore.exe"
             Case Executable.Settings
                 ExeFile = "Configure.exe"
+            Case Executable.RecoveryCenter
+                ExeFile = "RecoveryCenter.exe"
             Case Executable.SystemRestore
                 ' System Restore is launched from the Windows folder, not from the suite's folder,
                 ' so the method returns before the process launch.
                 LaunchRestoreTool() : Exit Sub
+            Case Executable.msinfo32 : LaunchWindowsTool("msinfo32.exe", Parameter) : Exit Sub
+            Case Executable.RunApp : LaunchWindowsTool("rundll32.exe", "shell32.dll,#61") : Exit Sub
+            Case Executable.EnvVars : LaunchWindowsTool("rundll32.exe", "sysdm.cpl,EditEnvironmentVariables") : Exit Sub
+            Case Executable.Task_Manager : LaunchWindowsTool("taskmgr.exe", Parameter) : Exit Sub
+            Case Executable.Performance_Monitor : LaunchWindowsTool("perfmon.exe", Parameter) : Exit Sub
+            Case Executable.Help : LaunchWindowsTool("HelpPane.exe", Parameter) : Exit Sub
+            Case Executable.ComputerMngt : LaunchWindowsTool("mmc.exe", "compmgmt.msc") : Exit Sub
+            Case Executable.ServiceMngt : LaunchWindowsTool("mmc.exe", "services.msc") : Exit Sub
+            Case Executable.Explorer : LaunchWindowsTool("explorer.exe", Parameter) : Exit Sub
+            Case Executable.Notepad : LaunchWindowsTool("notepad.exe", Parameter) : Exit Sub
+            Case Executable.TweakUI : LaunchWindowsTool("tweakui.exe", Parameter) : Exit Sub
+            Case Else
+                ' A name with no program behind it starts nothing.
+                Exit Sub
         End Select
 
         Try
@@ -59,6 +75,15 @@ Public Class Functions
             sp.StartInfo.Arguments = Parameter
             sp.StartInfo.WindowStyle = ProcessWindowStyle.Normal
             sp.Start()
+        Catch ex As Exception : End Try
+    End Sub
+
+    ''' <summary>
+    ''' Starts one of Windows' own tools from the System32 folder. Start failures are ignored.
+    ''' </summary>
+    Public Shared Sub LaunchWindowsTool(ByVal FileName As String, ByVal Parameter As String)
+        Try
+            Process.Start(GetWinDir() & "\System32\" & FileName, Parameter)
         Catch ex As Exception : End Try
     End Sub
 

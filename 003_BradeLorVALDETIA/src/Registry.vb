@@ -282,6 +282,50 @@ L1:
         lResult = RegCloseKey(keyhand)
     End Sub
 
+    Public Shared Function RegStringRead(ByVal RestofPath As String, ByVal ValueName As String, _
+       ByVal DefaultVal As String) As String
+        ' A missing key or value gives DefaultVal.
+        Dim value As Object = My.Computer.Registry.GetValue(SevenFixRegistry(True) + RestofPath, ValueName, DefaultVal)
+        If value Is Nothing Then Return DefaultVal
+        Return CStr(value)
+    End Function
+
+    Public Shared Function RegIntegerRead(ByVal RestofPath As String, ByVal ValueName As String, _
+       ByVal DefaultVal As Integer) As Integer
+        ' A missing key or value, or data that is not a number, gives DefaultVal.
+        Try
+            Dim value As Object = My.Computer.Registry.GetValue(SevenFixRegistry(True) + RestofPath, ValueName, DefaultVal)
+            If value Is Nothing Then Return DefaultVal
+            Return CInt(value)
+        Catch ex As Exception
+            Return DefaultVal
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Deletes one value; True when it was there and is gone.
+    ''' </summary>
+    Public Shared Function DeleteValue(ByVal hKey As RegistryKey, ByVal strPath As String, _
+       ByVal strValueName As String) As Boolean
+        Try
+            Using key As RegistryKey = hKey.OpenSubKey(strPath, True)
+                If key Is Nothing OrElse key.GetValue(strValueName) Is Nothing Then Return False
+                key.DeleteValue(strValueName)
+                Return True
+            End Using
+        Catch ex As Exception
+            Return False
+        End Try
+    End Function
+
+    ''' <summary>
+    ''' Starts a program of the suite by its launch code (Declares.Executable); Parameter is its
+    ''' command line.
+    ''' </summary>
+    Public Shared Sub Execute(ByVal Which As Executable, ByVal Parameter As String)
+        Functions.Execute(Which, Parameter)
+    End Sub
+
     Public Shared Sub RegStringWrite(ByVal RestofPath As String, ByVal ValueName As String, _
        ByVal Data As Object)
         ' SetValue creates any missing keys along the path.

@@ -5,11 +5,23 @@ Public Class frm_about
     Public isregistered As Boolean
     Public regorderid As String
     Public regkey As String
-    Public ini As IniFile
+    Public ini As New IniFile
+
+    ' Where the registration is kept: the section and keys of the settings file next to the programs.
+    Public Const settingfile As String = "settings.ini"
+    Public Const registration As String = "main"
+    Public Const registration_orderid As String = "regid"
+    Public Const registration_key As String = "regkey"
+    Public Const registration_wellcome As String = "Registration Successful"
+    Public Const registration_success As String = "Thank you for registering. All features are now unlocked."
+    Public Const registration_trouble As String = "Registration Failed"
+    Public Const registration_failure As String = "The order email and registration key do not match." & vbNewLine & vbNewLine & "Would you like to visit the purchase page?"
+    Public Const page_purchase As String = "order.html"
+    Public Const page_recover As String = "recover.html"
+    Public Const page_upgrade As String = "upgrade.html"
 
     ''' <summary>
-    ''' Shows p modally and returns its result. The ini field must be set first, because the
-    ''' settings are read through it.
+    ''' Shows p modally and returns its result. The settings are read through its ini field.
     ''' </summary>
     Public Shared Function DisplayAbout(ByVal p As frm_about) As DialogResult
         Return p.ShowDialog
@@ -26,7 +38,7 @@ Public Class frm_about
         ini.SetKeyValue(sSection, sKey, sValue)
     End Sub
 
-    Private Sub about_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub about_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ini.Load(VALDETIA.Functions.AppPath() & settingfile, False)
         Dim orderid As String = CStr(GetINISetting(registration, registration_orderid))

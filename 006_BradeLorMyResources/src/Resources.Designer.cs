@@ -118,6 +118,20 @@ namespace BradeLor.My.Resources {
             }
         }
 
+        internal static System.Drawing.Bitmap jalnemex6_about3 {
+            get {
+                object obj = ResourceManager.GetObject("jalnemex6_about3", resourceCulture);
+                return ((System.Drawing.Bitmap)(obj));
+            }
+        }
+
+        internal static System.Drawing.Bitmap res_16x16_help_round {
+            get {
+                object obj = ResourceManager.GetObject("res_16x16_help_round", resourceCulture);
+                return ((System.Drawing.Bitmap)(obj));
+            }
+        }
+
         internal static System.Drawing.Bitmap res_16x16_anonint {
             get {
                 object obj = ResourceManager.GetObject("res_16x16_anonint", resourceCulture);

@@ -1,0 +1,119 @@
+' Stands in for DevExpress.Utils (DevExpress WinForms suite), written from the suite's callers:
+' appearance settings that are applied to the real Windows Forms control, alignments, image collections.
+Imports System.ComponentModel
+Imports System.Drawing
+Imports System.Windows.Forms
+
+Namespace DevExpress.Utils
+
+    Public Enum HorzAlignment
+        [Default]
+        Near
+        Center
+        Far
+    End Enum
+
+    Public Enum VertAlignment
+        [Default]
+        Top
+        Center
+        Bottom
+    End Enum
+
+    Public Enum WordWrap
+        [Default]
+        Wrap
+        NoWrap
+    End Enum
+
+    Public Class AppearanceOptions
+        Public Property UseFont As Boolean
+        Public Property UseForeColor As Boolean
+        Public Property UseBackColor As Boolean
+        Public Property UseTextOptions As Boolean
+    End Class
+
+    Public Class TextOptions
+        Friend Changed As Action
+        Private _v As VertAlignment, _h As HorzAlignment, _w As WordWrap
+
+        Public Property VAlignment As VertAlignment
+            Get
+                Return _v
+            End Get
+            Set(value As VertAlignment)
+                _v = value : Changed?.Invoke()
+            End Set
+        End Property
+
+        Public Property HAlignment As HorzAlignment
+            Get
+                Return _h
+            End Get
+            Set(value As HorzAlignment)
+                _h = value : Changed?.Invoke()
+            End Set
+        End Property
+
+        Public Property WordWrap As WordWrap
+            Get
+                Return _w
+            End Get
+            Set(value As WordWrap)
+                _w = value : Changed?.Invoke()
+            End Set
+        End Property
+    End Class
+
+    ' Font and colours go straight onto the owning control, so they show and can be read back there.
+    Public Class AppearanceObject
+        Private ReadOnly _owner As Control
+        Private _font As Font
+        Private _fore As Color = Color.Empty
+        Private _back As Color = Color.Empty
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(owner As Control)
+            _owner = owner
+        End Sub
+
+        Public ReadOnly Property Options As New AppearanceOptions
+        Public ReadOnly Property TextOptions As New TextOptions
+
+        Public Property Font As Font
+            Get
+                If _font Is Nothing AndAlso _owner IsNot Nothing Then Return _owner.Font
+                Return _font
+            End Get
+            Set(value As Font)
+                _font = value
+                If _owner IsNot Nothing AndAlso value IsNot Nothing Then _owner.Font = value
+            End Set
+        End Property
+
+        Public Property ForeColor As Color
+            Get
+                If _fore.IsEmpty AndAlso _owner IsNot Nothing Then Return _owner.ForeColor
+                Return _fore
+            End Get
+            Set(value As Color)
+                _fore = value
+                If _owner IsNot Nothing AndAlso Not value.IsEmpty Then _owner.ForeColor = value
+            End Set
+        End Property
+
+        Public Property BackColor As Color
+            Get
+                If _back.IsEmpty AndAlso _owner IsNot Nothing Then Return _owner.BackColor
+                Return _back
+            End Get
+            Set(value As Color)
+                _back = value
+                If _owner IsNot Nothing AndAlso Not value.IsEmpty Then _owner.BackColor = value
+            End Set
+        End Property
+    End Class
+
+End Namespace
