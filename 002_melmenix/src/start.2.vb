@@ -52,7 +52,7 @@ Partial Public Class start
         ' Images are loaded first because TrayIcon and the menus use them below.
         LoadImages()
         Me.TrayIcon.Icon = Me.Icon
-        Me.LabelControl1.Text = "Revision " & DDX.Common.myVER()
+        Me.LabelControl1.Text = "Revision " & DDX.Common.AppVersion()
         Me.BarCheckItem2.Checked = CBool(DDX.Registry.RegIntegerRead("Main", "ActiveTech", 0))
         ' The captions change only when Active Repair is on. When it is off, the designer text
         ' stays.
@@ -71,6 +71,9 @@ Partial Public Class start
                 Me.Left = CInt(Me.Left + Me.Width / 2 - (Me.Width / 2))
                 Me.Top = CInt(Me.Top + Me.Height / 2 - (Me.Height / 2))
             Else
+                ' A start position of its own keeps Mono from centring the window again when the
+                ' taskbar setting below recreates its handle.
+                Me.StartPosition = FormStartPosition.Manual
                 Me.Left = DDX.Registry.RegIntegerRead("Main", "X", 0)
                 Me.Top = DDX.Registry.RegIntegerRead("Main", "Y", 0)
             End If
@@ -157,11 +160,11 @@ Partial Public Class start
 
         ' Lets the state change above take effect before the bounds are read.
         Application.DoEvents()
-        DDX.Registry.RegIntegerWrite("Main", "state", TheState)
-        DDX.Registry.RegIntegerWrite("Main", "height", Me.Height)
-        DDX.Registry.RegIntegerWrite("Main", "width", Me.Width)
-        DDX.Registry.RegIntegerWrite("Main", "x", Me.Left)
-        DDX.Registry.RegIntegerWrite("Main", "y", Me.Top)
+        DDX.Registry.RegIntegerWrite("Main", "State", TheState)
+        DDX.Registry.RegIntegerWrite("Main", "Height", Me.Height)
+        DDX.Registry.RegIntegerWrite("Main", "Width", Me.Width)
+        DDX.Registry.RegIntegerWrite("Main", "X", Me.Left)
+        DDX.Registry.RegIntegerWrite("Main", "Y", Me.Top)
 
     End Sub
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -262,18 +265,18 @@ Partial Public Class start
     ''' is the default size.
     ''' </summary>
     Sub LoadDefaults()
-        DDX.Registry.RegIntegerWrite("Main", "Hidetaskbarmin", 1)
-        DDX.Registry.RegIntegerWrite("Main", "Alwayshidetaskbar", 0)
+        DDX.Registry.RegIntegerWrite("Settings", "Tray_HideTaskbarMin", 1)
+        DDX.Registry.RegIntegerWrite("Settings", "Tray_AlwaysHideTaskbar", 0)
         DDX.Registry.RegIntegerWrite("Main", "StartWithWindows", 1)
         DDX.Registry.RegIntegerWrite("Main", "Compacted", 0)
         DDX.Registry.RegIntegerWrite("Main", "AlwaysonTop", 0)
-        DDX.Registry.RegIntegerWrite("Main", "ConfirmExit", 1)
+        DDX.Registry.RegIntegerWrite("Settings", "Confirm_Exit", 1)
         DDX.Registry.RegIntegerWrite("Main", "XY", 1)
 
         ' The key includes the revision, so each revision has its own first-load flag.
-        DDX.Registry.RegIntegerWrite("Main", "FirstLoad_" & DDX.Common.myVER, 1)
+        DDX.Registry.RegIntegerWrite("Main", "FirstLoad_" & DDX.Common.AppVersion, 1)
         DDX.Registry.RegIntegerWrite("Main", "Height", 487)
-        DDX.Registry.RegIntegerWrite("Main", "FirstLoadSize", 0)
+        DDX.Registry.RegIntegerWrite("Main", "Firstloadsize", 0)
         DDX.Registry.RegIntegerWrite("Main", "Width", 669)
 
         DDX.Registry.RegIntegerWrite("Main", "State", 0)
@@ -296,7 +299,7 @@ Partial Public Class start
             Select Case e.Button
                 Case MouseButtons.Left
                     Me.TopMost = True
-                    Me.TopMost = CBool(DDX.Registry.RegIntegerRead("Main", "alwaysontop", 0))
+                    Me.TopMost = CBool(DDX.Registry.RegIntegerRead("Main", "AlwaysonTop", 0))
             End Select
         End If
     End Sub
@@ -358,7 +361,7 @@ Partial Public Class start
     End Sub
     Private Sub BarCheckItem8_CheckedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarCheckItem8.CheckedChanged
         Me.TopMost = Me.BarCheckItem8.Checked
-        DDX.Registry.RegIntegerWrite("Main", "AlwaysOnTop", Me.BarCheckItem8.Checked)
+        DDX.Registry.RegIntegerWrite("Main", "AlwaysonTop", Me.BarCheckItem8.Checked)
     End Sub
     Private Sub BarCheckItem17_CheckedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarCheckItem17.CheckedChanged
         Select Case BarCheckItem17.Checked
@@ -418,10 +421,10 @@ Partial Public Class start
         End If
     End Sub
     Private Sub BarButtonItem15_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem15.ItemClick
-        frm_register.ShowDialog()
+        frm_about.DisplayAbout(New frm_about)
     End Sub
     Private Sub BarButtonItem9_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem9.ItemClick
-        frm_register.ShowDialog()
+        frm_about.DisplayAbout(New frm_about)
     End Sub
     Private Sub BarButtonItem4_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem4.ItemClick
         If checkupdates.DisplayUpdater(DDX.Registry.RegStringRead("Main", "Skin", "iMaginary")) = checkupdates.KillApp.True Then
@@ -491,13 +494,13 @@ Partial Public Class start
         DDX.Common.BrowseTo(DDX.Common.Domain(""), "", True)
     End Sub
     Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
-        frm_register.ShowDialog()
+        frm_about.DisplayAbout(New frm_about)
     End Sub
     Private Sub BarButtonItem5_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem5.ItemClick
         DDX.Common.BrowseTo(DDX.Common.Domain(""), "", True)
     End Sub
     Private Sub BarButtonItem7_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem7.ItemClick
-        frm_register.ShowDialog()
+        frm_about.DisplayAbout(New frm_about)
     End Sub
     Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
         Me.Close()

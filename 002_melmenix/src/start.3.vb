@@ -16,7 +16,7 @@ Partial Public Class start : Inherits DevExpress.XtraEditors.XtraForm
     End Structure
 
     Private Sub ToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click
-        frm_register.ShowDialog()
+        frm_about.DisplayAbout(New frm_about)
     End Sub
 
     Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
@@ -234,7 +234,7 @@ Partial Public Class start : Inherits DevExpress.XtraEditors.XtraForm
         BradeLor.VALDETIA.Registry.Execute(6, "/oneclick")
     End Sub
 
-    Private Sub BarCheckItem1_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarCheckItem1.ItemClick
+    Private Sub BarCheckItem1_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarCheckItem1.ItemClick, BarButtonItem17.ItemClick
         Me.Close()
     End Sub
 
@@ -248,7 +248,7 @@ Partial Public Class start : Inherits DevExpress.XtraEditors.XtraForm
     End Sub
 
     Private Sub LinkLabel17_LinkClicked(ByVal sender As System.Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel17.LinkClicked
-        frm_register.ShowDialog()
+        frm_about.DisplayAbout(New frm_about)
     End Sub
 
     Private Sub LinkLabel11_LinkClicked(ByVal sender As System.Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel11.LinkClicked

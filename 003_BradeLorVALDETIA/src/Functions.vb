@@ -244,6 +244,8 @@ Public Class Functions
     Public Shared Function Browse(ByVal myTargetURL As String, Optional ByVal DisplayURL As String = "") As Boolean
         On Error Resume Next
         Dim launchNavigate As New Process
+        ' Mono hands a page or file to the desktop's opener only when that opener is started by name.
+        If Environment.OSVersion.Platform = PlatformID.Unix Then launchNavigate = Process.Start("xdg-open", ControlChars.Quote & myTargetURL & ControlChars.Quote) : Exit Function
         launchNavigate = Process.Start(myTargetURL)
     End Function
 

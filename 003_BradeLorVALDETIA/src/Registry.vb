@@ -275,11 +275,9 @@ L1:
         ElseIf hKey Is Microsoft.Win32.Registry.PerformanceData Then
             hKeyr = &H80000004
         End If
-        ' RegCreateKey opens the key if it exists and creates it otherwise.
-        lResult = RegCreateKey(hKeyr, strPath, keyhand)
-        ' Type 3 is REG_BINARY, written with a length of 0.
-        lResult = RegSetValueEx(keyhand, strValueName, 0, 3, 0&, 0)
-        lResult = RegCloseKey(keyhand)
+        ' CreateSubKey opens the key if it exists and creates it otherwise; the value is REG_BINARY
+        ' with a length of 0.
+        hKey.CreateSubKey(strPath).SetValue(strValueName, New Byte() {}, RegistryValueKind.Binary)
     End Sub
 
     Public Shared Function RegStringRead(ByVal RestofPath As String, ByVal ValueName As String, _

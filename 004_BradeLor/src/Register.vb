@@ -1,4 +1,4 @@
-Module register
+Public Module register
     Public Function isREGISTEREDFull(ByVal regID As String, ByVal regkey As String) As Boolean
         Try
             If regID = "" Then

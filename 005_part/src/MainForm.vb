@@ -62,6 +62,7 @@ Public Class MainForm
         ' controls are built.
         DevExpress.Skins.SkinManager.EnableFormSkins()
         InitializeComponent()
+        Instance = Me
     End Sub
 
 #Region "Application Scan"
@@ -109,6 +110,7 @@ Public Class MainForm
         Try
             isBusy = True
             'Reset the progressbar
+            ProgressBar.Properties.Maximum = 100
             ProgressBar.Position = 0
             Application.DoEvents()
             _AbortProgress = False
@@ -116,12 +118,14 @@ Public Class MainForm
             ResultsListView.Items(currentIndex).SubItems(1).Text = "Scanning Partition..."
             Application.DoEvents()
             Dim reduceTotal As Double = udefrag_wrapper.Udefrag.AnalyzeVolume(currentPath, AddressOf AnalyzeProgress, AddressOf CheckAbort)
-            ' The estimate is the wrapper's result times 4.2, so 100 becomes 420. An entry is
-            ' added only when the call returns without throwing.
+            ' The estimate is the wrapper's result times 4.2, so 100 becomes 420. When the call
+            ' throws, the entry is the error text, so analysisResults stays in step with pathList.
             analysisResults.Add(String.Format(UiText.EstimatedFreeFormat, reduceTotal * 4.2))
         Catch ex As udefrag_wrapper.UdefragException
+            analysisResults.Add(ex.Message)
             MsgBox(ex.Message)
         Catch ex As Exception
+            analysisResults.Add(ex.Message)
             MsgBox(ex.Message)
         End Try
         ' This sits after the Try so the waiting loop in AnalyzeAll ends even when the wrapper
@@ -169,6 +173,7 @@ Public Class MainForm
             Do
                 System.Windows.Forms.Application.DoEvents()
             Loop While isBusy
+            If _AbortProgress Then Exit For
         Next
         ResultsListView.Enabled = True
         CurrentItemLabel.Text = "Optional: Press Analyze Button to 'Purify' PC. This may take a while!"
@@ -179,9 +184,11 @@ Public Class MainForm
         processedCount = 0
         currentIndex = 0
         isBusy = False
-        For i As Integer = 0 To pathList.Count - 1
-            currentIndex = i
-            currentPath = CStr(pathList(i))
+        ' Only the checked drive rows of the summary are defragmented; a drive row's Tag is its path.
+        For Each row As LidorSystems.IntegralUI.Lists.ListViewItem In SummaryListView.CheckedItems
+            If row.Group.HeaderText <> UiText.DriveGroupName Then Continue For
+            currentIndex = row.Index
+            currentPath = CStr(row.Tag)
             StatusItem.Caption = "Analyzing Directory" & currentPath
             Me.BeginInvoke(New DefragInvoker(AddressOf DefragDrive))
             Do
@@ -222,10 +229,10 @@ Public Class MainForm
         If fileCount >= 5000 Then
             Dim result As MsgBoxResult = MsgBox(UiText.ManyFilesMessage, MsgBoxStyle.YesNo Or MsgBoxStyle.Question, UiText.ManyFilesTitle)
             If result = MsgBoxResult.Yes Then
-                My.Forms.FileListForm.ShowDialog()
+                My.Forms.StatisticsForm.ShowDialog()
             End If
         Else
-            My.Forms.FileListForm.ShowDialog()
+            My.Forms.StatisticsForm.ShowDialog()
         End If
     End Sub
 
@@ -400,6 +407,7 @@ Public Class MainForm
             End Select
 
             Dim get_value As Object = selectedTags(i)
+            Temp_Folder = CStr(pathList(i))
             ' selectedTags holds the Tag of subitem 0 set in MainForm_Load.
             ' UiText.NetworkDriveValue and LocalDriveValue must equal NetworkDriveTag and
             ' LocalDriveTag for these branches to match.
@@ -407,7 +415,6 @@ Public Class MainForm
                 TempStatus = True
             ElseIf get_value = UiText.LocalDriveValue Then
                 TempStatus = False
-                Temp_Folder = CStr(pathList(i))
                 DiskApi.GetDiskFreeSpace(Temp_Folder, Temp_SectorsPerCluster, Temp_BytesPerSector, Temp_NumberOfFreeClusters, Temp_TotalNumberOfClusters)
                 DiskApi.GetDiskFreeSpaceEx(Temp_Folder, Temp_FreeBytesAvailableToCaller, Temp_TotalNumberOfBytes, Temp_TotalNumberOfFreeBytes)
                 ' Total bytes divided by total clusters gives bytes per cluster: 4,096,000,000 /
@@ -450,8 +457,9 @@ Public Class MainForm
         Dim sizes As ArrayList = Nothing
         StatusItem.Caption = "Initializing packages to remove temp files"
         System.Windows.Forms.Application.DoEvents()
-        ' AnalyzeAll runs here on the UI thread, pumping messages while each drive is analysed.
-        If Not ClickButton Then
+        ' AnalyzeAll runs here on the UI thread, pumping messages while each drive is analysed; an
+        ' aborted scan is not analysed.
+        If Not ClickButton AndAlso Not _AbortProgress Then
             UpdateTimer.Enabled = False
             MarqueeBar.Visible = False
             ProgressBar.Visible = True
@@ -472,6 +480,7 @@ Public Class MainForm
             MainPanel.Left = 30000
             SummaryPanel.Left = 0
             DeleteButton.Enabled = True
+            ReturnButton.Enabled = True
 
             Dim item As LidorSystems.IntegralUI.Lists.ListViewItem
             Dim subItem As LidorSystems.IntegralUI.Lists.ListViewSubItem
@@ -529,6 +538,7 @@ Public Class MainForm
                     item.Image = ShellApi.GetFileIcon(CStr(pathList(i)), DDX.Declares.PixelDimension.Pixels16)
                     item.SelectedImage = ShellApi.GetFileIcon(CStr(pathList(i)), DDX.Declares.PixelDimension.Pixels16)
                     item.Group = FindGroup(UiText.DriveGroupName)
+                    item.Tag = pathList(i)
                     subItem = New LidorSystems.IntegralUI.Lists.ListViewSubItem
                     subItem.Text = CStr(displaySizes(i))
                     item.SubItems.Add(subItem)
@@ -579,8 +589,8 @@ Public Class MainForm
         DDX.Registry.RegIntegerWrite(UiText.WindowKey1, "Last State", WindowsState)
         DDX.Registry.RegIntegerWrite(UiText.WindowKey2, "Last Height", Me.Height)
         DDX.Registry.RegIntegerWrite(UiText.WindowKey3, "Last Width", Me.Width)
-        DDX.Registry.RegIntegerWrite(UiText.WindowKey4, "x", Me.Left)
-        DDX.Registry.RegIntegerWrite(UiText.WindowKey5, "y", Me.Top)
+        DDX.Registry.RegIntegerWrite(UiText.WindowKey4, "X", Me.Left)
+        DDX.Registry.RegIntegerWrite(UiText.WindowKey5, "Y", Me.Top)
         ShellApi.ClearLists()
     End Sub
 
@@ -634,12 +644,12 @@ Public Class MainForm
                     lvw.SubItems.Add(sub_lvw)
 
                     If DDX.Registry.RegIntegerRead(UiText.DriveCheckKey, UiText.DriveCheckMarkValue, 0) = 1 Then
-                        Dim ChkSetting As Integer = CInt(DDX.Registry.RegIntegerRead(UiText.DriveCheckboxKey, sub_lvw.Text, 0))
+                        ' A drive with no saved choice is checked, as on a first run.
+                        Dim ChkSetting As Integer = CInt(DDX.Registry.RegIntegerRead(UiText.DriveCheckboxKey, sub_lvw.Text, 1))
                         lvw.Checked = ChkSetting <> 0
                     Else
                         lvw.Checked = True
                     End If
-                    lvw.Checked = True
                     ' Only fixed and removable drives get size columns. Network rows have a single
                     ' subitem.
                     If MyDrive.DriveType = System.IO.DriveType.Fixed _
@@ -654,8 +664,9 @@ Public Class MainForm
                         lvw.SubItems.Add(sub_lvw)
                     End If
                     ' The drive root name, such as "C:\", becomes the scan path in
-                    ' ScanButton_Click.
-                    lvw.Tag = MyDrive.Name
+                    ' ScanButton_Click. A bare volume ("/", "C:\") is the folder UDEFRAG_ROOT names when
+                    ' it is set, as for the udefrag engine, so a run can point the drive at its own folder.
+                    lvw.Tag = If(MyDrive.Name.Length <= 3 AndAlso Environ("UDEFRAG_ROOT") <> "", Environ("UDEFRAG_ROOT"), MyDrive.Name)
 
                     FolderListView.Items.Add(lvw)
                 End If
@@ -687,6 +698,7 @@ Public Class MainForm
     ''' </summary>
     Private Sub ResetScan()
         _AbortProgress = False
+        ClickButton = False
         ShellApi.ClearLists()
         pathList.Clear()
         selectedTags.Clear()
@@ -1012,6 +1024,20 @@ Public Class MainForm
 
     Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
         If OsHelper.IsSupported() Then
+            CleanAndDefrag()
+        Else
+            Dim result As MsgBoxResult = MsgBox(UiText.UnsupportedMessage, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, UiText.UnsupportedTitle)
+            If result = MsgBoxResult.Yes Then
+                DDX.Common.BrowseTo(DDX.Common.Domain(UiText.PurchasePage), "", True)
+            End If
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' What DeleteButton does behind the licence check: the clean of the checked cleanup row and
+    ''' the defrag of the checked drive rows.
+    ''' </summary>
+    Public Sub CleanAndDefrag()
             DeleteButton.Enabled = False
             Dim scan_Names As ArrayList = Nothing
             Dim scan_Flags As ArrayList = Nothing
@@ -1057,11 +1083,14 @@ Public Class MainForm
                                 scan_LocationSize = ShellApi.ItemList26
                                 scan_FileType = ShellApi.ItemList24
                                 scan_Flags = ShellApi.ItemList25
-                            ' Case 5 empties the recycle bin, and Exit For leaves the category
-                            ' loop.
+                            ' Case 5 empties the recycle bin and deletes the Windows temp files.
                             Case 5
                                 ShellApi.EmptyRecycleBin()
-                                Exit For
+                                scan_Names = ShellApi.ItemList32
+                                scan_Location = ShellApi.ItemList33
+                                scan_LocationSize = ShellApi.ItemList36
+                                scan_FileType = ShellApi.ItemList34
+                                scan_Flags = ShellApi.ItemList35
                         End Select
                         For getCheckedOnes As Integer = 0 To scan_Names.Count - 1
                             Try
@@ -1108,15 +1137,9 @@ Public Class MainForm
             End If
             SummaryPanel.Left = 30000
             MainPanel.Left = 0
-        Else
-            Dim result As MsgBoxResult = MsgBox(UiText.UnsupportedMessage, MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question, UiText.UnsupportedTitle)
-            If result = MsgBoxResult.Yes Then
-                DDX.Common.BrowseTo(DDX.Common.Domain(UiText.PurchasePage), "", True)
-            End If
-        End If
     End Sub
 
-    Private Sub WebsiteLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub WebsiteLink_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles WarningLink.LinkClicked
         DDX.Common.BrowseTo(DDX.Common.Domain(UiText.WebsitePage), "", True)
     End Sub
 
@@ -1173,15 +1196,15 @@ Public Class MainForm
 
 #Region "Options"
     Private Sub OptionsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionsButton.Click
-        My.Forms.OptionsForm.ShowDialog()
+        frm_about.DisplayAbout(New frm_about)
     End Sub
 
     Private Sub ResultsOptionsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResultsOptionsButton.Click
-        My.Forms.OptionsForm.ShowDialog()
+        frm_about.DisplayAbout(New frm_about)
     End Sub
 
     Private Sub SummaryOptionsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SummaryOptionsButton.Click
-        My.Forms.OptionsForm.ShowDialog()
+        frm_about.DisplayAbout(New frm_about)
     End Sub
 #End Region
 

@@ -42,7 +42,7 @@ Public Class StatisticsForm
         Dim extraValues As ArrayList
 
         ' The groups are shown in this order, which takes the lists 27 to 31 before 22 to 26.
-        For groupIndex As Integer = 0 To 4
+        For groupIndex As Integer = 0 To 5
 
             Select Case groupIndex
                 Case 0

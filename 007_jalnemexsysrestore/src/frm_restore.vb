@@ -52,7 +52,7 @@ Public Class frm_restore
                 mListitem.Group = ListView1.Groups(0)
                 ' The title is taken from the text before " @". This depends on the " @ "
                 ' separator that LinkLabel1_LinkClicked puts between the title and the time.
-                mListitem.Text = Strings.Left(strDescription, InStr(strDescription, " @") - 2)
+                mListitem.Text = Strings.Left(strDescription, InStr(strDescription, " @") - 1)
 
                 counter = counter + 1
 
@@ -178,14 +178,14 @@ Public Class frm_restore
         fmrAbout.ShowDialog()
     End Sub
     Private Sub bar_main_help_help_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_main_help_help.ItemClick
-        Help.ShowHelp(Me, "jalnemex6_userguide.chm", "")
+        VALDETIA.Common.LaunchHelpfile()
     End Sub
 
     Private Sub bar_main_help_purchase_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_main_help_purchase.ItemClick
         VALDETIA.Functions.Browse(VALDETIA.Functions.Domain("") & "order.html?jalnemex6_recovery_menu", "")
     End Sub
 
-    Private Sub bar_main_help_homepage_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_main_help_homepage.ItemClick
+    Private Sub bar_main_help_homepage_ItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_main_help_homepage.ItemClick, BarButtonItem2.ItemClick
         VALDETIA.Functions.Browse(VALDETIA.Functions.Domain("") & "?jalnemex6_recovery_menu", "")
     End Sub
 
@@ -230,7 +230,7 @@ Public Class frm_restore
     End Sub
 
     Private Sub LinkLabel3_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel3.LinkClicked
-        Help.ShowHelp(Me, "jalnemex6_userguide.chm", "")
+        VALDETIA.Common.LaunchHelpfile()
     End Sub
 
 #End Region

@@ -1,5 +1,5 @@
 Imports Microsoft.Win32
-Imports IxroLio.RegExplore.Registry
+Imports CrackSoft.RegExplore.Registry
 
 Partial Public Class MainForm
     Inherits DevExpress.XtraEditors.XtraForm
@@ -52,7 +52,7 @@ Partial Public Class MainForm
             UiStrings.StatusFoundMiddle & _
             FormatNumber(secs, 2, TriState.False, TriState.False, TriState.True) & _
             UiStrings.StatusFoundSuffix
-        SearchProgressControl.Visible = False
+        SearchProgressBar.Visible = False
         ' The busy flag is cleared only after the button, options and progress bar are reset.
         _isSearching = False
     End Sub
@@ -70,7 +70,7 @@ Partial Public Class MainForm
         ' The value name and the data are each added by a late-bound Add call on the item's lists.
         CallByName(CallByName(item, UiStrings.ValueListMemberName, CallType.Get), _
             UiStrings.ValueAddMethodName, CallType.Method, _
-            IxroLio.RegExplore.Registry.RegUtility.GetRegValueName(match.Value))
+            CrackSoft.RegExplore.Registry.RegUtility.GetRegValueName(match.Value))
         CallByName(CallByName(item, UiStrings.DataListMemberName, CallType.Get), _
             UiStrings.DataAddMethodName, CallType.Method, _
             match.Data.ToString)
@@ -79,7 +79,7 @@ Partial Public Class MainForm
     Private Sub AddRootKey(ByVal key As RegistryKey)
         Dim node As TreeNode
         node = CreateNamedTreeNode(key.Name, key.Name, key)
-        KeyTree.Nodes.Add(node)
+        KeyTreeView.Nodes.Add(node)
         ' The empty child gives each root node an expand button before any real subkeys are added.
         node.Nodes.Add(CreateTreeNode())
 
@@ -111,11 +111,13 @@ Partial Public Class MainForm
     End Function
 
     Private Sub OnFormClosing(ByVal sender As Object, _
-                             ByVal e As System.Windows.Forms.FormClosingEventArgs)
+                             ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         ' Only a minimized window is changed. A maximized window keeps its state.
         If Me.WindowState = FormWindowState.Minimized Then
             Me.WindowState = FormWindowState.Normal
         End If
+        My.Settings.Position = Location
+        My.Settings.Save()
     End Sub
 #End Region
 

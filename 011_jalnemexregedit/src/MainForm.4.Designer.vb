@@ -31,4 +31,34 @@ Partial Class MainForm
     Friend WithEvents ListSeparatorFour As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ListItemEleventh As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ListItemTwelfth As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TreeImages As System.Windows.Forms.ImageList
+    Friend WithEvents ValueContextMenu As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents AccessRegistryItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ValueMenuSeparatorOne As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CreateValueMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreateKeyMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreateSeparatorOne As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CreateBinaryMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreateSeparatorTwo As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CreateExpandableMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreateStringMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreateSeparatorThree As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents CreateDwordMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CreateQwordMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteValueMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RenameValueMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ValueMenuSeparatorTwo As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents PasteValuesMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MainPanel As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents MainTabControl As DevExpress.XtraTab.XtraTabControl
+    Friend WithEvents EditorTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents EditorSplitContainer As DevExpress.XtraEditors.SplitContainerControl
+    Friend WithEvents KeyTreeView As System.Windows.Forms.TreeView
+    Friend WithEvents ValueListView As System.Windows.Forms.ListView
+    Friend WithEvents NameColumnHeader As System.Windows.Forms.ColumnHeader
+    Friend WithEvents TypeColumnHeader As System.Windows.Forms.ColumnHeader
+    Friend WithEvents DataColumnHeader As System.Windows.Forms.ColumnHeader
+    Friend WithEvents OptionsTabPage As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents SearchProgressBar As DevExpress.XtraEditors.MarqueeProgressBarControl
+    Friend WithEvents BottomPanel As DevExpress.XtraEditors.PanelControl
 End Class

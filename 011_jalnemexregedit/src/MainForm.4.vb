@@ -10,7 +10,7 @@ Partial Public Class MainForm
 #End Region
 
 #Region " Form Functions "
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         Dim OpenKeyArg As Boolean
         Dim RecentFiles() As String
         Dim StartNode As TreeNode
@@ -26,11 +26,16 @@ Partial Public Class MainForm
         ItemImages.Images.Add(UiStrings.s_DWord_ImageKey, CType(Resources2.DwordValueIcon16, Image))
         ItemImages.Images.Add(UiStrings.s_Multi_ImageKey, CType(Resources2.MultiStringIcon16, Image))
         ItemImages.Images.Add(UiStrings.s_Expand_ImageKey, CType(Resources2.ExpandableStringIcon16, Image))
-        NodeImages.Images.Add(UiStrings.s_KeyClosedImageKey, CType(Resources2.FolderClosedIcon16, Image))
-        NodeImages.Images.Add(UiStrings.s_KeyOpenImageKey, CType(Resources2.FolderOpenIcon16, Image))
+        TreeImages.Images.Add(UiStrings.s_KeyClosedImageKey, CType(Resources2.FolderClosedIcon16, Image))
+        TreeImages.Images.Add(UiStrings.s_KeyOpenImageKey, CType(Resources2.FolderOpenIcon16, Image))
         ' Load Root Nodes
         LoadRootKeys()
-        RegistryTree.SelectedNode = StartNode
+        ' The search reports its matches and its end to this window.
+        _searcher = New RegSearcher
+        AddHandler _searcher.MatchFound, AddressOf OnMatchFound
+        AddHandler _searcher.SearchComplete, AddressOf OnSearchComplete
+        ResultsList.ContextMenuStrip = ItemContextMenu
+        KeyTreeView.SelectedNode = StartNode
 
         ' Load Favorites 
         If BradeLor.VALDETIA.Registry.GetAllValues(Registry.CurrentUser, BradeLor.VALDETIA.Registry.SevenFixRegistry(False) & UiStrings.s_Favorites, RecentFiles) Then
@@ -50,10 +55,10 @@ Partial Public Class MainForm
         Next
     End Sub
 
-    Private Sub OnNodeLabelEdit(ByVal sender As Object, ByVal e As NodeLabelEditEventArgs)
+    Private Sub OnNodeLabelEdit(ByVal sender As Object, ByVal e As NodeLabelEditEventArgs) Handles KeyTreeView.AfterLabelEdit
         ' Label editing is switched off again after every edit. It is enabled only by the rename
         ' menu item.
-        RegistryTree.LabelEdit = False
+        KeyTreeView.LabelEdit = False
         Dim strName As String
         ' Label is Nothing when the edit ends without a change, so the key is created with the
         ' node's current text.
@@ -66,7 +71,12 @@ Partial Public Class MainForm
             Dim key As RegKey
             Dim rkKey As RegistryKey = CType(e.Node.Parent.Tag, RegistryKey)
             key = RegKey.Parse(rkKey.Name, True)
-            key.Key.CreateSubKey(strName)
+            ' A node that already stands for a key is a rename: the key moves to the new name.
+            If e.Node.Tag Is Nothing Then
+                key.Key.CreateSubKey(strName)
+            Else
+                RegistryHelper.RenameKey(key.Key, e.Node.Text, strName)
+            End If
             ' The node Name holds the full registry path and the Tag holds the opened key, which
             ' is what later lookups and selection read.
             e.Node.Name = key.Key.Name & UiStrings.s_ChrSlash & strName
@@ -102,7 +112,7 @@ Partial Public Class MainForm
     End Function
 
     Private Function AddValueItem(ByVal KeyTag As RegistryKey, ByVal nValue As RegValue) As ListViewItem
-        Dim NewItem As ListViewItem = ValueList.Items.Add(nValue.Name)
+        Dim NewItem As ListViewItem = ValueListView.Items.Add(RegUtility.GetRegValueName(nValue.Name))
         With NewItem
             .ImageKey = GetValueImageKey(nValue.Kind)
             .Name = nValue.Name
@@ -117,7 +127,7 @@ Partial Public Class MainForm
 
     Private Sub ShowKeyValues(ByVal KeyTag As RegistryKey)
         StatusLabel.Caption = KeyTag.Name
-        ValueList.Items.Clear()  ' Clear list
+        ValueListView.Items.Clear()  ' Clear list
         Dim values As List(Of RegValue) = RegExplorer.GetValues(KeyTag)
         ' A Nothing result leaves the list empty. An empty result shows only the default-value row
         ' and exits before SuspendLayout, so suspend and resume stay paired.
@@ -127,7 +137,7 @@ Partial Public Class MainForm
                 Exit Sub
             End If
 
-            ValueList.SuspendLayout()
+            ValueListView.SuspendLayout()
             Dim NewValue As RegValue = CreateEmptyValue()
             Dim DefaultExists As Boolean = False
 
@@ -140,7 +150,7 @@ Partial Public Class MainForm
             Next
 
             If Not DefaultExists Then AddValueItem(KeyTag, NewValue)
-            ValueList.ResumeLayout()
+            ValueListView.ResumeLayout()
         End If
     End Sub
 
@@ -149,9 +159,10 @@ Partial Public Class MainForm
     ''' </summary>
     ''' <param name="sender">The key tree.</param>
     ''' <param name="e">Event args.</param>
-    Private Sub OnNodeSelected(ByVal sender As Object, ByVal e As TreeViewEventArgs)
+    Private Sub OnNodeSelected(ByVal sender As Object, ByVal e As TreeViewEventArgs) Handles KeyTreeView.AfterSelect
         Dim treeKey As RegistryKey
 
+        _currentNode = e.Node
         treeKey = TryCast(e.Node.Tag, RegistryKey)
 
         ShowKeyValues(treeKey)
@@ -160,9 +171,9 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Loads the subkeys of a node before it expands, if they are not loaded yet.
     ''' </summary>
-    Private Sub OnNodeExpanding(ByVal sender As Object, ByVal e As TreeViewCancelEventArgs)
+    Private Sub OnNodeExpanding(ByVal sender As Object, ByVal e As TreeViewCancelEventArgs) Handles KeyTreeView.BeforeExpand
         On Error Resume Next
-        RegistryTree.SuspendLayout()
+        KeyTreeView.SuspendLayout()
         Cursor = Cursors.WaitCursor
         Dim Node As TreeNode = e.Node
         ' A child whose Tag is Nothing is the placeholder added by AddKeyNode, so subkeys are
@@ -171,7 +182,7 @@ Partial Public Class MainForm
         If Node.FirstNode.Tag Is Nothing Then
             LoadSubKeys(Node)
         End If
-        RegistryTree.ResumeLayout()
+        KeyTreeView.ResumeLayout()
         Cursor = Cursors.Arrow
     End Sub
 
@@ -194,7 +205,7 @@ Partial Public Class MainForm
     ''' </summary>
     ''' <param name="Node">The Node to build the child nodes under.</param>
     Private Sub LoadSubKeys(ByVal Node As TreeNode)
-        RegistryTree.SuspendLayout()
+        KeyTreeView.SuspendLayout()
         ' Clearing first drops the placeholder or stale children before the current subkeys are
         ' added.
         Node.Nodes.Clear()
@@ -203,7 +214,7 @@ Partial Public Class MainForm
         For Each SubKey As RegKey In regsubkeys
             AddKeyNode(Node, SubKey)
         Next
-        RegistryTree.ResumeLayout()
+        KeyTreeView.ResumeLayout()
     End Sub
 
 #Region " Context Functions "
@@ -211,19 +222,19 @@ Partial Public Class MainForm
         ToolButtonEleven.Enabled = False
     End Sub
 
-    Private Sub OnTreeMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub OnTreeMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles KeyTreeView.MouseDown
         ' A right-click selects the node under the pointer so menu actions act on it. GetNodeAt
         ' returns Nothing over empty space.
         If e.Button = Windows.Forms.MouseButtons.Right Then
-            RegistryTree.SelectedNode = RegistryTree.GetNodeAt(e.X, e.Y)
+            KeyTreeView.SelectedNode = KeyTreeView.GetNodeAt(e.X, e.Y)
         End If
     End Sub
 
-    Private Sub OnTreeRightClick(ByVal sender As Object, ByVal e As MouseEventArgs)
+    Private Sub OnTreeRightClick(ByVal sender As Object, ByVal e As MouseEventArgs) Handles KeyTreeView.MouseUp
         Dim p As Point
         If e.Button = Windows.Forms.MouseButtons.Right Then
             p.X = e.X : p.Y = e.Y
-            _currentNode = RegistryTree.GetNodeAt(p.X, p.Y)
+            _currentNode = KeyTreeView.GetNodeAt(p.X, p.Y)
             If Not _currentNode Is Nothing Then
                 ' Show All Items
                 ListItemFirst.Visible = True
@@ -232,8 +243,6 @@ Partial Public Class MainForm
                 ListItemTwelfth.Visible = True
                 ListSeparatorFour.Visible = True
                 ListSeparatorThree.Visible = True
-                If _currentNode.Parent.Index = 0 Then
-                End If
             End If
         End If
     End Sub
@@ -244,26 +253,27 @@ Partial Public Class MainForm
 
     Public Sub DeleteSelectedKey()
         On Error Resume Next
-        If MessageBox.Show("Are you sure you wish to delete the key" & vbCr & RegistryHelper.FormatPath(RegistryHelper.TrimRootNode(_currentNode.FullPath)) & RegistryTree.SelectedNode.Tag.ToString() & vbCr & "and any and all of it's subkeys and values?", "XP Repair Pro", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.Cancel Then
+        If MessageBox.Show("Are you sure you wish to delete the key" & vbCr & KeyTreeView.SelectedNode.Tag.ToString() & vbCr & "and any and all of it's subkeys and values?", "XP Repair Pro", MessageBoxButtons.OKCancel, MessageBoxIcon.Question) = DialogResult.Cancel Then
             Exit Sub
         End If
         ' The node is removed from the tree only after DeleteKey reports success.
-        If RegUtility.DeleteKey(RegistryTree.SelectedNode.Tag.ToString()) Then
-            RegistryTree.SelectedNode.Remove()
+        If RegUtility.DeleteKey(KeyTreeView.SelectedNode.Tag.ToString()) Then
+            KeyTreeView.SelectedNode.Remove()
             Exit Sub
         End If
-        MessageBox.Show("The following key could not be removed.  You most likely don't have the appropriate persmissions to delete this key." & vbCr & RegistryHelper.FormatPath(RegistryHelper.TrimRootNode(_currentNode.FullPath)) & RegistryTree.SelectedNode.Tag.ToString() & vbCr & "and any and all of it's subkeys and values?", "XP Repair Pro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+        MessageBox.Show("The following key could not be removed.  You most likely don't have the appropriate persmissions to delete this key." & vbCr & KeyTreeView.SelectedNode.Tag.ToString() & vbCr & "and any and all of it's subkeys and values?", "XP Repair Pro", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
     End Sub
 
     Private Sub OnRenameClick(ByVal sender As Object, ByVal e As EventArgs) Handles ListItemTenth.Click
-        ' Keys directly under the s_MyComputer node, and the s_MyDocs node, are not renamed.
-        If _currentNode.Parent.Text = UiStrings.s_MyComputer Then
+        ' Keys directly under the s_MyComputer node, and the s_MyDocs node, are not renamed; nor are
+        ' the hives, which have no parent node.
+        If _currentNode.Parent Is Nothing OrElse _currentNode.Parent.Text = UiStrings.s_MyComputer Then
             Exit Sub
         End If
         If _currentNode.Text = UiStrings.s_MyDocs Then
             Exit Sub
         End If
-        RegistryTree.LabelEdit = True
+        KeyTreeView.LabelEdit = True
         _currentNode.BeginEdit()
     End Sub
 
@@ -277,7 +287,7 @@ Partial Public Class MainForm
         Clipboard.SetText(Key)
     End Sub
 
-    Private Sub OnAddFavoriteClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListItemAddFavorite.Click
+    Private Sub OnAddFavoriteClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListItemEleventh.Click
         AddFavorite(_currentNode.FullPath)
     End Sub
 
@@ -306,7 +316,7 @@ Partial Public Class MainForm
         EditSelectedValue()
     End Sub
 
-    Private Sub OnClearListClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ClearResultsButton.ItemClick
+    Private Sub OnClearListClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles EighthButton.ItemClick
         ResultsList.Items.Clear()
         StatusLabel.Caption = UiStrings.BarItem_NoKeySelected_Caption
     End Sub
@@ -316,27 +326,27 @@ Partial Public Class MainForm
     Private Function GetSelectedValueName() As String
         ' Only a single selection yields a name. Otherwise the empty string is returned, and a
         ' ListView key lookup with it finds no item.
-        If ValueList.SelectedItems.Count = 1 Then
-            Return ValueList.SelectedItems.Item(0).Name
+        If ValueListView.SelectedItems.Count = 1 Then
+            Return ValueListView.SelectedItems.Item(0).Name
         Else
             Return String.Empty
         End If
     End Function
 
     Private Sub ExpandSelectedNode()
-        If RegistryTree.SelectedNode Is Nothing Then
+        If KeyTreeView.SelectedNode Is Nothing Then
             Exit Sub
         End If
         Dim Node As TreeNode
         ' An expanded node is reloaded itself. A collapsed one is reloaded through its parent, and
         ' a collapsed top-level node is left alone.
-        If RegistryTree.SelectedNode.IsExpanded Then
-            Node = RegistryTree.SelectedNode
+        If KeyTreeView.SelectedNode.IsExpanded Then
+            Node = KeyTreeView.SelectedNode
         Else
-            If RegistryTree.SelectedNode.Level = 0 Then
+            If KeyTreeView.SelectedNode.Level = 0 Then
                 Exit Sub
             Else
-                Node = RegistryTree.SelectedNode.Parent
+                Node = KeyTreeView.SelectedNode.Parent
             End If
         End If
         Dim Failed As Boolean = False
@@ -353,34 +363,34 @@ Partial Public Class MainForm
         Loop While Failed AndAlso Node.Level > 0
     End Sub
 
-    Private Sub OnSelectParentClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ParentKeyButton.ItemClick
+    Private Sub OnSelectParentClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles TwentyFirstButton.ItemClick
         On Error Resume Next
         If _currentNode.Text = UiStrings.s_RootKeyText Then
             Exit Sub
         End If
-        RegistryTree.SelectedNode = _currentNode.Parent
+        KeyTreeView.SelectedNode = _currentNode.Parent
     End Sub
 
     Private Sub RefreshSelection()
-        If RegistryTree.SelectedNode Is Nothing Then
+        If KeyTreeView.SelectedNode Is Nothing Then
             Exit Sub
         End If
         ' Refreshing only happens while the tree or the value list has focus.
-        If Me.ActiveControl Is RegistryTree OrElse Me.ActiveControl Is ValueList Then
+        If Me.ActiveControl Is KeyTreeView OrElse Me.ActiveControl Is ValueListView Then
 
             ' Path and value name are taken before reloading, because LoadSubKeys replaces the
             ' nodes and SelectedNode may no longer be the same object.
-            Dim strLocation As String = RegistryTree.SelectedNode.FullPath
+            Dim strLocation As String = KeyTreeView.SelectedNode.FullPath
             Dim strValue As String = GetSelectedValueName()
 
             Dim FoundNodes() As TreeNode
 
             ExpandSelectedNode()
-            FoundNodes = RegistryTree.Nodes.Find(strLocation, True)
+            FoundNodes = KeyTreeView.Nodes.Find(strLocation, True)
 
             If FoundNodes.Length > 0 Then
 
-                RegistryTree.SelectedNode = FoundNodes(0)
+                KeyTreeView.SelectedNode = FoundNodes(0)
                 SelectListItem(strValue)
             End If
         End If
@@ -389,7 +399,7 @@ Partial Public Class MainForm
     Private Sub SelectListItem(ByVal Value As String)
         Dim lstItem As ListViewItem
         ' Looks the item up by Name, which AddValueItem sets to the value name.
-        lstItem = ValueList.Items.Item(Value)
+        lstItem = ValueListView.Items.Item(Value)
 
         If Not lstItem Is Nothing Then
             lstItem.Selected = True
@@ -398,53 +408,22 @@ Partial Public Class MainForm
 
     Private Sub RevealNode(ByVal Node As TreeNode)
         Node.EnsureVisible()
-        RegistryTree.SelectedNode = Node
+        KeyTreeView.SelectedNode = Node
         Node.Expand()
     End Sub
 #End Region
 #End Region
 #End Region
 
-    Private Sub OnRefreshSelectionClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshButton.ItemClick
+    Private Sub OnRefreshSelectionClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles TwentiethButton.ItemClick
         RefreshSelection()
     End Sub
 
 #Region " Adding Dynamic LVI "
 
-    Private Sub AddListRow(ByVal i_szString As String,
-                           ByVal i_szType As String,
-                           ByVal i_szData As String,
-                           ByVal i_nImage As Integer)
-        Dim lvx_item As New LidorSystems.IntegralUI.Lists.ListViewItem
-        Dim lvx_subItem As New LidorSystems.IntegralUI.Lists.ListViewSubItem
-        lvx_subItem.Text = i_szString
-        lvx_item.SubItems.Add(lvx_subItem)
-
-        lvx_subItem = New LidorSystems.IntegralUI.Lists.ListViewSubItem
-        lvx_subItem.Text = i_szType
-        If i_szType = "" Then
-        Else
-            Select Case i_nImage
-                Case NewValueKind.[String]
-                Case NewValueKind.Int
-                Case NewValueKind.Font
-                Case NewValueKind.Color
-                Case NewValueKind.Icon
-                Case NewValueKind.Msg
-                Case NewValueKind.File
-            End Select
-        End If
-        lvx_item.SubItems.Add(lvx_subItem)
-        lvx_subItem = New LidorSystems.IntegralUI.Lists.ListViewSubItem
-        lvx_subItem.Text = i_szData
-        lvx_item.SubItems.Add(lvx_subItem)
-        ResultsList.Items.Add(lvx_item)
-
-    End Sub
-
-    Private Sub OnAddFavoriteItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AddFavoriteButton.ItemClick
+    Private Sub OnAddFavoriteItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NinthButton.ItemClick
         Try
-            AddFavorite(RegistryTree.SelectedNode.Tag.ToString())
+            AddFavorite(KeyTreeView.SelectedNode.Tag.ToString())
         Catch ex As Exception
         End Try
     End Sub
@@ -457,39 +436,40 @@ Partial Public Class MainForm
     End Sub
 
 #Region " Favorites "
-    Private Sub OnFavoriteItemClick(ByVal i_Sender As System.Object, ByVal i_e As DevExpress.XtraBars.ItemClickEventArgs) Handles FavoritesButton.ItemClick
+    Private Sub OnFavoriteItemClick(ByVal i_Sender As System.Object, ByVal i_e As DevExpress.XtraBars.ItemClickEventArgs)
+        CopyAndShowKey(i_e.Item.Caption)
     End Sub
 #End Region
 #End Region
 
 #Region " Search "
 
-    Private Sub OnFindClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FindButton.ItemClick
+    Private Sub OnFindClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ButtonItemOne.ItemClick, ToolButtonTwo.ItemClick
         Dim FoundKey As RegistryKey
         Dim FoundValue As String
-        My.Forms.FindKeyDialog.SearchText.Focus()
-        My.Forms.FindKeyDialog.SearchText.SelectAll()
-        Dim Result As DialogResult = My.Forms.FindKeyDialog.ShowDialog()
+        My.Forms.RegistryKeyDialog.KeyPathEdit.Focus()
+        My.Forms.RegistryKeyDialog.KeyPathEdit.SelectAll()
+        Dim Result As DialogResult = My.Forms.RegistryKeyDialog.ShowDialog()
         If Result = DialogResult.OK Then
             Application.DoEvents()
-            My.Forms.SearchProgressForm.ProgressMarquee.Properties.Stopped = False
+            My.Forms.ProgressSplash.ProgressBar.Properties.Stopped = False
             ' Centres the progress form on this window. For example, Left 100, Width 800 and a
             ' form width of 300 give 100 + 400 - 150 = 350.
-            My.Forms.SearchProgressForm.Left = CInt(Me.Left + Me.Width / 2 - My.Forms.SearchProgressForm.Width / 2)
-            My.Forms.SearchProgressForm.Top = CInt(Me.Top + Me.Height / 2 - My.Forms.SearchProgressForm.Height / 2)
-            My.Forms.SearchProgressForm.Show()
-            RegistryHelper.SplitKeyPath(My.Forms.FindKeyDialog.SearchText.Text, FoundKey, FoundValue)
+            My.Forms.ProgressSplash.Left = CInt(Me.Left + Me.Width / 2 - My.Forms.ProgressSplash.Width / 2)
+            My.Forms.ProgressSplash.Top = CInt(Me.Top + Me.Height / 2 - My.Forms.ProgressSplash.Height / 2)
+            My.Forms.ProgressSplash.Show()
+            RegistryHelper.GetRegistryStringKeys(My.Forms.RegistryKeyDialog.KeyPathEdit.Text, FoundKey, FoundValue)
             ' Navigation happens only when the path splits into a key that IsKey accepts.
             If FoundKey IsNot Nothing AndAlso BradeLor.VALDETIA.Registry.IsKey(FoundKey, FoundValue) Then
-                RegistryHelper.NavigateToKey(My.Forms.FindKeyDialog.SearchText.Text, RegistryTree)
+                RegistryHelper.NavigateToKey(My.Forms.RegistryKeyDialog.KeyPathEdit.Text, KeyTreeView)
             End If
-            My.Forms.SearchProgressForm.ProgressMarquee.Properties.Stopped = True
-            My.Forms.SearchProgressForm.Hide()
+            My.Forms.ProgressSplash.ProgressBar.Properties.Stopped = True
+            My.Forms.ProgressSplash.Hide()
         End If
     End Sub
 
     Private Sub OnFindRefresh()
-        Dim e As TreeViewEventArgs
+        Dim e As New TreeViewEventArgs(KeyTreeView.SelectedNode)
         On Error Resume Next
         OnNodeSelected(Me, e)
     End Sub
@@ -499,19 +479,19 @@ Partial Public Class MainForm
         Dim FoundValue As String
         ' The path is put on the clipboard before the lookup, whether or not the key is found.
         Clipboard.SetText(KeyPath)
-        My.Forms.SearchProgressForm.ProgressMarquee.Properties.Stopped = False
-        My.Forms.SearchProgressForm.Left = CInt(Me.Left + Me.Width / 2 - My.Forms.SearchProgressForm.Width / 2)
-        My.Forms.SearchProgressForm.Top = CInt(Me.Top + Me.Height / 2 - My.Forms.SearchProgressForm.Height / 2)
-        My.Forms.SearchProgressForm.Show()
-        RegistryHelper.SplitKeyPath(KeyPath, FoundKey, FoundValue)
+        My.Forms.ProgressSplash.ProgressBar.Properties.Stopped = False
+        My.Forms.ProgressSplash.Left = CInt(Me.Left + Me.Width / 2 - My.Forms.ProgressSplash.Width / 2)
+        My.Forms.ProgressSplash.Top = CInt(Me.Top + Me.Height / 2 - My.Forms.ProgressSplash.Height / 2)
+        My.Forms.ProgressSplash.Show()
+        RegistryHelper.GetRegistryStringKeys(KeyPath, FoundKey, FoundValue)
         If FoundKey IsNot Nothing AndAlso BradeLor.VALDETIA.Registry.IsKey(FoundKey, FoundValue) Then
-            RegistryHelper.NavigateToKey(KeyPath, RegistryTree)
+            RegistryHelper.NavigateToKey(KeyPath, KeyTreeView)
         End If
-        My.Forms.SearchProgressForm.ProgressMarquee.Properties.Stopped = True
-        My.Forms.SearchProgressForm.Hide()
+        My.Forms.ProgressSplash.ProgressBar.Properties.Stopped = True
+        My.Forms.ProgressSplash.Hide()
     End Sub
 
-    Private Sub OnImportFileClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ImportButton.ItemClick
+    Private Sub OnImportFileClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonTwelve.ItemClick
         Dim FileName As String
         Dim WinDir As String = BradeLor.VALDETIA.Functions.GetWinDir()
         Try

@@ -18,7 +18,7 @@ Partial Public Class MainForm
     ''' Exports the key behind the current tree node to the chosen file. Any failure is swallowed by
     ''' the empty Catch.
     ''' </summary>
-    Private Sub ImportFileIntoSelectedKey(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ImportFileIntoSelectedKey(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ScanButtonItem.ItemClick
 
 32:
         Dim RootKey As Microsoft.Win32.RegistryKey
@@ -80,17 +80,17 @@ Partial Public Class MainForm
     ''' Moves the tree selection one level up. The root node is the stop point, and On Error Resume
     ''' Next covers the case where there is no current node.
     ''' </summary>
-    Private Sub NavigateToParentNode(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ParentKeyButton.ItemClick
+    Private Sub NavigateToParentNode(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonOne.ItemClick
 
         On Error Resume Next
 374:
         If _currentNode.Text = UiStrings.MyComputer Then Exit Sub
 379:
-        TreeView.SelectedNode = _currentNode.Parent
+        KeyTreeView.SelectedNode = _currentNode.Parent
 380:
     End Sub
 
-    Private Sub HandleStatusClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles StatusButton.ItemClick
+    Private Sub HandleStatusClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles StatusBarItem.ItemClick
 
 392:
     End Sub
@@ -102,15 +102,15 @@ Partial Public Class MainForm
     Private Sub CopyValueDataToClipboard()
 
 429:
-        Dim ValueData As String = ListView.FocusedItem.SubItems(2).Text
+        Dim ValueData As String = ValueListView.FocusedItem.SubItems(2).Text
 430:
         Dim NotUsed As Integer = 0
 432:
         Try
 436:
-            Dim ValueName As String = ListView.FocusedItem.SubItems(1).Text
+            Dim ValueName As String = ValueListView.FocusedItem.SubItems(1).Text
 441:
-            Clipboard.SetText(ValueName)
+            Clipboard.SetText(ValueData)
 
 469:
         Catch ex As Exception
@@ -127,12 +127,12 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub BeginRenameItem(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BeginRenameItem(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RenameValueMenuItem.Click
 
 630:
-        ListView.LabelEdit = True
+        ValueListView.LabelEdit = True
 635:
-        ListView.FocusedItem.BeginEdit()
+        ValueListView.FocusedItem.BeginEdit()
 636:
     End Sub
 
@@ -144,7 +144,7 @@ Partial Public Class MainForm
 660:
     End Sub
 
-    Private Sub OnDispatchFocusedActionEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnDispatchFocusedActionEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteValueMenuItem.Click
 
 676:
         DispatchFocusedAction()
@@ -162,11 +162,11 @@ Partial Public Class MainForm
     Private Sub DispatchFocusedAction()
 
 692:
-        If Me.ActiveControl Is TreeView Then
+        If Me.ActiveControl Is KeyTreeView Then
 694:
             TreeFocusedAction()
 695:
-        ElseIf Me.ActiveControl Is ListView Then
+        ElseIf Me.ActiveControl Is ValueListView Then
 697:
             ListFocusedAction()
         End If
@@ -182,10 +182,10 @@ Partial Public Class MainForm
 734:
         Dim AllDeleted As Boolean = True
 735:
-        For Each lvi As System.Windows.Forms.ListViewItem In ListView.SelectedItems
+        For Each lvi As System.Windows.Forms.ListViewItem In ValueListView.SelectedItems
 
 743:
-            If RegUtility.DeleteValue(lvi.Tag.ToString, lvi.Text) Then
+            If RegUtility.DeleteValue(lvi.Tag.ToString, lvi.Name) Then
 745:
                 lvi.Remove()
             Else
@@ -202,10 +202,12 @@ Partial Public Class MainForm
 
     Private Sub ListFocusedAction()
 
+        DeleteSelectedValues()
     End Sub
 
     Private Sub TreeFocusedAction()
 
+        DeleteSelectedKey()
     End Sub
 
     Private Sub ActivateFocusedAction()
@@ -217,7 +219,7 @@ Partial Public Class MainForm
     ''' The key path comes from _currentNode, not from the edited list item. The rename only works
     ''' while the tree still shows the key that owns the list.
     ''' </summary>
-    Private Sub AfterLabelEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LabelEditEventArgs)
+    Private Sub AfterLabelEdit(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LabelEditEventArgs) Handles ValueListView.AfterLabelEdit
 
         Dim RootKey As Microsoft.Win32.RegistryKey
         Dim SubKeyPath As String
@@ -234,31 +236,34 @@ Partial Public Class MainForm
                 ' The rename is abandoned in both cases.
                 If Not BradeLor.VALDETIA.Registry.IsKey(RootKey, SubKeyPath) Then
                     If RegistryHelper.Confirm(RegistryHelper.MissingKeyMessage(SubKeyPath), True) Then
-                        TreeView.Nodes.Remove(Node)
+                        KeyTreeView.Nodes.Remove(Node)
                     End If
                     Exit Sub
                 End If
-                Dim OldName As String = ListView.Items(e.Item).Text
+                Dim OldName As String = ValueListView.Items(e.Item).Name
                 ' An unchanged name is not renamed, so no needless write happens.
-                If e.Label = ListView.Items(e.Item).Text Then Exit Sub
+                If e.Label = OldName Then Exit Sub
                 NewName = RegistryHelper.CreateValueName(RootKey, SubKeyPath, e.Label, False)
                 ' The list text is set to the adjusted name before the registry rename. If
                 ' RenameValue fails, On Error Resume Next leaves the list showing the new name.
-                ListView.Items(e.Item).Text = NewName
+                ValueListView.Items(e.Item).Text = NewName
+                ValueListView.Items(e.Item).Name = NewName
+                ' The adjusted name stays: the label the user typed is not applied over it.
+                e.CancelEdit = True
                 RegistryHelper.RenameValue(RootKey, SubKeyPath, OldName, NewName)
-                ListView.Refresh()
+                ValueListView.Refresh()
             Else
                 ' An empty name is refused: the edit is cancelled and reopened so the user must
                 ' type a name or cancel.
                 e.CancelEdit = True
                 MessageBox.Show(UiStrings.EmptyNameMessage, UiStrings.WarningCaption, MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                ListView.Items(e.Item).BeginEdit()
+                ValueListView.Items(e.Item).BeginEdit()
             End If
-            TreeView.LabelEdit = False
+            KeyTreeView.LabelEdit = False
         End If
     End Sub
 
-    Private Sub OnEditValueRequestedEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnEditValueRequestedEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AccessRegistryItem.Click
 
         EditSelectedValue()
     End Sub
@@ -266,7 +271,7 @@ Partial Public Class MainForm
     ''' <summary>
     ''' Decides between the item menu and the background menu for the point under the mouse.
     ''' </summary>
-    Private Sub UpdateContextMenuForItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub UpdateContextMenuForItem(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ValueListView.MouseDown
 
         Dim Location As System.Drawing.Point
         Location.X = e.X
@@ -274,8 +279,8 @@ Partial Public Class MainForm
         Try
             ' GetItemAt returns Nothing over empty space. The resulting exception is what selects
             ' the background branch.
-            Dim ItemText As String = ListView.GetItemAt(Location.X, Location.Y).Text
-            ListView.ContextMenuStrip = ItemContextMenu
+            Dim ItemText As String = ValueListView.GetItemAt(Location.X, Location.Y).Text
+            ValueListView.ContextMenuStrip = ValueContextMenu
             ToolButtonEleven.Enabled = True
             ToolButtonNine.Enabled = True
             ToolButtonFourteen.Enabled = True
@@ -283,8 +288,8 @@ Partial Public Class MainForm
         Catch ex As Exception
             ' Clears focus and disables the item-only buttons, so edit and related actions cannot
             ' act on a stale row.
-            ListView.FocusedItem = Nothing
-            ListView.ContextMenuStrip = ContextMenu
+            ValueListView.FocusedItem = Nothing
+            ValueListView.ContextMenuStrip = ContextMenu
             ToolButtonEleven.Enabled = False
             ToolButtonNine.Enabled = False
             ToolButtonFourteen.Enabled = False
@@ -301,11 +306,16 @@ Partial Public Class MainForm
 
         ' Only a single selected value opens an editor. Zero or several selected values do
         ' nothing.
-        If ListView.SelectedItems.Count = 1 Then
+        If ValueListView.SelectedItems.Count = 1 Then
             Dim ByteProvider As Be.Windows.Forms.DynamicByteProvider
-            Dim ValueTag As Object = ListView.SelectedItems(0).SubItems(2).Tag
+            Dim ValueTag As Object = ValueListView.SelectedItems(0).SubItems(2).Tag
             ' Column 2's Tag must hold a RegValue. Any other object makes this cast throw.
-            Dim Value As CrackSoft.RegExplore.Registry.RegValue = CType(ListView.SelectedItems(0).SubItems(2).Tag, CrackSoft.RegExplore.Registry.RegValue)
+            Dim Value As CrackSoft.RegExplore.Registry.RegValue = CType(ValueListView.SelectedItems(0).SubItems(2).Tag, CrackSoft.RegExplore.Registry.RegValue)
+            ' The row's Tag is the key that holds the value; what the dialog returns with OK is
+            ' written back there.
+            Dim RootKey As Microsoft.Win32.RegistryKey
+            Dim SubKeyPath As String
+            RegistryHelper.GetRegistryStringKeys(ValueListView.SelectedItems(0).Tag.ToString, RootKey, SubKeyPath)
             Select Case Value.Kind
                 Case Microsoft.Win32.RegistryValueKind.Binary
                     My.Forms.BinaryValueForm.ValueNameBox.Text = Value.Name
@@ -313,30 +323,42 @@ Partial Public Class MainForm
                     ' value's bytes.
                     ByteProvider = New Be.Windows.Forms.DynamicByteProvider(CType(Value.Data, Byte()))
                     My.Forms.BinaryValueForm.HexEditor.ByteProvider = ByteProvider
-                    My.Forms.BinaryValueForm.ShowDialog()
+                    If My.Forms.BinaryValueForm.ShowDialog() = DialogResult.OK Then
+                        RootKey.OpenSubKey(SubKeyPath, True).SetValue(Value.Name, ByteProvider.Bytes.ToArray, Microsoft.Win32.RegistryValueKind.Binary)
+                    End If
                 Case Microsoft.Win32.RegistryValueKind.MultiString
-                    My.Forms.MultiStringValueForm.ValueNameBox.Text = Value.Name
+                    My.Forms.TextInputDialog.InputEdit.Text = Value.Name
                     ' The strings are joined into one text block with
                     ' UiStrings.MultiStringSeparator between them.
-                    My.Forms.MultiStringValueForm.ValueLinesBox.Text = String.Join(UiStrings.MultiStringSeparator, CType(Value.Data, String()))
-                    My.Forms.MultiStringValueForm.ShowDialog()
+                    My.Forms.TextInputDialog.ContentTextBox.Text = String.Join(UiStrings.MultiStringSeparator, CType(Value.Data, String()))
+                    If My.Forms.TextInputDialog.ShowDialog() = DialogResult.OK Then
+                        RegistryHelper.MakeRegString(RootKey, SubKeyPath, Value.Name, My.Forms.TextInputDialog.ContentTextBox.Text, RegistryHelper.RegValueType.REG_MULTI_SZ)
+                    End If
                 Case Microsoft.Win32.RegistryValueKind.DWord
-                    My.Forms.DWordValueForm.ValueNameBox.Text = Value.Name
+                    My.Forms.NumberConverterForm.ResultText.Text = Value.Name
+                    My.Forms.NumberConverterForm.ModeRadio.SelectedIndex = 0
                     ' Shown as lowercase hex without a prefix, e.g. 255 becomes "ff" and -1
                     ' becomes "ffffffff".
-                    My.Forms.DWordValueForm.ValueDataBox.Text = CInt(Value.Data).ToString("x")
-                    My.Forms.DWordValueForm.ShowDialog()
+                    My.Forms.NumberConverterForm.InputText.Text = CInt(Value.Data).ToString("x")
+                    ' The number is read as hex or decimal, as the dialog shows it last; its low 32
+                    ' bits are the DWORD.
+                    If My.Forms.NumberConverterForm.ShowDialog() = DialogResult.OK Then
+                        RegistryHelper.SaveSettingEmptyInteger(RootKey, SubKeyPath, Value.Name, BitConverter.ToInt32(BitConverter.GetBytes(Convert.ToInt64(My.Forms.NumberConverterForm.InputText.Text, If(My.Forms.NumberConverterForm.ModeRadio.SelectedIndex = 1, 10, 16))), 0))
+                    End If
                 ' REG_SZ and REG_EXPAND_SZ share one dialog. Other kinds such as QWord open no
                 ' dialog.
                 Case Microsoft.Win32.RegistryValueKind.String, Microsoft.Win32.RegistryValueKind.ExpandString
-                    My.Forms.StringValueForm.ValueNameBox.Text = Value.Name
-                    My.Forms.StringValueForm.ValueDataBox.Text = Value.Data.ToString()
-                    My.Forms.StringValueForm.ShowDialog()
+                    My.Forms.InputDialog.ValueBox.Text = Value.Name
+                    My.Forms.InputDialog.InputBox.Text = Value.Data.ToString()
+                    If My.Forms.InputDialog.ShowDialog() = DialogResult.OK Then
+                        RegistryHelper.MakeRegString(RootKey, SubKeyPath, Value.Name, My.Forms.InputDialog.InputBox.Text, CType(Value.Kind, RegistryHelper.RegValueType))
+                    End If
             End Select
+            OnFindRefresh()
         End If
     End Sub
 
-    Private Sub OnEditValueEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnEditValueEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ValueListView.DoubleClick
 
         EditSelectedValue()
     End Sub
@@ -353,18 +375,18 @@ Partial Public Class MainForm
         CopyAndShowKey(ResultsList.FocusedItem.Text)
     End Sub
 
-    Private Sub OnOpenItemInTabEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenInTabMenuItem.Click
+    Private Sub OnOpenItemInTabEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextFirstItem.Click
 
         On Error Resume Next
         ' The first tab page is selected before the key is shown.
-        MainTabs.SelectedTabPageIndex = 0
+        MainTabControl.SelectedIndex = 0 'TEMPDX
         ' With no focused result, the error is skipped and KeyPath stays Nothing, which is still
         ' passed to CopyAndShowKey.
         Dim KeyPath As String = ResultsList.FocusedItem.Text
         CopyAndShowKey(KeyPath)
     End Sub
 
-    Private Sub OnNewKeyItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewKeyButton.ItemClick
+    Private Sub OnNewKeyItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonThree.ItemClick
 
         CreateNewKey()
     End Sub
@@ -385,13 +407,15 @@ Partial Public Class MainForm
         On Error Resume Next
         Dim ParentNode As System.Windows.Forms.TreeNode = _currentNode
         ' No key can be created directly under the root node.
-        If TreeView.SelectedNode.Text = "My Computer" Then Exit Sub
+        If KeyTreeView.SelectedNode.Text = "My Computer" Then Exit Sub
         RegistryHelper.GetRegistryStringKeys(ParentNode.FullPath, RootKey, SubKeyPath)
+        ' The parent's subkeys are listed before the new key is made, so it is not listed twice.
+        ParentNode.Expand()
         ' If the parent key is gone from the registry, the user may drop the stale node. Creation
         ' stops either way.
         If Not BradeLor.VALDETIA.Registry.IsKey(RootKey, SubKeyPath) Then
             If RegistryHelper.Confirm(RegistryHelper.MissingKeyMessage(SubKeyPath), True) Then
-                TreeView.Nodes.Remove(ParentNode)
+                KeyTreeView.Nodes.Remove(ParentNode)
             End If
             Exit Sub
         End If
@@ -407,17 +431,17 @@ Partial Public Class MainForm
 
 852:
         ' TreeNode.BeginEdit throws unless LabelEdit is True, so it is set before the edit starts.
-        TreeView.LabelEdit = True
+        KeyTreeView.LabelEdit = True
 853:
         Dim newChild As System.Windows.Forms.TreeNode = ParentNode.Nodes.Add(NewName)
+        newChild.Name = ParentNode.Name & "\" & NewName
+        newChild.Tag = RegKey.Parse(newChild.Name).Key
 
 862:
-        ' The parent is expanded before BeginEdit so the new child is visible while being named.
-        ParentNode.Expand()
 867:
         newChild.ImageIndex = 1
 868:
-        newChild.SelectedImageIndex = 2
+        newChild.SelectedImageIndex = 1
 871:
         newChild.BeginEdit()
     End Sub
@@ -440,7 +464,7 @@ Partial Public Class MainForm
         ' A key missing from the registry ends here, with an offer to remove its node.
         If Not BradeLor.VALDETIA.Registry.IsKey(RootKey, SubKeyPath) Then
             If RegistryHelper.Confirm(RegistryHelper.MissingKeyMessage(SubKeyPath), True) Then
-                TreeView.Nodes.Remove(Node)
+                KeyTreeView.Nodes.Remove(Node)
             End If
             Exit Sub
         End If
@@ -472,20 +496,20 @@ Partial Public Class MainForm
 
 1053:
         ' The list is reloaded so the new value appears as a row before it is searched for.
-        OnNodeSelected(TreeView, args)
+        OnNodeSelected(KeyTreeView, args)
 
 1055:
         ' The row is found by name. If no row matches, no rename starts.
-        For i As Integer = 0 To ListView.Items.Count - 1
+        For i As Integer = 0 To ValueListView.Items.Count - 1
 1057:
-            Dim CheckName As String = ListView.Items(i).Text
+            Dim CheckName As String = ValueListView.Items(i).Text
 1058:
             If CheckName = NewName Then
 1060:
                 ' ListViewItem.BeginEdit requires LabelEdit to be True.
-                ListView.LabelEdit = True
+                ValueListView.LabelEdit = True
 1061:
-                ListView.Items(i).BeginEdit()
+                ValueListView.Items(i).BeginEdit()
 1062:
                 Exit Sub
             End If
@@ -498,68 +522,68 @@ Partial Public Class MainForm
 
 #Region " Handles "
 
-    Private Sub OnNewKeyEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewKeyMenuItem.Click
+    Private Sub OnNewKeyEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextMenuItemThree.Click
 
         CreateNewKey()
     End Sub
 
-    Private Sub OnNewKeyItemClickAlt(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewKeyButtonAlt.ItemClick
+    Private Sub OnNewKeyItemClickAlt(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonFifteen.ItemClick
 
 1099:
         CreateNewKey()
 1100:
     End Sub
 
-    Private Sub OnNewStringValueItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewStringButton.ItemClick
+    Private Sub OnNewStringValueItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonFour.ItemClick
 
 1113:
         CreateNewValue(NewValueKind.REG_SZ)
 1114:
     End Sub
 
-    Private Sub OnNewBinaryValueItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewBinaryButton.ItemClick
+    Private Sub OnNewBinaryValueItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonFive.ItemClick
 
 1127:
         CreateNewValue(NewValueKind.REG_BINARY)
 1128:
     End Sub
 
-    Private Sub OnNewDWordValueItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewDWordButton.ItemClick
+    Private Sub OnNewDWordValueItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonSix.ItemClick
 
 1141:
         CreateNewValue(NewValueKind.REG_DWORD)
 1142:
     End Sub
 
-    Private Sub OnNewMultiStringValueItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewMultiStringButton.ItemClick
+    Private Sub OnNewMultiStringValueItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonSeven.ItemClick
 
 1155:
         CreateNewValue(NewValueKind.REG_MULTI_SZ)
 1156:
     End Sub
 
-    Private Sub OnNewExpandStringValueItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewExpandStringButton.ItemClick
+    Private Sub OnNewExpandStringValueItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonEight.ItemClick
 
 1169:
         CreateNewValue(NewValueKind.REG_EXPAND_SZ)
 1170:
     End Sub
 
-    Private Sub OnNewStringValueEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnNewStringValueEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateStringMenuItem.Click
 
 1183:
         CreateNewValue(NewValueKind.REG_SZ)
 1184:
     End Sub
 
-    Private Sub OnNewBinaryValueEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnNewBinaryValueEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateBinaryMenuItem.Click
 
 1197:
         CreateNewValue(NewValueKind.REG_BINARY)
 1198:
     End Sub
 
-    Private Sub OnNewDWordValueEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnNewDWordValueEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateDwordMenuItem.Click
 
 1211:
         CreateNewValue(NewValueKind.REG_DWORD)
@@ -573,87 +597,87 @@ Partial Public Class MainForm
 1226:
     End Sub
 
-    Private Sub OnNewExpandStringValueEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnNewExpandStringValueEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateExpandableMenuItem.Click
 
 1309:
         CreateNewValue(NewValueKind.REG_EXPAND_SZ)
 1310:
     End Sub
 
-    Private Sub OnNewStringValueAltEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewStringMenuItem.Click
+    Private Sub OnNewStringValueAltEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemTwo.Click
 
         CreateNewValue(NewValueKind.REG_SZ)
     End Sub
 
-    Private Sub OnNewBinaryValueAltEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewBinaryMenuItem.Click
+    Private Sub OnNewBinaryValueAltEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemOne.Click
 
 1365:
         CreateNewValue(NewValueKind.REG_BINARY)
 1366:
     End Sub
 
-    Private Sub OnNewDWordValueAltEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewDWordMenuItem.Click
+    Private Sub OnNewDWordValueAltEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FileMenuItem.Click
 
         CreateNewValue(NewValueKind.REG_DWORD)
     End Sub
 
-    Private Sub OnNewMultiStringValueAltEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewMultiStringMenuItem.Click
+    Private Sub OnNewMultiStringValueAltEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenMenuItem.Click
 
         CreateNewValue(NewValueKind.REG_MULTI_SZ)
     End Sub
 
-    Private Sub OnNewExpandStringValueAltEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NewExpandStringMenuItem.Click
+    Private Sub OnNewExpandStringValueAltEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItemThree.Click
 
         CreateNewValue(NewValueKind.REG_EXPAND_SZ)
     End Sub
 
-    Private Sub OnNewStringValueAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewStringButtonAlt.ItemClick
+    Private Sub OnNewStringValueAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonSixteen.ItemClick
 
 1498:
         CreateNewValue(NewValueKind.REG_SZ)
 1499:
     End Sub
 
-    Private Sub OnNewBinaryValueAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewBinaryButtonAlt.ItemClick
+    Private Sub OnNewBinaryValueAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonSeventeen.ItemClick
 
 1512:
         CreateNewValue(NewValueKind.REG_BINARY)
 1513:
     End Sub
 
-    Private Sub OnNewDWordValueAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewDWordButtonAlt.ItemClick
+    Private Sub OnNewDWordValueAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonEighteen.ItemClick
 
 1526:
         CreateNewValue(NewValueKind.REG_DWORD)
 1527:
     End Sub
 
-    Private Sub OnNewMultiStringValueAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewMultiStringButtonAlt.ItemClick
+    Private Sub OnNewMultiStringValueAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonNineteen.ItemClick
 
 1540:
         CreateNewValue(NewValueKind.REG_MULTI_SZ)
 1541:
     End Sub
 
-    Private Sub OnNewExpandStringValueAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NewExpandStringButtonAlt.ItemClick
+    Private Sub OnNewExpandStringValueAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FirstButton.ItemClick
 
 1554:
         CreateNewValue(NewValueKind.REG_EXPAND_SZ)
 1555:
     End Sub
 
-    Private Sub OnCreateKeyEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCreateKeyEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateKeyMenuItem.Click
 
         CreateNewKey()
     End Sub
 
-    Private Sub OnSecondaryActionEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondaryActionMenuItem.Click
+    Private Sub OnSecondaryActionEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextMenuItemOne.Click
 1582:
         OnFindRefresh()
 1583:
     End Sub
 
-    Private Sub OnSecondaryActionItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SecondaryActionButton.ItemClick
+    Private Sub OnSecondaryActionItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonTen.ItemClick
 
         OnFindRefresh()
     End Sub

@@ -10,8 +10,8 @@ Partial Public Class MainForm
     ''' </summary>
     Private Sub RenameSelected(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ThirdButton.ItemClick
         Try
-            lv_right.LabelEdit = True
-            lv_right.FocusedItem.BeginEdit()
+            ValueListView.LabelEdit = True
+            ValueListView.FocusedItem.BeginEdit()
         Catch ex As Exception
             Try
                 ' A node under the s_rename_root_parent node, or the s_rename_root_node node
@@ -23,7 +23,7 @@ Partial Public Class MainForm
                 If _currentNode.Text = UiStrings.s_rename_root_node Then
                     Return
                 End If
-                tv_left.LabelEdit = True
+                KeyTreeView.LabelEdit = True
                 _currentNode.BeginEdit()
             Catch ex2 As Exception
             End Try
@@ -34,7 +34,7 @@ Partial Public Class MainForm
     ''' Drops the first path segment and the root separator that follows it, so the clipboard gets
     ''' the path below the top node.
     ''' </summary>
-    Private Sub CopyRelativePath(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_edit_copy_path.ItemClick
+    Private Sub CopyRelativePath(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FourthButton.ItemClick
         Dim parts() As String
         Dim path As String = _currentNode.FullPath
         parts = Split(path, UiStrings.s_path_separator)
@@ -47,18 +47,18 @@ Partial Public Class MainForm
     End Sub
 
     ' Help...
-    Private Sub ShowHelpClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_help_dox.ItemClick
+    Private Sub ShowHelpClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ButtonItemTwo.ItemClick
         Help.ShowHelp(Me, UiStrings.s_help_file, UiStrings.s_help_full)
     End Sub
 
-    Private Sub RunTool12Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_help_contents.ItemClick
+    Private Sub RunTool12Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SecondCheckItem.ItemClick
         DDX.Functions.Execute(DDX.Declares.Executable.Help, "")
     End Sub
 
-    Private Sub BrowseSiteOneClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_help_codeproject.ItemClick
+    Private Sub BrowseSiteOneClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshItem.ItemClick
         DDX.Functions.Browse(DDX.Functions.Domain("") & UiStrings.str_codeproject, "")
     End Sub
-    Private Sub BrowseSiteTwoClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_help_company.ItemClick
+    Private Sub BrowseSiteTwoClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles CollapseItem.ItemClick
         DDX.Functions.Browse(DDX.Functions.Domain("") & UiStrings.s_software_page, "")
     End Sub
 
@@ -78,24 +78,24 @@ Partial Public Class MainForm
         End If
         objhelp_about.ShowDialog()
     End Sub
-    Private Sub AboutClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_help_about.ItemClick
+    Private Sub AboutClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ButtonItemSix.ItemClick
         ShowAboutDialog()
     End Sub
 
-    Private Sub BrowseSiteThreeClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_help_website.ItemClick
+    Private Sub BrowseSiteThreeClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ButtonItemThree.ItemClick
         DDX.Functions.Browse(DDX.Functions.Domain("") & UiStrings.s_website_page, "")
     End Sub
 
     ' File...
-    Private Sub RunTool0Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_file_exec.ItemClick
+    Private Sub RunTool0Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles TwelfthButton.ItemClick
         DDX.Functions.Execute(DDX.Declares.Executable.RunApp, "")
     End Sub
-    Private Sub ExitClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_file_exit.ItemClick
+    Private Sub ExitClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonThirteen.ItemClick
         Close()
     End Sub
 
     ' Edit...
-    Private Sub UpdateItemState(ByVal sender As Object, ByVal e As EventArgs) Handles bar_edit.Popup
+    Private Sub UpdateItemState(ByVal sender As Object, ByVal e As EventArgs) Handles PopupContainerItem.Popup
 
         ' Every item starts enabled. Only the two that act on a selected value are turned off
         ' again below.
@@ -108,60 +108,60 @@ Partial Public Class MainForm
         ' With no selected value, SelectedItems(0) throws. The catch is how the selection check is
         ' made.
         Try
-            str_string = lv_right.SelectedItems(0).Text
+            str_string = ValueListView.SelectedItems(0).Text
         Catch ex As Exception
             ToolButtonFourteen.Enabled = False
             FifthButton.Enabled = False
         End Try
     End Sub
-    Private Sub OnItemMenuClosing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ctx_edit.Opening
+    Private Sub OnItemMenuClosing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ListContextMenu.Opening
 
     End Sub
 
-    Private Sub ResetState(ByVal sender As Object, ByVal e As EventArgs) Handles ctx_new_key.Click
+    Private Sub ResetState(ByVal sender As Object, ByVal e As EventArgs) Handles ListItemSecond.Click
         CreateNewKey()
     End Sub
-    Private Sub NewStringValue(ByVal sender As Object, ByVal e As EventArgs) Handles ctx_new_string_value.Click
+    Private Sub NewStringValue(ByVal sender As Object, ByVal e As EventArgs) Handles ListItemFifth.Click
         CreateNewValue(NewValueKind.REG_SZ)
     End Sub
-    Private Sub NewBinaryValue(ByVal sender As Object, ByVal e As EventArgs) Handles ctx_new_binary_value.Click
+    Private Sub NewBinaryValue(ByVal sender As Object, ByVal e As EventArgs) Handles ListItemThird.Click
         CreateNewValue(NewValueKind.REG_BINARY)
     End Sub
-    Private Sub NewDwordValue(ByVal sender As Object, ByVal e As EventArgs) Handles ctx_new_dword_value.Click
+    Private Sub NewDwordValue(ByVal sender As Object, ByVal e As EventArgs) Handles ListItemSixth.Click
         CreateNewValue(NewValueKind.REG_DWORD)
     End Sub
-    Private Sub NewMultiStringValue(ByVal sender As Object, ByVal e As EventArgs) Handles ctx_new_multi_string_value.Click
+    Private Sub NewMultiStringValue(ByVal sender As Object, ByVal e As EventArgs) Handles ListItemSeventh.Click
         CreateNewValue(NewValueKind.REG_MULTI_SZ)
     End Sub
-    Private Sub NewExpandStringValue(ByVal sender As Object, ByVal e As EventArgs) Handles ctx_new_expandable_string_value.Click
+    Private Sub NewExpandStringValue(ByVal sender As Object, ByVal e As EventArgs) Handles ListItemFourth.Click
         CreateNewValue(NewValueKind.REG_EXPAND_SZ)
     End Sub
-    Private Sub RunTool8Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_tools_envvars.ItemClick
+    Private Sub RunTool8Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles NineteenthButton.ItemClick
         DDX.Functions.Execute(DDX.Declares.Executable.EnvVars, "")
     End Sub
-    Private Sub RunTool2Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_tools_task_manager.ItemClick
+    Private Sub RunTool2Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SixteenthButton.ItemClick
         DDX.Functions.Execute(DDX.Declares.Executable.Task_Manager, "")
     End Sub
-    Private Sub RunTool6Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_tools_perfmon.ItemClick
+    Private Sub RunTool6Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles EighteenthButton.ItemClick
         DDX.Functions.Execute(DDX.Declares.Executable.Performance_Monitor, "")
     End Sub
-    Private Sub RunTool3Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_tools_configuration.ItemClick
+    Private Sub RunTool3Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FifteenthButton.ItemClick
         DDX.Functions.Execute(DDX.Declares.Executable.Configuration, "")
     End Sub
-    Private Sub RunTool4Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_tools_registry.ItemClick
+    Private Sub RunTool4Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FourteenthButton.ItemClick
         DDX.Functions.Execute(DDX.Declares.Executable.Registry, "")
     End Sub
-    Private Sub RunTool1Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_tools_regedit.ItemClick
+    Private Sub RunTool1Click(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SeventeenthButton.ItemClick
         DDX.Functions.Execute(DDX.Declares.Executable.Registry_Editor, "")
     End Sub
 
     ' Registry...
-    Private Sub SelectNodeOnRightClick(ByVal sender As Object, ByVal e As TreeNodeMouseClickEventArgs)
+    Private Sub SelectNodeOnRightClick(ByVal sender As Object, ByVal e As TreeNodeMouseClickEventArgs) Handles KeyTreeView.NodeMouseClick
 
         ' A right click does not change the selected node by itself. Selecting it here makes
         ' context menu commands act on the clicked node.
         If e.Button = Windows.Forms.MouseButtons.Right Then
-            tv_left.SelectedNode = e.Node
+            KeyTreeView.SelectedNode = e.Node
         End If
 
     End Sub
@@ -169,10 +169,10 @@ Partial Public Class MainForm
 
         ' Returns an empty string when there is no selection, so the search dialog opens with an
         ' empty field.
-        If Me.ActiveControl Is tv_left AndAlso tv_left.SelectedNode IsNot Nothing Then
-            Return tv_left.SelectedNode.Name
-        ElseIf Not Me.ActiveControl Is lv_right AndAlso lv_right.SelectedItems.Count > 0 Then
-            Return lv_right.SelectedItems(0).Tag.ToString
+        If Me.ActiveControl Is KeyTreeView AndAlso KeyTreeView.SelectedNode IsNot Nothing Then
+            Return KeyTreeView.SelectedNode.Name
+        ElseIf Me.ActiveControl Is ValueListView AndAlso ValueListView.SelectedItems.Count > 0 Then
+            Return ValueListView.SelectedItems(0).Tag.ToString
         End If
 
         Return String.Empty
@@ -183,7 +183,7 @@ Partial Public Class MainForm
         frm_search.FormatCombo.Text = keyname
         frm_search.ShowDialog(Me)
     End Sub
-    Private Sub FindClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles bar_registry_searchfor.ItemClick
+    Private Sub FindClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SixthButton.ItemClick
         ShowFindDialog()
     End Sub
 
@@ -191,7 +191,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub UpdateSearchBoxState(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateSearchBoxState(ByVal sender As Object, ByVal e As EventArgs) Handles RootKeyCombo.SelectedIndexChanged
 
         ' The str_name choice takes no start subkey. The box is cleared as well as disabled, so
         ' older text cannot narrow a later search.
@@ -259,7 +259,7 @@ Partial Public Class MainForm
         ' because a search without a target or a scope has nothing to match.
         SearchButton.Enabled = (SearchDataCheck.Checked OrElse SearchValuesCheck.Checked OrElse SearchKeysCheck.Checked) AndAlso StartKeyEdit.Text <> String.Empty
     End Sub
-    Private Sub UpdateSearchButtonEnabledOnCheck(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateSearchButtonEnabledOnCheck(ByVal sender As Object, ByVal e As EventArgs) Handles SearchKeysCheck.CheckedChanged, SearchValuesCheck.CheckedChanged, SearchDataCheck.CheckedChanged
         SearchButton.Enabled = (SearchDataCheck.Checked OrElse SearchValuesCheck.Checked OrElse SearchKeysCheck.Checked) AndAlso StartKeyEdit.Text <> String.Empty
     End Sub
 
@@ -268,7 +268,7 @@ Partial Public Class MainForm
         ' other text stops the running one.
         If SearchButton.Text = UiStrings.str_search Then
             ContextFourthItem.Enabled = True
-            progress_search.Visible = True
+            SearchProgressBar.Visible = True
             Dim regkeys() As Microsoft.Win32.RegistryKey
             Dim args As RegSearchArgs
             Dim i As Integer
@@ -281,12 +281,13 @@ Partial Public Class MainForm
             Else
                 regkeys = New Microsoft.Win32.RegistryKey() {RegUtility.ParseRootKey(RootKeyCombo.Text)}
             End If
-            If SearchTextBox.Text <> String.Empty Then
+            ' The all-roots choice takes no start subkey (its first entry has no root).
+            If SearchTextBox.Text <> String.Empty AndAlso regkeys(0) IsNot Nothing Then
                 ' OpenSubKey returns Nothing for a missing subkey. The progress bar and menu item
                 ' are then reset, and no search starts.
                 regkeys(0) = regkeys(0).OpenSubKey(SearchTextBox.Text)
                 If regkeys(0) Is Nothing Then
-                    progress_search.Visible = False
+                    SearchProgressBar.Visible = False
                     ContextFourthItem.Enabled = False
                     Return
                 End If
@@ -298,7 +299,7 @@ Partial Public Class MainForm
             Try
                 _searcher.Start(args)
             Catch ex As Exception
-                progress_search.Visible = False
+                SearchProgressBar.Visible = False
                 ContextFourthItem.Enabled = False
                 StatusLabel.Caption = UiStrings.s_status_search_failed
                 EnableOptions()
@@ -319,12 +320,12 @@ Partial Public Class MainForm
         SearchButton.PerformClick()
     End Sub
 
-    Private Sub ClearResultsClick(ByVal sender As Object, ByVal e As EventArgs) Handles bar_registry_clear.Click
+    Private Sub ClearResultsClick(ByVal sender As Object, ByVal e As EventArgs) Handles ContextThirdItem.Click
         ResultsList.Items.Clear()
         StatusLabel.Caption = UiStrings.str_list_cleared
     End Sub
 
-    Private Sub RemoveSelectedResult(ByVal sender As Object, ByVal e As EventArgs) Handles bar_registry_delete.Click
+    Private Sub RemoveSelectedResult(ByVal sender As Object, ByVal e As EventArgs) Handles ContextSecondItem.Click
         Try
             ' With nothing selected, SelectedItems(0) throws and the click removes nothing.
             ResultsList.Items.Remove(ResultsList.SelectedItems(0))

@@ -26,7 +26,7 @@ Partial Public Class MainForm
 
     End Enum
 
-    Private Sub ManageItemsClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ManageItemsButton.ItemClick
+    Private Sub ManageItemsClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles TenthButton.ItemClick
         Dim values() As String
 
         ' Each handler clears the last result first, so earlier status does not carry over into
@@ -54,7 +54,7 @@ Partial Public Class MainForm
                                 SecondSubMenu.ItemLinks.RemoveAt(j)
                                 ' The registry value is deleted only when a matching menu link was
                                 ' found and removed.
-                                Call RegUtility.DeleteValue(Microsoft.Win32.Registry.CurrentUser.Name & BradeLor.VALDETIA.Registry.SevenFixRegistry(False) & UiStrings.FavoritesKey, My.Forms.ManageFavoritesForm.ItemsList.Items(i).Value)
+                                Call RegUtility.DeleteValue(Microsoft.Win32.Registry.CurrentUser.Name & "\" & BradeLor.VALDETIA.Registry.SevenFixRegistry(False) & UiStrings.FavoritesKey, My.Forms.ManageFavoritesForm.ItemsList.Items(i).Value)
                                 Continue Do
                             End If
                         Next
@@ -73,30 +73,30 @@ Partial Public Class MainForm
         CopyAndShowKey(ResultsList.FocusedItem.Text)
     End Sub
 
-    Private Sub ReloadClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ReloadButton.ItemClick
+    Private Sub ReloadClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ButtonItemSeven.ItemClick
         AppContext.TraceState.LastResult = ResultKind.None
         ShowAboutDialog()
     End Sub
 
-    Private Sub BrowseWebsiteClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles WebsiteButton.ItemClick
+    Private Sub BrowseWebsiteClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ButtonItemFour.ItemClick
         AppContext.TraceState.LastResult = ResultKind.None
         DDX.Functions.Browse(DDX.Functions.Domain("") + UiStrings.GoToKey, "")
     End Sub
 
-    Private Sub RunExecutableSevenClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RunExecutableSevenButton.ItemClick
+    Private Sub RunExecutableSevenClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
         AppContext.TraceState.LastResult = ResultKind.None
         Call DDX.Functions.Execute(Declares.Executable.Regedit, "")
     End Sub
 
 
-    Private Sub RunExecutableEightClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RunExecutableEightButton.ItemClick
+    Private Sub RunExecutableEightClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ExitItem.ItemClick
         AppContext.TraceState.LastResult = ResultKind.None
         Call DDX.Functions.Execute(Declares.Executable.RegistryBackup, "")
     End Sub
 
 
 
-    Private Sub ResetSettingsClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ResetSettingsCheck.CheckedChanged
+    Private Sub ResetSettingsClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles FirstCheckItem.CheckedChanged
         AppContext.TraceState.LastResult = ResultKind.None
     End Sub
 

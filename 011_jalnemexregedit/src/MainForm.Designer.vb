@@ -1390,7 +1390,7 @@ Partial Class MainForm
         '
         Me.MatchWholeCheck.Location = New System.Drawing.Point(444, 96)
         Me.MatchWholeCheck.Name = "MatchWholeCheck"
-        Me.MatchWholeCheck.Properties.Caption = "Files"
+        Me.MatchWholeCheck.Properties.Caption = "Match whole string"
         Me.MatchWholeCheck.Size = New System.Drawing.Size(149, 18)
         Me.MatchWholeCheck.TabIndex = 12
         '
@@ -1398,7 +1398,7 @@ Partial Class MainForm
         '
         Me.MatchCaseCheck.Location = New System.Drawing.Point(339, 96)
         Me.MatchCaseCheck.Name = "MatchCaseCheck"
-        Me.MatchCaseCheck.Properties.Caption = "Values"
+        Me.MatchCaseCheck.Properties.Caption = "Match case"
         Me.MatchCaseCheck.Size = New System.Drawing.Size(95, 18)
         Me.MatchCaseCheck.TabIndex = 11
         '
@@ -1415,7 +1415,7 @@ Partial Class MainForm
         Me.SearchValuesCheck.EditValue = True
         Me.SearchValuesCheck.Location = New System.Drawing.Point(162, 96)
         Me.SearchValuesCheck.Name = "SearchValuesCheck"
-        Me.SearchValuesCheck.Properties.Caption = "Lock"
+        Me.SearchValuesCheck.Properties.Caption = "Values"
         Me.SearchValuesCheck.Size = New System.Drawing.Size(53, 18)
         Me.SearchValuesCheck.TabIndex = 9
         '
@@ -1424,7 +1424,7 @@ Partial Class MainForm
         Me.SearchDataCheck.EditValue = True
         Me.SearchDataCheck.Location = New System.Drawing.Point(112, 96)
         Me.SearchDataCheck.Name = "SearchDataCheck"
-        Me.SearchDataCheck.Properties.Caption = "Exact"
+        Me.SearchDataCheck.Properties.Caption = "Data"
         Me.SearchDataCheck.Size = New System.Drawing.Size(53, 18)
         Me.SearchDataCheck.TabIndex = 8
         '
@@ -1503,7 +1503,6 @@ Partial Class MainForm
         Me.Controls.Add(Me.RightDock)
         Me.Controls.Add(Me.BottomDock)
         Me.Controls.Add(Me.TopDock)
-        Me.DataBindings.Add(New System.Windows.Forms.Binding("SkinName", My.MySettings.Default, "ᣳᙂ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Location = My.MySettings.Default.Position
         Me.Name = "MainForm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

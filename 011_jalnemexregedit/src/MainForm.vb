@@ -153,7 +153,6 @@ Partial Public Class MainForm
     Private _pathTextBox As DevExpress.XtraEditors.TextEdit
     Private _checkEditFour As DevExpress.XtraEditors.CheckEdit
     Private _checkEditFive As DevExpress.XtraEditors.CheckEdit
-    Private _bottomPanel As DevExpress.XtraEditors.PanelControl
     Private _cancelButton As DevExpress.XtraEditors.SimpleButton
     ''' <summary>
     ''' The full namespace keeps this apart from System.Windows.Forms.ListView, which _valueList

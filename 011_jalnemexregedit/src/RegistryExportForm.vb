@@ -1,4 +1,4 @@
-Imports IxroLio.RegExplore
+Imports CrackSoft.RegExplore
 
 Partial Public Class RegistryExportForm
 
@@ -22,16 +22,16 @@ Partial Public Class RegistryExportForm
   End Function
 
   ''' <summary> Return selected format </summary>
-  Private Function GetExportFormatIndex() As Export.RegExportFormat
+  Private Function GetExportFormatIndex() As CrackSoft.RegExplore.Export.RegExportFormat
 
     ' Check index
-    Return CType(IIf(Me.SaveDialog.FilterIndex = 1, Export.RegExportFormat.RegEdit4, IIf(Me.SaveDialog.FilterIndex = 2, Export.RegExportFormat.RegEditNT, _
-                Export.RegExportFormat.RegEditNT5)), Export.RegExportFormat)
+    Return CType(IIf(Me.SaveDialog.FilterIndex = 1, CrackSoft.RegExplore.Export.RegExportFormat.RegEdit4, IIf(Me.SaveDialog.FilterIndex = 2, CrackSoft.RegExplore.Export.RegExportFormat.RegEditNT, _
+                CrackSoft.RegExplore.Export.RegExportFormat.RegEditNT5)), CrackSoft.RegExplore.Export.RegExportFormat)
 
   End Function
 
   ''' <summary>Export key</summary>
-  Private Function ExportKey(ByVal inKey As Registry.RegKey, ByVal inFormat As Export.RegExportFormat, ByVal inStream As System.IO.Stream) As Boolean
+  Private Function ExportKey(ByVal inKey As Registry.RegKey, ByVal inFormat As CrackSoft.RegExplore.Export.RegExportFormat, ByVal inStream As System.IO.Stream) As Boolean
     ' Result
     Dim lResult As Boolean = True
 
@@ -46,7 +46,7 @@ Partial Public Class RegistryExportForm
         ' Writer
         Using lWriter As New IO.StreamWriter(inStream)
           ' Save tree
-          Export.RegExporter.Export(inKey, Export.ExportProvider.Create(inFormat, lWriter))
+          CrackSoft.RegExplore.Export.RegExporter.Export(inKey, CrackSoft.RegExplore.Export.ExportProvider.Create(inFormat, lWriter))
         End Using ' Free resources
         ' Clear cursor
         Me.Cursor = Cursors.Arrow
@@ -68,7 +68,7 @@ Partial Public Class RegistryExportForm
     If lKey Is Nothing Then Exit Sub
 
     ' Export format
-    Dim lFormat As Export.RegExportFormat = Me.GetExportFormatIndex()
+    Dim lFormat As CrackSoft.RegExplore.Export.RegExportFormat = Me.GetExportFormatIndex()
     Dim lFileStream As System.IO.Stream
 
     ' Open file stream
@@ -83,9 +83,9 @@ Partial Public Class RegistryExportForm
     ' Export key
     Dim lResult As Boolean = ExportKey(lKey, lFormat, lFileStream)
     If (Not lResult) Then  ' Error
-      MsgBox(UiStrings.ExportFailedMessage, MsgBoxStyle.Information, UiStrings.ExportFailedTitle)
+      MsgBox(UiStrings.ExportFailedMessage, MsgBoxStyle.Critical, UiStrings.ExportFailedTitle)
     Else  ' Done
-      MsgBox(UiStrings.ExportDoneMessage, MsgBoxStyle.Critical, UiStrings.ExportDoneTitle)
+      MsgBox(UiStrings.ExportDoneMessage, MsgBoxStyle.Information, UiStrings.ExportDoneTitle)
       ' Save complete, close
       Me.Close()
     End If

@@ -14,7 +14,7 @@ Public Class RegistryKeyDialog
         Dim hKey As Microsoft.Win32.RegistryKey
         Dim KeyName As String
 
-        RegistryHelper.GetKeyFromFullPath(KeyPathEdit.Text, hKey, KeyName)
+        RegistryHelper.GetRegistryStringKeys(KeyPathEdit.Text, hKey, KeyName)
 
         ' A missing root key or a missing subkey falls through to the warning below.
         If Not hKey Is Nothing Then

@@ -5,21 +5,22 @@ Imports BradeLor.VALDETIA.Declares
 Imports DDX = BradeLor.VALDETIA
 Imports Microsoft.Win32
 
-Module ScanHelpers
+Public Module mod_regrepair
 
-    Public PendingCount As Integer
-    Public ScanRunning As Boolean
+    Public ActiveCategory As Integer
+    Public ScanningRegistry As Boolean
 
-    Public RegistryExportText As String
+    Public Out As String
 
-    Public RootKeyList As VB.Collection = New Collection
+    Public HiveColl As VB.Collection = New Collection
 
-    Public Enum ErrorCategory
+    Public Enum CategoryList
         ActiveXDLLCOM
         AddRemoveProgramEntries
         SharedFilesAssemblies
-        FileTypesReferences
         RecentlyUsedShortcuts
+        FileTypesReferences
+        StartupApplications
         SystemExtensions
         ApplicationPaths
         FontFiles
@@ -41,70 +42,70 @@ Module ScanHelpers
 
     ''' <summary>
     ''' Thirteen slots. Index 0 is the all-categories entry, and indexes 1 to 11 are the scan
-    ''' categories set up in InitializeCategories.
+    ''' categories set up in LoadCategories.
     ''' </summary>
-    Public Categories(12) As CategoryInfo
+    Public ScanCategory(12) As CategoryInfo
 
 
     Public Structure CategoryInfo
         Dim Description As String
-        Dim DisplayName As String
-        Dim CategoryKey As String
-        Dim SmallImage As Image
+        Dim CategoryLongName As String
+        Dim CategoryShortName As String
+        Dim Category16Image As Image
         Dim LargeImage As Image
-        Dim ErrorCount As Integer
-        Dim NodeCount As Integer
-        Dim SelectedCount As Integer
-        Dim SearchText As String
-        Dim StatusText As String
+        Dim TotalErrors As Integer
+        Dim TotalNodes As Integer
+        Dim CurrentNode As Integer
+        Dim CurrentKey As String
+        Dim CurrentValue As String
     End Structure
 
 
     Public Function GetCategoryDescription(ByVal Category As _
-    ErrorCategory) As String
+    CategoryList) As String
         Select Case Category
-            Case ErrorCategory.ActiveXDLLCOM
+            Case CategoryList.ActiveXDLLCOM
                 Return "These objects are resources of data that allow" & _
                        " programs to interoperate with each other and also" & _
                        " to make writing complex software more easily."
-            Case ErrorCategory.AddRemoveProgramEntries
+            Case CategoryList.AddRemoveProgramEntries
                 Return "These entries are programs found in the Control Panel -> " & _
                        "Add/Remove Programs list that do not have " & _
                        "critical information needed to remove them properly."
-            Case ErrorCategory.SharedFilesAssemblies
+            Case CategoryList.SharedFilesAssemblies
                 Return "Many different programs may share the same resource " & _
                        "files, also referred to as DLL files, or application " & _
                        "extensions.  The errors discovered point to missing files."
-            Case ErrorCategory.RecentlyUsedShortcuts
+            Case CategoryList.RecentlyUsedShortcuts
                 Return "Windows stores information about the most recent files " & _
                        "you have opened.  The items discovered during the scan are " & _
                        "links that point to missing items."
-            Case ErrorCategory.FileTypesReferences
+            Case CategoryList.FileTypesReferences
                 Return "File extensions(types), such as .txt and .mp3, " & _
                     "let Windows know which program is used to launch this type " & _
                     "of file.  It also stores other information about " & _
                     "the file type."
-            Case ErrorCategory.SystemExtensions
+            Case CategoryList.SystemExtensions
                 Return "System Extensions are addons that attach to " & _
                       "your web browser or media players.  If an extension " & _
                       "is missing, it will be displayed in " & _
                       "this category as an error."
-            Case ErrorCategory.ApplicationPaths
+            Case CategoryList.ApplicationPaths
                 Return "Windows stores a list of applications currently " & _
                     "installed on the system.  If you delete a program, " & _
                     "it may leave orphaned entries in your registry that " & _
                     "can cause errors."
-            Case ErrorCategory.FontFiles
+            Case CategoryList.FontFiles
                 Return "Windows keeps a detailed list of Fonts that " & _
                     "are installed on your machine.  Items discovered in " & _
                     "this category are fonts that are supposed to be " & _
                     "installed, but are missing."
-            Case ErrorCategory.HelpFiles
+            Case CategoryList.HelpFiles
                 Return "Windows keeps a detailed list of help files that " & _
                     "are installed on your machine.  Items discovered in " & _
                     "this category are help files that are supposed to be " & _
                     "installed, but are missing."
-            Case ErrorCategory.DeepAnalysis
+            Case CategoryList.DeepAnalysis
                 Return "The deep analysis scan is proprietary to XP Repair Pro.  " & _
                         "Our scanner thoroughly analyzes your registry for invalid " & _
                         "entries and compares it to a database of thousands of " & _
@@ -113,121 +114,119 @@ Module ScanHelpers
         End Select
     End Function
 
-    Public Function InitializeCategories()
-        Categories(1).SmallImage = Resources2.ActiveX16Image
-        Categories(2).SmallImage = Resources2.Uninstall16Image
-        Categories(3).SmallImage = Resources2.Shared16Image
-        Categories(4).SmallImage = Resources2.Shortcuts16Image
-        Categories(5).SmallImage = Resources2.FileType16Image
-        Categories(6).SmallImage = Resources2.Startup16Image
-        Categories(7).SmallImage = Resources2.SysExtension16Image
-        Categories(8).SmallImage = Resources2.AppPath16Image
-        Categories(9).SmallImage = Resources2.Font16Image
-        Categories(IndexTen).SmallImage = Resources2.Help16Image
-        Categories(11).SmallImage = Resources2.Deep16Image
+    Public Function LoadCategories()
+        ScanCategory(1).Category16Image = Resources2.ActiveX16Image
+        ScanCategory(2).Category16Image = Resources2.Uninstall16Image
+        ScanCategory(3).Category16Image = Resources2.Shared16Image
+        ScanCategory(4).Category16Image = Resources2.Shortcuts16Image
+        ScanCategory(5).Category16Image = Resources2.FileType16Image
+        ScanCategory(6).Category16Image = Resources2.Startup16Image
+        ScanCategory(7).Category16Image = Resources2.SysExtension16Image
+        ScanCategory(8).Category16Image = Resources2.AppPath16Image
+        ScanCategory(9).Category16Image = Resources2.Font16Image
+        ScanCategory(IndexTen).Category16Image = Resources2.Help16Image
+        ScanCategory(11).Category16Image = Resources2.Deep16Image
 
-        Categories(1).LargeImage = Resources2.ActiveX32Image
-        Categories(2).LargeImage = Resources2.AddRemove32Image
-        Categories(3).LargeImage = Resources2.SharedFiles32Image
-        Categories(4).LargeImage = Resources2.Shortcuts32Image
-        Categories(5).LargeImage = Resources2.FileTypes32Image
-        Categories(6).LargeImage = Resources2.StartupNew32Image
-        Categories(7).LargeImage = Resources2.SysExtension32Image
-        Categories(8).LargeImage = Resources2.AppPath32Image
-        Categories(9).LargeImage = Resources2.Fonts32Image
-        Categories(IndexTen).LargeImage = Resources2.Help32Image
-        Categories(11).LargeImage = Resources2.Deep32Image
+        ScanCategory(1).LargeImage = Resources2.ActiveX32Image
+        ScanCategory(2).LargeImage = Resources2.AddRemove32Image
+        ScanCategory(3).LargeImage = Resources2.SharedFiles32Image
+        ScanCategory(4).LargeImage = Resources2.Shortcuts32Image
+        ScanCategory(5).LargeImage = Resources2.FileTypes32Image
+        ScanCategory(6).LargeImage = Resources2.StartupNew32Image
+        ScanCategory(7).LargeImage = Resources2.SysExtension32Image
+        ScanCategory(8).LargeImage = Resources2.AppPath32Image
+        ScanCategory(9).LargeImage = Resources2.Fonts32Image
+        ScanCategory(IndexTen).LargeImage = Resources2.Help32Image
+        ScanCategory(11).LargeImage = Resources2.Deep32Image
 
-        Categories(0).CategoryKey = "AllCategories"
-        Categories(1).CategoryKey = "ActiveXDLLCOM"
-        Categories(2).CategoryKey = "AddRemoveProgramEntries"
-        Categories(3).CategoryKey = "SharedFilesAssemblies"
-        Categories(4).CategoryKey = "RecentlyUsedShortcuts"
-        Categories(5).CategoryKey = "FileTypesReferences"
-        Categories(6).CategoryKey = "StartupApplications"
-        Categories(7).CategoryKey = "SystemExtensions"
-        Categories(8).CategoryKey = "ApplicationPaths"
-        Categories(9).CategoryKey = "FontFiles"
-        Categories(IndexTen).CategoryKey = "HelpFiles"
-        Categories(11).CategoryKey = "DeepAnalysis"
+        ScanCategory(0).CategoryShortName = "AllCategories"
+        ScanCategory(1).CategoryShortName = "ActiveXDLLCOM"
+        ScanCategory(2).CategoryShortName = "AddRemoveProgramEntries"
+        ScanCategory(3).CategoryShortName = "SharedFilesAssemblies"
+        ScanCategory(4).CategoryShortName = "RecentlyUsedShortcuts"
+        ScanCategory(5).CategoryShortName = "FileTypesReferences"
+        ScanCategory(6).CategoryShortName = "StartupApplications"
+        ScanCategory(7).CategoryShortName = "SystemExtensions"
+        ScanCategory(8).CategoryShortName = "ApplicationPaths"
+        ScanCategory(9).CategoryShortName = "FontFiles"
+        ScanCategory(IndexTen).CategoryShortName = "HelpFiles"
+        ScanCategory(11).CategoryShortName = "DeepAnalysis"
 
-        Categories(0).DisplayName = "View Errors in All Categories"
-        Categories(1).DisplayName = "ActiveX, DLL and COM Objects"
-        Categories(2).DisplayName = "Add/Remove Program Entries"
-        Categories(3).DisplayName = "Shared Files and Assemblies"
-        Categories(4).DisplayName = "Recently Used Shortcut List"
-        Categories(5).DisplayName = "File Types and References"
-        Categories(6).DisplayName = "Startup Applications"
-        Categories(7).DisplayName = "System Extensions"
-        Categories(8).DisplayName = "Application Paths"
-        Categories(9).DisplayName = "Font Files"
-        Categories(IndexTen).DisplayName = "Help Files"
-        Categories(11).DisplayName = "Deep Analysis"
+        ScanCategory(0).CategoryLongName = "View Errors in All Categories"
+        ScanCategory(1).CategoryLongName = "ActiveX, DLL and COM Objects"
+        ScanCategory(2).CategoryLongName = "Add/Remove Program Entries"
+        ScanCategory(3).CategoryLongName = "Shared Files and Assemblies"
+        ScanCategory(4).CategoryLongName = "Recently Used Shortcut List"
+        ScanCategory(5).CategoryLongName = "File Types and References"
+        ScanCategory(6).CategoryLongName = "Startup Applications"
+        ScanCategory(7).CategoryLongName = "System Extensions"
+        ScanCategory(8).CategoryLongName = "Application Paths"
+        ScanCategory(9).CategoryLongName = "Font Files"
+        ScanCategory(IndexTen).CategoryLongName = "Help Files"
+        ScanCategory(11).CategoryLongName = "Deep Analysis"
 
-        ' Loop values 10 and 11 are past the last ErrorCategory member, so their descriptions come
-        ' back as Nothing from the unmatched Select Case.
-        For x As Integer = 0 To 11
-            Categories(x).Description = GetCategoryDescription(x)
+        For x As Integer = 0 To 10
+            ScanCategory(x + 1).Description = GetCategoryDescription(x)
         Next
 
     End Function
 
     ''' <summary>
-    ''' Keys are matched against Categories(x).CategoryKey, so InitializeCategories must run first.
+    ''' Keys are matched against ScanCategory(x).CategoryShortName, so LoadCategories must run first.
     ''' "AllCategories", an unknown key, or a size other than 16 or 32 returns Nothing.
     ''' </summary>
     Public Function GetCategoryImage(ByVal Category As String, ByVal Dimensions As PixelDimension) As Image
         Select Case Dimensions
             Case 16
                 Select Case Category
-                    Case Categories(0).CategoryKey
-                    Case Categories(1).CategoryKey
+                    Case ScanCategory(0).CategoryShortName
+                    Case ScanCategory(1).CategoryShortName
                         Return Resources2.ActiveX16Image
-                    Case Categories(2).CategoryKey
+                    Case ScanCategory(2).CategoryShortName
                         Return Resources2.Uninstall16Image
-                    Case Categories(3).CategoryKey
+                    Case ScanCategory(3).CategoryShortName
                         Return Resources2.Shared16Image
-                    Case Categories(4).CategoryKey
+                    Case ScanCategory(4).CategoryShortName
                         Return Resources2.Shortcuts16Image
-                    Case Categories(5).CategoryKey
+                    Case ScanCategory(5).CategoryShortName
                         Return Resources2.FileType16Image
-                    Case Categories(6).CategoryKey
+                    Case ScanCategory(6).CategoryShortName
                         Return Resources2.Startup16Image
-                    Case Categories(7).CategoryKey
+                    Case ScanCategory(7).CategoryShortName
                         Return Resources2.SysExtension16Image
-                    Case Categories(8).CategoryKey
+                    Case ScanCategory(8).CategoryShortName
                         Return Resources2.AppPath16Image
-                    Case Categories(9).CategoryKey
+                    Case ScanCategory(9).CategoryShortName
                         Return Resources2.Font16Image
-                    Case Categories(IndexTen).CategoryKey
+                    Case ScanCategory(IndexTen).CategoryShortName
                         Return Resources2.Help16Image
-                    Case Categories(11).CategoryKey
+                    Case ScanCategory(11).CategoryShortName
                         Return Resources2.Deep16Image
                 End Select
             Case 32
                 Select Case Category
-                    Case Categories(0).CategoryKey
-                    Case Categories(1).CategoryKey
+                    Case ScanCategory(0).CategoryShortName
+                    Case ScanCategory(1).CategoryShortName
                         Return Resources2.ActiveX32Image
-                    Case Categories(2).CategoryKey
+                    Case ScanCategory(2).CategoryShortName
                         Return Resources2.AddRemove32Image
-                    Case Categories(3).CategoryKey
+                    Case ScanCategory(3).CategoryShortName
                         Return Resources2.SharedFiles32Image
-                    Case Categories(4).CategoryKey
+                    Case ScanCategory(4).CategoryShortName
                         Return Resources2.Shortcuts32Image
-                    Case Categories(5).CategoryKey
+                    Case ScanCategory(5).CategoryShortName
                         Return Resources2.FileTypes32Image
-                    Case Categories(6).CategoryKey
+                    Case ScanCategory(6).CategoryShortName
                         Return Resources2.StartupNew32Image
-                    Case Categories(7).CategoryKey
+                    Case ScanCategory(7).CategoryShortName
                         Return Resources2.SysExtension32Image
-                    Case Categories(8).CategoryKey
+                    Case ScanCategory(8).CategoryShortName
                         Return Resources2.AppPath32Image
-                    Case Categories(9).CategoryKey
+                    Case ScanCategory(9).CategoryShortName
                         Return Resources2.Fonts32Image
-                    Case Categories(IndexTen).CategoryKey
+                    Case ScanCategory(IndexTen).CategoryShortName
                         Return Resources2.Help32Image
-                    Case Categories(11).CategoryKey
+                    Case ScanCategory(11).CategoryShortName
                         Return Resources2.Deep32Image
                 End Select
         End Select
@@ -237,7 +236,7 @@ Module ScanHelpers
     ''' Index 0 and index 12 never get a LargeImage, so they return Nothing.
     ''' </summary>
     Public Function GetCategoryLargeImage(ByVal ind As Integer) As Image
-        Return Categories(ind).LargeImage
+        Return ScanCategory(ind).LargeImage
     End Function
 
     ''' <summary>
@@ -245,7 +244,7 @@ Module ScanHelpers
     ''' Example: "C:\Prog\app.exe -run" keeps "C:" and "Prog" as folders, then tries "C:\Prog\a",
     ''' "C:\Prog\ap" and so on until "C:\Prog\app.exe" exists, so the trailing argument is dropped.
     ''' </summary>
-    Public Function ResolveExistingPath(ByVal ToData As String) As String
+    Public Function GetPathFromString(ByVal ToData As String) As String
         ' Quotes are removed first so a quoted path with arguments splits on backslashes like an
         ' unquoted one.
         ToData = Replace(ToData, Chr(34), "")
@@ -359,12 +358,12 @@ Module ScanHelpers
 
     End Function
 
-    Public Function EnsureTrailingBackslash(ByVal mPath As String) As String
+    Public Function AddBackSlash(ByVal mPath As String) As String
         On Error Resume Next
         If mPath.EndsWith("\") Then
-            EnsureTrailingBackslash = mPath
+            AddBackSlash = mPath
         Else
-            EnsureTrailingBackslash = mPath & "\"
+            AddBackSlash = mPath & "\"
         End If
 
     End Function
@@ -373,7 +372,7 @@ Module ScanHelpers
     ''' Accepts a path with or without a leading "My Computer\" segment, as shown in a registry tree
     ''' view. It returns the hive in Rootkey and the rest of the path in strPath.
     ''' </summary>
-    Public Sub SplitRegistryPath(ByVal FullPath As String, ByRef Rootkey As RegistryKey, ByRef strPath As String)
+    Public Sub GetRootKeyAndPath(ByVal FullPath As String, ByRef Rootkey As RegistryKey, ByRef strPath As String)
 
         Dim Root() As String
         Dim FixedPath As String
@@ -388,12 +387,12 @@ Module ScanHelpers
         End If
         Root = Split(FullPath, "\")
 
-        FixedPath = EnsureTrailingBackslash(FullPath)
+        FixedPath = AddBackSlash(FullPath)
 
         If Root(0) = "My Computer" Then
 
             ' Before RemoveBackSlash runs, strPath keeps the trailing backslash added by
-            ' EnsureTrailingBackslash. For example, "My Computer\HKEY_USERS\X" gives "X\" here.
+            ' AddBackSlash. For example, "My Computer\HKEY_USERS\X" gives "X\" here.
             strPath = FixedPath.Replace(Root(0) & "\" & Root(1) & "\", "")
             str = Root(1)
             ' An unknown hive name leaves Rootkey unchanged.
@@ -464,98 +463,100 @@ Module ScanHelpers
     End Function
 
     ''' <summary>
-    ''' RootKeyList is keyed by hive name. Under On Error Resume Next, a second call skips the
+    ''' HiveColl is keyed by hive name. Under On Error Resume Next, a second call skips the
     ''' duplicate-key errors from Collection.Add and keeps the existing entries.
     ''' </summary>
-    Public Sub PopulateRootKeys()
+    Public Sub PopulateHiveColumns()
         On Error Resume Next
         If DDX.Registry.IsKey(Registry.ClassesRoot, "") Then
-            RootKeyList.Add(Registry.ClassesRoot, "HKEY_CLASSES_ROOT")
+            HiveColl.Add(Registry.ClassesRoot, "HKEY_CLASSES_ROOT")
         End If
         If DDX.Registry.IsKey(Registry.CurrentUser, "") Then
-            RootKeyList.Add(Registry.CurrentUser, "HKEY_CURRENT_USER")
+            HiveColl.Add(Registry.CurrentUser, "HKEY_CURRENT_USER")
         End If
         If DDX.Registry.IsKey(Registry.LocalMachine, "") Then
-            RootKeyList.Add(Registry.LocalMachine, "HKEY_LOCAL_MACHINE")
+            HiveColl.Add(Registry.LocalMachine, "HKEY_LOCAL_MACHINE")
         End If
         If DDX.Registry.IsKey(Registry.Users, "") Then
-            RootKeyList.Add(Registry.Users, "HKEY_USERS")
+            HiveColl.Add(Registry.Users, "HKEY_USERS")
         End If
         If DDX.Registry.IsKey(Registry.CurrentConfig, "") Then
-            RootKeyList.Add(Registry.CurrentConfig, "HKEY_CURRENT_CONFIG")
+            HiveColl.Add(Registry.CurrentConfig, "HKEY_CURRENT_CONFIG")
         End If
         If DDX.Registry.IsKey(Registry.DynData, "") Then
-            RootKeyList.Add(Registry.DynData, "HKEY_DYNDATA")
+            HiveColl.Add(Registry.DynData, "HKEY_DYNDATA")
         End If
         If DDX.Registry.IsKey(Registry.PerformanceData, "") Then
-            RootKeyList.Add(Registry.PerformanceData, "HKEY_PERFORMANCE_DATA")
+            HiveColl.Add(Registry.PerformanceData, "HKEY_PERFORMANCE_DATA")
         End If
 
     End Sub
 
     ''' <summary>
-    ''' Covers indexes 0 to 11 to match InitializeCategories. Slot 12 is left untouched.
+    ''' Covers indexes 0 to 11 to match LoadCategories. Slot 12 is left untouched.
     ''' </summary>
-    Public Sub ClearScanCounts()
+    Public Sub ClearErrorArrays()
         Dim i As Integer
 
         For i = 0 To 11
-            Categories(i).StatusText = ""
-            Categories(i).SelectedCount = 0
-            Categories(i).SearchText = ""
-            Categories(i).ErrorCount = 0
-            Categories(i).NodeCount = 0
+            ScanCategory(i).CurrentValue = ""
+            ScanCategory(i).CurrentNode = 0
+            ScanCategory(i).CurrentKey = ""
+            ScanCategory(i).TotalErrors = 0
+            ScanCategory(i).TotalNodes = 0
         Next i
 
         For i = 1 To 11
-            ItemLists.ThirdList.Clear()
-            ItemLists.FirstList.Clear()
-            ItemLists.SecondList.Clear()
-            ItemLists.FourthList.Clear()
-            ItemLists.FifthList.Clear()
-            ItemLists.SixthList.Clear()
-            ItemLists.SeventhList.Clear()
-            ItemLists.EighthList.Clear()
+            Category_Values.Clear()
+            Category_Data.Clear()
+            Category_Keys.Clear()
+            Category_Description.Clear()
+            Category_Threat.Clear()
+            Category_Status.Clear()
+            Category_Hash.Clear()
+            Category_Category.Clear()
         Next
     End Sub
 
-    Public Sub ClearScanCaches()
-        ItemLists.NinthList.Clear()
-        ItemLists.TenthList.Clear()
-        ItemLists.EleventhList.Clear()
-        ItemLists.TwelfthList.Clear()
-        ItemLists.ThirteenthList.Clear()
-        ItemLists.FourteenthList.Clear()
-        ItemLists.FifteenthList.Clear()
-        ItemLists.SixteenthList.Clear()
+    Public Sub ClearIgnoredArrays()
+        Category_Ignored_Data.Clear()
+        Category_Ignored_Keys.Clear()
+        Category_Ignored_Values.Clear()
+        Category_Ignored_Description.Clear()
+        Category_Ignored_Threat.Clear()
+        Category_Ignored_Status.Clear()
+        Category_Ignored_Hash.Clear()
+        Category_Ignored_Category.Clear()
 
     End Sub
 
-    Public Function GetCategoryName(ByVal Category _
-        As ErrorCategory) As String
+    Public Function ReturnCategoryStringFromIndex(ByVal Category _
+        As CategoryList) As String
         Select Case Category
-            Case ErrorCategory.ActiveXDLLCOM
-                Return Categories(0).CategoryKey
-            Case ErrorCategory.AddRemoveProgramEntries
-                Return Categories(1).CategoryKey
-            Case ErrorCategory.SharedFilesAssemblies
-                Return Categories(2).CategoryKey
-            Case ErrorCategory.RecentlyUsedShortcuts
-                Return Categories(3).CategoryKey
-            Case ErrorCategory.FileTypesReferences
-                Return Categories(4).CategoryKey
-            Case ErrorCategory.SystemExtensions
-                Return Categories(5).CategoryKey
-            Case ErrorCategory.ApplicationPaths
-                Return Categories(6).CategoryKey
-            Case ErrorCategory.FontFiles
-                Return Categories(7).CategoryKey
-            Case ErrorCategory.HelpFiles
-                Return Categories(8).CategoryKey
-            Case ErrorCategory.DeepAnalysis
-                Return Categories(9).CategoryKey
+            Case CategoryList.ActiveXDLLCOM
+                Return ScanCategory(1).CategoryShortName
+            Case CategoryList.AddRemoveProgramEntries
+                Return ScanCategory(2).CategoryShortName
+            Case CategoryList.SharedFilesAssemblies
+                Return ScanCategory(3).CategoryShortName
+            Case CategoryList.RecentlyUsedShortcuts
+                Return ScanCategory(4).CategoryShortName
+            Case CategoryList.FileTypesReferences
+                Return ScanCategory(5).CategoryShortName
+            Case CategoryList.StartupApplications
+                Return ScanCategory(6).CategoryShortName
+            Case CategoryList.SystemExtensions
+                Return ScanCategory(7).CategoryShortName
+            Case CategoryList.ApplicationPaths
+                Return ScanCategory(8).CategoryShortName
+            Case CategoryList.FontFiles
+                Return ScanCategory(9).CategoryShortName
+            Case CategoryList.HelpFiles
+                Return ScanCategory(10).CategoryShortName
+            Case CategoryList.DeepAnalysis
+                Return ScanCategory(11).CategoryShortName
             Case Else
-                Return Categories(11).CategoryKey
+                Return ScanCategory(11).CategoryShortName
         End Select
     End Function
 
@@ -563,7 +564,7 @@ Module ScanHelpers
     ''' Returns one string with entries separated by vbNewLine rather than an array, so callers must
     ''' split it themselves.
     ''' </summary>
-    Public Function GetIgnoredProgIds() As Object
+    Public Function SKIPEXTENSIONS() As Object
 
         Dim str As Object
 
@@ -586,7 +587,7 @@ Module ScanHelpers
     ''' the number followed by " Errors were". AppendText 1 adds just the noun, and any other value
     ''' gives the number alone.
     ''' </summary>
-    Public Function FormatErrorCount(ByVal NumofErrors As Integer, _
+    Public Function WriteScanErrors(ByVal NumofErrors As Integer, _
 Optional ByVal AppendText As AppendErrorString = 0) As String
 
         Dim strStatus As String
@@ -613,7 +614,7 @@ Optional ByVal AppendText As AppendErrorString = 0) As String
     End Function
 
     ''' <summary>
-    ''' Same wording rules as FormatErrorCount, with "Node" and "Nodes".
+    ''' Same wording rules as WriteScanErrors, with "Node" and "Nodes".
     ''' </summary>
     Public Function FormatNodeCount(ByVal NumofNodes As Integer, _
             Optional ByVal AppendText As AppendErrorString = 0) As String
@@ -666,7 +667,7 @@ strPath As String, ByRef strValue As String) As Byte()
     ''' <summary>
     ''' Builds .reg text for a key, its values and then every subkey, recursing depth-first.
     ''' </summary>
-    Public Function ExportRegistryKey(ByVal hkey As RegistryKey, ByVal Key As String) As Object
+    Public Function ExportOneKey(ByVal hkey As RegistryKey, ByVal Key As String) As Object
 
         Dim Array() As String
         Dim value As String
@@ -681,49 +682,49 @@ strPath As String, ByRef strValue As String) As Byte()
         Temp(2) = "\"
         Temp(3) = Key.ToString
         Temp(4) = "]"
-        ' RegistryExportText is shared module state and is reset at the start of every call,
+        ' Out is shared module state and is reset at the start of every call,
         ' including the recursive ones below.
-        RegistryExportText = String.Concat(Temp)
+        Out = String.Concat(Temp)
         If DDX.Registry.GetAllValues(hkey, Key, Array) Then
             For i = 0 To Array.GetUpperBound(0)
                 value = Array(i)
                 ' An empty value name is the key's default value, written as @= in .reg format.
                 ' Quotes inside a name are escaped with a backslash.
                 If value = "" Then
-                    RegistryExportText = RegistryExportText & vbNewLine & "@="
+                    Out = Out & vbNewLine & "@="
                 Else
-                    RegistryExportText = RegistryExportText & vbNewLine & Chr(34) & _
+                    Out = Out & vbNewLine & Chr(34) & _
                        Replace(value, Chr(34), "\" & Chr(34)) & _
                       Chr(34) & "="
                 End If
-                Handle = DDX.Registry.GetValueType(hkey, Key, value)
+                Handle = hkey.OpenSubKey(Key).GetValueKind(value)
                 ' The prefixes written below (hex(2), hex, dword, hex(7), hex(b)) follow the Win32
-                ' REG_* type numbers returned for each value.
+                ' REG_* type numbers, which RegistryValueKind shares.
                 Select Case Handle
                     Case 0
 
                     Case 1
                         'the replace function is used to write the
                         'registry format correctly.
-                        RegistryExportText = RegistryExportText & Chr(34) & _
+                        Out = Out & Chr(34) & _
                             Replace(My.Computer.Registry.GetValue _
                             (hkey.ToString & "\" & _
                             Key, value, Nothing), "\", "\\") & Chr(34)
 
                     Case 2
-                        RegistryExportText = RegistryExportText & "hex(2):" & _
+                        Out = Out & "hex(2):" & _
                             FormatStringHex(My.Computer.Registry.GetValue _
                             (hkey.ToString & "\" & Key, value, Nothing), Len(value) + IndexTen)
 
                     Case 3
-                        RegistryExportText = RegistryExportText & "hex:" & _
+                        Out = Out & "hex:" & _
                             FormatHexBytes(My.Computer.Registry.GetValue _
                             (hkey.ToString & "\" & Key, value, Nothing), Len(value) + 6)
 
                     Case 4
                         ' Right("00000000" & ..., 8) pads to eight lowercase hex digits. For
                         ' example, 255 gives "ff" and becomes "000000ff".
-                        RegistryExportText = RegistryExportText & "dword:" & _
+                        Out = Out & "dword:" & _
                                 VB.Right("00000000" & VB.LCase _
                                 (VB.Hex((My.Computer.Registry.GetValue _
                                 (hkey.ToString & "\" & _
@@ -734,14 +735,14 @@ strPath As String, ByRef strValue As String) As Byte()
                     Case 6
 
                     Case 7
-                        RegistryExportText = RegistryExportText & "hex(7):" & _
+                        Out = Out & "hex(7):" & _
                             FormatMultiStringHex(My.Computer.Registry.GetValue _
                             (hkey.ToString & "\" & Key, value, Nothing), Len(value) + IndexTen)
 
                     Case 8
 
                     Case 9
-                        RegistryExportText = RegistryExportText & "hex(" & _
+                        Out = Out & "hex(" & _
                             Handle & "):" & FormatHexBytes _
                                 (ReadRegistryBinaryValue _
                                 (hkey, "\" & Key & "\", value), Len(value) + IndexTen)
@@ -756,7 +757,7 @@ strPath As String, ByRef strValue As String) As Byte()
                                 Key, value, Nothing))
                         str2 = String.Format("{0:x12}", intConvertedValue)
 
-                        RegistryExportText = RegistryExportText & "hex(b):" & Hex(intConvertedValue)
+                        Out = Out & "hex(b):" & Hex(intConvertedValue)
 
                 End Select
             Next
@@ -765,14 +766,14 @@ strPath As String, ByRef strValue As String) As Byte()
         If Not Array Is Nothing Then
             For i = 0 To Array.GetUpperBound(0)
                 ' The left operand is read before the recursive call overwrites
-                ' RegistryExportText, so this key's text survives. Swapping the operands would
+                ' Out, so this key's text survives. Swapping the operands would
                 ' lose it.
-                RegistryExportText = RegistryExportText & ExportRegistryKey _
+                Out = Out & ExportOneKey _
                             (hkey, Key & "\" & Array(i))
             Next
         End If
         ' Each key block starts on a new line, so nested keys end up separated by blank lines.
-        ret = vbNewLine & RegistryExportText
+        ret = vbNewLine & Out
         Return ret
 
     End Function

@@ -263,13 +263,11 @@ Partial Class frm_errors
         Me.CM_ErrorList_Button02.Size = New System.Drawing.Size(217, 22)
         Me.CM_ErrorList_Button02.Text = "Ignore Error"
         Me.CM_ErrorList_Button02.ToolTipText = resources.GetString("CM_ErrorList_Button02.ToolTipText")
-        Me.CM_ErrorList_Button02.Visible = False
         '
         'ToolStripSeparator2
         '
         Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
         Me.ToolStripSeparator2.Size = New System.Drawing.Size(214, 6)
-        Me.ToolStripSeparator2.Visible = False
         '
         'CM_ErrorList_Button03
         '
@@ -277,7 +275,6 @@ Partial Class frm_errors
         Me.CM_ErrorList_Button03.Name = "CM_ErrorList_Button03"
         Me.CM_ErrorList_Button03.Size = New System.Drawing.Size(217, 22)
         Me.CM_ErrorList_Button03.Text = "Check Selection"
-        Me.CM_ErrorList_Button03.Visible = False
         '
         'CM_ErrorList_Button03_Drop01
         '
@@ -304,7 +301,6 @@ Partial Class frm_errors
         '
         Me.ToolStripSeparator3.Name = "ToolStripSeparator3"
         Me.ToolStripSeparator3.Size = New System.Drawing.Size(214, 6)
-        Me.ToolStripSeparator3.Visible = False
         '
         'ToolStripMenuItem2
         '

@@ -63,7 +63,7 @@ Public Class frm_errors
         Next q
         'scans each error from the Category_Ignored_Category array, and checks to see if it should be displayed (IE - To show NLTB errors in the NLTB context, etc)
         For q = 0 To Category_Ignored_Category.Count - 1
-            If Category_Ignored_Category(q).ToString = CategoryNumber.ToString Then
+            If Category_Ignored_Category(q).ToString = ReturnCategoryStringFromIndex(CategoryNumber) Then
 
                 NewItem = New LidorSystems.IntegralUI.Lists.ListViewItem
                 NewItem.CheckBoxVisible = False
@@ -116,7 +116,7 @@ Public Class frm_errors
 
         KeyIndex = RichListView1.Items(index).Tag
 
-        CategoryNumber = frm_scanner.RichListView1.SelectedItem.Index
+        CategoryNumber = ReturnCategoryStringFromIndex(frm_scanner.RichListView1.SelectedItem.Index)
 
         Dim p As Integer
         ' If the same hash appears more than once, the last match wins.
@@ -144,7 +144,7 @@ Public Class frm_errors
         Category_Ignored_Description.Add(Category_Description(index))
         Category_Ignored_Threat.Add(Category_Threat(index))
         Category_Ignored_Status.Add(Category_Status(index))
-        Category_Ignored_Category.Add(Category_Category(index))
+        Category_Ignored_Category.Add(CategoryNumber)
         Category_Ignored_Hash.Add(Category_Hash(index))
 
         ' Remove at one index in every list so all lists stay aligned.
@@ -165,18 +165,20 @@ Public Class frm_errors
             Loop While DDX.Registry.IsKey(Registry.CurrentUser, DDX.Common.SevenFixRegistry(False) & "RegistryRepair\Ignored\" & CategoryNumber & "\" & KeyIndex)
             Category_Ignored_Hash(Category_Ignored_Hash.Count - 1) = KeyIndex
         End If
-        ActualLoc = DDX.Common.SevenFixRegistry(True) & "RegistryRepair\Ignored\" & RichListView1.FocusedItem.SubItems(10).Text & "\" & KeyIndex
+        ActualLoc = DDX.Common.SevenFixRegistry(True) & "RegistryRepair\Ignored\" & CategoryNumber & "\" & KeyIndex
+        ' The entry's fields are the ones just moved to the end of the ignored lists.
+        Dim last As Integer = Category_Ignored_Hash.Count - 1
 
         ' My.Computer.Registry.SetValue takes a full key name starting with a root hive, and it
         ' creates the key when missing.
-        My.Computer.Registry.SetValue(ActualLoc, "Key", RichListView1.FocusedItem.SubItems(4).Text, RegistryValueKind.String)
-        My.Computer.Registry.SetValue(ActualLoc, "Value", RichListView1.FocusedItem.SubItems(5).Text, RegistryValueKind.String)
-        My.Computer.Registry.SetValue(ActualLoc, "Data", RichListView1.FocusedItem.SubItems(6).Text, RegistryValueKind.String)
-        My.Computer.Registry.SetValue(ActualLoc, "Threat", RichListView1.FocusedItem.SubItems(7).Text, RegistryValueKind.String)
+        My.Computer.Registry.SetValue(ActualLoc, "Key", CStr(Category_Ignored_Keys(last)), RegistryValueKind.String)
+        My.Computer.Registry.SetValue(ActualLoc, "Value", CStr(Category_Ignored_Values(last)), RegistryValueKind.String)
+        My.Computer.Registry.SetValue(ActualLoc, "Data", CStr(Category_Ignored_Data(last)), RegistryValueKind.String)
+        My.Computer.Registry.SetValue(ActualLoc, "Threat", CStr(Category_Ignored_Threat(last)), RegistryValueKind.String)
         ' The status is always stored as "Ignored", whatever it was before.
         My.Computer.Registry.SetValue(ActualLoc, "Status", "Ignored", RegistryValueKind.String)
-        My.Computer.Registry.SetValue(ActualLoc, "Description", RichListView1.FocusedItem.SubItems(9).Text, RegistryValueKind.String)
-        My.Computer.Registry.SetValue(ActualLoc, "Location", RichListView1.FocusedItem.SubItems(10).Text, RegistryValueKind.String)
+        My.Computer.Registry.SetValue(ActualLoc, "Description", CStr(Category_Ignored_Description(last)), RegistryValueKind.String)
+        My.Computer.Registry.SetValue(ActualLoc, "Location", CategoryNumber, RegistryValueKind.String)
 
         RichListView1.Items.RemoveAt(RichListView1.SelectedItem.Index)
         ' Both the overall total and the category's own total drop by one.
@@ -266,21 +268,31 @@ Public Class frm_errors
 
     Private Sub CM_ErrorList_Button04_Drop03_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CM_ErrorList_Button04_Drop03.Click
         ' Clipboard.SetText throws on an empty string.
-        Clipboard.SetText(RichListView1.FocusedItem.SubItems(1).Text)
+        Clipboard.SetText(FocusedEntry(Category_Values))
     End Sub
 
     Private Sub CM_ErrorList_Button04_Drop04_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CM_ErrorList_Button04_Drop04.Click
         ' Line breaks become two spaces so that the copied text stays on one line.
-        Clipboard.SetText(Replace(RichListView1.FocusedItem.SubItems(3).Text, vbNewLine, "  "))
+        Clipboard.SetText(Replace(FocusedEntry(Category_Description), vbNewLine, "  "))
     End Sub
 
     Private Sub CM_ErrorList_Button04_Drop05_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CM_ErrorList_Button04_Drop05.Click
-        Clipboard.SetText(RichListView1.FocusedItem.SubItems(4).Text)
+        Clipboard.SetText(FocusedEntry(Category_Keys))
     End Sub
 
     Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
-        Clipboard.SetText(RichListView1.FocusedItem.SubItems(6).Text)
+        Clipboard.SetText(FocusedEntry(Category_Data))
     End Sub
+
+    ''' <summary>
+    ''' The focused row's field from one of the parallel Category_ lists, found by the hash in the
+    ''' row's Tag; "" for a row with no entry there (an ignored one).
+    ''' </summary>
+    Private Function FocusedEntry(ByVal list As ArrayList) As String
+        Dim index As Integer = Category_Hash.IndexOf(RichListView1.FocusedItem.Tag)
+        If index < 0 Then Return ""
+        Return CStr(list(index))
+    End Function
 
     Private Sub LinkLabel13_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel13.LinkClicked
         ddxMsg.DisplayLocal("Windows and other programs installed on your computer are the root cause of errors discovered by XP Repair Pro." & vbNewLine & vbNewLine & "Using these programs can cause the error to return, and the scanner will repair the error, but the error is re-created" _

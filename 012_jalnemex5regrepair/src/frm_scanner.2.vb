@@ -55,7 +55,7 @@ Partial Public Class frm_scanner
         Category_Ignored_Description.Add(Category_Description.Item(SelectedIndex))
         Category_Ignored_Threat.Add(Category_Threat.Item(SelectedIndex))
         Category_Ignored_Status.Add(Category_Status.Item(SelectedIndex))
-        Category_Ignored_Category.Add(Category_Category.Item(SelectedIndex))
+        Category_Ignored_Category.Add(ActivescanCategoryName)
         Category_Ignored_Hash.Add(Category_Hash.Item(SelectedIndex))
 
         Category_Data.RemoveAt(SelectedIndex)
@@ -73,17 +73,17 @@ Partial Public Class frm_scanner
         ' If this category already holds an ignored key under the same hash, random hashes are
         ' drawn until an unused one is found. The new hash is then written back to the ignored
         ' list so it matches the registry key name.
-        If (IsKey(keyPath, SevenFixRegistry(False) & "RegistryRepair\Ignored\" & ActivescanCategoryName & "\" & Hash)) Then
+        If (IsKey(keyPath, DDX.Common.SevenFixRegistry(False) & "RegistryRepair\Ignored\" & ActivescanCategoryName & "\" & Hash)) Then
             Do
                 Hash = RndNum()
                 keyPath = Registry.CurrentUser
-            Loop While (IsKey(keyPath, SevenFixRegistry(False) & "RegistryRepair\Ignored\" & ActivescanCategoryName & "\" & Hash) = True)
+            Loop While (IsKey(keyPath, DDX.Common.SevenFixRegistry(False) & "RegistryRepair\Ignored\" & ActivescanCategoryName & "\" & Hash) = True)
             Category_Ignored_Hash(Category_Ignored_Hash.Count - 1) = Hash
         End If
 
         ' The saved key is named by category and hash, so one finding maps to exactly one registry
         ' key.
-        SavePath = SevenFixRegistry(True) & "RegistryRepair\Ignored\" & CType(RichListView1.FocusedItem.SubItems(10), LidorSystems.IntegralUI.Lists.ListBaseSubItem).Text & "\" & Hash
+        SavePath = DDX.Common.SevenFixRegistry(True) & "RegistryRepair\Ignored\" & CType(RichListView1.FocusedItem.SubItems(10), LidorSystems.IntegralUI.Lists.ListBaseSubItem).Text & "\" & Hash
 
         My.Computer.Registry.SetValue(SavePath, "Key", CType(RichListView1.FocusedItem.SubItems(4), LidorSystems.IntegralUI.Lists.ListBaseSubItem).Text, RegistryValueKind.String)
         My.Computer.Registry.SetValue(SavePath, "Value", CType(RichListView1.FocusedItem.SubItems(5), LidorSystems.IntegralUI.Lists.ListBaseSubItem).Text, RegistryValueKind.String)

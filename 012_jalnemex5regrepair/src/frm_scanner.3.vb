@@ -52,7 +52,7 @@ Partial Public Class frm_scanner
                             ' Upper-cases the first character, so "c:\dir\a.dll" is shown as
                             ' "C:\dir\a.dll". An empty name throws here and the inner Catch skips
                             ' it.
-                            Dim file2use As String = UCase(Left(keyValues(i), 1)) & Right(keyValues(i), Len(keyValues(i)) - 1)
+                            Dim file2use As String = UCase(Strings.Left(keyValues(i), 1)) & Strings.Right(keyValues(i), Len(keyValues(i)) - 1)
                             ' The default is 1 when the value is absent. Data that cannot convert
                             ' to Long throws, and the entry is skipped.
                             Dim keyData As Long = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\" & keyName, keyValues(i), 1)
@@ -119,6 +119,8 @@ Partial Public Class frm_scanner
             ScanCategory(0).TotalNodes += ScanCategory(ActiveCategory).TotalNodes
             For Each C As String In My.Computer.FileSystem.GetFiles(My.Computer.FileSystem.CurrentDirectory)
                 If StopScanning Then Exit Try
+                ' The name and folder are split at "\", so the path takes that separator.
+                C = C.Replace(IO.Path.DirectorySeparatorChar, "\"c)
                 Try
                     ' This matches ".lnk" anywhere in the full path, not only at the end.
                     If InStr(C, ".lnk") Then
@@ -129,11 +131,11 @@ Partial Public Class frm_scanner
                         If DDX.Common.FileExists(targetFile) = False Then
                             ' The value is the file name and the key is its folder. For
                             ' "C:\Recent\a.lnk" that gives "a.lnk" and "C:\Recent".
-                            If isIgnored(ActiveCategory, Mid(C, InStrRev(C, "\") + 1), targetFile, Left(C, InStrRev(C, "\") - 1)) = False Then
+                            If isIgnored(ActiveCategory, Mid(C, InStrRev(C, "\") + 1), targetFile, Strings.Left(C, InStrRev(C, "\") - 1)) = False Then
                                 ScanCategory(ActiveCategory).TotalErrors += 1
                                 ScanCategory(0).TotalErrors += 1
                                 Category_Values.Add(Mid(C, InStrRev(C, "\") + 1))
-                                Category_Keys.Add(Left(C, InStrRev(C, "\") - 1))
+                                Category_Keys.Add(Strings.Left(C, InStrRev(C, "\") - 1))
                                 Category_Data.Add(targetFile)
                                 Dim errReport As String = "Link:  " & Mid(C, InStrRev(C, "\") + 1) & vbNewLine & vbNewLine
                                 errReport &= "Points to the missing file: " & targetFile
@@ -214,7 +216,7 @@ Partial Public Class frm_scanner
 
                             ' isIgnored runs first. On Vista, 7 and 2008 the key is still exported
                             ' but never recorded.
-                            If isIgnored(ActiveCategory, theKeys(i), Out, keyHive.ToString) = False AndAlso (DDX.Common.GetOSVersion <> "Vista" And DDX.Common.GetOSVersion <> "7" And DDX.Common.GetOSVersion <> "2008") Then
+                            If isIgnored(ActiveCategory, theKeys(i), Out, keyHive.ToString) = False AndAlso (DDX.Common.GetOSVersion <> "Windows Vista" And DDX.Common.GetOSVersion <> "Windows 7" And DDX.Common.GetOSVersion <> "Windows 2008") Then
                                 ScanCategory(ActiveCategory).TotalErrors += 1
                                 ScanCategory(0).TotalErrors += 1
                                 Category_Values.Add(theKeys(i))
@@ -234,11 +236,11 @@ Partial Public Class frm_scanner
                         ' Applies only to keys starting with ".", such as ".abc" with default
                         ' "abcfile" when HKEY_CLASSES_ROOT\abcfile does not exist. And evaluates
                         ' all three tests, so IsKey also runs for keys without a leading dot.
-                        If Left(theKeys(i), 1) = "." And shellValue <> "" And Not DDX.Registry.IsKey(keyHive, shellValue) Then
+                        If Strings.Left(theKeys(i), 1) = "." And shellValue <> "" And Not DDX.Registry.IsKey(keyHive, shellValue) Then
                             Out = ""
                             ExportOneKey(keyHive, theKeys(i))
 
-                            If isIgnored(ActiveCategory, theKeys(i), Out, keyHive.ToString) = False AndAlso (DDX.Common.GetOSVersion <> "Vista" And DDX.Common.GetOSVersion <> "7" And DDX.Common.GetOSVersion <> "2008") Then
+                            If isIgnored(ActiveCategory, theKeys(i), Out, keyHive.ToString) = False AndAlso (DDX.Common.GetOSVersion <> "Windows Vista" And DDX.Common.GetOSVersion <> "Windows 7" And DDX.Common.GetOSVersion <> "Windows 2008") Then
                                 ScanCategory(ActiveCategory).TotalErrors += 1
                                 ScanCategory(0).TotalErrors += 1
                                 Category_Values.Add(theKeys(i))
@@ -291,9 +293,9 @@ shortcircuit:
                     regData = My.Computer.Registry.GetValue(keyName, "", "")
                     ' When the first character is a quote, the first and last characters are both
                     ' removed. So "C:\p\a.exe" in quotes becomes C:\p\a.exe.
-                    If Left(regData, 1) = Chr(34) Then
-                        regData = Left(regData, Len(regData) - 1)
-                        regData = Right(regData, Len(regData) - 1)
+                    If Strings.Left(regData, 1) = Chr(34) Then
+                        regData = Strings.Left(regData, Len(regData) - 1)
+                        regData = Strings.Right(regData, Len(regData) - 1)
                     End If
                     If regData <> "" Then
                         ' Only values containing ":" are checked. Bare program names are never

@@ -72,11 +72,11 @@ Partial Public Class frm_scanner
     End Sub
 
     Private Sub LinkLabel7_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
-        DDX.Registry.Execute(DDX.Declares.Executable.RegEdit, "RunAs")
+        DDX.Registry.Execute(DDX.Declares.Executable.StartCenter, "RunAs")
     End Sub
 
     Private Sub LinkLabel4_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
-        DDX.Registry.Execute(DDX.Declares.Executable.MSConfig, "RunAs")
+        DDX.Registry.Execute(DDX.Declares.Executable.RecoveryCenter, "RunAs")
     End Sub
 
     Private Sub LinkLabel9_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
@@ -157,7 +157,7 @@ Partial Public Class frm_scanner
                 ' Paired line breaks become two spaces, so "a" & vbNewLine & vbNewLine & "b" is
                 ' written as "a  b".
                 p_data = Replace(CType(Category_Description(p_item), String), vbNewLine & vbNewLine, "  ")
-                cdb_col = cdb_col & cat_col & delim & key_col & delim & values_col & delim & tab_col & p_data & vbNewLine
+                cdb_col = cdb_col & cat_col & delim & key_col & delim & values_col & delim & tab_col & delim & p_data & vbNewLine
 
             Next
 
@@ -171,6 +171,6 @@ Partial Public Class frm_scanner
     End Sub
 
     Private Sub LinkLabel8_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel8.LinkClicked
-        frm_register.ShowDialog()
+        frm_about.DisplayAbout(New frm_about)
     End Sub
 End Class

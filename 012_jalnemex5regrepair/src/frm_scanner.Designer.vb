@@ -4,6 +4,8 @@ Imports LidorSystems.IntegralUI.Lists.Style
 Partial Class frm_scanner
     Inherits DevExpress.XtraEditors.XtraForm
 
+    Private components As System.ComponentModel.IContainer
+
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.

@@ -59,23 +59,25 @@ Partial Public Class frm_scanner
 
         ' The skin and topmost setting are re-read on every activation, so preference changes made
         ' elsewhere apply when the user returns to this form.
-        Me.DefaultLookAndFeel1.LookAndFeel.SetSkinStyle(ddx.Registry.regstringread("Main", "skin", "iMaginary"))
+        Me.DefaultLookAndFeel1.LookAndFeel.SetSkinStyle(ddx.Registry.regstringread("Main", "Skin", "iMaginary"))
 
     End Sub
     Private Sub SetCheckupFormSizePosition2()
-        If ddx.Registry.regintegerread("RegistryRepair", "Firstloadsize", 0) = 1 Then
+        If ddx.Registry.regintegerread("RegistryRepair", "firstloadsize", 0) = 1 Then
             ' set size/location of form
-            Me.windowstate = ddx.Registry.regintegerread("RegistryRepair", "State", 0)
+            Me.Width = ddx.Registry.regintegerread("RegistryRepair", "width", Me.Width)
+            Me.Height = ddx.Registry.regintegerread("RegistryRepair", "height", Me.Height)
+            Me.windowstate = ddx.Registry.regintegerread("RegistryRepair", "state", 0)
 
             ' A saved X of 0 counts as "no saved position", so a window closed at the left screen
             ' edge reopens centred.
-            If ddx.Registry.regintegerread("RegistryRepair", "X", 0) = 0 Then
+            If ddx.Registry.regintegerread("RegistryRepair", "x", 0) = 0 Then
                 Me.StartPosition = FormStartPosition.CenterScreen
                 Me.Left = Me.Left + Me.Width / 2 - Me.Width / 2
                 Me.Top = Me.Top + Me.Height / 2 - Me.Height / 2
             Else
-                Me.Left = ddx.Registry.regintegerread("RegistryRepair", "X", 0)
-                Me.Top = ddx.Registry.regintegerread("RegistryRepair", "Y", 0)
+                Me.Left = ddx.Registry.regintegerread("RegistryRepair", "x", 0)
+                Me.Top = ddx.Registry.regintegerread("RegistryRepair", "y", 0)
             End If
         Else
             Me.StartPosition = FormStartPosition.CenterScreen
@@ -240,8 +242,9 @@ Partial Public Class frm_scanner
             Dim m_data As String = "Data:" & vbTab & Category_Data.Item(i)
 
             DestinationKey.SetValue(m_data, 2)
-            DestinationKey.SetValue("Category:" & vbTab & Category_Category.Item(i), 3)
-            My.Computer.registry.SetValue(Backupkey, i, DestinationKey, Microsoft.Win32.RegistryValueKind.MultiString)
+            DestinationKey.SetValue("Category:" & vbTab & ReturnCategoryStringFromIndex(Category_Category.Item(i)), 3)
+            ' A copy, as Mono's registry keeps the array it is given rather than its contents.
+            My.Computer.registry.SetValue(Backupkey, i, DestinationKey.Clone(), Microsoft.Win32.RegistryValueKind.MultiString)
         Next
         CleanErrors()
 
@@ -380,6 +383,7 @@ Partial Public Class frm_scanner
 
     End Sub
     Private Sub frm_scanner_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        LoadCategories()
         If register.isREGISTEREDFree() Then
             LinkLabel8.Visible = False
             LinkLabel9.Visible = False
@@ -435,11 +439,12 @@ NextIgnoredLoop:
         Next
 
         Try
-            ' Only the exact lowercase argument "/oneclick" matches. It starts the scan and then
-            ' minimizes, and any exception here is ignored.
+            ' Only the exact lowercase argument "/oneclick" matches. It starts a one-click scan and
+            ' repair and then minimizes, and any exception here is ignored.
             For Each a As String In Environment.GetCommandLineArgs()
                 Select Case a
                     Case "/oneclick"
+                        OneClick = True
                         btn_next.PerformClick()
                         Me.WindowState = FormWindowState.Minimized
                 End Select

@@ -40,9 +40,11 @@ Partial Public Class MainForm
 
         Dim df() As String
         Dim sText As String = AppPath() & Messages.AppName
-        ' Each line of the saved list is split into fields: 0 section, 1 source, 2 entry name, 3
+        ' Each line of the saved list is split into fields: 0 type, 1 section, 2 entry name, 3
         ' path, 4 file, 5 location.
         Dim lines() As String = Split(My.Computer.FileSystem.ReadAllText(sText), Messages.AppEnter, , CompareMethod.Binary)
+        ' Without a saved list there are no lines, and the loop must not be entered.
+        If lines Is Nothing Then lines = New String() {""}
 
         ' The upper bound minus one skips the last piece, which is whatever follows the final line
         ' separator.
@@ -50,31 +52,31 @@ Partial Public Class MainForm
             df = Split(lines(ik), Messages.AppSep, , CompareMethod.Binary)
             ' The key is added before the With block, but every list still gets exactly one item
             ' per entry, which keeps all lists aligned by index.
-            EntryStore.Keys.Add(MD5File(df(4)))
+            EntryStore.EntryList.Add(MD5File(df(4)))
 
             With EntryStore
 
-                .Files.Add(df(4))
-                .Paths.Add(df(3))
+                .nDataList.Add(df(4))
+                .cDataList.Add(df(3))
                 .Argument.Add("")
-                .Locations.Add(df(5))
-                .Descriptions.Add("")
+                .ItemPathList.Add(df(5))
+                .appUsersList.Add("")
 
                 Dim sFileDescription As String = FileVersionInfo.GetVersionInfo(df(4)).FileDescription()
                 ' A file with no version description falls back to the saved entry name.
                 If sFileDescription = "" Then sFileDescription = df(2)
-                .Labels.Add(sFileDescription)
+                .NameList.Add(sFileDescription)
 
                 .Sources.Add(df(1))
-                .Sections.Add(df(0))
+                .SectionList.Add(df(1))
                 ' Icons go into the small and large lists in the same order, so the index returned
                 ' for the small list is also valid for the large one.
-                .IconIndexes.Add(Extract(SmallImageList, df(4)))
+                .ImageList.Add(Extract(SmallImageList, df(4)))
                 Extract(LargeImageList, df(4))
                 .Details.Add("")
-                .Pids.Add("0")
-                .EntryNames.Add(df(2))
-                .Types.Add("")
+                .CheckList.Add("0")
+                .ValueNameList.Add(df(2))
+                .TypeList.Add(df(0))
                 .Comments.Add("")
                 .FileNames.Add("")
             End With
@@ -87,8 +89,8 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
-        _state.Open(AppPath() & Messages.SettingsFile, False)
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        _state.Load(AppPath() & Messages.SettingsFile, False)
         Me.Icon = ImageResources.AppIcon
         Me.Cursor = Cursors.AppStarting
         ' The form is shown and painted before the scan so the window appears while entries are
@@ -117,6 +119,7 @@ Partial Public Class MainForm
                 ' on every start.
                 If r = 3 Or r = 5 Then
                     Dim f As New frm_about()
+                    f.ini = _state
                     Select Case f.ShowDialog()
                         Case DialogResult.OK
                         Case DialogResult.Cancel
@@ -140,14 +143,14 @@ Partial Public Class MainForm
     End Sub
 
     Function ReadSetting(ByVal sSection As String, ByVal sKey As String)
-        Return _state.ReadValue(sSection, sKey)
+        Return _state.GetKeyValue(sSection, sKey)
     End Function
 
     Sub WriteSetting(ByVal sSection As String, ByVal sKey As String, ByVal sValue As String)
         ' Boolean text is stored as 0 or 1, so "True" becomes "1" in the settings file.
         If sValue = "False" Then sValue = 0
         If sValue = "True" Then sValue = 1
-        _state.WriteValue(sSection, sKey, sValue)
+        _state.SetKeyValue(sSection, sKey, sValue)
     End Sub
 
     Private Sub ScanRegistry()
@@ -213,13 +216,15 @@ Partial Public Class MainForm
                     ' The entry key is the MD5 of the parsed file path.
                     Dim svc As String = MD5File(registry_type)
                     Dim entryType As String = Messages.AppCMDReg
+                    If rKey_Org Then entryType = Messages._TYPE_HKLM_WOW
+                    If sHKCRHKCUHKLM Is Microsoft.Win32.Registry.CurrentUser Then entryType = Messages._TYPE_HKCU
                     Dim paths As String = ""
                     Dim extSize As String = ""
                     Dim extLnk As String = colReg(n).Name
 
 
                     '====FILL DATA
-                    AddEntry(fileName, registry_type, pth, s1, registry_desc, extPort, lbl, srk, sd, CStr(fileIDI), extSize, extLnk, 1, entryType, paths, svc)
+                    AddEntry(fileName, registry_type, pth, s1, registry_desc, extPort, lbl, sd, srk, CStr(fileIDI), extSize, extLnk, 1, entryType, paths, svc)
 
                 End If
             Next n
@@ -250,10 +255,10 @@ Partial Public Class MainForm
                             Dim objWSHShell = CreateObject(Messages.AppShell, "")
                             Dim target = CallByName(CallByName(objWSHShell, Messages.LinkMethodA, CallType.Get, File), Messages.LinkPropertyA, CallType.Get)
                             Dim pth As String = target & " " & CallByName(CallByName(objWSHShell, Messages.LinkMethodB, CallType.Get, File), Messages.LinkPropertyB, CallType.Get)
-                            Dim un1 As String = GetFileNameWithoutExtFromPath(File)
+                            Dim un1 As String = IO.Path.GetFileNameWithoutExtension(File)
                             Dim lnkTarget As String = CStr(target)
                             Dim args As String = CStr(CallByName(CallByName(objWSHShell, Messages.LinkMethodC, CallType.Get, File), Messages.LinkPropertyC, CallType.Get))
-                            Dim v_Section As String = ""
+                            Dim v_Section As String = strPfad
 
                             Dim SARGVER = 0
                             SARGVER = InStr(LCase(args), Messages.LinkCmdMarker)
@@ -264,7 +269,7 @@ Partial Public Class MainForm
                             Else
                                 EntryStore.ProcessReg(lnkTarget, folder, fileName, arguments, longCommand, command, description, linkPath, filePath)
                             End If
-                            Dim lbl As String = description
+                            Dim lbl As String = If(description <> "", description, un1)
                             Dim fileIDI As Integer = Extract(SmallImageList, lnkTarget)
                             Extract(LargeImageList, lnkTarget)
 
@@ -309,21 +314,21 @@ Partial Public Class MainForm
     ''' callers pass values by position, not by matching names.
     ''' </summary>
     Private Sub AddEntry(ByVal fileName As String, ByVal filePath As String, ByVal path As String, ByVal argument As String, ByVal location As String, ByVal description As String, ByVal label As String, ByVal source As String, ByVal section As String, ByVal iconIndex As String, ByVal detail As String, ByVal entryName As String, ByVal pid As Integer, ByVal entryType As String, ByVal comment As String, ByVal key As String)
-        EntryStore.Paths.Add(path)
-        EntryStore.Files.Add(filePath)
-        EntryStore.Descriptions.Add(description)
-        EntryStore.Locations.Add(location)
-        EntryStore.Labels.Add(label)
+        EntryStore.cDataList.Add(path)
+        EntryStore.nDataList.Add(filePath)
+        EntryStore.appUsersList.Add(description)
+        EntryStore.ItemPathList.Add(location)
+        EntryStore.NameList.Add(label)
         EntryStore.Sources.Add(source)
-        EntryStore.Sections.Add(section)
+        EntryStore.SectionList.Add(section)
         EntryStore.Argument.Add(argument)
-        EntryStore.IconIndexes.Add(iconIndex)
+        EntryStore.ImageList.Add(iconIndex)
         EntryStore.Details.Add(detail)
-        EntryStore.EntryNames.Add(entryName)
-        EntryStore.Pids.Add(pid)
-        EntryStore.Types.Add(entryType)
+        EntryStore.ValueNameList.Add(entryName)
+        EntryStore.CheckList.Add(pid)
+        EntryStore.TypeList.Add(entryType)
         EntryStore.Comments.Add(comment)
-        EntryStore.Keys.Add(key)
+        EntryStore.EntryList.Add(key)
         EntryStore.FileNames.Add(fileName)
     End Sub
 

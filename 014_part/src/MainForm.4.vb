@@ -24,7 +24,7 @@ Partial Public Class MainForm
             nSubItem = New LidorSystems.IntegralUI.Lists.ListViewSubItem
 
             Me.Tag = Me.Tag - 1
-            nItem.Tag = EntryStore.ImageList(Loop1)
+            nItem.Tag = Loop1
 
             ' The name goes in the first subitem. The remaining subitems are path, location,
             ' nData, then type and section joined by _LIST_TYPE_SEPARATOR.
@@ -89,6 +89,8 @@ Partial Public Class MainForm
         Select Case bChecked
             Case True
                 Select Case EntryStore.TypeList.Item(nIndex)
+                    Case Messages._TYPE_HKCU
+                        Registry.SetValue(EntryStore.RUN_USER & EntryStore.SectionList.Item(nIndex), EntryStore.ValueNameList.Item(nIndex), EntryStore.cDataList.Item(nIndex))
                     Case Messages._TYPE_HKLM
                         ' Recreates the run value from cData, the command kept when the entry was
                         ' loaded.
@@ -139,7 +141,7 @@ Partial Public Class MainForm
                 ' cData and nData, which enabling later needs to recreate the entry.
                 EntryStore.CheckList.Item(nIndex) = 0
                 Dim FileLoc As String = BradeLor.VALDETIA.Functions.AppPath & Messages._LOCATION_APPMGR_DISABLED
-                Dim nText As String = EntryStore.TypeList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_1 & EntryStore.SectionList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_2 & EntryStore.ValueNameList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_3 & Messages._DISABLED_REPORT_SEP_4 & EntryStore.cDataList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_5 & EntryStore.nDataList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_6 & EntryStore.ItemPathList.Item(nIndex) & Chr(13) & Chr(10)
+                Dim nText As String = EntryStore.TypeList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_1 & EntryStore.SectionList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_2 & EntryStore.ValueNameList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_3 & EntryStore.cDataList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_5 & EntryStore.nDataList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_6 & EntryStore.ItemPathList.Item(nIndex) & Chr(13) & Chr(10)
 
                 Try
                     ' Appended, one line per disable, so disabling the same entry twice writes two
@@ -152,6 +154,8 @@ Partial Public Class MainForm
 
                 Try
                     Select Case EntryStore.TypeList.Item(nIndex)
+                        Case Messages._TYPE_HKCU
+                            CrackSoft.RegExplore.Registry.RegUtility.DeleteValue(EntryStore.RUN_USER & EntryStore.SectionList.Item(nIndex), EntryStore.ValueNameList.Item(nIndex))
                         Case Messages._DELETE_TYPE_HKLM
                             CrackSoft.RegExplore.Registry.RegUtility.DeleteValue(EntryStore.RUN_MACHINE & EntryStore.SectionList.Item(nIndex), EntryStore.ValueNameList.Item(nIndex))
                         Case Messages._DELETE_TYPE_HKLM_WOW
@@ -215,12 +219,12 @@ Partial Public Class MainForm
             ' Shows the stored users value first. A bad-app match below replaces it.
             StatusLabel9.Text = EntryStore.appUsersList.Item(nSelect)
 
-            imgIcon.Image = imgList16.Images(ImageCheck)
+            imgIcon.Image = SmallImageList.Images(ImageCheck)
 
             StatusItem1.Caption = Messages._MAIN_CONTEXT_DETAILS & EntryStore.cDataList.Item(nSelect)
 
             Select Case EntryStore.TypeList.Item(nSelect)
-                Case Messages._KEY_HKLM
+                Case Messages._KEY_HKLM, Messages._TYPE_HKCU
                     bIsKey = True
                     bIsPrimary = True
                 Case Messages._KEY_HKLM_WOW
@@ -326,7 +330,7 @@ Partial Public Class MainForm
         End Select
     End Sub
 
-    Private Sub OnOptionsClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles OptionsButton.ItemClick
+    Private Sub OnOptionsClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SettingsButton.ItemClick
         Dim dlg As System.Windows.Forms.DialogResult
         ' The package list is reloaded only when the dialog returns OK.
         dlg = frmAppDetailsPopup.ShowDialog

@@ -41,17 +41,17 @@ Partial Public Class MainForm
 
                 ' The flag is set before the loop so the loop below skips this entry. Only entries
                 ' whose flag is still 0 are written back.
-                EntryStore.ᤍᙂ.Item(index) = 1
-                Dim listPath As String = AppPath() & Messages.mm
+                EntryStore.CheckList.Item(index) = 1
+                Dim listPath As String = AppPath() & Messages._LOCATION_APPMGR_DISABLED
 
                 Dim i As Integer
-                ' The loop runs over the count of nt, so every other EntryStore list must hold at
-                ' least as many items.
-                For i = 0 To EntryStore.nt.Count - 1
-                    If EntryStore.ᤍᙂ.Item(i) = 0 Then
+                ' The loop runs over the count of NameList, so every other EntryStore list must hold
+                ' at least as many items.
+                For i = 0 To EntryStore.NameList.Count - 1
+                    If EntryStore.CheckList.Item(i) = 0 Then
                         ' One line per kept entry, fields in a fixed order, ending in CR LF.
                         ' Concatenating onto the unassigned string starts from an empty string.
-                        entryLines += EntryStore.ᥥᙂ.Item(i) & Messages.ᢱᙂ & EntryStore.ᥧᙂ.Item(i) & Messages.ᣵᙂ & EntryStore.ᥣᙂ.Item(i) & Messages.ᣃᙂ & EntryStore.ᤉᙂ.Item(i) & Messages.ᣅᙂ & EntryStore.ᥨᙂ.Item(i) & Messages.ᣇᙂ & EntryStore.ᥩᙂ.Item(i) & ControlChars.Cr & ControlChars.Lf
+                        entryLines += EntryStore.TypeList.Item(i) & Messages._ENABLED_REPORT_SEP_1 & EntryStore.SectionList.Item(i) & Messages._ENABLED_REPORT_SEP_2 & EntryStore.ValueNameList.Item(i) & Messages._ENABLED_REPORT_SEP_3 & EntryStore.cDataList.Item(i) & Messages._ENABLED_REPORT_SEP_4 & EntryStore.nDataList.Item(i) & Messages._ENABLED_REPORT_SEP_5 & EntryStore.ItemPathList.Item(i) & ControlChars.Cr & ControlChars.Lf
                     End If
                 Next
 
@@ -75,18 +75,20 @@ Partial Public Class MainForm
 
                 Try
 
-                    ' The kind picks the registry prefix to delete under. An empty kind means a
-                    ' file in a startup folder, whose path is ᥧᙂ, then ml, then ᥣᙂ.
-                    entryKind = EntryStore.ᥥᙂ.Item(index)
+                    ' The kind picks the registry prefix to delete under. A folder kind means a
+                    ' shortcut in a startup folder: the section, the separator, the name, the suffix.
+                    entryKind = EntryStore.TypeList.Item(index)
 
                     ' XXXXXXXXXXXXXXXXXXX Delete Branches XXXXXXXXXXXXXXXXXXXX
                     ' XXXXXXXXXXXXXXXXXXX Delete Branches XXXXXXXXXXXXXXXXXXXX
-                    If entryKind = Messages.mh Then
-                        RegUtility.DeleteValue(EntryStore.ns & EntryStore.ᥧᙂ.Item(index), CType(EntryStore.ᥣᙂ.Item(index), String))
-                    ElseIf entryKind = Messages.mj Then
-                        RegUtility.DeleteValue(EntryStore.ᥰᙂ & EntryStore.ᥧᙂ.Item(index), CType(EntryStore.ᥣᙂ.Item(index), String))
-                    ElseIf entryKind = "" Then
-                        My.Computer.FileSystem.DeleteFile(EntryStore.ᥧᙂ.Item(index) & Messages.ml & EntryStore.ᥣᙂ.Item(index))
+                    If entryKind = Messages._DELETE_TYPE_HKLM Then
+                        RegUtility.DeleteValue(EntryStore.RUN_MACHINE & EntryStore.SectionList.Item(index), CType(EntryStore.ValueNameList.Item(index), String))
+                    ElseIf entryKind = Messages._DELETE_TYPE_HKLM_WOW Then
+                        RegUtility.DeleteValue(EntryStore.RUN_MACHINE_WOW & EntryStore.SectionList.Item(index), CType(EntryStore.ValueNameList.Item(index), String))
+                    ElseIf entryKind = Messages._TYPE_HKCU Then
+                        RegUtility.DeleteValue(EntryStore.RUN_USER & EntryStore.SectionList.Item(index), CType(EntryStore.ValueNameList.Item(index), String))
+                    ElseIf entryKind = Messages._TYPE_FOLDER Then
+                        My.Computer.FileSystem.DeleteFile(EntryStore.SectionList.Item(index) & Messages._DELETE_PATH_SEPARATOR & EntryStore.ValueNameList.Item(index) & Messages._LINK_SUFFIX)
                     End If
                     ' XXXXXXXXXXXXXXXXXXX Delete Branches XXXXXXXXXXXXXXXXXXXX
                     ' XXXXXXXXXXXXXXXXXXX Delete Branches XXXXXXXXXXXXXXXXXXXX
@@ -94,7 +96,7 @@ Partial Public Class MainForm
                 Catch ex As Exception
                     ' The list is reloaded even after a failed delete, so the view shows what
                     ' actually remains.
-                    MsgBox(ex)
+                    MsgBox(ex.Message)
                 End Try
 
                 Me.Cursor = Cursors.AppStarting
@@ -115,7 +117,7 @@ Partial Public Class MainForm
         Dim caption As String
         Dim prForm As EditEntryForm = New EditEntryForm
 
-        prForm.ᝧ.Image = ᝧ.Image
+        prForm.ᝧ.Image = imgIcon.Image
         prForm.pt.Text = StatusLabel1.Text
         caption = StatusItem1.Caption
         ' Mid$ is 1-based, so this drops the first 10 characters. For example, "0123456789abc"
@@ -152,9 +154,9 @@ Partial Public Class MainForm
             ' An OK result from the about dialog changes the title and hides three bar items.
             Me.Text = "Startup Manager  -  XP Repair Pro 6"            ' XXXXXXXX Titel ändern XXXXXXXX
 
-            ᤑ.Visibility = BarItemVisibility.Never                ' XXXXXXXX unsichtbar XXXXXXXX
-            ᤋ.Visibility = BarItemVisibility.Never                ' XXXXXXXX unsichtbar XXXXXXXX
-            ᣓ.Visibility = BarItemVisibility.Never                ' XXXXXXXX unsichtbar XXXXXXXX
+            EvalItem1.Visibility = BarItemVisibility.Never                ' XXXXXXXX unsichtbar XXXXXXXX
+            EvalItem2.Visibility = BarItemVisibility.Never                ' XXXXXXXX unsichtbar XXXXXXXX
+            EvalItem3.Visibility = BarItemVisibility.Never                ' XXXXXXXX unsichtbar XXXXXXXX
         End If
     End Sub
 
@@ -184,60 +186,60 @@ Partial Public Class MainForm
         Browse(Domain("") & Messages.ᣍᙂ, "")
 
     End Sub
-    Private Sub WebLink4_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub WebLink4_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton1.ItemClick
 
         Browse(Domain("") & Messages.ᣏᙂ, "")
 
     End Sub
 
-    Private Sub AboutMenuItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub AboutMenuItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton2.ItemClick
 
         ShowAboutDialog()
 
     End Sub
-    Private Sub AboutButton_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub AboutButton_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AboutButton.ItemClick
 
         ShowAboutDialog()
 
     End Sub
 
-    Private Sub HomepageItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub HomepageItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton3.ItemClick
 
-        Browse(Messages.ᣑᙂ, "")
+        Browse(Domain(""), "")
 
     End Sub
 
-    Private Sub CmdClipperItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub CmdClipperItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton4.ItemClick
 
         Execute(Executable.CmdClipper, "")
 
     End Sub
 
-    Private Sub ComputerMngtItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ComputerMngtItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton5.ItemClick
 
         Execute(Executable.ComputerMngt, "")
 
     End Sub
 
-    Private Sub ExplorerItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ExplorerItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton6.ItemClick
 
         Execute(Executable.Explorer, "")
 
     End Sub
 
-    Private Sub NotepadItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub NotepadItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton7.ItemClick
 
         Execute(Executable.Notepad, "")
 
     End Sub
 
-    Private Sub RegEditorItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub RegEditorItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton8.ItemClick
 
         Execute(Executable.RegEditor, "")
 
     End Sub
 
-    Private Sub ServiceMngtItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ServiceMngtItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton9.ItemClick
 
         Execute(Executable.ServiceMngt, "")
 
@@ -249,19 +251,19 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub TweakUIItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub TweakUIItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton10.ItemClick
 
         Execute(Executable.TweakUI, "")
 
     End Sub
 
-    Private Sub TweakUIButton_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub TweakUIButton_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButton.ItemClick
 
         Execute(Executable.TweakUI, "")
 
     End Sub
 
-    Private Sub ExitItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ExitItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton12.ItemClick
 
         Application.Exit()
 
@@ -300,13 +302,13 @@ Partial Public Class MainForm
             Exit Sub
         End Try
 
-        ' The lookup query is built from nt, the bare file name from ᥨᙂ and ᥩᙂ, all at the
-        ' selected row's index.
-        Browse(Domain("") & Messages.ᣛᙂ & EntryStore.nt.Item(index) & Messages.ᣝᙂ & GetFileNameFromPath(CType(EntryStore.ᥨᙂ.Item(index), String)) & Messages.ᣟᙂ & EntryStore.ᥩᙂ.Item(index), "")
+        ' The lookup query is built from the name, the bare file name and the publisher, all at
+        ' the selected row's index.
+        Browse(Domain("") & Messages.ᣛᙂ & EntryStore.NameList.Item(index) & Messages.ᣝᙂ & GetFileNameFromPath(CType(EntryStore.nDataList.Item(index), String)) & Messages.ᣟᙂ & EntryStore.ItemPathList.Item(index), "")
 
     End Sub
 
-    Private Sub HelpItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub HelpItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton13.ItemClick
 
         System.Windows.Forms.Help.ShowHelp(Me, Messages.ᣡᙂ, Messages.ᣣᙂ)
 

@@ -106,7 +106,7 @@ Partial Public Class MainForm
 
 #Region " Declarations "
 
-    Private _state As IniFile
+    Private _state As New IniFile
     Private _isBusy As Boolean
     ''' <summary>
     ''' Integer fields start at 0, which is also the index of the first entry, until code assigns a

@@ -212,6 +212,7 @@ Namespace CrackSoft.RegExplore.Export
     ''' </summary>
     Friend Class TextProvider
         Inherits ExportProvider
+        Private _keys As Integer
         Private _index As Integer
 
         Friend Sub New(ByVal writer As TextWriter)
@@ -222,8 +223,9 @@ Namespace CrackSoft.RegExplore.Export
         End Sub
 
         Friend Overrides Sub BeginKey(ByVal path As String)
-            If _index >= 0 Then Writer.WriteLine()
+            If _keys > 0 Then Writer.WriteLine()
             Writer.WriteLine("Key Name:          " & path)
+            _keys += 1
             _index = 0
         End Sub
 

@@ -75,21 +75,22 @@ Namespace CrackSoft.RegExplore.Registry
         Public Event MatchFound As EventHandler(Of MatchFoundEventArgs)
         Public Event SearchComplete As EventHandler(Of SearchCompleteEventArgs)
 
-        Private _worker As Thread
         Private _context As SynchronizationContext
         Private _stopping As Boolean
+        Private _busy As Boolean
 
         ''' <summary>
         ''' Starts a search; throws InvalidOperationException while one is running.
         ''' </summary>
         Public Sub Start(ByVal args As RegSearchArgs)
             If args Is Nothing Then Throw New ArgumentNullException(NameOf(args))
-            If _worker IsNot Nothing AndAlso _worker.IsAlive Then Throw New InvalidOperationException("A search is already running.")
+            If Volatile.Read(_busy) Then Throw New InvalidOperationException("A search is already running.")
+            _busy = True
             _stopping = False
             _context = SynchronizationContext.Current
-            _worker = New Thread(Sub() Search(args))
-            _worker.IsBackground = True
-            _worker.Start()
+            Dim worker As New Thread(Sub() Search(args))
+            worker.IsBackground = True
+            worker.Start()
         End Sub
 
         ''' <summary>
@@ -106,6 +107,7 @@ Namespace CrackSoft.RegExplore.Registry
                     If root IsNot Nothing Then SearchKey(root, args)
                 Next
             Finally
+                Volatile.Write(_busy, False)
                 Raise(AddressOf RaiseSearchComplete, Nothing)
             End Try
         End Sub

@@ -14,7 +14,7 @@ Namespace DevExpress.LookAndFeel
 
     Public Class UserLookAndFeel
         Private Shared ReadOnly _default As New UserLookAndFeel() With {.UseDefaultLookAndFeel = False}
-        Private _skinName As String = "DevExpress Style"
+        Private _skinName As String = "Caramel"
 
         Public Shared ReadOnly Property [Default] As UserLookAndFeel
             Get

@@ -111,9 +111,63 @@ Namespace DevExpress.Utils
             End Get
             Set(value As Color)
                 _back = value
-                If _owner IsNot Nothing AndAlso Not value.IsEmpty Then _owner.BackColor = value
+                If _owner Is Nothing OrElse value.IsEmpty Then Return
+                Try
+                    _owner.BackColor = value
+                Catch ex As ArgumentException
+                    ' A control that cannot be transparent keeps its colour.
+                End Try
             End Set
         End Property
     End Class
+
+    ' Image data a designer stores for an ImageCollection.
+    <Serializable>
+    Public Class ImageCollectionStreamer
+        Public ReadOnly Property Images As New List(Of Image)
+    End Class
+
+    Public Class ImageCollection
+        Inherits Component
+        Implements ISupportInitialize
+
+        Private _stream As ImageCollectionStreamer
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(container As IContainer)
+            If container IsNot Nothing Then container.Add(Me)
+        End Sub
+
+        Public ReadOnly Property Images As New List(Of Image)
+
+        Public Property ImageStream As ImageCollectionStreamer
+            Get
+                Return _stream
+            End Get
+            Set(value As ImageCollectionStreamer)
+                _stream = value
+                Images.Clear()
+                If value IsNot Nothing Then Images.AddRange(value.Images)
+            End Set
+        End Property
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+    End Class
+
+End Namespace
+
+Namespace DevExpress.Utils.Drawing
+
+    Public Enum ProgressAnimationMode
+        [Default]
+        Cycle
+        PingPong
+    End Enum
 
 End Namespace

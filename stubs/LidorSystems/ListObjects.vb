@@ -366,14 +366,9 @@ Namespace LidorSystems.IntegralUI.Lists
         End Function
 
         Public Sub AddRange(ByVal newItems As Object())
-            _owner.BeginBatch()
-            Try
-                For Each item As ListViewItem In newItems
-                    Add(item)
-                Next
-            Finally
-                _owner.EndBatch()
-            End Try
+            For Each item As ListViewItem In newItems
+                Add(item)
+            Next
         End Sub
 
         Public Sub Remove(ByVal item As ListViewItem)
@@ -408,6 +403,11 @@ Namespace LidorSystems.IntegralUI.Lists
             Items.Add(subItem)
             subItem.Item = _item
             _item.OnChanged()
+        End Sub
+
+        ''' <summary>Adds a sub-item showing Text (011's search results add theirs by late binding).</summary>
+        Public Sub Add(ByVal text As String)
+            Add(New ListViewSubItem With {.Text = text})
         End Sub
 
         Public Sub AddRange(ByVal subItems As Object())

@@ -11,20 +11,25 @@
  *      points a bare-volume path ("/", "C:", "C:\", any path of 3 characters or less) at a
  *      folder it made.
  *   3. else the letter '/' means "/"; any other letter is "volume not found".
- * The walk stays on the file system the folder is on and follows no symlinks.
+ * So a path of 3 characters or less ("/ab") is taken as its letter; the wrapper's combined
+ * form "[a;b]" is not split. The walk stays on the file system the folder is on and follows
+ * no symlinks.
  *
  * Analysis (job 0): counts directories and regular files, asks the file system for each
  * file's extents (FIEMAP ioctl with FIEMAP_FLAG_SYNC, else FIBMAP, else 1 extent); a file is
  * fragmented when its extents are not physically contiguous, and "fragments" sums the
  * contiguous runs of the fragmented files; "compressed" counts files with an encoded extent.
- * Total and free space come from statvfs (free = f_bfree). Percentage runs 0-100 by files.
+ * Total and free space come from statvfs (free = f_bfree). Two walks: the first counts the
+ * files (percentage stays 0), the second analyses them (percentage 0-100 by files);
+ * clusters_to_process/processed_clusters are the files' allocated f_frsize blocks.
  * Defragmentation (job 1): the same analysis, then a pass over the fragmented files that
  * checks each one again and reports it; NO DATA IS MOVED (moved_clusters and total_moves stay
  * 0), so the job only reports what a defragmentation would have to do.
  * Both jobs run synchronously on the caller's thread, call the terminator and the progress
  * callback about every 50 ms, and end with one callback with completion_status 1 (done) or
- * 2 (stopped by the terminator), then return 0. An empty folder reports files = 0 (the
- * wrapper's AnalyzeVolume then throws "Invalid number of files found: 0").
+ * 2 (stopped by the terminator), then return 0. An empty folder, or a job stopped before a
+ * file was analysed, reports files = 0 (the wrapper's AnalyzeVolume then throws "Invalid
+ * number of files found: 0").
  * Errors: validate/start_job return a negative code; get_error_description returns a
  * malloc'ed text (the marshaller frees it).
  */

@@ -60,3 +60,11 @@ Public Class FormattingTests
         Assert.Equal(#1/1/2000#, Common.UNIX_ToDate(946684800))
     End Sub
 End Class
+
+Public Class BrowseTests
+    <Fact>
+    Public Sub PagesGoToTheBrowser()
+        Functions.Browse(Functions.Domain("support.html"))
+        Assert.Equal(New String() {Declares.Website & "support.html"}, ReadLog(IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "xdg-open.log")))
+    End Sub
+End Class

@@ -1,0 +1,24 @@
+''' <summary>
+''' The update check the programs offer: it starts the suite's update checker (CheckUpdates.exe),
+''' which runs as its own program.
+''' </summary>
+Public Class checkupdates
+
+    ''' <summary>
+    ''' What the caller does after the check: True (Yes) ends the caller. True and Yes, False and No
+    ''' are the same values under the names the callers use.
+    ''' </summary>
+    Public Enum KillApp
+        [False] = 0
+        [True] = 1
+        No = [False]
+        Yes = [True]
+    End Enum
+
+    Public Shared Function DisplayUpdater(ByVal Skin As String) As KillApp
+        VALDETIA.Functions.Execute(VALDETIA.Declares.Executable.CheckUpdates, "")
+        ' The checker ends what an installation needs ended itself, so the caller goes on.
+        Return KillApp.False
+    End Function
+
+End Class

@@ -1,0 +1,94 @@
+Imports System.Reflection
+Imports Microsoft.Win32
+Imports jalnemex_regedit
+
+''' <summary>
+''' Opening the editor on keys a test made, and reaching its designer items (bar items are not
+''' controls, so they are read by name).
+''' </summary>
+Public Module Editor
+
+    Public Const TestRoot As String = "Software\RegEdTest"
+
+    ''' <summary>The editor's designer item or dialog field named Name.</summary>
+    Public Function Item(Of T)(ByVal Owner As Object, ByVal Name As String) As T
+        Return CType(Owner.GetType().GetProperty(Name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Owner), T)
+    End Function
+
+    Public Sub Click(ByVal Owner As Object, ByVal Name As String)
+        Item(Of DevExpress.XtraBars.BarItem)(Owner, Name).PerformClick()
+    End Sub
+
+    ''' <summary>A fresh HKCU\Software\RegEdTest\Name with a string value; its full name.</summary>
+    Public Function MakeKey(ByVal Name As String) As String
+        Registry.CurrentUser.DeleteSubKeyTree(TestRoot & "\" & Name, False)
+        Using key As RegistryKey = Registry.CurrentUser.CreateSubKey(TestRoot & "\" & Name)
+            key.SetValue("Planted", "needle " & Name)
+            Return key.Name
+        End Using
+    End Function
+
+    Public Function Open() As MainForm
+        Dim f As New MainForm
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ''' <summary>Expands the tree down to KeyName and selects that node, as clicks would.</summary>
+    Public Function Reveal(ByVal f As MainForm, ByVal KeyName As String) As TreeNode
+        Dim tree As TreeView = Item(Of TreeView)(f, "KeyTreeView")
+        Dim parts() As String = KeyName.Split("\"c)
+        Dim name As String = parts(0)
+        Dim node As TreeNode = tree.Nodes.Find(name, False)(0)
+        For i As Integer = 1 To parts.Length - 1
+            node.Expand()
+            name &= "\" & parts(i)
+            node = node.Nodes.Find(name, False)(0)
+        Next
+        tree.SelectedNode = node
+        f.ActiveControl = tree
+        Return node
+    End Function
+
+    Public Function Values(ByVal f As MainForm) As ListView
+        Return Item(Of ListView)(f, "ValueListView")
+    End Function
+
+    ''' <summary>Selects the value row named Name (the focused row too) and focuses the list.</summary>
+    Public Function SelectValue(ByVal f As MainForm, ByVal Name As String) As ListViewItem
+        Dim row As ListViewItem = Values(f).Items(Name)
+        Values(f).SelectedItems.Clear()
+        row.Selected = True
+        row.Focused = True
+        f.ActiveControl = Values(f)
+        Return row
+    End Function
+
+    ''' <summary>
+    ''' When the next modal dialog of type T shows, runs Answer on it (which fills it in and closes it).
+    ''' </summary>
+    Public Sub WhenShown(Of T As Form)(ByVal Answer As Action(Of T))
+        Dim timer As New Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each open As Form In Application.OpenForms
+                                       If TypeOf open Is T AndAlso open.Modal Then
+                                           timer.Stop()
+                                           timer.Dispose()
+                                           Answer(CType(open, T))
+                                           Exit Sub
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+    End Sub
+
+    ''' <summary>Ends a label edit the way the user's Enter does: the control raises AfterLabelEdit.</summary>
+    Public Sub EndLabelEdit(ByVal Control As Control, ByVal e As EventArgs)
+        Control.GetType().GetMethod("OnAfterLabelEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Control, New Object() {e})
+    End Sub
+
+    Public Function Fresh(ByVal KeyName As String) As RegistryKey
+        Return Registry.CurrentUser.OpenSubKey(KeyName.Substring(KeyName.IndexOf("\"c) + 1))
+    End Function
+End Module

@@ -1,0 +1,35 @@
+Imports Xunit
+Imports Microsoft.Win32
+Imports jalnemex_regedit
+
+Public Class KeyTests
+    <Fact>
+    Public Sub ANewKeyIsNamedByEditingItsLabelAndARenameMovesIt()
+        Dim key As String = MakeKey("Keys")
+        Dim f As MainForm = Open()
+        Dim parent As TreeNode = Reveal(f, key)
+        Click(f, "ToolButtonThree")
+        Dim made As TreeNode = parent.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "New Key #1")
+        Assert.True(made.IsEditing)
+        EndLabelEdit(Item(Of TreeView)(f, "KeyTreeView"), New NodeLabelEditEventArgs(made, "Named"))
+        Dim keys As RegistryKey = Fresh(key)
+        Assert.Equal(New String() {"named"}, keys.GetSubKeyNames)
+        Assert.Equal("", keys.OpenSubKey("named").GetValue(""))
+        ' Rename (F2 on the tree's menu): the key and its values move.
+        keys.Close()
+        Registry.CurrentUser.OpenSubKey(TestRoot & "\Keys\Named", True).SetValue("Kept", "yes")
+        Item(Of TreeView)(f, "KeyTreeView").SelectedNode = made
+        Item(Of ToolStripMenuItem)(f, "ListItemTenth").PerformClick()
+        EndLabelEdit(Item(Of TreeView)(f, "KeyTreeView"), New NodeLabelEditEventArgs(made, "Moved"))
+        Assert.Equal(New String() {"moved"}, Fresh(key).GetSubKeyNames)
+        Assert.Equal("yes", Fresh(key & "\moved").GetValue("Kept"))
+        ' Delete asks first.
+        Item(Of TreeView)(f, "KeyTreeView").SelectedNode = made
+        f.ActiveControl = Item(Of TreeView)(f, "KeyTreeView")
+        AnswerNext("OK")
+        Click(f, "SecondButton")
+        Assert.Empty(Fresh(key).GetSubKeyNames)
+        Assert.Empty(parent.Nodes)
+        f.Close()
+    End Sub
+End Class
