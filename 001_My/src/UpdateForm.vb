@@ -4,21 +4,22 @@ Imports DevExpress.XtraEditors
 Public Class UpdateForm
 
 #Region "Declares"
-    Public _config As IniFile
+    Public _config As New IniFile
     Public _latestVersion As String
     Public _downloadLink As String
     Public _installerUrl As String
     Private UpdaterIsAlreadyThere As Boolean
     Private silentRun As Boolean
     Dim WithEvents downloader As Downloader
+    Dim WithEvents ManifestClient As New Net.WebClient
 #End Region
 
     Public Function ReadSetting(ByVal sSection As String, ByVal sKey As String) As Object
-        Return _config.GetSettings(sSection, sKey)
+        Return _config.GetKeyValue(sSection, sKey)
     End Function
 
     Public Sub WriteSetting(ByVal sSection As String, ByVal sKey As String, ByVal sValue As String)
-        _config.SaveSettings(sSection, sKey, sValue)
+        _config.SetKeyValue(sSection, sKey, sValue)
     End Sub
 
 #Region "Compare Versions Function"
@@ -35,13 +36,13 @@ Public Class UpdateForm
 #End Region
 
 #Region "Form functions"
-    Private Sub UpdateForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub UpdateForm_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
         Try
-            _config.ExecProgram(BradeLor.VALDETIA.Functions.AppPath() & "Updater.exe")
+            If File.Exists(BradeLor.VALDETIA.Functions.AppPath() & "Updater.exe") Then Process.Start(BradeLor.VALDETIA.Functions.AppPath() & "Updater.exe")
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub UpdateForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub UpdateForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
     End Sub
     Private Function GenRandomString(ByVal Length As Integer) As String
         Dim s As String = ""
@@ -50,21 +51,21 @@ Public Class UpdateForm
         End While
         Return Microsoft.VisualBasic.Left(System.Guid.NewGuid.ToString(), Length)
     End Function
-    Private Sub UpdateForm_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdateForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Try
             Me.Icon = AppResources.ddx
 
-            _config.CreateAppSettingsFile(BradeLor.VALDETIA.Functions.AppPath() & "Update.ddx", False)
+            _config.Load(BradeLor.VALDETIA.Functions.AppPath() & "Update.ddx", False)
 
             VersionLabel.Text = BradeLor.VALDETIA.Functions.AppVersion()
             Dim code As String = BradeLor.VALDETIA.Platform.Tracking.strLinkId & GenRandomString(5)
             If BradeLor.VALDETIA.Declares.is32Bit Then
-                ManifestBrowser.Navigate(BradeLor.VALDETIA.Functions.Domain("") & BradeLor.VALDETIA.Platform.Tracking.Paths.Path & code)
+                ManifestClient.DownloadStringAsync(New Uri(BradeLor.VALDETIA.Functions.Domain("") & BradeLor.VALDETIA.Platform.Tracking.Paths.Path & code))
             Else
-                ManifestBrowser.Navigate(BradeLor.VALDETIA.Functions.Domain("") & BradeLor.VALDETIA.Platform.Tracking.Paths.Path & code)
+                ManifestClient.DownloadStringAsync(New Uri(BradeLor.VALDETIA.Functions.Domain("") & BradeLor.VALDETIA.Platform.Tracking.Paths.Path & code))
             End If
 
-            AutoUpdateCheckItem.Checked = ReadSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.update.Name, BradeLor.VALDETIA.Platform.Tracking.Content.updates.update.checkAutomatically)
+            AutoUpdateCheckItem.Checked = BradeLor.VALDETIA.Registry.RegIntegerRead(BradeLor.VALDETIA.Platform.Tracking.Content.updates.update.Name, BradeLor.VALDETIA.Platform.Tracking.Content.updates.update.checkAutomatically, 1)
             Dim param As String
             Dim args() As String = Environment.GetCommandLineArgs
             For Each param In args
@@ -76,19 +77,19 @@ Public Class UpdateForm
         End Try
     End Sub
 
-    Private Sub ManifestBrowser_DocumentCompleted(ByVal sender As Object, ByVal e As System.Windows.Forms.WebBrowserDocumentCompletedEventArgs) Handles ManifestBrowser.DocumentCompleted
+    Private Sub ManifestBrowser_DocumentCompleted(ByVal sender As Object, ByVal e As System.Net.DownloadStringCompletedEventArgs) Handles ManifestClient.DownloadStringCompleted
         Try
-            UpdaterIsAlreadyThere = ParseXMLData(ManifestBrowser.DocumentText, _latestVersion, _downloadLink, _installerUrl)
+            UpdaterIsAlreadyThere = ParseXMLData(e.Result, _latestVersion, _downloadLink, _installerUrl)
             If UpdaterIsAlreadyThere = True Then
                 DownloadButton.Enabled = True
                 MessageLabel.Text = "Release Notes" & ControlChars.NewLine & ControlChars.NewLine & _latestVersion & vbNewLine & "Current Version: " & BradeLor.VALDETIA.Functions.AppVersion()
                 NotesBrowser.Navigate(_installerUrl)
                 NeverAskButton.Enabled = True
 
-                If ReadSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.update.Name, "Build Version " & _latestVersion) = "1" Then
+                If ReadSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.ignored, BradeLor.VALDETIA.Platform.Tracking.Content.updates.ignored & _latestVersion) = "1" Then
                     If silentRun = False Then
                     Else
-                        WriteSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.lastcheck, BradeLor.VALDETIA.Platform.Tracking.Content.updates.Name, Now.ToString)
+                        BradeLor.VALDETIA.Registry.RegIntegerWrite(BradeLor.VALDETIA.Platform.Tracking.Content.updates.Name, BradeLor.VALDETIA.Platform.Tracking.Content.updates.lastcheck, BradeLor.VALDETIA.Functions.UNIX_Timestamp(Now))
                         Application.Exit()
                     End If
                 Else
@@ -104,7 +105,7 @@ Public Class UpdateForm
                     MessageLabel.Text = BradeLor.VALDETIA.Platform.Tracking.Content.updates.release
                     CloseButton.Text = BradeLor.VALDETIA.Platform.Tracking.Content.updates.close
                 Else
-                    WriteSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.lastcheck, BradeLor.VALDETIA.Platform.Tracking.Content.updates.Name, Now.ToString)
+                    BradeLor.VALDETIA.Registry.RegIntegerWrite(BradeLor.VALDETIA.Platform.Tracking.Content.updates.Name, BradeLor.VALDETIA.Platform.Tracking.Content.updates.lastcheck, BradeLor.VALDETIA.Functions.UNIX_Timestamp(Now))
                     Application.Exit()
                 End If
             End If
@@ -140,7 +141,7 @@ Public Class UpdateForm
         Dim addversion As MsgBoxResult = MsgBox(BradeLor.VALDETIA.Platform.Tracking.Content.updates.ignore.msg, MsgBoxStyle.YesNo + MsgBoxStyle.Question, BradeLor.VALDETIA.Platform.Tracking.Content.updates.ignore.Title)
         If addversion = MsgBoxResult.Yes Then
             WriteSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.ignored, BradeLor.VALDETIA.Platform.Tracking.Content.updates.ignored & _latestVersion, "1")
-            WriteSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.lastcheck, BradeLor.VALDETIA.Platform.Tracking.Content.updates.Name, Now.ToString)
+            BradeLor.VALDETIA.Registry.RegIntegerWrite(BradeLor.VALDETIA.Platform.Tracking.Content.updates.Name, BradeLor.VALDETIA.Platform.Tracking.Content.updates.lastcheck, BradeLor.VALDETIA.Functions.UNIX_Timestamp(Now))
             Application.Exit()
         End If
     End Sub
@@ -149,13 +150,13 @@ Public Class UpdateForm
             Application.Exit()
         Else
             MsgBox(BradeLor.VALDETIA.Platform.Tracking.Content.updates.cancel.Msg, vbInformation, BradeLor.VALDETIA.Platform.Tracking.Content.updates.cancel.Title)
-            WriteSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.lastcheck, BradeLor.VALDETIA.Platform.Tracking.Content.updates.Name, Now.ToString)
+            BradeLor.VALDETIA.Registry.RegIntegerWrite(BradeLor.VALDETIA.Platform.Tracking.Content.updates.Name, BradeLor.VALDETIA.Platform.Tracking.Content.updates.lastcheck, BradeLor.VALDETIA.Functions.UNIX_Timestamp(Now))
             Application.Exit()
         End If
     End Sub
     Private Function GetFilename(ByVal url As String) As String
         If url.IndexOf("/"c) = -1 Then Return String.Empty
-        Return "\FenreLor\" & Path.GetFileName(url.Substring(url.LastIndexOf("/"c) + 1))
+        Return Path.DirectorySeparatorChar & "FenreLor" & Path.DirectorySeparatorChar & Path.GetFileName(url.Substring(url.LastIndexOf("/"c) + 1))
     End Function
     Private Sub DownloadButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DownloadButton.Click
 
@@ -214,7 +215,7 @@ Public Class UpdateForm
         If doTheExitThing = MsgBoxResult.Yes Then
 
             Try
-                System.Diagnostics.Process.Start(My.Computer.FileSystem.SpecialDirectories.MyDocuments & GetFilename(_downloadLink))
+                BradeLor.VALDETIA.Functions.Browse(My.Computer.FileSystem.SpecialDirectories.MyDocuments & GetFilename(_downloadLink))
                 Try
                     Dim Proc() As Process
                     Proc = System.Diagnostics.Process.GetProcessesByName("MoneyTwins")
@@ -257,6 +258,6 @@ Public Class UpdateForm
         If AutoUpdateCheckItem.Checked = True Then
             ischecked = 1
         End If
-        WriteSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.update.Name, BradeLor.VALDETIA.Platform.Tracking.Content.updates.update.checkAutomatically, ischecked)
+        BradeLor.VALDETIA.Registry.RegIntegerWrite(BradeLor.VALDETIA.Platform.Tracking.Content.updates.update.Name, BradeLor.VALDETIA.Platform.Tracking.Content.updates.update.checkAutomatically, ischecked)
     End Sub
 End Class

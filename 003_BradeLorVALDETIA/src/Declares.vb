@@ -103,13 +103,13 @@ Public Module Declares
         Configuration = Settings
         Registry = RegRepair
         ' 008's tool items.
-        bv_ = 50
-        setup = 51
-        w_ = 52
-        wizard = 53
-        si = 54
-        silent = 55
-        ī = 56
+        bv_ = StartCenter
+        setup = RegRepair
+        w_ = RegOptimize
+        wizard = DiskDefrag
+        si = StartupMgr
+        silent = RegEditor
+        ī = RecoveryWizard
     End Enum
 
 End Module

@@ -297,16 +297,16 @@ Public Class Functions
             fiShell.szDisplayName = New String(Chr(0), 260)
             fiShell.szTypeName = New String(Chr(0), 80)
 
-            With ImgList.ImageSize
-                ' Only 16 and 32 pixel lists query the shell. Other sizes leave hIcon unset and
-                ' end up with the fallback image.
-                Select Case .Width
-                    Case 16 : lIcon = SHGetFileInfo(Path, 0, fiShell, Marshal.SizeOf(fiShell), CUInt(SHGFI_ICON Or SHGFI_SMALLICON))
-                    Case 32 : lIcon = SHGetFileInfo(Path, 0, fiShell, Marshal.SizeOf(fiShell), CUInt(SHGFI_ICON Or SHGFI_LARGEICON))
-                End Select
-            End With
-
             Try
+                With ImgList.ImageSize
+                    ' Only 16 and 32 pixel lists query the shell. Other sizes leave hIcon unset and
+                    ' end up with the fallback image.
+                    Select Case .Width
+                        Case 16 : lIcon = SHGetFileInfo(Path, 0, fiShell, Marshal.SizeOf(fiShell), CUInt(SHGFI_ICON Or SHGFI_SMALLICON))
+                        Case 32 : lIcon = SHGetFileInfo(Path, 0, fiShell, Marshal.SizeOf(fiShell), CUInt(SHGFI_ICON Or SHGFI_LARGEICON))
+                    End Select
+                End With
+
                 Icon = Icon.FromHandle(fiShell.hIcon)
                 ' The path is the image key, and Add appends, so Count - 1 is the new entry's
                 ' index.

@@ -3,7 +3,7 @@ Imports DevExpress.XtraEditors
 Partial Public Class MainForm
     Inherits XtraForm
 
-    Public Ini As IniFile
+    Public Ini As New IniFile
 
 #Region "Declarations"
 
@@ -15,8 +15,15 @@ Partial Public Class MainForm
 #End Region
 
 
-    Private Sub BalloonFormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs)
+    Private Sub DbgClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
+        Console.Error.WriteLine("DBG closing " & Application.OpenForms.Count)
+    End Sub
+    Protected Overrides Sub OnHandleDestroyed(e As EventArgs)
+        Console.Error.WriteLine("DBG handle destroyed") : MyBase.OnHandleDestroyed(e)
+    End Sub
+    Private Sub BalloonFormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
         TrayIcon.Visible = False  'Hide
+        Console.Error.WriteLine("DBG closed")
     End Sub
 
     Private Sub Form3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -27,7 +34,7 @@ Partial Public Class MainForm
         Me.Hide()
 
         ' Must run before the ReadSetting calls below, which read through the same Ini.
-        Ini.ConnStr(BradeLor.VALDETIA.Functions.AppPath() & UiText.USM, False)
+        Ini.Load(BradeLor.VALDETIA.Functions.AppPath() & UiText.USM, False)
 
 
         ' A flag is only set when the stored value equals 1. Any other value, or a missing key,
@@ -94,7 +101,8 @@ Partial Public Class MainForm
 
     Public Function ReadSetting(ByVal sSection As String, ByVal sKey As String) As Object
 
-        Return Ini.ReadINI(sSection, sKey)
+        ' A missing key reads as "", which must compare as no number rather than fail.
+        Return Val(Ini.GetKeyValue(sSection, sKey))
 
     End Function
 
@@ -106,7 +114,7 @@ Partial Public Class MainForm
         If sValue = "False" Then sValue = CStr(0)
         If sValue = "True" Then sValue = CStr(1)
 
-        Ini.WriteINI(sSection, sKey, sValue)
+        Ini.SetKeyValue(sSection, sKey, sValue)
 
     End Sub
 

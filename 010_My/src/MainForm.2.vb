@@ -68,10 +68,9 @@ Partial Public Class MainForm
     End Sub
     Private Sub SetNodeCountMax(ByVal CountMax As Integer)
         Try
-            ' Tag is assigned before Value, so it keeps CountMax even when setting Value throws.
-            ' That exception is swallowed.
+            ' Tag keeps CountMax for the settings (ResetViewCore).
             MainProgressBar.Tag = CountMax
-            MainProgressBar.Value = CountMax
+            MainProgressBar.Maximum = CountMax
         Catch ex As Exception
             Exit Sub
         End Try
@@ -90,7 +89,7 @@ Partial Public Class MainForm
     ''' Restores a minimized window before the close finishes. The tray icon is hidden so it does
     ''' not stay in the notification area after the form is gone.
     ''' </summary>
-    Private Sub OnFormClosedToTray(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs)
+    Private Sub OnFormClosedToTray(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
         If Me.WindowState = FormWindowState.Minimized Then Me.WindowState = FormWindowState.Normal
         hideOnClose = True
         TrayIcon.Visible = False
@@ -98,20 +97,20 @@ Partial Public Class MainForm
 
 #Region "Registry UI"
     Public Function ReadSetting(ByVal sSection As String, ByVal sKey As String)
-        Return iniFile.ReadFromRegistry(sSection, sKey)
+        Return iniFile.GetKeyValue(sSection, sKey)
     End Function
     Public Sub WriteSetting(ByVal sSection As String, ByVal sKey As String, ByVal sValue As String)
         ' Boolean strings are stored as "0" or "1". Every other value, including other casings of
         ' True or False, is written unchanged.
         If sValue = "False" Then sValue = 0
         If sValue = "True" Then sValue = 1
-        iniFile.WriteToRegistry(sSection, sKey, sValue)
+        iniFile.SetKeyValue(sSection, sKey, sValue)
     End Sub
 
 #End Region
 
-    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        iniFile.Initialize(DDX.Functions.AppPath() & Constants.SettingsFileName, False)
+    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        iniFile.Load(DDX.Functions.AppPath() & Constants.SettingsFileName, False)
         Dim StartupArgs() As String = Environment.GetCommandLineArgs
 
         ' Index 0 is the program path, so a switch can only match a later entry. Any entry equal
@@ -226,23 +225,23 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub OnWindowResize(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnWindowResize(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Resize
         ' The taskbar button is hidden on minimize only when the minimize-to-tray item is checked.
         ' Restoring always shows it again.
         If Me.WindowState = FormWindowState.Minimized Then
-            LogMenuItem.Text = Constants.ShowLabel
+            LogMenuItem.Text = Constants.ShowText
             If WordWrapItem.Checked Then Me.ShowInTaskbar = False
         ElseIf Me.WindowState = FormWindowState.Normal Then
-            LogMenuItem.Text = Constants.HideLabel
+            LogMenuItem.Text = Constants.HideText
             Me.ShowInTaskbar = True
         End If
     End Sub
 
     Private Sub OnTrayToggleClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogMenuItem.Click
-        ' Restores only when the caption equals ShowOption. Any other caption minimizes the
+        ' Restores only when the caption equals ShowText. Any other caption minimizes the
         ' window.
         Select Case LogMenuItem.Text
-            Case Constants.ShowOption
+            Case Constants.ShowText
                 Me.WindowState = FormWindowState.Normal
             Case Else
                 Me.WindowState = FormWindowState.Minimized
@@ -260,7 +259,7 @@ Partial Public Class MainForm
             Panel.BackgroundImage = ImageResources.PanelHover
         End If
     End Sub
-    Private Sub OnPanelOneLinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles PanelOneLink.LinkClicked
+    Private Sub OnPanelOneLinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles ContactLink.LinkClicked
         ' A click on the link, label, picture or panel toggles the same check box, so the whole
         ' panel acts as one control.
         AutoStartCheck.Toggle()
@@ -269,22 +268,22 @@ Partial Public Class MainForm
     ''' Entering any child of the header panel highlights the whole panel, so the highlight holds
     ''' while the pointer moves between its parts.
     ''' </summary>
-    Private Sub OnPanelOneEnableClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelOneLink.MouseEnter
+    Private Sub OnPanelOneEnableClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ContactLink.MouseEnter
         SetPanelBackground(True, HeaderPanel)
     End Sub
-    Private Sub OnPanelOneToggleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelOneLabel.Click
+    Private Sub OnPanelOneToggleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TitleLabel2.Click
         AutoStartCheck.Toggle()
     End Sub
-    Private Sub OnPanelOneShowClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelOneLabel.MouseEnter
+    Private Sub OnPanelOneShowClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles TitleLabel2.MouseEnter
         SetPanelBackground(True, HeaderPanel)
     End Sub
-    Private Sub OnPanelOneToggleMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelOnePicture.Click
+    Private Sub OnPanelOneToggleMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles LogoImage.Click
         AutoStartCheck.Toggle()
     End Sub
-    Private Sub OnPanelOneEnableMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelOnePicture.MouseEnter
+    Private Sub OnPanelOneEnableMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles LogoImage.MouseEnter
         SetPanelBackground(True, HeaderPanel)
     End Sub
-    Private Sub OnPanelOneDisable(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelOnePicture.MouseLeave
+    Private Sub OnPanelOneDisable(ByVal sender As Object, ByVal e As System.EventArgs) Handles LogoImage.MouseLeave
         SetPanelBackground(False, HeaderPanel)
     End Sub
     Private Sub OnPanelOneToggleOther(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HeaderPanel.Click
@@ -299,17 +298,17 @@ Partial Public Class MainForm
     Private Sub OnPanelOneShowThird(ByVal sender As Object, ByVal e As System.EventArgs) Handles AutoStartCheck.MouseEnter
         SetPanelBackground(True, HeaderPanel)
     End Sub
-    Private Sub OnPanelTwoLinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles PanelTwoLink.LinkClicked
+    Private Sub OnPanelTwoLinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles ReleaseNotesLink.LinkClicked
         ' A click on any part of the footer panel toggles the minimize-to-tray check box.
         MinimizeToTrayCheck.Toggle()
     End Sub
-    Private Sub OnPanelTwoShow(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelTwoLink.MouseEnter
+    Private Sub OnPanelTwoShow(ByVal sender As Object, ByVal e As System.EventArgs) Handles ReleaseNotesLink.MouseEnter
         SetPanelBackground(True, FooterPanel)
     End Sub
-    Private Sub OnPanelTwoToggle(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PanelTwoLabel.Click
+    Private Sub OnPanelTwoToggle(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusLabel.Click
         MinimizeToTrayCheck.Toggle()
     End Sub
-    Private Sub OnPanelTwoShowMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelTwoLabel.MouseEnter
+    Private Sub OnPanelTwoShowMenu(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusLabel.MouseEnter
         SetPanelBackground(True, FooterPanel)
     End Sub
     Private Sub OnPanelTwoShowAlt(ByVal sender As Object, ByVal e As System.EventArgs) Handles MinimizeToTrayCheck.MouseEnter
@@ -324,23 +323,23 @@ Partial Public Class MainForm
     Private Sub OnPanelTwoHide(ByVal sender As Object, ByVal e As System.EventArgs) Handles FooterPanel.MouseLeave
         SetPanelBackground(False, FooterPanel)
     End Sub
-    Private Sub OnPanelTwoToggleThird(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PanelTwoPicture.Click
+    Private Sub OnPanelTwoToggleThird(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BannerImage.Click
         MinimizeToTrayCheck.Toggle()
     End Sub
-    Private Sub OnPanelTwoShowFourth(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelTwoPicture.MouseEnter
+    Private Sub OnPanelTwoShowFourth(ByVal sender As Object, ByVal e As System.EventArgs) Handles BannerImage.MouseEnter
         SetPanelBackground(True, FooterPanel)
     End Sub
-    Private Sub OnPanelTwoHideFourth(ByVal sender As Object, ByVal e As System.EventArgs) Handles PanelTwoPicture.MouseLeave
+    Private Sub OnPanelTwoHideFourth(ByVal sender As Object, ByVal e As System.EventArgs) Handles BannerImage.MouseLeave
         SetPanelBackground(False, FooterPanel)
     End Sub
-    Private Sub OnBrowseFirstClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrivacyButton.ItemClick
+    Private Sub OnBrowseFirstClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintButton.ItemClick
         ' Each page address is the Domain("") base followed by the page constant.
         DDX.Functions.Browse(DDX.Functions.Domain("") & Constants.PrivacyInfoUri, "")
     End Sub
-    Private Sub OnBrowseSecondClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SoftwareButton.ItemClick
+    Private Sub OnBrowseSecondClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AboutItem.ItemClick
         DDX.Functions.Browse(DDX.Functions.Domain("") & Constants.SoftwareInfoUri, "")
     End Sub
-    Private Sub OnBrowseThirdClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ProductButton.ItemClick
+    Private Sub OnBrowseThirdClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshButton.ItemClick
         DDX.Functions.Browse(DDX.Functions.Domain("") & Constants.ProductInfoUri, "")
     End Sub
     Private Sub OnBrowseFourthClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveButton.ItemClick
@@ -361,6 +360,87 @@ Partial Public Class MainForm
     Private Sub OnStartMinimizedChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ShowGridItem.CheckedChanged
         My.Settings.bar_main_settings_startminimized = ShowGridItem.Checked
     End Sub
+    Private Sub OnRebootChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AutoSaveCheck.CheckedChanged
+        My.Settings.bar_main_settings_reboot = AutoSaveCheck.Checked
+    End Sub
+
+#Region "Analyse and defrag"
+    Private runDefrag As Boolean
+    Private Sub OnAnalyzeClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConfirmButton.Click
+        StartRun(False)
+    End Sub
+    Private Sub OnDefragClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelButton.Click, AboutMenuItem2.Click
+        StartRun(True)
+    End Sub
+    Private Sub OnDefragItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles DeleteItem.ItemClick
+        StartRun(True)
+    End Sub
+    ''' <summary>
+    ''' Shows the progress view and runs the job in BackgroundTask; a click while a run is going
+    ''' on is ignored.
+    ''' </summary>
+    Private Sub StartRun(ByVal Defragging As Boolean)
+        If BackgroundTask.IsBusy Then Exit Sub
+        For Each view As Control In New Control() {DetailLabel, CountLabel, SubProgressBar, ProgressLabel, MainProgressBar, VersionLabel, TitleLabel3, CopyrightLabel, WebsiteLabel}
+            view.Visible = True
+        Next
+        MainProgressBar.Value = 0
+        SetProgressMaximum(100)
+        runDefrag = Defragging
+        BackgroundTask.WorkerReportsProgress = True
+        BackgroundTask.RunWorkerAsync()
+    End Sub
+    ''' <summary>
+    ''' The fixed volumes one after another through the udefrag engine, which runs each job on
+    ''' this thread. A volume is a bare root (C:\ on Windows, / here), which UDEFRAG_ROOT can point
+    ''' at a folder. Reports the volume count, each volume's name and the engine's progress.
+    ''' </summary>
+    Private Sub OnBackgroundTaskDoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundTask.DoWork
+        Dim volumes = (From drive In IO.DriveInfo.GetDrives() Where drive.DriveType = IO.DriveType.Fixed AndAlso drive.Name.Length <= 3 Select drive.Name).ToArray()
+        BackgroundTask.ReportProgress(0, volumes.Length)
+        For Each volume As String In volumes
+            BackgroundTask.ReportProgress(0, volume)
+            If runDefrag Then
+                Udefrag.DefragVolume(volume, AddressOf OnUdefragProgress, Nothing)
+            Else
+                e.Result = Udefrag.AnalyzeVolume(volume, AddressOf OnUdefragProgress, Nothing)
+            End If
+        Next
+    End Sub
+    Private Sub OnUdefragProgress(ByVal Progress As UdefragProgress)
+        BackgroundTask.ReportProgress(CInt(Progress.Percentage), Progress)
+    End Sub
+    Private Sub OnBackgroundTaskProgress(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundTask.ProgressChanged
+        If TypeOf e.UserState Is Integer Then
+            SetNodeCountMax(e.UserState)
+        ElseIf TypeOf e.UserState Is String Then
+            SetCaption(e.UserState)
+        Else
+            Dim progress As UdefragProgress = e.UserState
+            SetProgress(e.ProgressPercentage)
+            SetLabelText(e.ProgressPercentage & "%")
+            _fileCount = progress.Files
+            ShowFileCount(progress.Files)
+            _fragmentCount = progress.Fragmented
+            ShowFragmentCount(progress.Fragmented)
+            If progress.CompletionStatus > 0 Then MainProgressBar.PerformStep()
+        End If
+    End Sub
+    ''' <summary>
+    ''' An analysis leaves its result in view and enables the Defrag menu's Defragment; a defrag
+    ''' resets the view (notice, and the reboot when that preference is set).
+    ''' </summary>
+    Private Sub OnBackgroundTaskCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundTask.RunWorkerCompleted
+        If e.Error IsNot Nothing Then
+            SetCaption(e.Error.Message)
+        ElseIf runDefrag Then
+            ResetView(True)
+        Else
+            SetCaption(String.Format(Constants.AnalysisDoneText, e.Result))
+            DeleteItem.Enabled = True
+        End If
+    End Sub
+#End Region
 
 
 End Class

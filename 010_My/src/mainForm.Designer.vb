@@ -69,9 +69,9 @@ Partial Class MainForm
     Private workerThread As System.Threading.Thread
     Private _fileCount As Integer
     Private _fragmentCount As Integer
-    Private iniFile As AppSettings
+    Private iniFile As New BradeLor.IniFile
     Private isClosing As Boolean
-    Private pendingList As System.Collections.ArrayList
+    Private pendingList As New System.Collections.ArrayList
     Public IsActive As Boolean
     Private lastState As Integer
 End Class

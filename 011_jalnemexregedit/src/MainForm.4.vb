@@ -391,6 +391,8 @@ Partial Public Class MainForm
             If FoundNodes.Length > 0 Then
 
                 KeyTreeView.SelectedNode = FoundNodes(0)
+                ' The same node stays selected when it was expanded, so its values are reloaded here.
+                OnFindRefresh()
                 SelectListItem(strValue)
             End If
         End If

@@ -62,7 +62,9 @@ Partial Public Class MainForm
                 .ItemPathList.Add(df(5))
                 .appUsersList.Add("")
 
-                Dim sFileDescription As String = FileVersionInfo.GetVersionInfo(df(4)).FileDescription()
+                ' A missing file throws here; the name must not stay from the line before.
+                Dim sFileDescription As String = ""
+                sFileDescription = FileVersionInfo.GetVersionInfo(df(4)).FileDescription()
                 ' A file with no version description falls back to the saved entry name.
                 If sFileDescription = "" Then sFileDescription = df(2)
                 .NameList.Add(sFileDescription)

@@ -87,10 +87,15 @@ Namespace DevExpress.XtraEditors.Repository
             End If
         End Sub
 
+        ' True from BeginInit to EndInit, while the designer sets the properties.
+        Public ReadOnly Property IsLoading As Boolean
+
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            _IsLoading = True
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
+            _IsLoading = False
         End Sub
     End Class
 

@@ -194,6 +194,11 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
+        ' No SelectedIndexChanged while the Properties load (the designer's initial value).
+        Protected Overrides Sub OnSelectedIndexChanged(e As EventArgs)
+            If Not Properties.IsLoading Then MyBase.OnSelectedIndexChanged(e)
+        End Sub
+
         Private Sub SupportBeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 

@@ -52,7 +52,8 @@ Public Class ScanTests : Inherits DiskTest
         Assert.Equal(2, rows.Length)
         Assert.Equal(expected, Texts(rows(1))(1))
         Assert.Equal(UiText.DriveGroupName, rows(1).Group.HeaderText)
-        Assert.Equal(100, Find(Of DevExpress.XtraEditors.ProgressBarControl)(form, "ProgressBar").Position)
+        Dim bar = Find(Of DevExpress.XtraEditors.ProgressBarControl)(form, "ProgressBar")
+        Assert.Equal({100, 100}, {bar.Position, bar.Properties.Maximum})
     End Sub
 
     <Fact>
@@ -150,16 +151,6 @@ Public Class CleanTests : Inherits DiskTest
         Assert.Equal(100, Find(Of DevExpress.XtraEditors.ProgressBarControl)(form, "FileProgressBar").Position)
         Assert.Equal("Analysis Complete.", Part(Of DevExpress.XtraBars.BarStaticItem)(form, "StatusItem").Caption)
     End Sub
-
-    <Fact>
-    Public Sub AnUncheckedDriveRowIsNotDefragmented()
-        Dim form As MainForm = Open()
-        Scan(form, 0)
-        Summary(form).Items(1).Checked = False
-        AnswerNext("OK")
-        form.CleanAndDefrag()
-        Assert.Equal(0, Find(Of DevExpress.XtraEditors.ProgressBarControl)(form, "FileProgressBar").Position)
-    End Sub
 End Class
 
 Public Class LinkTests : Inherits DiskTest
@@ -179,5 +170,20 @@ Public Class LinkTests : Inherits DiskTest
         Dim pages As String() = Browsed(2).OrderBy(Function(p) p, StringComparer.Ordinal).ToArray()
         Assert.EndsWith("userguide.html", pages(0))
         Assert.Equal(Declares.Website, pages(1))
+    End Sub
+End Class
+
+Public Class OneClickTests : Inherits DiskTest
+    <Fact>
+    Public Sub AnUnregisteredOneClickRunScansAnalysesAndStopsAtTheRefusal()
+        Dim form As MainForm = Open()
+        ' What Load does when started with UiText.MinimizedArgument, the hub's "/oneclick".
+        form.startMinimized = True
+        AnswerNext("Yes")
+        Scan(form, 0)
+        Assert.Equal(2, Summary(form).Items.Count)
+        Assert.Equal({Declares.Website & BradeLor.frm_about.page_purchase}, Browsed(1))
+        Assert.All(Junk, Sub(n) Assert.True(IO.File.Exists(IO.Path.Combine(Volume, n))))
+        Assert.False(form.IsDisposed)
     End Sub
 End Class

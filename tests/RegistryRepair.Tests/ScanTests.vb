@@ -24,12 +24,12 @@ Public Class ScanControlTests
         Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
         Dim scanner As frm_scanner = jalnemex5_regrepair.My.MyProject.Forms.frm_scanner
         scanner.Show()
-        scanner.CheckEdit2.Checked = True
+        scanner.CheckEdit2.Checked = Not scanner.CheckEdit2.Checked
         Assert.True(scanner.RichListView1.Items.All(Function(i) Not i.Checked))
         AnswerNext("OK")
         scanner.btn_next.PerformClick()
         Assert.Equal("Begin Scan", scanner.btn_next.Text)
-        scanner.CheckEdit1.Checked = True
+        scanner.CheckEdit1.Checked = Not scanner.CheckEdit1.Checked
         Assert.True(scanner.RichListView1.Items.All(Function(i) i.Checked))
         scanner.btn_next.PerformClick()
         scanner.btn_next.PerformClick()

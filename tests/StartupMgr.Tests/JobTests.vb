@@ -47,12 +47,8 @@ Public Class EnableDisableTests : Inherits StartupTest
         Assert.False(File.Exists(LinkFile("Tool")))
         Assert.Equal(3, File.ReadAllLines(DisabledFile).Length)
 
-        Console.Error.WriteLine(File.ReadAllText(DisabledFile))
         f.Close()
         f = Open()
-        For Each item In f.ItemList.Items
-            Console.Error.WriteLine("ROW[" & item.SubItems(0).Text & "][" & item.Checked & "][" & item.SubItems(4).Text)
-        Next
         Assert.Equal(3, f.ItemList.Items.Count)
         Assert.True(f.ItemList.Items.All(Function(item) Not item.Checked))
         Row(f, "Agent").Selected = True
@@ -123,6 +119,7 @@ Public Class WebTests : Inherits StartupTest
         Dim f As MainForm = Open()
         Row(f, "Updater").Selected = True
         f.ᝋᙂ.PerformClick()
+        ReadLog(log, 1)
         f.ToolbarButton3.PerformClick()
         Dim pages As String() = ReadLog(log, 2)
         Assert.StartsWith(Declares.Website, pages(0))

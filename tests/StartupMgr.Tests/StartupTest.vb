@@ -17,7 +17,9 @@ Public MustInherit Class StartupTest
     Protected Refusals As Integer
     Private ReadOnly opened As New List(Of MainForm)
     Private ReadOnly machineValues As New List(Of String)
-    Private createdMachineKey As String
+    ' The first part of the machine Run key missing before any test ran (Mono keeps opened keys per
+    ' process, so this is looked up once).
+    Private Shared ReadOnly createdMachineKey As String = FirstMissingMachineKey()
     Private WithEvents NagAnswer As New Timer With {.Interval = 50, .Enabled = True}
     Private answering As Boolean
 
@@ -62,14 +64,16 @@ Public MustInherit Class StartupTest
         Return Registry.CurrentUser.OpenSubKey(EntryStore.RunKey).GetValue(name)
     End Function
 
+    Private Shared Function FirstMissingMachineKey() As String
+        Dim path As String = ""
+        For Each part As String In EntryStore.RunKey.Split("\"c)
+            path = If(path = "", part, path & "\" & part)
+            If Registry.LocalMachine.OpenSubKey(path) Is Nothing Then Return path
+        Next
+        Return Nothing
+    End Function
+
     Protected Sub MachineRun(ByVal name As String, ByVal command As String)
-        If createdMachineKey Is Nothing Then
-            Dim path As String = ""
-            For Each part As String In EntryStore.RunKey.Split("\"c)
-                path = If(path = "", part, path & "\" & part)
-                If Registry.LocalMachine.OpenSubKey(path) Is Nothing Then createdMachineKey = path : Exit For
-            Next
-        End If
         Registry.LocalMachine.CreateSubKey(EntryStore.RunKey).SetValue(name, command)
         machineValues.Add(name)
     End Sub

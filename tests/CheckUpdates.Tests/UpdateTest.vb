@@ -1,0 +1,86 @@
+Imports System.IO
+Imports System.Reflection
+Imports Xunit
+Imports BradeLor.VALDETIA
+
+''' <summary>
+''' Serves a copy of stubs/update-server on a free port (Declares.Website points at it), its
+''' manifest offering the version a test names, and opens UpdateForm as CheckUpdates.exe does.
+''' </summary>
+Public MustInherit Class UpdateTest
+    Implements IDisposable
+
+    Protected Shared ReadOnly Site As String = StartServer()
+    Protected Shared ReadOnly Newer As String = (New Version(Functions.AppVersion()).Major + 1) & ".0.0"
+    Private Shared served As String
+    Private ReadOnly opened As New List(Of UpdateForm)
+
+    Protected Sub New()
+        Declares.Website = Site
+        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(Registry.SevenFixRegistry(False) & "updater", False)
+        File.Delete(Functions.AppPath() & "Update.ddx")
+    End Sub
+
+    Private Shared Function StartServer() As String
+        served = Path.Combine(Path.GetTempPath(), "update-server-" & Guid.NewGuid().ToString("N"))
+        My.Computer.FileSystem.CopyDirectory(Functions.AppPath() & "update-server", served)
+        Dim listener As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        listener.Start()
+        Dim port As Integer = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
+        listener.Stop()
+        Dim server As Process = Process.Start(New ProcessStartInfo("python3", "-m http.server " & port & " --bind 127.0.0.1 --directory """ & served & """") With {.UseShellExecute = False, .RedirectStandardError = True})
+        server.BeginErrorReadLine()
+        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() server.Kill()
+        Dim address As String = "http://localhost:" & port & "/"
+        For i As Integer = 1 To 50
+            Try
+                Call New Net.WebClient().DownloadString(address & "update/notes.html")
+                Exit For
+            Catch ex As Net.WebException
+                Threading.Thread.Sleep(100)
+            End Try
+        Next
+        Return address
+    End Function
+
+    ''' <summary>
+    ''' The manifest offers Version (or holds Text as it is), at this server's address.
+    ''' </summary>
+    Protected Shared Sub Serve(ByVal Version As String, Optional ByVal Text As String = Nothing)
+        If Text Is Nothing Then Text = File.ReadAllText(Functions.AppPath() & "update-server/update/manifest.xml").Replace("<latest>1.1.0<", "<latest>" & Version & "<").Replace("http://localhost:8765/", Site)
+        File.WriteAllText(Path.Combine(served, "update/manifest.xml"), Text)
+    End Sub
+
+    ''' <summary>
+    ''' Opens the window; Silent stands for the /silent argument.
+    ''' </summary>
+    Protected Function Open(Optional ByVal Silent As Boolean = False) As UpdateForm
+        Dim f As New UpdateForm
+        opened.Add(f)
+        GetType(UpdateForm).GetField("silentRun", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(f, Silent)
+        f.Show()
+        Return f
+    End Function
+
+    ''' <summary>
+    ''' Lets the window work (manifest, download, dialogs) until Done, for up to ten seconds.
+    ''' </summary>
+    Protected Shared Sub WaitFor(ByVal Done As Func(Of Boolean))
+        Dim until As Date = Now.AddSeconds(10)
+        Do Until Done() OrElse Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Assert.True(Done())
+    End Sub
+
+    Protected Shared Function LastCheck() As Integer
+        Return Registry.RegIntegerRead("updater", "lastcheck", 0)
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each f As UpdateForm In opened
+            If Not f.IsDisposed Then f.Dispose()
+        Next
+    End Sub
+End Class

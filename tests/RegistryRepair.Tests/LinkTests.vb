@@ -1,0 +1,55 @@
+Imports Xunit
+Imports jalnemex5_regrepair
+Imports BradeLor
+Imports BradeLor.VALDETIA
+
+Public Class LinkTests
+    <Fact>
+    Public Sub ExportWritesEveryEntryToTheChosenFile()
+        Dim f As String = Seed()
+        Dim scanner As frm_scanner = Scan()
+        scanner.ExporttoFile.FileName = IO.Path.Combine(f, "results.csv")
+        scanner.ExporttoFile.FilterIndex = 2
+        AnswerNext("Save")
+        ClickLink(scanner.linklabel_export)
+        Assert.Contains(vbCrLf & "9,HKEY_LOCAL_MACHINE\" & Help & ",missing.hlp," & f & "/nohelp/,Help File:  missing.hlp  Points to the missing Help File  (" & f & "/nohelp/)" & vbCrLf, _
+                        vbCrLf & IO.File.ReadAllText(IO.Path.Combine(f, "results.csv")))
+        scanner.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LinksStartTheirProgramsAndPages()
+        Dim folder As String = Functions.AppPath().TrimEnd("\"c)
+        Dim log As String = PlantProgram(folder, "StartCenter.exe")
+        PlantProgram(folder, "RecoveryCenter.exe")
+        IO.File.Delete(log)
+        Dim scanner As frm_scanner = jalnemex5_regrepair.My.MyProject.Forms.frm_scanner
+        scanner.Show()
+        ClickLink(scanner.LinkLabel7)
+        ClickLink(scanner.LinkLabel4)
+        Assert.Equal({"StartCenter.exe RunAs", "RecoveryCenter.exe RunAs"}, ReadLog(log, 2))
+        ClickLink(scanner.LinkLabel2)
+        Assert.Equal(Functions.Domain("support"), ReadLog(IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "xdg-open.log")).Last())
+        Dim shown As Boolean
+        WhenShown(Of frm_about)(Sub(about) shown = True)
+        ClickLink(scanner.LinkLabel8)
+        Checked()
+        Assert.True(shown)
+        scanner.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TheWindowComesBackWhereItWasClosed()
+        Dim scanner As frm_scanner = jalnemex5_regrepair.My.MyProject.Forms.frm_scanner
+        scanner.Show()
+        scanner.Close()
+        scanner = jalnemex5_regrepair.My.MyProject.Forms.frm_scanner
+        scanner.Show()
+        scanner.SetBounds(123, 45, 900, 500)
+        scanner.Close()
+        scanner = jalnemex5_regrepair.My.MyProject.Forms.frm_scanner
+        scanner.Show()
+        Assert.Equal(New Rectangle(123, 45, 900, 500), scanner.Bounds)
+        scanner.Close()
+    End Sub
+End Class
