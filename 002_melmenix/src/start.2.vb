@@ -167,7 +167,11 @@ Partial Public Class start
         DDX.Registry.RegIntegerWrite("Main", "Y", Me.Top)
 
     End Sub
+    Private Loaded As Boolean
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' Mono raises Load again each time a taskbar setting recreates the window's handle.
+        If Loaded Then Exit Sub
+        Loaded = True
         ' The free licence is checked first. If neither licence check is true, the designer
         ' captions stay as they are.
         If register.isREGISTEREDFree = True Then
@@ -223,30 +227,30 @@ Partial Public Class start
                     Case 0
                         ' End stops the process at once without raising FormClosing, so the exit
                         ' prompt is skipped and the window position is not saved.
-                        If checkupdates.DisplayUpdater(DDX.Registry.RegStringRead("Main", "Skin", "iMaginary")) = checkupdates.KillApp.True Then
+                        If checkupdates.DisplayUpdater(DDX.Registry.RegStringRead("Main", "Skin", "iMaginary"), "/silent") = checkupdates.KillApp.True Then
                             End
                         End If
                     Case 1
                         If intLastCheck > 23 Then
-                            If checkupdates.DisplayUpdater(DDX.Registry.RegStringRead("Main", "Skin", "iMaginary")) = checkupdates.KillApp.True Then
+                            If checkupdates.DisplayUpdater(DDX.Registry.RegStringRead("Main", "Skin", "iMaginary"), "/silent") = checkupdates.KillApp.True Then
                                 End
                             End If
                         End If
                     Case 2
                         If intLastCheck > 167 Then
-                            If checkupdates.DisplayUpdater(DDX.Registry.RegStringRead("Main", "Skin", "iMaginary")) = checkupdates.KillApp.True Then
+                            If checkupdates.DisplayUpdater(DDX.Registry.RegStringRead("Main", "Skin", "iMaginary"), "/silent") = checkupdates.KillApp.True Then
                                 End
                             End If
                         End If
                     Case 3
                         If intLastCheck > 336 Then
-                            If checkupdates.DisplayUpdater(DDX.Registry.RegStringRead("Main", "Skin", "iMaginary")) = checkupdates.KillApp.True Then
+                            If checkupdates.DisplayUpdater(DDX.Registry.RegStringRead("Main", "Skin", "iMaginary"), "/silent") = checkupdates.KillApp.True Then
                                 End
                             End If
                         End If
                     Case 4
                         If intLastCheck > 720 Then
-                            If checkupdates.DisplayUpdater(DDX.Registry.RegStringRead("Main", "Skin", "iMaginary")) = checkupdates.KillApp.True Then
+                            If checkupdates.DisplayUpdater(DDX.Registry.RegStringRead("Main", "Skin", "iMaginary"), "/silent") = checkupdates.KillApp.True Then
                                 End
                             End If
                         End If

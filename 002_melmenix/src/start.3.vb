@@ -244,7 +244,7 @@ Partial Public Class start : Inherits DevExpress.XtraEditors.XtraForm
     End Sub
 
     Private Sub LinkLabel15_LinkClicked(ByVal sender As System.Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel15.LinkClicked
-        Common.BrowseTo(Common.Domain(""), "", True)
+        Common.BrowseTo(Common.Domain("support"), "", True)
     End Sub
 
     Private Sub LinkLabel17_LinkClicked(ByVal sender As System.Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel17.LinkClicked

@@ -15,9 +15,13 @@ Public Class checkupdates
         Yes = [True]
     End Enum
 
-    Public Shared Function DisplayUpdater(ByVal Skin As String) As KillApp
-        VALDETIA.Functions.Execute(VALDETIA.Declares.Executable.CheckUpdates, "")
-        ' The checker ends what an installation needs ended itself, so the caller goes on.
+    ''' <summary>
+    ''' Starts the checker; a scheduled check passes "/silent", so that the checker only speaks up
+    ''' when there is an update and otherwise just records the check.
+    ''' </summary>
+    Public Shared Function DisplayUpdater(ByVal Skin As String, Optional ByVal Arguments As String = "") As KillApp
+        VALDETIA.Functions.Execute(VALDETIA.Declares.Executable.CheckUpdates, Arguments)
+        ' The checker runs as its own program, so the caller carries on beside it.
         Return KillApp.False
     End Function
 

@@ -31,7 +31,7 @@ Public Class settings
     Public Sub New()
         Me.Text = "Preferences"
         Me.FormBorderStyle = FormBorderStyle.FixedDialog
-        Me.StartPosition = FormStartPosition.CenterParent
+        Me.StartPosition = FormStartPosition.CenterScreen
         Me.MinimizeBox = False : Me.MaximizeBox = False : Me.ShowInTaskbar = False
         Me.ClientSize = New Size(352, 280)
         ' Interval codes as the hub reads them: 0 every start, 1 daily, 2 weekly, 3 every two

@@ -15,15 +15,10 @@ Partial Public Class MainForm
 #End Region
 
 
-    Private Sub DbgClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
-        Console.Error.WriteLine("DBG closing " & Application.OpenForms.Count)
-    End Sub
-    Protected Overrides Sub OnHandleDestroyed(e As EventArgs)
-        Console.Error.WriteLine("DBG handle destroyed") : MyBase.OnHandleDestroyed(e)
-    End Sub
-    Private Sub BalloonFormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles Me.FormClosed
+    ' Application.Exit raises FormClosing (under Mono not FormClosed); an icon left showing a balloon
+    ' fails the exit there.
+    Private Sub BalloonFormClosed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.FormClosing
         TrayIcon.Visible = False  'Hide
-        Console.Error.WriteLine("DBG closed")
     End Sub
 
     Private Sub Form3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -31,7 +26,8 @@ Partial Public Class MainForm
         Me.Icon = AppImages.InfoIcon
         TrayIcon.Icon = Me.Icon
 
-        Me.Hide()
+        ' Hidden once the window has shown (a Hide during Load is undone by the Show that follows).
+        Me.BeginInvoke(New MethodInvoker(AddressOf Me.Hide))
 
         ' Must run before the ReadSetting calls below, which read through the same Ini.
         Ini.Load(BradeLor.VALDETIA.Functions.AppPath() & UiText.USM, False)

@@ -126,7 +126,8 @@ Partial Public Class MainForm
             ConfirmButton.PerformClick()
             Me.ShowInTaskbar = False
             Me.WindowState = FormWindowState.Minimized
-            Me.Hide()
+            ' A form shown after its Load would undo a Hide made here, so it hides once shown.
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Hide))
         Else
             ' Repeats only when the reminder dialog returns OK, which re-runs the licence check. A
             ' valid licence, any other dialog result, or a random value other than 3 or 5 leaves

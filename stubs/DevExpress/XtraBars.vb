@@ -468,7 +468,8 @@ Namespace DevExpress.XtraBars
                     Next
                 End If
                 UpdateViews()
-                RaiseEvent CheckedChanged(Me, New ItemClickEventArgs(Me, Nothing))
+                ' The designer's values (set while the manager initializes) raise no event.
+                If Manager Is Nothing OrElse Not Manager.IsLoading Then RaiseEvent CheckedChanged(Me, New ItemClickEventArgs(Me, Nothing))
             End Set
         End Property
 
@@ -812,6 +813,12 @@ Namespace DevExpress.XtraBars
                 _form = value
                 If Not _initializing Then Build()
             End Set
+        End Property
+
+        Public ReadOnly Property IsLoading As Boolean
+            Get
+                Return _initializing
+            End Get
         End Property
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit

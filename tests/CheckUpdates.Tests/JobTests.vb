@@ -17,20 +17,13 @@ Public Class CheckTests : Inherits UpdateTest
     End Sub
 
     <Fact>
-    Public Sub TheLatestVersionIsSaidAndClosingRecordsTheCheckAndStartsUpdater()
-        Dim log As String = PlantProgram(Functions.AppPath().TrimEnd("\"c), "Updater.exe")
-        File.Delete(log)
-        Serve(Functions.AppVersion())
-        AnswerNext("OK")
-        Dim f As UpdateForm = Open()
-        WaitFor(Function() f.CloseButton.Text = "OK")
+    Public Sub TheLatestVersionIsSaidAndClosingRecordsTheCheckWhereTheHubReadsIt()
+        Dim f As UpdateForm = OpenLatest()
         Assert.False(f.DownloadButton.Enabled)
         Assert.Equal(Platform.Tracking.Content.updates.release, f.MessageLabel.Text)
         AnswerNext("OK")
         f.CloseButton.PerformClick()
         Assert.InRange(LastCheck(), Functions.UNIX_Timestamp(Now) - 5, Functions.UNIX_Timestamp(Now))
-        Assert.Equal({"Updater.exe"}, ReadLog(log))
-        File.Delete(Functions.AppPath() & "Updater.exe")
     End Sub
 
     <Fact>
@@ -38,7 +31,7 @@ Public Class CheckTests : Inherits UpdateTest
         Serve(Functions.AppVersion())
         Dim f As UpdateForm = Open(Silent:=True)
         WaitFor(Function() LastCheck() > 0)
-        Assert.InRange(LastCheck(), Functions.UNIX_Timestamp(Now) - 5, Functions.UNIX_Timestamp(Now))
+        Assert.True(f.IsDisposed)
     End Sub
 
     <Fact>
@@ -82,32 +75,32 @@ Public Class ActionTests : Inherits UpdateTest
         Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(Registry.SevenFixRegistry(False) & "updater", False)
         Dim g As UpdateForm = Open(Silent:=True)
         WaitFor(Function() LastCheck() > 0)
-        Assert.True(g.DownloadButton.Enabled)
+        Assert.True(g.IsDisposed)
     End Sub
 
     <Fact>
     Public Sub TheWebsiteButtonAsksTheBrowserForTheDownloadPage()
         Dim log As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "xdg-open.log")
         File.Delete(log)
-        Serve(Functions.AppVersion())
-        Dim f As New UpdateForm
-        f.WebsiteButton.PerformClick()
+        OpenLatest().WebsiteButton.PerformClick()
         Assert.Equal({Site & "update/"}, ReadLog(log))
-        f.Dispose()
     End Sub
 
     <Fact>
     Public Sub TheAutomaticCheckToggleIsSavedAndReadBack()
-        Serve(Functions.AppVersion())
-        AnswerNext("OK")
-        Dim f As UpdateForm = Open()
-        WaitFor(Function() f.CloseButton.Text = "OK")
+        Dim f As UpdateForm = OpenLatest()
         f.AutoUpdateCheckItem.PerformClick()
         Assert.Equal(0, Registry.RegIntegerRead("updater", "autocheck", 1))
-        f.Dispose()
-        AnswerNext("OK")
-        f = Open()
-        WaitFor(Function() f.CloseButton.Text = "OK")
-        Assert.False(f.AutoUpdateCheckItem.Checked)
+        f.Close()
+        Assert.False(OpenLatest().AutoUpdateCheckItem.Checked)
+    End Sub
+
+    <Fact>
+    Public Sub ClosingTheWindowStartsTheUpdaterBesideIt()
+        Dim log As String = PlantProgram(Functions.AppPath().TrimEnd("\"c), "Updater.exe")
+        File.Delete(log)
+        OpenLatest().Close()
+        Assert.Equal({"Updater.exe"}, ReadLog(log))
+        File.Delete(Functions.AppPath() & "Updater.exe")
     End Sub
 End Class

@@ -63,14 +63,34 @@ Public MustInherit Class UpdateTest
     End Function
 
     ''' <summary>
+    ''' Opens the window over a manifest offering this version, and answers that it is the latest.
+    ''' </summary>
+    Protected Function OpenLatest() As UpdateForm
+        Serve(Functions.AppVersion())
+        AnswerNext("OK")
+        Dim f As UpdateForm = Open()
+        WaitFor(Function() f.CloseButton.Text = Platform.Tracking.Content.updates.close)
+        Return f
+    End Function
+
+    ''' <summary>
     ''' Lets the window work (manifest, download, dialogs) until Done, for up to ten seconds.
     ''' </summary>
     Protected Shared Sub WaitFor(ByVal Done As Func(Of Boolean))
         Dim until As Date = Now.AddSeconds(10)
-        Do Until Done() OrElse Now > until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
+        ' A dialog nobody answers is closed at that time, so the test fails instead of waiting.
+        Using guard As New Timer With {.Interval = 200, .Enabled = True}
+            AddHandler guard.Tick, Sub()
+                                       If Now < until Then Exit Sub
+                                       For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(d) d.Modal).ToArray()
+                                           dialog.Close()
+                                       Next
+                                   End Sub
+            Do Until Done() OrElse Now > until
+                Application.DoEvents()
+                Threading.Thread.Sleep(20)
+            Loop
+        End Using
         Assert.True(Done())
     End Sub
 

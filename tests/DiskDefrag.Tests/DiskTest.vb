@@ -33,7 +33,7 @@ Public MustInherit Class DiskTest
         Environment.SetEnvironmentVariable("UDEFRAG_ROOT", Volume)
     End Sub
 
-    ''' <summary>The main window as the program starts it; Only leaves only the test's volume checked.</summary>
+    ''' <summary>The main window as the program starts it; with Only, the test's volume is the one drive checked.</summary>
     Protected Function Open(Optional ByVal only As Boolean = True) As MainForm
         Dim form As New MainForm
         opened.Add(form)
@@ -112,7 +112,7 @@ Public MustInherit Class DiskTest
         Return item.SubItems.Cast(Of ListViewSubItem).Select(Function(s) s.Text).ToArray()
     End Function
 
-    '''<summary>The addresses the browser stand-in was given, waiting for Count of them.</summary>
+    ''' <summary>The addresses the browser stand-in was given, waiting for Count of them.</summary>
     Protected Shared Function Browsed(ByVal count As Integer) As String()
         Return ReadLog(BrowserLog, count)
     End Function

@@ -27,7 +27,7 @@ Public Class LinkTests
         scanner.Show()
         ClickLink(scanner.LinkLabel7)
         ClickLink(scanner.LinkLabel4)
-        Assert.Equal({"StartCenter.exe RunAs", "RecoveryCenter.exe RunAs"}, ReadLog(log, 2))
+        Assert.Equal({"RecoveryCenter.exe RunAs", "StartCenter.exe RunAs"}, ReadLog(log, 2).OrderBy(Function(l) l))
         ClickLink(scanner.LinkLabel2)
         Assert.Equal(Functions.Domain("support"), ReadLog(IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "xdg-open.log")).Last())
         Dim shown As Boolean

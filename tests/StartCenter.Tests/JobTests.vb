@@ -106,7 +106,7 @@ Public Class UpdateTests : Inherits HubTest
         Open()
         ReadLog(log, 1)
         Threading.Thread.Sleep(1000)
-        Assert.Single(IO.File.ReadAllLines(log))
+        Assert.Equal({"CheckUpdates.exe /silent"}, IO.File.ReadAllLines(log))
     End Sub
 End Class
 
@@ -216,9 +216,9 @@ Public Class WebTests : Inherits HubTest
     <Fact>
     Public Sub WebLinksAskTheBrowserForTheSitePages()
         If IO.File.Exists(Browsed()) Then IO.File.Delete(Browsed())
-        Click(Open(), "BarButtonItem2", "BarButtonItem6", "BarButtonItem12", "LinkLabel5", "PictureBox4")
-        Dim pages = {"", "support", "register", "compare", "/?refer=apptitle"}.Select(Function(p) Declares.Website & p)
-        Assert.Equal(pages.OrderBy(Function(l) l, StringComparer.Ordinal), ReadLog(Browsed(), 5).OrderBy(Function(l) l, StringComparer.Ordinal))
+        Click(Open(), "BarButtonItem2", "BarButtonItem6", "BarButtonItem12", "LinkLabel5", "PictureBox4", "LinkLabel15")
+        Dim pages = {"", "support", "register", "compare", "/?refer=apptitle", "support"}.Select(Function(p) Declares.Website & p)
+        Assert.Equal(pages.OrderBy(Function(l) l, StringComparer.Ordinal), ReadLog(Browsed(), 6).OrderBy(Function(l) l, StringComparer.Ordinal))
     End Sub
 
     <Fact>

@@ -120,6 +120,21 @@ Public Class RecoveryWizardTests
     End Sub
 
     <Fact>
+    Public Sub WebPagesAndHelpGoToTheBrowser()
+        Dim log As String = IO.Path.Combine(home, "xdg-open.log")
+        If IO.File.Exists(log) Then IO.File.Delete(log)
+        Using form As New frm_restore
+            form.Show()
+            ClickMenu(form, "Help", "Homepage")
+            ReadLog(log, 1)
+            ClickMenu(form, "Help", "Help Contents")
+            Dim lines As String() = ReadLog(log, 2)
+            Assert.StartsWith(Declares.Website, lines(0))
+            Assert.EndsWith("userguide.html", lines(1))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub AWrongRegistrationKeyIsRefused()
         Dim settings As String = Functions.AppPath() & BradeLor.frm_about.settingfile
         Using form As New frm_restore

@@ -1,0 +1,225 @@
+Imports Xunit
+Imports System.Reflection
+Imports BradeLor.VALDETIA
+Imports udefrag_wrapper
+
+''' <summary>
+''' Opens RegistryDefrag's MainForm as the program starts it. The run goes over the bare root volume,
+''' which UDEFRAG_ROOT points at a fresh folder the test makes: four small files, a subfolder and two
+''' files written in turns (in pieces on most file systems). My.Settings start from their defaults.
+''' </summary>
+Public Class MainFormTests
+    Implements IDisposable
+
+    Private ReadOnly Volume As String = IO.Path.Combine(IO.Path.GetTempPath(), "rdvol" & Guid.NewGuid.ToString("N"))
+    Private ReadOnly Home As String = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile)
+    Private ReadOnly SettingsFile As String = Functions.AppPath() & "settings.ini"
+    Private ReadOnly Settings As Configuration.ApplicationSettingsBase = CType(GetType(MainForm).Assembly.GetType("My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
+    Private ReadOnly opened As New List(Of MainForm)
+
+    Public Sub New()
+        Settings.Reset()
+        IO.File.Delete(SettingsFile)
+        IO.File.Delete(IO.Path.Combine(Home, "shutdown.log"))
+        IO.File.Delete(IO.Path.Combine(Home, "xdg-open.log"))
+        IO.Directory.CreateDirectory(IO.Path.Combine(Volume, "sub"))
+        For Each name As String In {"a.txt", "b.txt", "sub" & IO.Path.DirectorySeparatorChar & "c.txt", "d.txt"}
+            IO.File.WriteAllText(IO.Path.Combine(Volume, name), name)
+        Next
+        Using one As New IO.FileStream(IO.Path.Combine(Volume, "frag1.dat"), IO.FileMode.Create), two As New IO.FileStream(IO.Path.Combine(Volume, "frag2.dat"), IO.FileMode.Create)
+            For i As Integer = 1 To 8
+                one.Write(New Byte(4095) {}, 0, 4096) : one.Flush(True)
+                two.Write(New Byte(4095) {}, 0, 4096) : two.Flush(True)
+            Next
+        End Using
+        Environment.SetEnvironmentVariable("UDEFRAG_ROOT", Volume)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each form In opened
+            WaitForRun(form)
+            form.Dispose()
+        Next
+        IO.Directory.Delete(Volume, True)
+        IO.File.Delete(SettingsFile)
+    End Sub
+
+    ''' <summary>
+    ''' The main window as the program starts it. The unregistered start may show 004's nag: Nag
+    ''' answers it, else "Decide later" does.
+    ''' </summary>
+    Private Function Open(Optional ByVal Nag As Action(Of BradeLor.frm_about) = Nothing) As MainForm
+        Dim watch As New Timer With {.Interval = 50}
+        AddHandler watch.Tick, Sub()
+                                   For Each about In Application.OpenForms.OfType(Of BradeLor.frm_about)().Where(Function(f) f.Visible).ToArray()
+                                       watch.Stop()
+                                       If Nag Is Nothing Then ClickLink(Find(Of LinkLabel)(about, "link_decidelater")) Else Nag(about)
+                                   Next
+                               End Sub
+        watch.Start()
+        Dim form As New MainForm
+        opened.Add(form)
+        form.Show()
+        watch.Dispose()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    Private Shared Sub WaitForRun(ByVal form As MainForm)
+        Dim until As Date = Now.AddSeconds(60)
+        Do While form.BackgroundTask.IsBusy AndAlso Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+        Application.DoEvents()
+    End Sub
+
+    Private Shared Sub Raise(ByVal target As Control, ByVal method As String)
+        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {EventArgs.Empty})
+    End Sub
+
+    Private Shared Sub ClickLink(ByVal link As LinkLabel)
+        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
+    End Sub
+
+    <Fact>
+    Public Sub AnUnregisteredStartShowsTheNagWhichRefusesAWrongKey()
+        IO.File.WriteAllText(SettingsFile, "[main]" & vbLf & "regid=someone@example.com" & vbLf & "regkey=ABCDEF123456" & vbLf)
+        Dim nagged As Boolean
+        ' The code's random pick opens the nag on about two starts in seven.
+        For attempt As Integer = 1 To 40
+            Dim form As MainForm = Open(Sub(about)
+                                            nagged = True
+                                            Find(Of Control)(about, "text_orderid").Text = "someone@example.com"
+                                            Find(Of Control)(about, "text_registration").Text = "WRONG-KEY-123"
+                                            AnswerNext("No")
+                                            Find(Of Button)(about, "btn_activate").PerformClick()
+                                        End Sub)
+            Assert.True(form.InfoLabel.Visible)
+            Assert.Equal(DevExpress.XtraBars.BarItemVisibility.Always, form.SaveButton.Visibility)
+            Assert.Equal(Constants.ProgramName, form.Text)
+            Assert.StartsWith(Constants.AboutPrefix, form.StatusLabel2.Text)
+            If nagged Then Exit For
+        Next
+        Assert.True(nagged)
+        Assert.Contains("regkey=ABCDEF123456", IO.File.ReadAllText(SettingsFile))
+    End Sub
+
+    <Fact>
+    Public Sub TheFivePreferencesAreSavedAndReadBackOnTheNextStartWhichAnalyses()
+        Dim form As MainForm = Open()
+        For Each item In {form.ShowToolbarItem, form.ShowStatusBarItem, form.WordWrapItem, form.ShowGridItem, form.AutoSaveCheck}
+            item.PerformClick()
+        Next
+        Assert.True(form.TopMost)
+        form.Close()
+        Settings.Save()
+        Settings.Reload()
+
+        Dim again As MainForm = Open()
+        For Each item In {again.ShowToolbarItem, again.ShowStatusBarItem, again.WordWrapItem, again.ShowGridItem, again.AutoSaveCheck}
+            Assert.True(item.Checked, item.Caption)
+        Next
+        Assert.True(again.TopMost)
+        WaitForRun(again)
+        Assert.StartsWith("Analysis complete", again.CountLabel.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Xvfb has no window manager, so a window is never really minimized here: the test checks what
+    ''' the tray's double-click, the show/hide item and the resize that follows a restore do.
+    ''' </summary>
+    <Fact>
+    Public Sub TheTrayTogglesTheWindowAndMinimizingHidesTheTaskbarButtonWhenSet()
+        Dim form As MainForm = Open()
+        form.WordWrapItem.PerformClick()
+        GetType(NotifyIcon).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.TrayIcon, New Object() {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
+        Assert.Equal(Constants.ShowText, form.LogMenuItem.Text)
+        Assert.False(form.ShowInTaskbar)
+        form.LogMenuItem.PerformClick()
+        Raise(form, "OnResize")
+        Assert.Equal(FormWindowState.Normal, form.WindowState)
+        Assert.True(form.ShowInTaskbar)
+        Assert.Equal(Constants.HideText, form.LogMenuItem.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ThePanelsHighlightOnHoverAndToggleTheirChecksBoundToTheSettings()
+        Dim form As MainForm = Open()
+        Raise(form.TitleLabel2, "OnMouseEnter")
+        Assert.NotNull(form.HeaderPanel.BackgroundImage)
+        Raise(form.LogoImage, "OnMouseLeave")
+        Assert.Null(form.HeaderPanel.BackgroundImage)
+        Raise(form.TitleLabel2, "OnClick")
+        ClickLink(form.ReleaseNotesLink)
+        Assert.False(CBool(Settings("bar_misabex_registerdefrag_setstandard")))
+        Assert.False(CBool(Settings("bar_defragwindows_registry_backup_full")))
+        Raise(form.BannerImage, "OnClick")
+        Assert.True(CBool(Settings("bar_defragwindows_registry_backup_full")))
+
+        Dim again As MainForm = Open()
+        Assert.False(again.AutoStartCheck.Checked)
+        Assert.True(again.MinimizeToTrayCheck.Checked)
+    End Sub
+
+    <Fact>
+    Public Sub TheHelpItemsOpenTheirPagesOnTheSite()
+        Dim form As MainForm = Open()
+        Dim pages = {form.PrintButton, form.AboutItem, form.RefreshButton, form.SaveButton}.Zip({"privacy.html", "software.html", "product.html", "support.html"}, Function(item, page) New With {item, page})
+        Dim log As String = IO.Path.Combine(Home, "xdg-open.log")
+        For Each pair In pages
+            Dim before As Integer = If(IO.File.Exists(log), IO.File.ReadAllLines(log).Length, 0)
+            pair.item.PerformClick()
+            Assert.Equal(Functions.Domain("") & pair.page, ReadLog(log, before + 1).Last())
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub AnalyseReportsTheCountsAndResultThenTheMenusDefragmentRuns()
+        Dim final As UdefragProgress = Nothing
+        Dim expected As String = String.Format(Constants.AnalysisDoneText, Udefrag.AnalyzeVolume(Volume, Sub(p) final = p, Nothing))
+        Dim form As MainForm = Open()
+        Assert.False(form.DeleteItem.Enabled)
+        form.ConfirmButton.PerformClick()
+        WaitForRun(form)
+        Assert.Equal(expected, form.CountLabel.Text)
+        Assert.True(form.CountLabel.Visible)
+        Assert.Equal("6", form.TitleLabel3.Text)
+        Assert.Equal(CStr(final.Fragmented), form.WebsiteLabel.Text)
+        Assert.Equal(100, form.SubProgressBar.Value)
+        Assert.Equal(form.MainProgressBar.Maximum, form.MainProgressBar.Value)
+
+        form.DeleteItem.PerformClick()
+        WaitForRun(form)
+        Assert.Equal(Constants.DefragNowStop, form.StatusItem.Caption)
+    End Sub
+
+    <Fact>
+    Public Sub DefragmentReportsItsEndAndRequestsTheRebootOnlyWhenSet()
+        Dim form As MainForm = Open()
+        form.CancelButton.PerformClick()
+        WaitForRun(form)
+        Assert.Equal("6", form.TitleLabel3.Text)
+        Assert.Equal(Constants.DefragNowStop, form.StatusItem.Caption)
+        Assert.Equal(Constants.StatusHoverStorm, form.ConfirmButton.Text)
+        Assert.False(form.SubProgressBar.Visible)
+        Assert.False(IO.File.Exists(IO.Path.Combine(Home, "shutdown.log")))
+
+        form.AutoSaveCheck.PerformClick()
+        form.AboutMenuItem2.PerformClick()
+        WaitForRun(form)
+        Assert.Equal({Constants.RebootSafeArguments}, ReadLog(IO.Path.Combine(Home, "shutdown.log")))
+    End Sub
+
+    <Fact>
+    Public Sub AnEmptyVolumeGivesTheEnginesErrorAndNoDefragment()
+        For Each entry As String In IO.Directory.GetFileSystemEntries(Volume)
+            If IO.Directory.Exists(entry) Then IO.Directory.Delete(entry, True) Else IO.File.Delete(entry)
+        Next
+        Dim form As MainForm = Open()
+        form.ConfirmButton.PerformClick()
+        WaitForRun(form)
+        Assert.Equal("Invalid number of files found: 0", form.CountLabel.Text)
+        Assert.False(form.DeleteItem.Enabled)
+    End Sub
+End Class
