@@ -77,7 +77,7 @@ Public Class UpdateForm
         End Try
     End Sub
 
-    Private Sub ManifestBrowser_DocumentCompleted(ByVal sender As Object, ByVal e As System.Net.DownloadStringCompletedEventArgs) Handles ManifestClient.DownloadStringCompleted
+    Private Sub ManifestClient_DownloadStringCompleted(ByVal sender As Object, ByVal e As System.Net.DownloadStringCompletedEventArgs) Handles ManifestClient.DownloadStringCompleted
         Try
             UpdaterIsAlreadyThere = ParseXMLData(e.Result, _latestVersion, _downloadLink, _installerUrl)
             If UpdaterIsAlreadyThere = True Then

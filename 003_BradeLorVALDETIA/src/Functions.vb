@@ -69,9 +69,9 @@ Public Class Functions
 
         Try
             Dim sp As New System.Diagnostics.Process()
-            ' AppPath ends with a backslash, so the file name is appended directly. Start failures
-            ' are ignored.
-            sp.StartInfo.FileName = AppPath() & ExeFile
+            ' The program's own folder joined to the file name the system's way (Mono loads a
+            ' started program's assemblies from the folder its path names). Start failures are ignored.
+            sp.StartInfo.FileName = IO.Path.Combine(My.Application.Info.DirectoryPath, ExeFile)
             sp.StartInfo.Arguments = Parameter
             sp.StartInfo.WindowStyle = ProcessWindowStyle.Normal
             sp.Start()

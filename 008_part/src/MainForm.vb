@@ -73,7 +73,8 @@ Partial Public Class MainForm
         Try
             Dim ActProcess As New Process
 
-            ActProcess.StartInfo.FileName = ProcessPath
+            ' The system's separator: Mono loads a started program's assemblies from the folder its path names.
+            ActProcess.StartInfo.FileName = ProcessPath.Replace("\"c, IO.Path.DirectorySeparatorChar)
             ActProcess.StartInfo.Arguments = CommandArg
 
             ActProcess.StartInfo.WindowStyle = ProcessWindowStyle.Minimized

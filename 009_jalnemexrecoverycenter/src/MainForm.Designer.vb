@@ -84,7 +84,7 @@ Partial Class MainForm
         '
         'LogoPictureBox
         '
-        Me.LogoPictureBox.Image = CType(IconResources.BackupDetailsIcon32, System.Drawing.Image)
+        Me.LogoPictureBox.Image = CType(My.Resources.Resources.res_32x32_backupdetails, System.Drawing.Image)
         Me.LogoPictureBox.Location = New System.Drawing.Point(7, 8)
         Me.LogoPictureBox.Name = Resources2.ᥫ
         Me.LogoPictureBox.Size = New System.Drawing.Size(36, 35)
@@ -94,7 +94,7 @@ Partial Class MainForm
         'PagesButton
         '
         Me.PagesButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.PagesButton.Image = CType(IconResources.BackupIcon16, System.Drawing.Image)
+        Me.PagesButton.Image = CType(My.Resources.Resources.res_16x16_backup, System.Drawing.Image)
         Me.PagesButton.Location = New System.Drawing.Point(271, 426)
         Me.PagesButton.LookAndFeel.SkinName = Resources2.ᥭ
         Me.PagesButton.Name = Resources2.gc

@@ -59,7 +59,7 @@ Partial Class TopMostDialog
         '
         Me.OkButton.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.OkButton.DialogResult = System.Windows.Forms.DialogResult.OK
-        Me.OkButton.Image = IconResources.SysRestoreIcon16
+        Me.OkButton.Image = My.Resources.Resources.res_16x16_sysrestore
         Me.OkButton.Location = New System.Drawing.Point(213, 93)
         Me.OkButton.LookAndFeel.SkinName = "Black"
         Me.OkButton.Name = "buttonOK"
@@ -80,7 +80,7 @@ Partial Class TopMostDialog
         '
         'IconBox
         '
-        Me.IconBox.Image = IconResources.RestoreIcon32
+        Me.IconBox.Image = My.Resources.Resources.res_32x32_restore
         Me.IconBox.Location = New System.Drawing.Point(10, 11)
         Me.IconBox.Name = "pictureBox1"
         Me.IconBox.Size = New System.Drawing.Size(32, 32)

@@ -12,7 +12,7 @@ Public Class backup
   Private Sub backup_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Activated
     ' A nonzero AlwaysonTop converts to True.
     Me.TopMost = reg.RegIntegerRead("Main", "AlwaysonTop", 0)
-    DefaultLookAndFeel1.LookAndFeel.SetSkinStyle(reg.RegStringRead("Main", "skin", "iMaginary"))
+    DefaultLookAndFeel1.LookAndFeel.SetSkinStyle(reg.RegStringRead("Main", "Skin", "iMaginary"))
   End Sub
   Private Sub LoadImages()
     '// Menu
@@ -38,7 +38,7 @@ Public Class backup
     BarButtonItem4.Glyph = DDX.Common.GetFileImage("res_16x16_xdelete.png")
     '// Navbar
     NavBarItem3.SmallImage = BarButtonItem4.Glyph
-    backupdetails.PictureBox1.Image = DDX.Common.GetFileImage("res_32x32_recoverycenter")
+    MainForm.LogoPictureBox.Image = DDX.Common.GetFileImage("res_32x32_recoverycenter")
   End Sub
   ''' <summary>
   ''' Maximized or minimized windows are first returned to Normal so the saved Height, Width, Left
@@ -61,11 +61,11 @@ Public Class backup
     End Select
     ' This lets the state change take effect before the bounds are read.
     Application.DoEvents()
-    reg.RegIntegerWrite("Recovery", "state", RegState)
-    reg.RegIntegerWrite("Recovery", "height", Me.Height)
-    reg.RegIntegerWrite("Recovery", "width", Me.Width)
-    reg.RegIntegerWrite("Recovery", "x", Me.Left)
-    reg.RegIntegerWrite("Recovery", "y", Me.Top)
+    reg.RegIntegerWrite("Recovery", "State", RegState)
+    reg.RegIntegerWrite("Recovery", "Height", Me.Height)
+    reg.RegIntegerWrite("Recovery", "Width", Me.Width)
+    reg.RegIntegerWrite("Recovery", "X", Me.Left)
+    reg.RegIntegerWrite("Recovery", "Y", Me.Top)
     ' This path must match the one used by RestoreFromRegistry and RestoreLayoutFromRegistry in
     ' backup_Load.
     NavBarControl1.SaveToRegistry(DDX.Common.SevenFixRegistry(True) & "\Recovery")
@@ -137,12 +137,14 @@ Public Class backup
         Me.Left = Me.Left + (Me.Width / 2) - Me.Width / 2
         Me.Top = Me.Top + (Me.Height / 2) - Me.Height / 2
       Else
+        ' Manual: Mono centers a CenterScreen form after Load, over the saved place.
+        Me.StartPosition = FormStartPosition.Manual
         Me.Left = reg.RegIntegerRead("Recovery", "X", 0)
         Me.Top = reg.RegIntegerRead("Recovery", "Y", 0)
       End If
     Else
       Me.StartPosition = FormStartPosition.CenterScreen
-      reg.RegIntegerWrite("Recovery", "firstloadsize", 1)
+      reg.RegIntegerWrite("Recovery", "Firstloadsize", 1)
     End If
     Me.TopMost = reg.RegIntegerRead("Main", "AlwaysonTop", 0)
   End Sub
@@ -154,9 +156,9 @@ Public Class backup
     Dim valueNames As String()
     '// populate list
     LoadCategories()
-    backupdetails.ListView1.Items.Clear()
-    backupdetails.ListView1.Groups.Clear()
-    backupdetails.ImageList1.Images.Clear()
+    MainForm.PageListView.Items.Clear()
+    MainForm.PageListView.Groups.Clear()
+    MainForm.IconImageList.Images.Clear()
     Try
       ' With no focused item, or a missing backup key, the exception exits before the dialog
       ' opens.
@@ -167,8 +169,8 @@ Public Class backup
     ' Categories 1 to 11 supply both the group and the image key. Each item's ImageKey is taken
     ' from field 3, the category short name.
     For y As Integer = 1 To 11
-      backupdetails.ImageList1.Images.Add(ScanCategory(y).CategoryShortName, DDX.Common.ReturnIcon(ScanCategory(y).Category16Image))
-      backupdetails.ListView1.Groups.Add(ScanCategory(y).CategoryShortName, ScanCategory(y).CategoryLongName)
+      MainForm.IconImageList.Images.Add(ScanCategory(y).CategoryShortName, DDX.Common.ReturnIcon(ScanCategory(y).Category16Image))
+      MainForm.PageListView.Groups.Add(ScanCategory(y).CategoryShortName, ScanCategory(y).CategoryLongName)
     Next
     For x As Integer = 0 To valueNames.Length - 1
       sKeyDetails = My.Computer.Registry.GetValue(DDX.Common.SevenFixRegistry(True) & "RegistryRepair\Backup\" & RichListView1.FocusedItem.Tag, valueNames(x), "ERP")
@@ -176,6 +178,7 @@ Public Class backup
       Dim lvSubItem As New ListViewItem.ListViewSubItem
       lvItem.Text = Mid$(sKeyDetails(1), InStr(sKeyDetails(1), ":") + 2)
       lvItem.ImageKey = Mid$(sKeyDetails(3), InStr(sKeyDetails(3), ":") + 2)
+      lvItem.Group = MainForm.PageListView.Groups(lvItem.ImageKey)
       lvSubItem = New ListViewItem.ListViewSubItem
       ' Line breaks in the additional info are flattened so they fit a single-line column.
       lvSubItem.Text = Replace(Mid$(sKeyDetails(2), InStr(sKeyDetails(2), ":") + 2), vbCrLf, " ")
@@ -183,10 +186,10 @@ Public Class backup
       lvSubItem = New ListViewItem.ListViewSubItem
       lvSubItem.Text = Mid$(sKeyDetails(0), InStr(sKeyDetails(0), ":") + 2)
       lvItem.SubItems.Add(lvSubItem)
-      backupdetails.ListView1.Items.Add(lvItem)
+      MainForm.PageListView.Items.Add(lvItem)
     Next x
-    backupdetails.BarStaticItem1.Caption = valueNames.Length & " Items"
-    backupdetails.ShowDialog()
+    MainForm.StatusItem.Caption = valueNames.Length & " Items"
+    MainForm.ShowDialog()
   End Sub
 #End Region
 #Region "Delete Backup"
@@ -200,15 +203,15 @@ Public Class backup
                                  MessageBoxDefaultButton.Button2, "Delete", "Cancel", "OK")
     If result = DialogResult.Yes Then
       Try
-        ' This only reads the count; deletion below uses FocusedItem.
-        Dim cnt = RichListView1.SelectedItems.Count
+        ' With no backup focused, reading its Tag throws and the message shows.
+        Dim sTag As String = RichListView1.FocusedItem.Tag
       Catch
         ddxMsg.DisplayLocal("You must select a backup to delete.", "No Backup Selected", ddxMsg.DDXButtons.OK, DDX.Common.GetFileImage("res_32x32_info"), MessageBoxDefaultButton.Button1, "OK", "OK", "OK")
         Exit Sub
       End Try
       reg.DeleteKey(Registry.CurrentUser, DDX.Common.SevenFixRegistry(False) & "RegistryRepair\Backup\" & RichListView1.FocusedItem.Tag)
-      ' The list is not repopulated here, and Refresh (F5) rebuilds it from the registry.
       RichListView1.SelectedItems.Clear()
+      PopulateBackups()
     End If
   End Sub
 #End Region
@@ -240,7 +243,7 @@ Public Class backup
   End Function
   Private Sub CreateRestorePoint()
     Dim result As New DialogResult()
-    result = sysrestoretitle.ShowDialog
+    result = TopMostDialog.ShowDialog
     If result = Windows.Forms.DialogResult.OK Then
       Try
         BarStaticItem2.Visibility = DevExpress.XtraBars.BarItemVisibility.Always
@@ -248,7 +251,7 @@ Public Class backup
         Me.Cursor = Cursors.WaitCursor
         ' A False result is turned into an exception so the Catch resets the cursor and reports
         ' it.
-        If Not CreatePoint(sysrestoretitle.TextEdit1.Text) Then Throw New Exception("The restore point could not be created.")
+        If Not CreatePoint(TopMostDialog.InputEdit.Text) Then Throw New Exception("The restore point could not be created.")
         Me.Cursor = Cursors.Arrow
         BarStaticItem2.Caption = "Restore Point Created"
       Catch ex As Exception
@@ -296,6 +299,8 @@ Public Class backup
     Dim sBackups() As String
     Dim sMSGBox As String
     Dim sAdditionalInfo, sLocation, sItemChanged, sRegNameKey As String
+    ' With no backup selected there is nothing to restore.
+    If RichListView1.FocusedItem Is Nothing Then Exit Sub
     Try
       ' The Yes result comes from the "Restore" button, and Button2 (Cancel) is the default. Any
       ' other result, or an exception from the dialog, aborts before anything is written.
@@ -410,9 +415,6 @@ restore_complete:
   Private Sub BarButtonItem15_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem15.ItemClick
     LaunchRestoreTool()
   End Sub
-  Private Sub LinkLabel1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LinkLabel1.Click
-    RestoreSelected()
-  End Sub
   Private Sub LinkLabel1_LinkClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
     RestoreSelected()
   End Sub
@@ -440,7 +442,7 @@ restore_complete:
 #End Region
 #Region "Support & Update Items"
   Private Sub BarButtonItem10_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem10.ItemClick
-    frm_register.ShowDialog()
+    frm_about.DisplayAbout(New frm_about)
   End Sub
   Private Sub BarButtonItem9_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem9.ItemClick
     DDX.Common.BrowseTo(DDX.Common.Domain("support"), "", True)

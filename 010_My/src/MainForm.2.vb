@@ -429,7 +429,8 @@ Partial Public Class MainForm
     End Sub
     ''' <summary>
     ''' An analysis leaves its result in view and enables the Defrag menu's Defragment; a defrag
-    ''' resets the view (notice, and the reboot when that preference is set).
+    ''' resets the view (notice, and the reboot when that preference is set). A run the minimize
+    ''' switch started closes the program at its end.
     ''' </summary>
     Private Sub OnBackgroundTaskCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundTask.RunWorkerCompleted
         If e.Error IsNot Nothing Then
@@ -440,6 +441,7 @@ Partial Public Class MainForm
             SetCaption(String.Format(Constants.AnalysisDoneText, e.Result))
             DeleteItem.Enabled = True
         End If
+        If isClosing Then Me.Close()
     End Sub
 #End Region
 

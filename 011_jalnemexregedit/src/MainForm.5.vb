@@ -379,7 +379,7 @@ Partial Public Class MainForm
 
         On Error Resume Next
         ' The first tab page is selected before the key is shown.
-        MainTabControl.SelectedIndex = 0 'TEMPDX
+        MainTabControl.SelectedTabPageIndex = 0
         ' With no focused result, the error is skipped and KeyPath stays Nothing, which is still
         ' passed to CopyAndShowKey.
         Dim KeyPath As String = ResultsList.FocusedItem.Text

@@ -61,7 +61,7 @@ Friend NotInheritable Class UiStrings
     Friend Const str_list_cleared As String = "List cleared"
     Friend Const s_status_search_failed As String = "The search could not be started."
     Friend Const StatusFoundPrefix As String = "Found "
-    Friend Const StatusFoundMiddle As String = " in "
+    Friend Const StatusFoundMiddle As String = " matches in "
     Friend Const StatusFoundSuffix As String = " seconds"
     ' A result row keeps its match in Tag; the value name and the data go into its sub-items.
     Friend Const MatchMemberName As String = "Tag"

@@ -12,6 +12,7 @@ Namespace CrackSoft.RegExplore.Registry
         ''' </summary>
         Public Shared Function GetSubKeys(ByVal key As RegistryKey) As List(Of RegKey)
             If key Is Nothing Then Return Nothing
+            key = Reopen(key)
             Dim result As New List(Of RegKey)
             For Each name As String In key.GetSubKeyNames
                 Try
@@ -28,12 +29,30 @@ Namespace CrackSoft.RegExplore.Registry
         ''' </summary>
         Public Shared Function GetValues(ByVal key As RegistryKey) As List(Of RegValue)
             If key Is Nothing Then Return Nothing
+            key = Reopen(key)
             Dim result As New List(Of RegValue)
             For Each name As String In key.GetValueNames
-                Dim value As New RegValue(name, key.GetValueKind(name), key.GetValue(name, Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames))
+                Dim value As RegValue
+                Try
+                    value = New RegValue(name, key.GetValueKind(name), key.GetValue(name, Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames))
+                Catch ex As NullReferenceException
+                    ' Mono reads an empty expandable string back from its file as a value it cannot
+                    ' read; it is listed with no kind and no data.
+                    value = New RegValue(name, RegistryValueKind.Unknown, Nothing)
+                End Try
                 If name = "" Then result.Insert(0, value) Else result.Add(value)
             Next
             Return result
+        End Function
+
+        ''' <summary>
+        ''' The key opened again by its name (the handle given when the key is gone). Under Mono,
+        ''' closing any handle of a key makes the process's other handles of that key unusable, so
+        ''' a handle a caller keeps (a tree node's) is not read directly.
+        ''' </summary>
+        Private Shared Function Reopen(ByVal key As RegistryKey) As RegistryKey
+            Dim again As RegKey = RegKey.Parse(key.Name)
+            Return If(again Is Nothing, key, again.Key)
         End Function
 
         ''' <summary>

@@ -561,6 +561,9 @@ Namespace DevExpress.XtraEditors
         Implements ISupportInitialize
 
         Public Sub New()
+            ' DevExpress's split container is no container control: the form's ActiveControl is
+            ' the focused control inside it.
+            SetStyle(ControlStyles.ContainerControl, False)
             Panel1 = New SplitGroupPanel With {.Dock = DockStyle.Fill}
             Panel2 = New SplitGroupPanel With {.Dock = DockStyle.Fill}
             MyBase.Panel1.Controls.Add(Panel1)

@@ -46,6 +46,15 @@ Namespace DevExpress.XtraTab
             End Set
         End Property
 
+        Public Property SelectedTabPageIndex As Integer
+            Get
+                Return SelectedIndex
+            End Get
+            Set(value As Integer)
+                SelectedIndex = value
+            End Set
+        End Property
+
         Private Sub SupportBeginInit() Implements ISupportInitialize.BeginInit
         End Sub
 

@@ -28,9 +28,9 @@ Public MustInherit Class UpdateTest
         listener.Start()
         Dim port As Integer = CType(listener.LocalEndpoint, Net.IPEndPoint).Port
         listener.Stop()
-        Dim server As Process = Process.Start(New ProcessStartInfo("python3", "-m http.server " & port & " --bind 127.0.0.1 --directory """ & served & """") With {.UseShellExecute = False, .RedirectStandardError = True})
+        ' The server ends when the test run does (its input closes), however the run ends.
+        Dim server As Process = Process.Start(New ProcessStartInfo("sh", "-c 'python3 -m http.server " & port & " --bind 127.0.0.1 --directory """ & served & """ & read x; kill $!'") With {.UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardError = True})
         server.BeginErrorReadLine()
-        AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() server.Kill()
         Dim address As String = "http://localhost:" & port & "/"
         For i As Integer = 1 To 50
             Try

@@ -64,7 +64,9 @@ End Class
 Public Class BrowseTests
     <Fact>
     Public Sub PagesGoToTheBrowser()
+        Dim pages As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "xdg-open.log")
+        IO.File.Delete(pages)
         Functions.Browse(Functions.Domain("support.html"))
-        Assert.Equal(New String() {Declares.Website & "support.html"}, ReadLog(IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "xdg-open.log")))
+        Assert.Equal(New String() {Declares.Website & "support.html"}, ReadLog(pages))
     End Sub
 End Class

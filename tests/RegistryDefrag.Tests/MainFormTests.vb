@@ -16,6 +16,9 @@ Public Class MainFormTests
     Private ReadOnly SettingsFile As String = Functions.AppPath() & "settings.ini"
     Private ReadOnly Settings As Configuration.ApplicationSettingsBase = CType(GetType(MainForm).Assembly.GetType("My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
     Private ReadOnly opened As New List(Of MainForm)
+    Private ReadOnly watch As New Timer With {.Interval = 50}
+    Private ReadOnly answered As New HashSet(Of Form)
+    Private answer As Action(Of BradeLor.frm_about)
 
     Public Sub New()
         Settings.Reset()
@@ -33,6 +36,8 @@ Public Class MainFormTests
             Next
         End Using
         Environment.SetEnvironmentVariable("UDEFRAG_ROOT", Volume)
+        AddHandler watch.Tick, AddressOf AnswerNags
+        watch.Start()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -40,30 +45,29 @@ Public Class MainFormTests
             WaitForRun(form)
             form.Dispose()
         Next
+        watch.Dispose()
         IO.Directory.Delete(Volume, True)
         IO.File.Delete(SettingsFile)
     End Sub
 
     ''' <summary>
-    ''' The main window as the program starts it. The unregistered start may show 004's nag: Nag
-    ''' answers it, else "Decide later" does.
+    ''' The main window as the program starts it. An unregistered start may show 004's nag (again
+    ''' when Mono makes the window anew): Nag answers it, else "Decide later" does.
     ''' </summary>
     Private Function Open(Optional ByVal Nag As Action(Of BradeLor.frm_about) = Nothing) As MainForm
-        Dim watch As New Timer With {.Interval = 50}
-        AddHandler watch.Tick, Sub()
-                                   For Each about In Application.OpenForms.OfType(Of BradeLor.frm_about)().Where(Function(f) f.Visible).ToArray()
-                                       watch.Stop()
-                                       If Nag Is Nothing Then ClickLink(Find(Of LinkLabel)(about, "link_decidelater")) Else Nag(about)
-                                   Next
-                               End Sub
-        watch.Start()
+        answer = If(Nag, Sub(about) ClickLink(Find(Of LinkLabel)(about, "link_decidelater")))
         Dim form As New MainForm
         opened.Add(form)
         form.Show()
-        watch.Dispose()
         Application.DoEvents()
         Return form
     End Function
+
+    Private Sub AnswerNags()
+        For Each about In Application.OpenForms.OfType(Of BradeLor.frm_about)().Where(Function(f) f.Visible AndAlso answered.Add(f)).ToArray()
+            answer(about)
+        Next
+    End Sub
 
     Private Shared Sub WaitForRun(ByVal form As MainForm)
         Dim until As Date = Now.AddSeconds(60)
@@ -103,6 +107,15 @@ Public Class MainFormTests
         Next
         Assert.True(nagged)
         Assert.Contains("regkey=ABCDEF123456", IO.File.ReadAllText(SettingsFile))
+    End Sub
+
+    ''' <summary>The minimize switch runs the analysis hidden, and the program ends with the run.</summary>
+    <Fact>
+    Public Sub TheMinimizeSwitchRunsHiddenAndEndsWithTheRun()
+        Using program As Process = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(Functions.AppPath().TrimEnd("\"c), "RegistryDefrag.exe") & """ " & Constants.CommandLineSwitchMinimize) With {.UseShellExecute = False})
+            Assert.True(program.WaitForExit(30000))
+            Assert.Equal(0, program.ExitCode)
+        End Using
     End Sub
 
     <Fact>

@@ -83,9 +83,31 @@ Public Module Editor
         timer.Start()
     End Sub
 
-    ''' <summary>Ends a label edit the way the user's Enter does: the control raises AfterLabelEdit.</summary>
-    Public Sub EndLabelEdit(ByVal Control As Control, ByVal e As EventArgs)
-        Control.GetType().GetMethod("OnAfterLabelEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Control, New Object() {e})
+    ''' <summary>Types Text into the node's open label editor and ends the edit, as Enter does.</summary>
+    Public Sub TypeLabel(ByVal Node As TreeNode, ByVal Text As String)
+        Node.TreeView.Controls.OfType(Of TextBox).First(Function(b) b.Visible).Text = Text
+        Node.EndEdit(False)
+    End Sub
+
+    ''' <summary>A value row's label edit ends with Text: the list raises AfterLabelEdit (its editor
+    ''' is not reachable from outside under Mono).</summary>
+    Public Sub EndLabelEdit(ByVal List As ListView, ByVal Row As ListViewItem, ByVal Text As String)
+        GetType(ListView).GetMethod("OnAfterLabelEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(List, New Object() {New LabelEditEventArgs(Row.Index, Text)})
+    End Sub
+
+    ''' <summary>
+    ''' Answers the next file dialog with the file name it was given (Caption: Open or Save), once it has
+    ''' listed its folder (Mono's dialog hangs on a click before that).
+    ''' </summary>
+    Public Sub ChooseFile(ByVal Caption As String)
+        WhenShown(Of Form)(Sub(d)
+                               Dim until As Date = Now.AddSeconds(1)
+                               Do While Now < until
+                                   Application.DoEvents()
+                                   Threading.Thread.Sleep(20)
+                               Loop
+                               d.Controls.OfType(Of Button).First(Function(b) b.Text = Caption).PerformClick()
+                           End Sub)
     End Sub
 
     Public Function Fresh(ByVal KeyName As String) As RegistryKey

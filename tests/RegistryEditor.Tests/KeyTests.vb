@@ -11,7 +11,7 @@ Public Class KeyTests
         Click(f, "ToolButtonThree")
         Dim made As TreeNode = parent.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text = "New Key #1")
         Assert.True(made.IsEditing)
-        EndLabelEdit(Item(Of TreeView)(f, "KeyTreeView"), New NodeLabelEditEventArgs(made, "Named"))
+        TypeLabel(made, "Named")
         Dim keys As RegistryKey = Fresh(key)
         Assert.Equal(New String() {"named"}, keys.GetSubKeyNames)
         Assert.Equal("", keys.OpenSubKey("named").GetValue(""))
@@ -20,7 +20,7 @@ Public Class KeyTests
         Registry.CurrentUser.OpenSubKey(TestRoot & "\Keys\Named", True).SetValue("Kept", "yes")
         Item(Of TreeView)(f, "KeyTreeView").SelectedNode = made
         Item(Of ToolStripMenuItem)(f, "ListItemTenth").PerformClick()
-        EndLabelEdit(Item(Of TreeView)(f, "KeyTreeView"), New NodeLabelEditEventArgs(made, "Moved"))
+        TypeLabel(made, "Moved")
         Assert.Equal(New String() {"moved"}, Fresh(key).GetSubKeyNames)
         Assert.Equal("yes", Fresh(key & "\moved").GetValue("Kept"))
         ' Delete asks first.

@@ -28,8 +28,10 @@ Public Class LinkTests
         ClickLink(scanner.LinkLabel7)
         ClickLink(scanner.LinkLabel4)
         Assert.Equal({"RecoveryCenter.exe RunAs", "StartCenter.exe RunAs"}, ReadLog(log, 2).OrderBy(Function(l) l))
+        Dim pages As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "xdg-open.log")
+        IO.File.Delete(pages)
         ClickLink(scanner.LinkLabel2)
-        Assert.Equal(Functions.Domain("support"), ReadLog(IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "xdg-open.log")).Last())
+        Assert.Equal(Functions.Domain("support"), ReadLog(pages).Last())
         Dim shown As Boolean
         WhenShown(Of frm_about)(Sub(about) shown = True)
         ClickLink(scanner.LinkLabel8)

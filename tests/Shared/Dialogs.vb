@@ -11,7 +11,7 @@ Public Module Dialogs
     Public Sub AnswerNext(ByVal Caption As String)
         Dim timer As New Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToArray()
                                        Dim button As Button = FindButton(f, Caption)
                                        If f.Modal AndAlso button IsNot Nothing Then
                                            timer.Stop()
@@ -47,7 +47,7 @@ Public Module Dialogs
     Public Function PlantProgram(ByVal Folder As String, ByVal FileName As String) As String
         Dim log As String = IO.Path.Combine(Folder, "started.log")
         Dim path As String = IO.Path.Combine(Folder, FileName)
-        IO.File.WriteAllText(path, "#!/bin/sh" & vbLf & "echo " & FileName & " ""$@"" >> """ & log & """" & vbLf)
+        IO.File.WriteAllText(path, "#!/bin/sh" & vbLf & "l=" & FileName & "; for a in ""$@""; do l=""$l $a""; done; printf '%s\n' ""$l"" >> """ & log & """" & vbLf)
         Process.Start("chmod", "+x """ & path & """").WaitForExit()
         Return log
     End Function
