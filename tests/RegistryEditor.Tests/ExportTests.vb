@@ -11,7 +11,8 @@ Public Class ExportTests
             k.SetValue("Count", 42, RegistryValueKind.DWord)
             k.SetValue("Lines", {"a", "b"}, RegistryValueKind.MultiString)
         End Using
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "export" & Guid.NewGuid.ToString("N") & ".reg")
+        Dim folder As String = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), Guid.NewGuid.ToString("N"))).FullName
+        Dim file As String = IO.Path.Combine(folder, "export.reg")
         Dim f As MainForm = Open()
         Reveal(f, key)
         ' Export (the form the menu opens is filled with the selected key).
@@ -28,7 +29,7 @@ Public Class ExportTests
         Assert.Contains(vbCrLf & """Count""=dword:0000002a" & vbCrLf, text)
         Assert.Contains("""Lines""=hex(7):61,00,62,00,00", text)
         ' The Home menu's export writes the selected key as a version 5 file.
-        Dim file5 As String = file & "5"
+        Dim file5 As String = IO.Path.Combine(folder, "export5.reg")
         Item(Of SaveFileDialog)(f, "SaveDialog").FileName = file5
         ChooseFile("Save")
         Click(f, "ScanButtonItem")
