@@ -3,7 +3,7 @@
 ''' Names that must agree share a value: NetworkDriveValue = NetworkDriveTag, LocalDriveValue =
 ''' LocalDriveTag, CleanupGroupName = CleanupGroupHeader, and the two group names are the headers of
 ''' SummaryListView's groups (MainForm.Designer.vb). Every setting lives under
-''' HKCU\Software\XPRepairPro5\DiskCleanup, one name for each value whoever writes or reads it.
+''' the DiskCleanup key under the suite's registry key (SevenFixRegistry), one name for each value whoever writes or reads it.
 ''' </summary>
 Public Module UiText
 

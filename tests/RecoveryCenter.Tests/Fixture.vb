@@ -2,13 +2,13 @@ Imports Microsoft.Win32
 Imports jalnemex_recoverycenter
 
 ''' <summary>
-''' Backups in RegistryRepair's format (HKCU\Software\XPRepairPro5\RegistryRepair\Backup\&lt;unix
+''' Backups in RegistryRepair's format (RegistryRepair\Backup\&lt;unix
 ''' time&gt;, one multi-string a entry), a machine-wide registry store of this test process's own,
 ''' and the Recovery Center's window over them.
 ''' </summary>
 Public Module Fixture
-    Public Const Suite As String = "Software\XPRepairPro5"
-    Public Const Backups As String = Suite & "\RegistryRepair\Backup"
+    Public ReadOnly Suite As String = BradeLor.VALDETIA.Registry.SevenFixRegistry(False).TrimEnd("\"c)
+    Public ReadOnly Backups As String = Suite & "\RegistryRepair\Backup"
 
     Private _dir As String
 

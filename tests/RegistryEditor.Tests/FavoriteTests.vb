@@ -5,7 +5,7 @@ Imports DevExpress.XtraEditors
 Imports jalnemex_regedit
 
 Public Class FavoriteTests
-    Private Const Favorites As String = "Software\XPRepairPro5\Favorites"
+    Private Shared ReadOnly Favorites As String = BradeLor.VALDETIA.Registry.SevenFixRegistry(False) & "Favorites"
 
     Private Shared Function Links(ByVal f As MainForm) As String()
         Return Item(Of BarSubItem)(f, "SecondSubMenu").ItemLinks.Select(Function(l) l.Caption).ToArray

@@ -11,7 +11,7 @@ Public Module Fixture
     Public Const SharedDlls As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\SharedDLLs"
     Public Const AppPaths As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths"
     Public Const Help As String = "Software\Microsoft\Windows\Help"
-    Public Const Suite As String = "Software\XPRepairPro5"
+    Public ReadOnly Suite As String = BradeLor.VALDETIA.Registry.SevenFixRegistry(False).TrimEnd("\"c)
     ''' <summary>The errors each row of the scanner finds in the seeded registry, in row order.</summary>
     Public ReadOnly Expected As Integer() = {1, 1, 1, 1, 2, 0, 0, 1, 0, 1, 0}
 

@@ -17,7 +17,7 @@ Public Class OpenTests : Inherits HubTest
         Assert.False(hub.ShowInTaskbar)
         Assert.True(Part(Of BarCheckItem)(hub, "BarCheckItem17").Checked)
         Assert.Equal(0.15, hub.Opacity, 2)
-        Assert.Equal("XP Repair Pro  - Trial Version", hub.Text)
+        Assert.EndsWith(" - Trial Version", hub.Text)
         Assert.True(Part(Of Control)(hub, "LabelControl2").Visible)
         Assert.Equal("Revision " & Functions.AppVersion(), Part(Of Control)(hub, "LabelControl1").Text)
         Assert.NotNull(Part(Of BarItem)(hub, "BarButtonItem17").Glyph)

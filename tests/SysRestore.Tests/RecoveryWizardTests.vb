@@ -72,7 +72,7 @@ Public Class RecoveryWizardTests
         Using again As New frm_restore
             again.Show()
             Dim items = Find(Of BetterListView)(again, "ListView1").Items.Cast(Of ListViewItem).ToArray()
-            Assert.Equal({"XP Repair Pro 6 - Before cleanup", "XP Repair Pro 6 - Second"}, items.Select(Function(i) i.Text).ToArray())
+            Assert.Equal({"Before cleanup", "Second"}, items.Select(Function(i) i.Text.Substring(i.Text.IndexOf(" - ") + 3)).ToArray())
             For Each item In items
                 Assert.InRange(CDate(item.SubItems(1).Text), before, Now)
             Next
@@ -84,10 +84,10 @@ Public Class RecoveryWizardTests
     Public Sub RestoringTheSelectedBackupAsksTheServiceAndRequestsARestart()
         Dim shutdownLog As String = IO.Path.Combine(home, "shutdown.log")
         If IO.File.Exists(shutdownLog) Then IO.File.Delete(shutdownLog)
-        Functions.CreateRestorePoint("XP Repair Pro 6 - One @ " & Now, False)
-        Functions.CreateRestorePoint("XP Repair Pro 6 - Two @ " & Now, False)
         Using form As New frm_restore
             form.Show()
+            CreateBackup(form, "One")
+            CreateBackup(form, "Two")
             ' Nothing selected: the wizard says so and restores nothing.
             AnswerNext("OK")
             Find(Of Button)(form, "SimpleButton2").PerformClick()
