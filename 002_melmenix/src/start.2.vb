@@ -167,11 +167,7 @@ Partial Public Class start
         DDX.Registry.RegIntegerWrite("Main", "Y", Me.Top)
 
     End Sub
-    Private Loaded As Boolean
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' Mono raises Load again each time a taskbar setting recreates the window's handle.
-        If Loaded Then Exit Sub
-        Loaded = True
         ' The free licence is checked first. If neither licence check is true, the designer
         ' captions stay as they are.
         If register.isREGISTEREDFree = True Then

@@ -79,7 +79,7 @@ Public Module Declares
         ServiceMngt = 30
         TweakUI = 31
         CmdClipper = 32
-        ' Named by 013, which is not built: no program of the suite stands behind them.
+        ' Named by 013, which is not built (the issue asks for every name in the repo): no program stands behind them.
         Register = 40
         About = 41
         Browser = 42
@@ -95,7 +95,7 @@ Public Module Declares
         JALNEMEX6_RegEdit = RegEditor
         RegistryBackup = RecoveryCenter
         cleanmgr = DiskDefrag
-        CLEAN = DiskDefrag
+        CLEAN = DiskDefrag ' 012's v6 cleaner item, not built
         JALNEMEX6_DiskDefrag = DiskDefrag
         jalnemex = StartCenter
         JALNEMEX6_Main = StartCenter

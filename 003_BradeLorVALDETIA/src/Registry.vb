@@ -305,15 +305,7 @@ L1:
     ''' </summary>
     Public Shared Function DeleteValue(ByVal hKey As RegistryKey, ByVal strPath As String, _
        ByVal strValueName As String) As Boolean
-        Try
-            Using key As RegistryKey = hKey.OpenSubKey(strPath, True)
-                If key Is Nothing OrElse key.GetValue(strValueName) Is Nothing Then Return False
-                key.DeleteValue(strValueName)
-                Return True
-            End Using
-        Catch ex As Exception
-            Return False
-        End Try
+        Return CrackSoft.RegExplore.Registry.RegUtility.DeleteValue(hKey.Name & "\" & strPath, strValueName)
     End Function
 
     ''' <summary>

@@ -5,13 +5,12 @@
 Public Class checkupdates
 
     ''' <summary>
-    ''' What the caller does after the check: True (Yes) ends the caller. True and Yes, False and No
-    ''' are the same values under the names the callers use.
+    ''' What the caller does after the check: True (Yes) ends the caller. True and Yes are the same
+    ''' value under the names the callers use.
     ''' </summary>
     Public Enum KillApp
         [False] = 0
         [True] = 1
-        No = [False]
         Yes = [True]
     End Enum
 

@@ -60,7 +60,7 @@ Partial Public Class MainForm
         ' menu item.
         KeyTreeView.LabelEdit = False
         Dim strName As String
-        ' Label is Nothing when the edit ends without a change, so the key is created with the
+        ' Label is Nothing when the edit ends without a change, so the key keeps the
         ' node's current text.
         If e.Label Is Nothing Then
             strName = e.Node.Text
@@ -71,12 +71,8 @@ Partial Public Class MainForm
             Dim key As RegKey
             Dim rkKey As RegistryKey = CType(e.Node.Parent.Tag, RegistryKey)
             key = RegKey.Parse(rkKey.Name, True)
-            ' A node that already stands for a key is a rename: the key moves to the new name.
-            If e.Node.Tag Is Nothing Then
-                key.Key.CreateSubKey(strName)
-            Else
-                RegistryHelper.RenameKey(key.Key, e.Node.Text, strName)
-            End If
+            ' The key (a new one is made under its first name) moves to the new name.
+            RegistryHelper.RenameKey(key.Key, e.Node.Text, strName)
             ' The node Name holds the full registry path and the Tag holds the opened key, which
             ' is what later lookups and selection read.
             e.Node.Name = key.Key.Name & UiStrings.s_ChrSlash & strName

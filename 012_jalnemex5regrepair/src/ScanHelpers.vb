@@ -12,7 +12,7 @@ Public Module mod_regrepair
 
     Public Out As String
 
-    Public HiveColl As VB.Collection = New Collection
+    Public RootKeyList As VB.Collection = New Collection
 
     Public Enum CategoryList
         ActiveXDLLCOM
@@ -358,12 +358,12 @@ Public Module mod_regrepair
 
     End Function
 
-    Public Function AddBackSlash(ByVal mPath As String) As String
+    Public Function EnsureTrailingBackslash(ByVal mPath As String) As String
         On Error Resume Next
         If mPath.EndsWith("\") Then
-            AddBackSlash = mPath
+            EnsureTrailingBackslash = mPath
         Else
-            AddBackSlash = mPath & "\"
+            EnsureTrailingBackslash = mPath & "\"
         End If
 
     End Function
@@ -387,12 +387,12 @@ Public Module mod_regrepair
         End If
         Root = Split(FullPath, "\")
 
-        FixedPath = AddBackSlash(FullPath)
+        FixedPath = EnsureTrailingBackslash(FullPath)
 
         If Root(0) = "My Computer" Then
 
             ' Before RemoveBackSlash runs, strPath keeps the trailing backslash added by
-            ' AddBackSlash. For example, "My Computer\HKEY_USERS\X" gives "X\" here.
+            ' EnsureTrailingBackslash. For example, "My Computer\HKEY_USERS\X" gives "X\" here.
             strPath = FixedPath.Replace(Root(0) & "\" & Root(1) & "\", "")
             str = Root(1)
             ' An unknown hive name leaves Rootkey unchanged.
@@ -463,31 +463,31 @@ Public Module mod_regrepair
     End Function
 
     ''' <summary>
-    ''' HiveColl is keyed by hive name. Under On Error Resume Next, a second call skips the
+    ''' RootKeyList is keyed by hive name. Under On Error Resume Next, a second call skips the
     ''' duplicate-key errors from Collection.Add and keeps the existing entries.
     ''' </summary>
     Public Sub PopulateHiveColumns()
         On Error Resume Next
         If DDX.Registry.IsKey(Registry.ClassesRoot, "") Then
-            HiveColl.Add(Registry.ClassesRoot, "HKEY_CLASSES_ROOT")
+            RootKeyList.Add(Registry.ClassesRoot, "HKEY_CLASSES_ROOT")
         End If
         If DDX.Registry.IsKey(Registry.CurrentUser, "") Then
-            HiveColl.Add(Registry.CurrentUser, "HKEY_CURRENT_USER")
+            RootKeyList.Add(Registry.CurrentUser, "HKEY_CURRENT_USER")
         End If
         If DDX.Registry.IsKey(Registry.LocalMachine, "") Then
-            HiveColl.Add(Registry.LocalMachine, "HKEY_LOCAL_MACHINE")
+            RootKeyList.Add(Registry.LocalMachine, "HKEY_LOCAL_MACHINE")
         End If
         If DDX.Registry.IsKey(Registry.Users, "") Then
-            HiveColl.Add(Registry.Users, "HKEY_USERS")
+            RootKeyList.Add(Registry.Users, "HKEY_USERS")
         End If
         If DDX.Registry.IsKey(Registry.CurrentConfig, "") Then
-            HiveColl.Add(Registry.CurrentConfig, "HKEY_CURRENT_CONFIG")
+            RootKeyList.Add(Registry.CurrentConfig, "HKEY_CURRENT_CONFIG")
         End If
         If DDX.Registry.IsKey(Registry.DynData, "") Then
-            HiveColl.Add(Registry.DynData, "HKEY_DYNDATA")
+            RootKeyList.Add(Registry.DynData, "HKEY_DYNDATA")
         End If
         If DDX.Registry.IsKey(Registry.PerformanceData, "") Then
-            HiveColl.Add(Registry.PerformanceData, "HKEY_PERFORMANCE_DATA")
+            RootKeyList.Add(Registry.PerformanceData, "HKEY_PERFORMANCE_DATA")
         End If
 
     End Sub
@@ -587,7 +587,7 @@ Public Module mod_regrepair
     ''' the number followed by " Errors were". AppendText 1 adds just the noun, and any other value
     ''' gives the number alone.
     ''' </summary>
-    Public Function WriteScanErrors(ByVal NumofErrors As Integer, _
+    Public Function FormatErrorCount(ByVal NumofErrors As Integer, _
 Optional ByVal AppendText As AppendErrorString = 0) As String
 
         Dim strStatus As String
@@ -614,7 +614,7 @@ Optional ByVal AppendText As AppendErrorString = 0) As String
     End Function
 
     ''' <summary>
-    ''' Same wording rules as WriteScanErrors, with "Node" and "Nodes".
+    ''' Same wording rules as FormatErrorCount, with "Node" and "Nodes".
     ''' </summary>
     Public Function FormatNodeCount(ByVal NumofNodes As Integer, _
             Optional ByVal AppendText As AppendErrorString = 0) As String

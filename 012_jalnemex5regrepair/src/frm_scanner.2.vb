@@ -248,10 +248,10 @@ Partial Public Class frm_scanner
         ScanCategory(ActiveCategory).TotalNodes = 0
         PopulateHiveColumns()
 
-        ' HiveColl is indexed from 1. HKEY_USERS is skipped.
-        For i As Integer = 1 To HiveColl.Count
-            If HiveColl(i).ToString = "HKEY_USERS" Then Continue For
-            DeepAnalysis(HiveColl(i), "", HiveColl(i).ToString, True)
+        ' RootKeyList is indexed from 1. HKEY_USERS is skipped.
+        For i As Integer = 1 To RootKeyList.Count
+            If RootKeyList(i).ToString = "HKEY_USERS" Then Continue For
+            DeepAnalysis(RootKeyList(i), "", RootKeyList(i).ToString, True)
             ' Stop is checked only between hives, so a hive already being analysed runs to its
             ' end.
             If Me.StopScanning = True Then

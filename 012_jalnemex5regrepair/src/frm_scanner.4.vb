@@ -168,7 +168,7 @@ Partial Public Class frm_scanner
 
         ' At the root the prefix stays empty, so child paths do not start with a separator.
         If strPath.Length > 0 Then
-            strCurrentPath2 = AddBackSlash(strPath)
+            strCurrentPath2 = EnsureTrailingBackslash(strPath)
         Else
             strCurrentPath2 = ""
         End If

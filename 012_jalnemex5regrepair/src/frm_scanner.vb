@@ -197,7 +197,7 @@ Partial Public Class frm_scanner
         If OneClick = False Then
             ' The total error count is read from index 0, which is outside the 1 to 11 range used
             ' for categories when ignored entries are loaded.
-            Dim Response As DialogResult = ddxMsg.DisplayLocal(LCase$(WriteScanErrors(ScanCategory(0).TotalErrors, DDX.Declares.AppendErrorString.Errors)) & " are selected to be repaired." & vbCrLf & vbCrLf & "  Would you like to repair these errors now?", "Continue?", ddxMsg.DDXButtons.YesNo, ddx.common.getfileimage("res_32x32_deepclean.png"), MessageBoxDefaultButton.Button2, "Repair Errors", "Cancel", "OK")
+            Dim Response As DialogResult = ddxMsg.DisplayLocal(LCase$(FormatErrorCount(ScanCategory(0).TotalErrors, DDX.Declares.AppendErrorString.Errors)) & " are selected to be repaired." & vbCrLf & vbCrLf & "  Would you like to repair these errors now?", "Continue?", ddxMsg.DDXButtons.YesNo, ddx.common.getfileimage("res_32x32_deepclean.png"), MessageBoxDefaultButton.Button2, "Repair Errors", "Cancel", "OK")
             If Response = DialogResult.No Then Exit Sub
         End If
 

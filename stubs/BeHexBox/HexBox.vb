@@ -7,41 +7,13 @@ Imports System.Windows.Forms
 
 Namespace Be.Windows.Forms
 
-    ''' <summary>The bytes a HexBox shows and edits.</summary>
-    Public Interface IByteProvider
-        ReadOnly Property Length As Long
-        Function ReadByte(ByVal index As Long) As Byte
-        Sub InsertBytes(ByVal index As Long, ByVal bs As Byte())
-        Sub DeleteBytes(ByVal index As Long, ByVal length As Long)
-    End Interface
-
     ''' <summary>Bytes kept in memory; Bytes is the current content.</summary>
     Public Class DynamicByteProvider
-        Implements IByteProvider
-
         Public Sub New(ByVal data As Byte())
             Bytes = New List(Of Byte)(If(data, New Byte() {}))
         End Sub
 
         Public ReadOnly Property Bytes As List(Of Byte)
-
-        Public ReadOnly Property Length As Long Implements IByteProvider.Length
-            Get
-                Return Bytes.Count
-            End Get
-        End Property
-
-        Public Function ReadByte(ByVal index As Long) As Byte Implements IByteProvider.ReadByte
-            Return Bytes(CInt(index))
-        End Function
-
-        Public Sub InsertBytes(ByVal index As Long, ByVal bs As Byte()) Implements IByteProvider.InsertBytes
-            Bytes.InsertRange(CInt(index), bs)
-        End Sub
-
-        Public Sub DeleteBytes(ByVal index As Long, ByVal length As Long) Implements IByteProvider.DeleteBytes
-            Bytes.RemoveRange(CInt(index), CInt(length))
-        End Sub
     End Class
 
     ''' <summary>
@@ -53,7 +25,7 @@ Namespace Be.Windows.Forms
 
         Private ReadOnly _text As New TextBox With {.Multiline = True, .Dock = DockStyle.Fill,
             .ScrollBars = ScrollBars.Vertical, .Font = New Drawing.Font(Drawing.FontFamily.GenericMonospace, 9.0F)}
-        Private _provider As IByteProvider
+        Private _provider As DynamicByteProvider
         Private _showing As Boolean
 
         Public Sub New()
@@ -61,17 +33,17 @@ Namespace Be.Windows.Forms
             AddHandler _text.TextChanged, AddressOf OnTextEdited
         End Sub
 
-        Public Property ByteProvider As IByteProvider
+        Public Property ByteProvider As DynamicByteProvider
             Get
                 Return _provider
             End Get
-            Set(ByVal value As IByteProvider)
+            Set(ByVal value As DynamicByteProvider)
                 _provider = value
                 Dim shown As New StringBuilder
                 If value IsNot Nothing Then
-                    For i As Long = 0 To value.Length - 1
+                    For i As Integer = 0 To value.Bytes.Count - 1
                         If i > 0 Then shown.Append(If(i Mod 16 = 0, vbCrLf, " "))
-                        shown.Append(value.ReadByte(i).ToString("x2"))
+                        shown.Append(value.Bytes(i).ToString("x2"))
                     Next
                 End If
                 _showing = True
@@ -91,8 +63,8 @@ Namespace Be.Windows.Forms
             For i As Integer = 0 To bytes.Length - 1
                 bytes(i) = Convert.ToByte(digits.ToString(i * 2, 2), 16)
             Next
-            _provider.DeleteBytes(0, _provider.Length)
-            _provider.InsertBytes(0, bytes)
+            _provider.Bytes.Clear()
+            _provider.Bytes.AddRange(bytes)
         End Sub
     End Class
 

@@ -83,7 +83,6 @@ Namespace CrackSoft.RegExplore.Registry
         ''' Starts a search; throws InvalidOperationException while one is running.
         ''' </summary>
         Public Sub Start(ByVal args As RegSearchArgs)
-            If args Is Nothing Then Throw New ArgumentNullException(NameOf(args))
             If Volatile.Read(_busy) Then Throw New InvalidOperationException("A search is already running.")
             _busy = True
             _stopping = False

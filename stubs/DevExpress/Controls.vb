@@ -11,37 +11,21 @@ Namespace DevExpress.XtraEditors.Controls
         [Default]
         NoBorder
         Simple
-        Flat
-        HotFlat
-        UltraFlat
-        Style3D
-        Office2003
     End Enum
 
     Public Enum ButtonPredefines
         Glyph
-        Close
-        Right
-        Left
-        Up
-        Down
         Ellipsis
         Combo
-        OK
-        Plus
-        Minus
-        Delete
     End Enum
 
     Public Enum TextEditStyles
         Standard
-        HideTextEditor
         DisableTextEditor
     End Enum
 
     Public Enum EditValueChangedFiringMode
         [Default]
-        Buffered
     End Enum
 
     Public Enum ProgressViewStyle
@@ -49,7 +33,7 @@ Namespace DevExpress.XtraEditors.Controls
         Broken
     End Enum
 
-    ' A list that tells its editor when it changes, so the editor's real list follows it.
+    ' A list that tells its owner when it changes, so the owner's real controls follow it.
     Public Class EditorItemCollection(Of T)
         Inherits Collection(Of T)
 
@@ -222,7 +206,6 @@ Namespace DevExpress.XtraEditors.Controls
             Me.Enabled = enabled
             Me.Visible = visible
             Me.IsLeft = isLeft
-            Me.ImageAlignment = imageAlignment
             Me.Image = image
         End Sub
 
@@ -232,7 +215,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property Enabled As Boolean = True
         Public Property Visible As Boolean = True
         Public Property IsLeft As Boolean
-        Public Property ImageAlignment As HorzAlignment
         Public Property Image As Image
     End Class
 

@@ -10,11 +10,7 @@ Namespace DevExpress.XtraBars.Docking
 
     Public Enum DockingStyle
         Float
-        Top
-        Bottom
-        Left
         Right
-        Fill
     End Enum
 
     Public Class ControlContainer
@@ -50,14 +46,7 @@ Namespace DevExpress.XtraBars.Docking
             End Get
             Set(value As DockingStyle)
                 _dock = value
-                Select Case value
-                    Case DockingStyle.Top : MyBase.Dock = System.Windows.Forms.DockStyle.Top
-                    Case DockingStyle.Bottom : MyBase.Dock = System.Windows.Forms.DockStyle.Bottom
-                    Case DockingStyle.Left : MyBase.Dock = System.Windows.Forms.DockStyle.Left
-                    Case DockingStyle.Right : MyBase.Dock = System.Windows.Forms.DockStyle.Right
-                    Case DockingStyle.Fill : MyBase.Dock = System.Windows.Forms.DockStyle.Fill
-                    Case Else : MyBase.Dock = System.Windows.Forms.DockStyle.None
-                End Select
+                MyBase.Dock = If(value = DockingStyle.Right, System.Windows.Forms.DockStyle.Right, System.Windows.Forms.DockStyle.None)
             End Set
         End Property
 
@@ -80,16 +69,6 @@ Namespace DevExpress.XtraBars.Docking
         End Sub
     End Class
 
-    Public Class StringList
-        Inherits Collection(Of String)
-
-        Public Sub AddRange(values As String())
-            For Each v In values
-                Add(v)
-            Next
-        End Sub
-    End Class
-
     ' Puts its root panels on its form (those not placed there already).
     Public Class DockManager
         Inherits Component
@@ -106,7 +85,6 @@ Namespace DevExpress.XtraBars.Docking
         End Sub
 
         Public ReadOnly Property RootPanels As New DockPanelCollection
-        Public ReadOnly Property TopZIndexControls As New StringList
 
         Public Property Form As ContainerControl
             Get

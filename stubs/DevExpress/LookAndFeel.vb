@@ -6,15 +6,11 @@ Namespace DevExpress.LookAndFeel
 
     Public Enum LookAndFeelStyle
         Flat
-        UltraFlat
-        Style3D
-        Office2003
         Skin
     End Enum
 
     Public Class UserLookAndFeel
         Private Shared ReadOnly _default As New UserLookAndFeel() With {.UseDefaultLookAndFeel = False}
-        Private _skinName As String = "Caramel"
 
         Public Shared ReadOnly Property [Default] As UserLookAndFeel
             Get
@@ -25,19 +21,12 @@ Namespace DevExpress.LookAndFeel
         Public Property UseDefaultLookAndFeel As Boolean = True
         Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
 
-        Public Property SkinName As String
-            Get
-                Return _skinName
-            End Get
-            Set(value As String)
-                _skinName = value
-            End Set
-        End Property
+        Public Property SkinName As String = "Caramel"
 
         Public ReadOnly Property ActiveSkinName As String
             Get
                 If UseDefaultLookAndFeel AndAlso Me IsNot _default Then Return _default.ActiveSkinName
-                Return _skinName
+                Return SkinName
             End Get
         End Property
 

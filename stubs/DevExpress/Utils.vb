@@ -10,14 +10,11 @@ Namespace DevExpress.Utils
         [Default]
         Near
         Center
-        Far
     End Enum
 
     Public Enum VertAlignment
         [Default]
         Top
-        Center
-        Bottom
     End Enum
 
     Public Enum WordWrap
@@ -33,36 +30,10 @@ Namespace DevExpress.Utils
         Public Property UseTextOptions As Boolean
     End Class
 
+    ' Recorded only.
     Public Class TextOptions
-        Friend Changed As Action
-        Private _v As VertAlignment, _h As HorzAlignment, _w As WordWrap
-
         Public Property VAlignment As VertAlignment
-            Get
-                Return _v
-            End Get
-            Set(value As VertAlignment)
-                _v = value : Changed?.Invoke()
-            End Set
-        End Property
-
-        Public Property HAlignment As HorzAlignment
-            Get
-                Return _h
-            End Get
-            Set(value As HorzAlignment)
-                _h = value : Changed?.Invoke()
-            End Set
-        End Property
-
         Public Property WordWrap As WordWrap
-            Get
-                Return _w
-            End Get
-            Set(value As WordWrap)
-                _w = value : Changed?.Invoke()
-            End Set
-        End Property
     End Class
 
     ' Font and colours go straight onto the owning control, so they show and can be read back there.

@@ -14,22 +14,13 @@ Imports DevExpress.XtraEditors.Repository
 Namespace DevExpress.XtraBars
 
     Public Enum BarDockStyle
-        None
-        Left
         Top
-        Right
         Bottom
-        Standalone
     End Enum
 
     <Flags>
     Public Enum BarCanDockStyle
-        Floating = 1
-        Left = 2
-        Top = 4
-        Right = 8
         Bottom = 16
-        Standalone = 32
         All = 63
     End Enum
 
@@ -37,13 +28,10 @@ Namespace DevExpress.XtraBars
         Always
         Never
         OnlyInCustomizing
-        OnlyInRuntime
     End Enum
 
     Public Enum BarItemPaintStyle
         Standard
-        Caption
-        CaptionInMenu
         CaptionGlyph
     End Enum
 
@@ -54,7 +42,6 @@ Namespace DevExpress.XtraBars
     End Enum
 
     Public Enum BarStaticItemSize
-        None
         Content
         Spring
     End Enum
@@ -62,8 +49,6 @@ Namespace DevExpress.XtraBars
     <Flags>
     Public Enum BarLinkUserDefines
         None = 0
-        Caption = 1
-        PaintStyle = 2
         Width = 4
     End Enum
 
@@ -78,13 +63,11 @@ Namespace DevExpress.XtraBars
     Public Class ItemClickEventArgs
         Inherits EventArgs
 
-        Public Sub New(item As BarItem, link As BarItemLink)
+        Public Sub New(item As BarItem)
             Me.Item = item
-            Me.Link = link
         End Sub
 
         Public ReadOnly Property Item As BarItem
-        Public ReadOnly Property Link As BarItemLink
     End Class
 
     Public Delegate Sub ItemClickEventHandler(sender As Object, e As ItemClickEventArgs)
@@ -99,8 +82,6 @@ Namespace DevExpress.XtraBars
 
     ' One place on a bar, sub menu or popup menu where an item is shown.
     Public Class BarItemLink
-        Private _caption As String
-
         Friend Sub New(item As BarItem, beginGroup As Boolean)
             Me.Item = item
             Me.BeginGroup = beginGroup
@@ -110,21 +91,15 @@ Namespace DevExpress.XtraBars
         Public Property BeginGroup As Boolean
         Public Property Width As Integer
 
-        Public Property Caption As String
+        Public ReadOnly Property Caption As String
             Get
-                Return If(_caption, Item.Caption)
+                Return Item.Caption
             End Get
-            Set(value As String)
-                _caption = value
-                Item.UpdateViews()
-            End Set
         End Property
     End Class
 
     Public Class BarItemLinkCollection
-        Inherits Collection(Of BarItemLink)
-
-        Friend Changed As Action
+        Inherits EditorItemCollection(Of BarItemLink)
 
         Public Overloads Function Add(item As BarItem) As BarItemLink
             Return Add(item, False)
@@ -135,26 +110,6 @@ Namespace DevExpress.XtraBars
             Add(link)
             Return link
         End Function
-
-        Protected Overrides Sub InsertItem(index As Integer, item As BarItemLink)
-            MyBase.InsertItem(index, item)
-            Changed?.Invoke()
-        End Sub
-
-        Protected Overrides Sub RemoveItem(index As Integer)
-            MyBase.RemoveItem(index)
-            Changed?.Invoke()
-        End Sub
-
-        Protected Overrides Sub ClearItems()
-            MyBase.ClearItems()
-            Changed?.Invoke()
-        End Sub
-
-        Protected Overrides Sub SetItem(index As Integer, item As BarItemLink)
-            MyBase.SetItem(index, item)
-            Changed?.Invoke()
-        End Sub
     End Class
 
     ' How the designer lists the links of a bar or menu; each entry becomes a link at once.
@@ -176,14 +131,12 @@ Namespace DevExpress.XtraBars
         Public Sub New(userDefines As BarLinkUserDefines, item As BarItem, caption As String, beginGroup As Boolean, mostRecentlyUsed As Boolean, visible As Boolean, width As Integer)
             Me.New(item, beginGroup)
             Me.UserDefines = userDefines
-            Me.Caption = caption
             Me.Width = width
         End Sub
 
         Public ReadOnly Property Item As BarItem
         Public ReadOnly Property BeginGroup As Boolean
         Public ReadOnly Property UserDefines As BarLinkUserDefines
-        Public ReadOnly Property Caption As String
         Public ReadOnly Property Width As Integer
     End Class
 
@@ -205,7 +158,6 @@ Namespace DevExpress.XtraBars
         Protected Overrides Sub InsertItem(index As Integer, info As LinkPersistInfo)
             MyBase.InsertItem(index, info)
             Dim link As New BarItemLink(info.Item, info.BeginGroup)
-            If (info.UserDefines And BarLinkUserDefines.Caption) <> 0 Then link.Caption = info.Caption
             If (info.UserDefines And BarLinkUserDefines.Width) <> 0 Then link.Width = info.Width
             _links.Add(link)
         End Sub
@@ -368,20 +320,19 @@ Namespace DevExpress.XtraBars
 
         ' Does what a user's click on the item does (nothing while the item is disabled).
         Public Sub PerformClick()
-            Dim link = If(Views.Count > 0, TryCast(Views(0).Tag, BarItemLink), Nothing)
-            OnClick(link)
+            OnClick()
         End Sub
 
-        Protected Overridable Sub OnClick(link As BarItemLink)
+        Protected Overridable Sub OnClick()
             If Not Enabled Then Return
-            RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me, link))
+            RaiseEvent ItemClick(Me, New ItemClickEventArgs(Me))
         End Sub
 
         ' The real strip item for one link; it is kept in step with this item's properties.
         Friend Function CreateView(link As BarItemLink, place As ViewPlace) As ToolStripItem
             Dim view = NewView(place)
             view.Tag = link
-            AddHandler view.Click, Sub() OnClick(link)
+            AddHandler view.Click, Sub() OnClick()
             Views.Add(view)
             ApplyTo(view)
             Return view
@@ -405,7 +356,7 @@ Namespace DevExpress.XtraBars
         Protected Overridable Sub ApplyTo(view As ToolStripItem)
             Dim link = DirectCast(view.Tag, BarItemLink)
             view.Enabled = Enabled
-            view.Available = (Visibility = BarItemVisibility.Always OrElse Visibility = BarItemVisibility.OnlyInRuntime)
+            view.Available = (Visibility = BarItemVisibility.Always)
             view.Alignment = If(Alignment = BarItemLinkAlignment.Right, ToolStripItemAlignment.Right, ToolStripItemAlignment.Left)
             If link.Width > 0 Then view.AutoSize = False : view.Width = link.Width
             ' An edit item's editor keeps its own text.
@@ -415,8 +366,6 @@ Namespace DevExpress.XtraBars
             If UseOwnFont AndAlso OwnFont IsNot Nothing Then view.Font = OwnFont
             If TypeOf view Is ToolStripMenuItem OrElse Glyph Is Nothing OrElse PaintStyle = BarItemPaintStyle.CaptionGlyph Then
                 view.DisplayStyle = ToolStripItemDisplayStyle.ImageAndText
-            ElseIf PaintStyle = BarItemPaintStyle.Caption Then
-                view.DisplayStyle = ToolStripItemDisplayStyle.Text
             Else
                 view.DisplayStyle = ToolStripItemDisplayStyle.Image
             End If
@@ -469,14 +418,14 @@ Namespace DevExpress.XtraBars
                 End If
                 UpdateViews()
                 ' The designer's values (set while the manager initializes) raise no event.
-                If Manager Is Nothing OrElse Not Manager.IsLoading Then RaiseEvent CheckedChanged(Me, New ItemClickEventArgs(Me, Nothing))
+                If Manager Is Nothing OrElse Not Manager.IsLoading Then RaiseEvent CheckedChanged(Me, New ItemClickEventArgs(Me))
             End Set
         End Property
 
-        Protected Overrides Sub OnClick(link As BarItemLink)
+        Protected Overrides Sub OnClick()
             If Not Enabled Then Return
             If Not (Checked AndAlso GroupIndex <> 0 AndAlso Not AllowAllUp) Then Checked = Not Checked
-            MyBase.OnClick(link)
+            MyBase.OnClick()
         End Sub
 
         Protected Overrides Sub ApplyTo(view As ToolStripItem)
@@ -490,7 +439,6 @@ Namespace DevExpress.XtraBars
         Inherits BarItem
 
         Private _autoSize As BarStaticItemSize = BarStaticItemSize.Content
-        Private _width As Integer
         Private _border As BorderStyles
         Private _textAlignment As StringAlignment
 
@@ -504,15 +452,8 @@ Namespace DevExpress.XtraBars
             End Set
         End Property
 
+        ' Recorded only: the item sizes to its content or springs.
         Public Property Width As Integer
-            Get
-                Return _width
-            End Get
-            Set(value As Integer)
-                _width = value
-                UpdateViews()
-            End Set
-        End Property
 
         Public Property Border As BorderStyles
             Get
@@ -543,7 +484,6 @@ Namespace DevExpress.XtraBars
             MyBase.ApplyTo(view)
             view.TextAlign = If(TextAlignment = StringAlignment.Far, ContentAlignment.MiddleRight,
                                 If(TextAlignment = StringAlignment.Center, ContentAlignment.MiddleCenter, ContentAlignment.MiddleLeft))
-            If AutoSize = BarStaticItemSize.None AndAlso Width > 0 Then view.AutoSize = False : view.Width = Width
             Dim status = TryCast(view, ToolStripStatusLabel)
             If status IsNot Nothing Then
                 status.Spring = (AutoSize = BarStaticItemSize.Spring)
@@ -686,13 +626,7 @@ Namespace DevExpress.XtraBars
         End Property
 
         Private Shared Function ToDock(style As BarDockStyle) As DockStyle
-            Select Case style
-                Case BarDockStyle.Bottom : Return System.Windows.Forms.DockStyle.Bottom
-                Case BarDockStyle.Left : Return System.Windows.Forms.DockStyle.Left
-                Case BarDockStyle.Right : Return System.Windows.Forms.DockStyle.Right
-                Case BarDockStyle.None, BarDockStyle.Standalone : Return System.Windows.Forms.DockStyle.None
-                Case Else : Return System.Windows.Forms.DockStyle.Top
-            End Select
+            Return If(style = BarDockStyle.Bottom, System.Windows.Forms.DockStyle.Bottom, System.Windows.Forms.DockStyle.Top)
         End Function
 
         Friend Sub Realize(host As Control)
@@ -709,7 +643,6 @@ Namespace DevExpress.XtraBars
             Strip.Name = BarName
             Strip.Text = Text
             Strip.Dock = ToDock(DockStyle)
-            If DockStyle = BarDockStyle.Left OrElse DockStyle = BarDockStyle.Right Then Strip.LayoutStyle = ToolStripLayoutStyle.VerticalStackWithOverflow
             If Appearance.Options.UseBackColor Then
                 Try
                     Strip.BackColor = Appearance.BackColor
@@ -872,18 +805,13 @@ Namespace DevExpress.XtraBars
         End Sub
     End Class
 
-    ' A context menu of links, shown as a ContextMenuStrip.
+    ' A context menu of links; the suite never shows it, so its links are only kept.
     Public Class PopupMenu
         Inherits Component
         Implements ISupportInitialize
 
-        Private ReadOnly _views As LinkViews
-        Private ReadOnly _menu As New ContextMenuStrip
-
         Public Sub New()
             LinksPersistInfo = New LinksInfo(ItemLinks)
-            _views = New LinkViews(ItemLinks)
-            _views.AddTarget(_menu.Items, ViewPlace.DropDown)
         End Sub
 
         Public Sub New(container As IContainer)
@@ -895,10 +823,6 @@ Namespace DevExpress.XtraBars
         Public Property Name As String
         Public ReadOnly Property ItemLinks As New BarItemLinkCollection
         Public ReadOnly Property LinksPersistInfo As LinksInfo
-
-        Public Sub ShowPopup(screenPoint As Point)
-            _menu.Show(screenPoint)
-        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub

@@ -21,6 +21,12 @@ Namespace DevExpress.XtraEditors
 
         Public ReadOnly Property Appearance As AppearanceObject
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
+
+        ' Mono raises Load again each time it recreates the window's handle (a taskbar setting, for
+        ' example); the real form raises it only when the form is shown.
+        Protected Overrides Sub OnLoad(ByVal e As EventArgs)
+            If Not RecreatingHandle Then MyBase.OnLoad(e)
+        End Sub
     End Class
 
     Public Class SimpleButton
@@ -420,14 +426,12 @@ Namespace DevExpress.XtraEditors
     Public Enum LabelAutoSizeMode
         [Default]
         None
-        Horizontal
         Vertical
     End Enum
 
     Public Enum LabelLineOrientation
         [Default]
         Horizontal
-        Vertical
     End Enum
 
     Public Enum LineLocation
@@ -435,8 +439,6 @@ Namespace DevExpress.XtraEditors
         Top
         Center
         Bottom
-        Left
-        Right
     End Enum
 
     Public Class LabelControl
@@ -447,7 +449,6 @@ Namespace DevExpress.XtraEditors
         Public Sub New()
             Appearance = New AppearanceObject(Me)
             AutoSize = True
-            Appearance.TextOptions.Changed = AddressOf ApplyTextOptions
         End Sub
 
         Public ReadOnly Property Appearance As AppearanceObject
@@ -457,23 +458,16 @@ Namespace DevExpress.XtraEditors
         Public Property LineOrientation As LabelLineOrientation
         Public Property LineVisible As Boolean
 
-        ' None and Vertical keep the size the caller gives; the others size to the text.
+        ' None and Vertical keep the size the caller gives; Default sizes to the text.
         Public Shadows Property AutoSizeMode As LabelAutoSizeMode
             Get
                 Return _autoSizeMode
             End Get
             Set(value As LabelAutoSizeMode)
                 _autoSizeMode = value
-                AutoSize = (value = LabelAutoSizeMode.Default OrElse value = LabelAutoSizeMode.Horizontal)
+                AutoSize = (value = LabelAutoSizeMode.Default)
             End Set
         End Property
-
-        Private Sub ApplyTextOptions()
-            Dim t = Appearance.TextOptions
-            Dim row = If(t.VAlignment = VertAlignment.Center, 1, If(t.VAlignment = VertAlignment.Bottom, 2, 0))
-            Dim col = If(t.HAlignment = HorzAlignment.Center, 1, If(t.HAlignment = HorzAlignment.Far, 2, 0))
-            TextAlign = CType(CInt(Math.Pow(2, row * 4 + col)), ContentAlignment)
-        End Sub
     End Class
 
     ' NoBorder takes the border off; ContentImage is drawn in the middle of the panel.
@@ -598,13 +592,8 @@ Namespace DevExpress.XtraEditors.Mask
 
     Public Enum MaskType
         None
-        DateTime
-        DateTimeAdvancingCaret
-        Numeric
         RegEx
-        Regular
         Simple
-        Custom
     End Enum
 
     ' Only RegEx masks are enforced (on typing); the other settings are kept.

@@ -13,27 +13,17 @@ Namespace DevExpress.XtraNavBar
 
     Public Enum NavBarGroupStyle
         [Default]
-        SmallIconsText
         LargeIconsText
-        SmallIconsList
-        LargeIconsList
         ControlContainer
     End Enum
 
     Public Enum SkinExplorerBarViewScrollStyle
         [Default]
-        ScrollBar
         ScrollButtons
     End Enum
 
     Public Class NavBarLinkEventArgs
         Inherits EventArgs
-
-        Public Sub New(link As NavBarItemLink)
-            Me.Link = link
-        End Sub
-
-        Public ReadOnly Property Link As NavBarItemLink
     End Class
 
     Public Delegate Sub NavBarLinkEventHandler(sender As Object, e As NavBarLinkEventArgs)
@@ -73,8 +63,8 @@ Namespace DevExpress.XtraNavBar
             End Set
         End Property
 
-        Friend Sub RaiseLinkClicked(link As NavBarItemLink)
-            RaiseEvent LinkClicked(Me, New NavBarLinkEventArgs(link))
+        Friend Sub RaiseLinkClicked()
+            RaiseEvent LinkClicked(Me, New NavBarLinkEventArgs())
         End Sub
     End Class
 
@@ -224,7 +214,7 @@ Namespace DevExpress.XtraNavBar
                 .FlatStyle = FlatStyle.Flat, .TextAlign = ContentAlignment.MiddleLeft, .ImageAlign = ContentAlignment.MiddleLeft,
                 .TextImageRelation = TextImageRelation.ImageBeforeText, .Tag = link, .Cursor = Cursors.Hand}
             b.FlatAppearance.BorderSize = 0
-            AddHandler b.Click, Sub() link.Item.RaiseLinkClicked(link)
+            AddHandler b.Click, Sub() link.Item.RaiseLinkClicked()
             link.Item.Views.Add(b)
             _made.Add(b)
             Return b

@@ -68,7 +68,6 @@ Namespace LidorSystems.IntegralUI
     ''' <summary>Whether an embedded control is drawn as a captured image; recorded only.</summary>
     Public Enum ControlImageCaptured
         None
-        Always
     End Enum
 
 End Namespace

@@ -340,7 +340,7 @@ Namespace LidorSystems.IntegralUI.Lists
         End Sub
 
         Friend Sub SelectItem(ByVal item As ListBaseItem, ByVal value As Boolean)
-            If item.Twin.Selected = value Then Return
+            Dim wasSelected As Boolean = item.Twin.Selected
             _syncing = True
             Try
                 If value Then
@@ -351,7 +351,7 @@ Namespace LidorSystems.IntegralUI.Lists
             Finally
                 _syncing = False
             End Try
-            If value Then
+            If value AndAlso Not wasSelected Then
                 _focused = DirectCast(item, ListViewItem)
                 RaiseEvent AfterSelect(Me, New ObjectEventArgs(item))
             End If

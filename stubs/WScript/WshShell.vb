@@ -15,11 +15,9 @@ Namespace WScript
     End Class
 
     Public Class WshShortcut
-        Public ReadOnly Property FullName As String
+        Private ReadOnly FullName As String
         Public Property TargetPath As String = ""
         Public Property Arguments As String = ""
-        Public Property WorkingDirectory As String = ""
-        Public Property Description As String = ""
         Public Property IconLocation As String = ""
 
         Friend Sub New(ByVal PathLink As String)
@@ -33,8 +31,6 @@ Namespace WScript
                     Select Case line.Substring(0, i)
                         Case "TargetPath" : TargetPath = value
                         Case "Arguments" : Arguments = value
-                        Case "WorkingDirectory" : WorkingDirectory = value
-                        Case "Description" : Description = value
                         Case "IconLocation" : IconLocation = value
                     End Select
                 Next
@@ -43,8 +39,7 @@ Namespace WScript
         End Sub
 
         Public Sub Save()
-            File.WriteAllLines(FullName, New String() {"TargetPath=" & TargetPath, "Arguments=" & Arguments, _
-               "WorkingDirectory=" & WorkingDirectory, "Description=" & Description, "IconLocation=" & IconLocation})
+            File.WriteAllLines(FullName, New String() {"TargetPath=" & TargetPath, "Arguments=" & Arguments, "IconLocation=" & IconLocation})
         End Sub
     End Class
 

@@ -6,10 +6,7 @@ Imports BradeLor.VALDETIA
 Public Class CheckTests : Inherits UpdateTest
     <Fact>
     Public Sub ANewerVersionIsOfferedWithItsNotesAndDownload()
-        Serve(Newer)
-        AnswerNext("No")
-        Dim f As UpdateForm = Open()
-        WaitFor(Function() f.DownloadButton.Enabled)
+        Dim f As UpdateForm = OpenNewer()
         Assert.True(f.NeverAskButton.Enabled)
         Assert.Contains(Newer & vbNewLine & "Current Version: " & Functions.AppVersion(), f.MessageLabel.Text)
         Assert.Equal(Site & "update/notes.html", f._installerUrl)
@@ -50,10 +47,7 @@ Public Class ActionTests : Inherits UpdateTest
     Public Sub TheOfferedFileIsDownloadedIntoTheDocumentsFolder()
         Dim target As String = Path.Combine(My.Computer.FileSystem.SpecialDirectories.MyDocuments, "FenreLor", "suite-update-1.1.0.zip")
         File.Delete(target)
-        Serve(Newer)
-        AnswerNext("No")
-        Dim f As UpdateForm = Open()
-        WaitFor(Function() f.DownloadButton.Enabled)
+        Dim f As UpdateForm = OpenNewer()
         AnswerNext("No")
         f.DownloadButton.PerformClick()
         WaitFor(Function() f.DownloadButton.Text = "Try again...")
@@ -65,14 +59,11 @@ Public Class ActionTests : Inherits UpdateTest
 
     <Fact>
     Public Sub AVersionNeverToBeAskedAgainStaysSilent()
-        Serve(Newer)
-        AnswerNext("No")
-        Dim f As UpdateForm = Open()
-        WaitFor(Function() f.NeverAskButton.Enabled)
+        Dim f As UpdateForm = OpenNewer()
         AnswerNext("Yes")
         f.NeverAskButton.PerformClick()
         Assert.True(LastCheck() > 0)
-        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(Registry.SevenFixRegistry(False) & "updater", False)
+        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(Suite & "\updater", False)
         Dim g As UpdateForm = Open(Silent:=True)
         WaitFor(Function() LastCheck() > 0)
         Assert.True(g.IsDisposed)
@@ -80,8 +71,7 @@ Public Class ActionTests : Inherits UpdateTest
 
     <Fact>
     Public Sub TheWebsiteButtonAsksTheBrowserForTheDownloadPage()
-        Dim log As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "xdg-open.log")
-        File.Delete(log)
+        Dim log As String = ClearedLog("xdg-open.log")
         OpenLatest().WebsiteButton.PerformClick()
         Assert.Equal({Site & "update/"}, ReadLog(log))
     End Sub
@@ -97,8 +87,7 @@ Public Class ActionTests : Inherits UpdateTest
 
     <Fact>
     Public Sub ClosingTheWindowStartsTheUpdaterBesideIt()
-        Dim log As String = PlantProgram(Functions.AppPath().TrimEnd("\"c), "Updater.exe")
-        File.Delete(log)
+        Dim log As String = PlantProgram("Updater.exe")
         OpenLatest().Close()
         Assert.Equal({"Updater.exe"}, ReadLog(log))
         File.Delete(Functions.AppPath() & "Updater.exe")

@@ -1,6 +1,5 @@
 Imports System.IO
 Imports System.Reflection
-Imports Xunit
 Imports BradeLor.VALDETIA
 
 ''' <summary>
@@ -17,7 +16,7 @@ Public MustInherit Class UpdateTest
 
     Protected Sub New()
         Declares.Website = Site
-        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(Registry.SevenFixRegistry(False) & "updater", False)
+        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(Suite & "\updater", False)
         File.Delete(Functions.AppPath() & "Update.ddx")
     End Sub
 
@@ -44,11 +43,11 @@ Public MustInherit Class UpdateTest
     End Function
 
     ''' <summary>
-    ''' The manifest offers Version (or holds Text as it is), at this server's address.
+    ''' The manifest offers Version, at this server's address.
     ''' </summary>
-    Protected Shared Sub Serve(ByVal Version As String, Optional ByVal Text As String = Nothing)
-        If Text Is Nothing Then Text = File.ReadAllText(Functions.AppPath() & "update-server/update/manifest.xml").Replace("<latest>1.1.0<", "<latest>" & Version & "<").Replace("http://localhost:8765/", Site)
-        File.WriteAllText(Path.Combine(served, "update/manifest.xml"), Text)
+    Protected Shared Sub Serve(ByVal Version As String)
+        Dim text As String = File.ReadAllText(Functions.AppPath() & "update-server/update/manifest.xml").Replace("<latest>1.1.0<", "<latest>" & Version & "<").Replace("http://localhost:8765/", Site)
+        File.WriteAllText(Path.Combine(served, "update/manifest.xml"), text)
     End Sub
 
     ''' <summary>
@@ -74,25 +73,16 @@ Public MustInherit Class UpdateTest
     End Function
 
     ''' <summary>
-    ''' Lets the window work (manifest, download, dialogs) until Done, for up to ten seconds.
+    ''' Opens the window over a manifest offering a newer version, and answers No when it asks to
+    ''' download it at once.
     ''' </summary>
-    Protected Shared Sub WaitFor(ByVal Done As Func(Of Boolean))
-        Dim until As Date = Now.AddSeconds(10)
-        ' A dialog nobody answers is closed at that time, so the test fails instead of waiting.
-        Using guard As New Timer With {.Interval = 200, .Enabled = True}
-            AddHandler guard.Tick, Sub()
-                                       If Now < until Then Exit Sub
-                                       For Each dialog As Form In Application.OpenForms.Cast(Of Form)().Where(Function(d) d.Modal).ToArray()
-                                           dialog.Close()
-                                       Next
-                                   End Sub
-            Do Until Done() OrElse Now > until
-                Application.DoEvents()
-                Threading.Thread.Sleep(20)
-            Loop
-        End Using
-        Assert.True(Done())
-    End Sub
+    Protected Function OpenNewer() As UpdateForm
+        Serve(Newer)
+        AnswerNext("No")
+        Dim f As UpdateForm = Open()
+        WaitFor(Function() f.DownloadButton.Enabled)
+        Return f
+    End Function
 
     Protected Shared Function LastCheck() As Integer
         Return Registry.RegIntegerRead("updater", "lastcheck", 0)

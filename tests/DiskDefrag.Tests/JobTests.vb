@@ -96,17 +96,16 @@ Public Class ResultTests : Inherits DiskTest
         Dim listed As String()() = Nothing
         WhenShown(Of StatisticsForm)(Sub(list)
                                          listed = Find(Of ListView)(list, "FileList").Items.Cast(Of ListViewItem).Select(Function(i) Texts(i)).ToArray()
-                                         list.Close()
                                      End Sub)
         Summary(form).Items(0).Selected = True
-        ClickLink(form, "DetailsLink")
+        Click(form, "DetailsLink")
         Dim expected = Junk.Select(Function(n) IO.Path.Combine(Volume, n)).Select(Function(p) {IO.Path.GetFileName(p), Common.ConvertBytes(New IO.FileInfo(p).Length, convTo.MB, True), IO.Path.GetExtension(p).Substring(1).ToUpper() & " File", IO.Path.GetDirectoryName(p)})
         Assert.Equal(expected.OrderBy(Function(r) r(0)).ToArray(), listed.OrderBy(Function(r) r(0)).ToArray())
 
         Summary(form).Items(0).Selected = False
         Summary(form).Items(1).Selected = True
         AnswerNext("Close")
-        ClickLink(form, "DetailsLink")
+        Click(form, "DetailsLink")
         Assert.Empty(Application.OpenForms.OfType(Of BradeLor.ddxMsg))
     End Sub
 
@@ -132,13 +131,13 @@ Public Class CleanTests : Inherits DiskTest
         Scan(form, 0)
         AnswerNext("Yes")
         Click(form, "DeleteButton")
-        Assert.Equal({Declares.Website & BradeLor.frm_about.page_purchase}, Browsed(1))
+        Assert.Equal({Declares.Website & BradeLor.frm_about.page_purchase}, ReadLog(Pages, 1))
         Assert.All(Junk, Sub(n) Assert.True(IO.File.Exists(IO.Path.Combine(Volume, n))))
     End Sub
 
     <Fact>
     Public Sub BehindTheCheckTheJunkIsDeletedTheTrashEmptiedAndTheDriveDefragmented()
-        Dim trash As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), ".local/share/Trash/files/old.txt")
+        Dim trash As String = IO.Path.Combine(Home, ".local/share/Trash/files/old.txt")
         IO.Directory.CreateDirectory(IO.Path.GetDirectoryName(trash))
         IO.File.WriteAllText(trash, "x")
         Dim form As MainForm = Open()
@@ -158,18 +157,15 @@ Public Class LinkTests : Inherits DiskTest
     Public Sub OptionsOpenTheRegistrationAndHelpAndWebsiteAreBrowsed()
         Dim form As MainForm = Open()
         Dim shown As Boolean
-        WhenShown(Of BradeLor.frm_about)(Sub(about)
-                                             shown = True
-                                             about.Close()
-                                         End Sub)
+        WhenShown(Of BradeLor.frm_about)(Sub(about) shown = True)
         Click(form, "OptionsButton")
         Assert.True(shown)
         Click(form, "HelpButton")
         AnswerNext("OK")
-        ClickLink(form, "WarningLink")
-        Dim pages As String() = Browsed(2).OrderBy(Function(p) p, StringComparer.Ordinal).ToArray()
-        Assert.EndsWith("userguide.html", pages(0))
-        Assert.Equal(Declares.Website, pages(1))
+        Click(form, "WarningLink")
+        Dim browsed As String() = ReadLog(Pages, 2).OrderBy(Function(p) p, StringComparer.Ordinal).ToArray()
+        Assert.EndsWith("userguide.html", browsed(0))
+        Assert.Equal(Declares.Website, browsed(1))
     End Sub
 End Class
 
@@ -182,7 +178,7 @@ Public Class OneClickTests : Inherits DiskTest
         AnswerNext("Yes")
         Scan(form, 0)
         Assert.Equal(2, Summary(form).Items.Count)
-        Assert.Equal({Declares.Website & BradeLor.frm_about.page_purchase}, Browsed(1))
+        Assert.Equal({Declares.Website & BradeLor.frm_about.page_purchase}, ReadLog(Pages, 1))
         Assert.All(Junk, Sub(n) Assert.True(IO.File.Exists(IO.Path.Combine(Volume, n))))
         Assert.False(form.IsDisposed)
     End Sub

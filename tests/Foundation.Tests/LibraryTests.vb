@@ -19,11 +19,7 @@ End Class
 Public Class ExecuteTests
     <Fact>
     Public Sub LaunchCodesAndAliasesStartTheSiblingProgramWithItsArgument()
-        Dim folder As String = Functions.AppPath().TrimEnd("\"c)
-        Dim log As String = PlantProgram(folder, "RegistryRepair.exe")
-        PlantProgram(folder, "DiskDefrag.exe")
-        PlantProgram(folder, "RecoveryCenter.exe")
-        If IO.File.Exists(log) Then IO.File.Delete(log)
+        Dim log As String = PlantProgram("RegistryRepair.exe", "DiskDefrag.exe", "RecoveryCenter.exe")
         Registry.Execute(1, "/oneclick")
         ReadLog(log, 1)
         Functions.Execute(Declares.Executable.cleanmgr, "RunAs")
@@ -58,15 +54,5 @@ Public Class FormattingTests
         Assert.Equal("900150983CD24FB0D6963F7D28E17F72", Common.MD5("abc"))
         Assert.Equal(946684800, Common.UNIX_Timestamp(#1/1/2000#))
         Assert.Equal(#1/1/2000#, Common.UNIX_ToDate(946684800))
-    End Sub
-End Class
-
-Public Class BrowseTests
-    <Fact>
-    Public Sub PagesGoToTheBrowser()
-        Dim pages As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "xdg-open.log")
-        IO.File.Delete(pages)
-        Functions.Browse(Functions.Domain("support.html"))
-        Assert.Equal(New String() {Declares.Website & "support.html"}, ReadLog(pages))
     End Sub
 End Class

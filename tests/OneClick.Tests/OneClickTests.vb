@@ -1,5 +1,4 @@
 Imports System.IO
-Imports System.Reflection
 Imports Xunit
 Imports BradeLor
 Imports BradeLor.VALDETIA
@@ -13,51 +12,23 @@ Public Class OneClickTests
     Implements IDisposable
 
     Private ReadOnly folder As String = Functions.AppPath().TrimEnd("\"c)
-    Private ReadOnly log As String = Path.Combine(folder, "started.log")
+    Private ReadOnly log As String = PlantProgram("RegistryRepair.exe", "RegistryDefrag.exe", "DiskDefrag.exe", "StartCenter.exe", "StartupMgr.exe", "RegistryEditor.exe", "SysRestore.exe")
     Private ReadOnly opened As New List(Of MainForm)
     Private sleeper As Process
-
-    Public Sub New()
-        File.Delete(log)
-        For Each program As String In {"RegistryRepair.exe", "RegistryDefrag.exe", "DiskDefrag.exe", "StartCenter.exe", "StartupMgr.exe", "RegistryEditor.exe", "SysRestore.exe"}
-            PlantProgram(folder, program)
-        Next
-    End Sub
 
     ''' <summary>Turns on the named flags (sections of oneclick.ini, Run=1) and opens the window.</summary>
     Private Function Open(ByVal ParamArray flagsOn As String()) As MainForm
         File.WriteAllLines(Path.Combine(folder, UiText.USM), flagsOn.SelectMany(Function(s) {"[" & s & "]", "Run=1"}))
         Dim f As New MainForm
         opened.Add(f)
-        ServiceTimer(f).Interval = 300
+        Part(Of Timer)(f, "ServiceTimer").Interval = 300
         f.Show()
         Application.DoEvents()
         Return f
     End Function
 
-    Private Shared Function ServiceTimer(ByVal f As MainForm) As Timer
-        Return CType(GetType(MainForm).GetProperty("ServiceTimer", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f, Nothing), Timer)
-    End Function
-
-    Private Shared Sub Pump(ByVal done As Func(Of Boolean), Optional ByVal seconds As Double = 10)
-        Dim limit As Date = Now.AddSeconds(seconds)
-        Do Until done() OrElse Now > limit
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
-    End Sub
-
     Private Shared Function Balloons() As String()
         Return Application.OpenForms.Cast(Of Form).Where(Function(w) TypeOf w IsNot MainForm).Select(Function(w) w.Text).ToArray()
-    End Function
-
-    ''' <summary>Clicks each item, waiting for its line in LogFile, and returns the lines.</summary>
-    Private Shared Function ClickEach(ByVal logFile As String, ByVal ParamArray items As ToolStripItem()) As String()
-        For i As Integer = 0 To items.Length - 1
-            items(i).PerformClick()
-            ReadLog(logFile, i + 1)
-        Next
-        Return ReadLog(logFile, items.Length)
     End Function
 
     ''' <summary>A running process under a step's process name (a copy of sleep).</summary>
@@ -84,8 +55,7 @@ Public Class OneClickTests
     <Fact>
     Public Sub FlaggedStepsStartOnceEachInOrderAndTheRunnerExits()
         Dim f As MainForm = Open("Scheduler", "RegistryRepair", "DiskDefrag")
-        Pump(Function() f.IsDisposed)
-        Assert.True(f.IsDisposed)
+        WaitFor(Function() f.IsDisposed)
         Assert.Equal({"RegistryRepair.exe /oneclick", "DiskDefrag.exe /oneclick"}, ReadLog(log, 2))
     End Sub
 
@@ -93,10 +63,11 @@ Public Class OneClickTests
     Public Sub AStepWaitsUntilTheStepBeforeItIsGone()
         StartNamed("RegistryRepair")
         Dim f As MainForm = Open("Scheduler", "RegistryRepair", "RegistryDefrag")
-        Pump(Function() False, 2)
+        Dim later As Date = Now.AddSeconds(2)
+        WaitFor(Function() Now > later)
         Assert.Equal({"RegistryRepair.exe /oneclick"}, ReadLog(log, 1))
         sleeper.Kill()
-        Pump(Function() f.IsDisposed)
+        WaitFor(Function() f.IsDisposed)
         Assert.Equal({"RegistryRepair.exe /oneclick", "RegistryDefrag.exe /oneclick"}, ReadLog(log, 2))
     End Sub
 
@@ -105,8 +76,7 @@ Public Class OneClickTests
         StartNamed("RegistryDefrag")
         Dim f As MainForm = Open("Scheduler", "RegistryRepair")
         f.StopAllItem.PerformClick()
-        Pump(Function() f.IsDisposed)
-        Assert.True(f.IsDisposed)
+        WaitFor(Function() f.IsDisposed)
         Assert.True(sleeper.WaitForExit(5000))
         Assert.False(File.Exists(log))
     End Sub
@@ -121,21 +91,14 @@ Public Class OneClickTests
     <Fact>
     Public Sub HelpItemsOpenTheAboutDialogAndThePagesAndExitEnds()
         Dim f As MainForm = Open("Scheduler")
-        ServiceTimer(f).Stop()
+        Part(Of Timer)(f, "ServiceTimer").Stop()
         Dim abouts As Integer
-        Dim closer As New Timer With {.Interval = 50, .Enabled = True}
-        AddHandler closer.Tick, Sub()
-                                    For Each about As frm_about In Application.OpenForms.OfType(Of frm_about)().ToArray()
-                                        If about.Modal Then abouts += 1 : about.Close()
-                                    Next
-                                End Sub
+        WhenEverShown(Of frm_about)(Sub(about) abouts += 1)
         f.AboutItem.PerformClick()
         f.ContactItem.PerformClick()
-        closer.Dispose()
         Assert.Equal(2, abouts)
 
-        Dim pages As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "xdg-open.log")
-        File.Delete(pages)
+        Dim pages As String = ClearedLog("xdg-open.log")
         Assert.Equal({Declares.Website, Declares.Website & "support.html", Declares.Website & "forum.html"},
                      ClickEach(pages, f.WebsiteItem, f.SupportItem, f.ForumItem))
 

@@ -5,7 +5,6 @@ Imports jalnemex_recoverycenter
 
 Public Class BackupTests
     Private Const Help As String = "HKEY_LOCAL_MACHINE\Software\Microsoft\Windows\Help"
-    Private ReadOnly Home As String = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile)
 
     <Fact>
     Public Sub BackupsAreListedWithDateAndEntryCountAndRefreshShowsNewOnes()
@@ -36,7 +35,6 @@ Public Class BackupTests
         Using form As backup = Open(0)
             form.BarButtonItem3.PerformClick()
         End Using
-        Checked()
         Assert.Equal({"a.hlp|Help Files|C:\a\|" & Help & "|True", "gone.lnk|Recently Used Shortcut List|C:\gone.txt|C:\Recent|True"}, rows)
         Assert.Equal("2 Items", status)
     End Sub
@@ -44,7 +42,7 @@ Public Class BackupTests
     <Fact>
     Public Sub RestorePutsValuesBackWithTheirKindsImportsTheRegPartRebuildsShortcutsAndAsksForTheRestart()
         Clean()
-        Dim f As String = IO.Path.Combine(Dir(), Guid.NewGuid.ToString("N"))
+        Dim f As String = IO.Path.Combine(OwnStore(), Guid.NewGuid.ToString("N"))
         IO.Directory.CreateDirectory(IO.Path.Combine(f, "Recent"))
         Dim sharedDlls As String = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\SharedDLLs"
         Dim orphan As String = "SOFTWARE\Microsoft\Windows\CurrentVersion\Uninstall\Orphan" & Guid.NewGuid.ToString("N")
@@ -52,11 +50,11 @@ Public Class BackupTests
         WriteBackup("1600000000", {sharedDlls, f & "/gone.dll", "3", "SharedFilesAssemblies"}, {Help, "gone.hlp", f & "/help/", "HelpFiles"}, _
                     {"HKEY_LOCAL_MACHINE\" & orphan, "(Default)", reg, "AddRemoveProgramEntries"}, _
                     {(f & "/Recent").Replace("/", "\"), "gone.lnk", f & "/gone.txt", "RecentlyUsedShortcuts"})
-        IO.File.Delete(IO.Path.Combine(Home, "shutdown.log"))
+        Dim restarts As String = ClearedLog("shutdown.log")
         Using form As backup = Open(0)
             AnswerNext("Restore")
             AnswerNext("Restart Now")
-            ClickLink(form.LinkLabel1)
+            Click(form.LinkLabel1)
         End Using
         Assert.Equal(3, Registry.GetValue(sharedDlls, f & "/gone.dll", Nothing))
         Assert.Equal(RegistryValueKind.DWord, Registry.LocalMachine.OpenSubKey(sharedDlls.Substring(19)).GetValueKind(f & "/gone.dll"))
@@ -66,7 +64,7 @@ Public Class BackupTests
             Assert.Equal(5, key.GetValue("Size"))
         End Using
         Assert.Contains("TargetPath=" & f & "/gone.txt", IO.File.ReadAllLines(IO.Path.Combine(f, "Recent", "gone.lnk")))
-        Assert.Equal({"-r -t 05"}, ReadLog(IO.Path.Combine(Home, "shutdown.log")))
+        Assert.Equal({"-r -t 05"}, ReadLog(restarts))
     End Sub
 
     <Fact>
@@ -100,7 +98,7 @@ Public Class BackupTests
         WriteBackup("1600000000", {Help, "a.hlp", "C:\a\", "HelpFiles"})
         Using form As backup = Open()
             AnswerNext("Delete")
-            Dim title As Func(Of String) = AnswerNextTitle("OK")
+            Dim title As Func(Of String) = AnswerNext("OK")
             form.BarButtonItem4.PerformClick()
             Assert.Equal("No Backup Selected", title())
         End Using
@@ -116,15 +114,8 @@ Public Class BackupTests
                                     End Sub)
         Using form As backup = Open()
             form.BarButtonItem14.PerformClick()
-            Checked()
             Assert.Equal("Restore Point Created", form.BarStaticItem2.Caption)
         End Using
         Assert.Contains(IO.File.ReadAllLines(IO.Path.Combine(Home, ".systemrestore", "points.txt")), Function(l) l.EndsWith(vbTab & "Before the test"))
-    End Sub
-
-    ''' <summary>What a click on the link label does.</summary>
-    Private Shared Sub ClickLink(ByVal link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-            .Invoke(link, {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 End Class

@@ -3,31 +3,15 @@ Imports jalnemex_recoverycenter
 
 ''' <summary>
 ''' Backups in RegistryRepair's format (RegistryRepair\Backup\&lt;unix
-''' time&gt;, one multi-string a entry), a machine-wide registry store of this test process's own,
-''' and the Recovery Center's window over them.
+''' time&gt;, one multi-string a entry), in a machine-wide registry store of this test process's own
+''' (OwnStore), and the Recovery Center's window over them.
 ''' </summary>
 Public Module Fixture
-    Public ReadOnly Suite As String = BradeLor.VALDETIA.Registry.SevenFixRegistry(False).TrimEnd("\"c)
     Public ReadOnly Backups As String = Suite & "\RegistryRepair\Backup"
-
-    Private _dir As String
-
-    ''' <summary>
-    ''' A folder of this test process. Its first use sends HKLM to a store in it (Mono reads
-    ''' MONO_REGISTRY_PATH at the first machine-wide access; regedit, a child, inherits it).
-    ''' </summary>
-    Public Function Dir() As String
-        If _dir Is Nothing Then
-            _dir = IO.Path.Combine(IO.Path.GetTempPath(), "recovery" & Guid.NewGuid.ToString("N"))
-            IO.Directory.CreateDirectory(_dir)
-            Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", IO.Path.Combine(_dir, "registry"))
-        End If
-        Return _dir
-    End Function
 
     ''' <summary>Removes every backup and setting of the suite.</summary>
     Public Sub Clean()
-        Dir()
+        OwnStore()
         Registry.CurrentUser.DeleteSubKeyTree(Suite, False)
     End Sub
 
@@ -49,52 +33,4 @@ Public Module Fixture
         Return form
     End Function
 
-    ''' <summary>Clicks the button Caption of the next modal message; gives that message's title.</summary>
-    Public Function AnswerNextTitle(ByVal Caption As String) As Func(Of String)
-        Dim title As String = Nothing
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       Dim b As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.Text = Caption)
-                                       If f.Modal AndAlso b IsNot Nothing Then
-                                           timer.Stop()
-                                           title = f.Text
-                                           b.PerformClick()
-                                           Exit Sub
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Return Function() title
-    End Function
-
-    ''' <summary>What failed inside the last WhenShown check (thrown again by Checked).</summary>
-    Private Failure As Exception
-
-    Public Sub Checked()
-        Dim ex As Exception = Failure
-        Failure = Nothing
-        If ex IsNot Nothing Then Throw New Exception("In the dialog: " & ex.Message, ex)
-    End Sub
-
-    ''' <summary>Runs Check on the next modal form of type T once it shows, then closes it.</summary>
-    Public Sub WhenShown(Of T As Form)(ByVal Check As Action(Of T))
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If TypeOf f Is T AndAlso f.Modal AndAlso f.Visible Then
-                                           timer.Stop()
-                                           Try
-                                               Check(DirectCast(f, T))
-                                           Catch ex As Exception
-                                               Failure = ex
-                                           Finally
-                                               If f.Visible Then f.Close()
-                                           End Try
-                                           Exit Sub
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-    End Sub
 End Module

@@ -24,25 +24,17 @@ Public Class MenuTests
     <Fact>
     Public Sub UtilitiesStartTheSuitesPrograms()
         Clean()
-        Dim folder As String = Functions.AppPath().TrimEnd("\"c)
-        Dim log As String = PlantProgram(folder, "StartupMgr.exe")
-        IO.File.Delete(log)
-        PlantProgram(folder, "RegistryDefrag.exe")
+        Dim log As String = PlantProgram("StartupMgr.exe", "RegistryDefrag.exe")
         Using form As backup = Open()
-            form.BarButtonItem21.PerformClick()
-            ReadLog(log)
-            form.BarButtonItem22.PerformClick()
+            Assert.Equal({"StartupMgr.exe RunAs", "RegistryDefrag.exe RunAs"}, ClickEach(log, form.BarButtonItem21, form.BarButtonItem22))
         End Using
-        Assert.Equal({"StartupMgr.exe RunAs", "RegistryDefrag.exe RunAs"}, ReadLog(log, 2))
     End Sub
 
     <Fact>
     Public Sub SupportOpensThePagesTheUpdaterAndTheRegistration()
         Clean()
-        Dim pages As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "xdg-open.log")
-        IO.File.Delete(pages)
-        Dim log As String = PlantProgram(Functions.AppPath().TrimEnd("\"c), "CheckUpdates.exe")
-        IO.File.Delete(log)
+        Dim pages As String = ClearedLog("xdg-open.log")
+        Dim log As String = PlantProgram("CheckUpdates.exe")
         Dim shown As Boolean = False
         WhenShown(Of BradeLor.frm_about)(Sub(d) shown = True)
         Using form As backup = Open()
@@ -50,7 +42,6 @@ Public Class MenuTests
             form.BarButtonItem7.PerformClick()
             form.BarButtonItem10.PerformClick()
         End Using
-        Checked()
         Assert.True(shown)
         Assert.Equal({Declares.Website & "support"}, ReadLog(pages))
         Assert.Equal({"CheckUpdates.exe"}, ReadLog(log))

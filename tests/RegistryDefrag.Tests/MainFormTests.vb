@@ -1,43 +1,27 @@
 Imports Xunit
-Imports System.Reflection
 Imports BradeLor.VALDETIA
 Imports udefrag_wrapper
 
 ''' <summary>
 ''' Opens RegistryDefrag's MainForm as the program starts it. The run goes over the bare root volume,
-''' which UDEFRAG_ROOT points at a fresh folder the test makes: four small files, a subfolder and two
-''' files written in turns (in pieces on most file systems). My.Settings start from their defaults.
+''' a folder the test makes (MakeVolume): four small files, a subfolder and two files in pieces.
+''' My.Settings start from their defaults.
 ''' </summary>
 Public Class MainFormTests
     Implements IDisposable
 
-    Private ReadOnly Volume As String = IO.Path.Combine(IO.Path.GetTempPath(), "rdvol" & Guid.NewGuid.ToString("N"))
-    Private ReadOnly Home As String = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile)
+    Private ReadOnly Volume As String = MakeVolume("a.txt", "b.txt", "sub" & IO.Path.DirectorySeparatorChar & "c.txt", "d.txt")
     Private ReadOnly SettingsFile As String = Functions.AppPath() & "settings.ini"
     Private ReadOnly Settings As Configuration.ApplicationSettingsBase = CType(GetType(MainForm).Assembly.GetType("My.MySettings").GetProperty("Default").GetValue(Nothing), Configuration.ApplicationSettingsBase)
+    Private ReadOnly Restarts As String = ClearedLog("shutdown.log")
+    Private ReadOnly Pages As String = ClearedLog("xdg-open.log")
     Private ReadOnly opened As New List(Of MainForm)
-    Private ReadOnly watch As New Timer With {.Interval = 50}
-    Private ReadOnly answered As New HashSet(Of Form)
     Private answer As Action(Of BradeLor.frm_about)
 
     Public Sub New()
         Settings.Reset()
         IO.File.Delete(SettingsFile)
-        IO.File.Delete(IO.Path.Combine(Home, "shutdown.log"))
-        IO.File.Delete(IO.Path.Combine(Home, "xdg-open.log"))
-        IO.Directory.CreateDirectory(IO.Path.Combine(Volume, "sub"))
-        For Each name As String In {"a.txt", "b.txt", "sub" & IO.Path.DirectorySeparatorChar & "c.txt", "d.txt"}
-            IO.File.WriteAllText(IO.Path.Combine(Volume, name), name)
-        Next
-        Using one As New IO.FileStream(IO.Path.Combine(Volume, "frag1.dat"), IO.FileMode.Create), two As New IO.FileStream(IO.Path.Combine(Volume, "frag2.dat"), IO.FileMode.Create)
-            For i As Integer = 1 To 8
-                one.Write(New Byte(4095) {}, 0, 4096) : one.Flush(True)
-                two.Write(New Byte(4095) {}, 0, 4096) : two.Flush(True)
-            Next
-        End Using
-        Environment.SetEnvironmentVariable("UDEFRAG_ROOT", Volume)
-        AddHandler watch.Tick, AddressOf AnswerNags
-        watch.Start()
+        WhenEverShown(Of BradeLor.frm_about)(Sub(about) answer(about))
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -45,7 +29,6 @@ Public Class MainFormTests
             WaitForRun(form)
             form.Dispose()
         Next
-        watch.Dispose()
         IO.Directory.Delete(Volume, True)
         IO.File.Delete(SettingsFile)
     End Sub
@@ -55,7 +38,7 @@ Public Class MainFormTests
     ''' when Mono makes the window anew): Nag answers it, else "Decide later" does.
     ''' </summary>
     Private Function Open(Optional ByVal Nag As Action(Of BradeLor.frm_about) = Nothing) As MainForm
-        answer = If(Nag, Sub(about) ClickLink(Find(Of LinkLabel)(about, "link_decidelater")))
+        answer = If(Nag, Sub(about) Click(Find(Of LinkLabel)(about, "link_decidelater")))
         Dim form As New MainForm
         opened.Add(form)
         form.Show()
@@ -63,27 +46,9 @@ Public Class MainFormTests
         Return form
     End Function
 
-    Private Sub AnswerNags()
-        For Each about In Application.OpenForms.OfType(Of BradeLor.frm_about)().Where(Function(f) f.Visible AndAlso answered.Add(f)).ToArray()
-            answer(about)
-        Next
-    End Sub
-
     Private Shared Sub WaitForRun(ByVal form As MainForm)
-        Dim until As Date = Now.AddSeconds(60)
-        Do While form.BackgroundTask.IsBusy AndAlso Now < until
-            Application.DoEvents()
-            Threading.Thread.Sleep(20)
-        Loop
+        WaitFor(Function() Not form.BackgroundTask.IsBusy, 60)
         Application.DoEvents()
-    End Sub
-
-    Private Shared Sub Raise(ByVal target As Control, ByVal method As String)
-        GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {EventArgs.Empty})
-    End Sub
-
-    Private Shared Sub ClickLink(ByVal link As LinkLabel)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
     End Sub
 
     <Fact>
@@ -113,7 +78,10 @@ Public Class MainFormTests
     <Fact>
     Public Sub TheMinimizeSwitchRunsHiddenAndEndsWithTheRun()
         Using program As Process = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(Functions.AppPath().TrimEnd("\"c), "RegistryDefrag.exe") & """ " & Constants.CommandLineSwitchMinimize) With {.UseShellExecute = False})
-            Assert.True(program.WaitForExit(30000))
+            Dim ended As Boolean = program.WaitForExit(30000)
+            ' One that never ends would outlive the run.
+            If Not ended Then program.Kill()
+            Assert.True(ended)
             Assert.Equal(0, program.ExitCode)
         End Using
     End Sub
@@ -146,7 +114,7 @@ Public Class MainFormTests
     Public Sub TheTrayTogglesTheWindowAndMinimizingHidesTheTaskbarButtonWhenSet()
         Dim form As MainForm = Open()
         form.WordWrapItem.PerformClick()
-        GetType(NotifyIcon).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.TrayIcon, New Object() {New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)})
+        Raise(form.TrayIcon, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
         Assert.Equal(Constants.ShowText, form.LogMenuItem.Text)
         Assert.False(form.ShowInTaskbar)
         form.LogMenuItem.PerformClick()
@@ -164,7 +132,7 @@ Public Class MainFormTests
         Raise(form.LogoImage, "OnMouseLeave")
         Assert.Null(form.HeaderPanel.BackgroundImage)
         Raise(form.TitleLabel2, "OnClick")
-        ClickLink(form.ReleaseNotesLink)
+        Click(form.ReleaseNotesLink)
         Assert.False(CBool(Settings("bar_misabex_registerdefrag_setstandard")))
         Assert.False(CBool(Settings("bar_defragwindows_registry_backup_full")))
         Raise(form.BannerImage, "OnClick")
@@ -178,13 +146,8 @@ Public Class MainFormTests
     <Fact>
     Public Sub TheHelpItemsOpenTheirPagesOnTheSite()
         Dim form As MainForm = Open()
-        Dim pages = {form.PrintButton, form.AboutItem, form.RefreshButton, form.SaveButton}.Zip({"privacy.html", "software.html", "product.html", "support.html"}, Function(item, page) New With {item, page})
-        Dim log As String = IO.Path.Combine(Home, "xdg-open.log")
-        For Each pair In pages
-            Dim before As Integer = If(IO.File.Exists(log), IO.File.ReadAllLines(log).Length, 0)
-            pair.item.PerformClick()
-            Assert.Equal(Functions.Domain("") & pair.page, ReadLog(log, before + 1).Last())
-        Next
+        Assert.Equal({"privacy.html", "software.html", "product.html", "support.html"}.Select(Function(page) Functions.Domain("") & page),
+                     ClickEach(Pages, form.PrintButton, form.AboutItem, form.RefreshButton, form.SaveButton))
     End Sub
 
     <Fact>
@@ -216,12 +179,12 @@ Public Class MainFormTests
         Assert.Equal(Constants.DefragNowStop, form.StatusItem.Caption)
         Assert.Equal(Constants.StatusHoverStorm, form.ConfirmButton.Text)
         Assert.False(form.SubProgressBar.Visible)
-        Assert.False(IO.File.Exists(IO.Path.Combine(Home, "shutdown.log")))
+        Assert.False(IO.File.Exists(Restarts))
 
         form.AutoSaveCheck.PerformClick()
         form.AboutMenuItem2.PerformClick()
         WaitForRun(form)
-        Assert.Equal({Constants.RebootSafeArguments}, ReadLog(IO.Path.Combine(Home, "shutdown.log")))
+        Assert.Equal({Constants.RebootSafeArguments}, ReadLog(Restarts))
     End Sub
 
     <Fact>

@@ -8,7 +8,7 @@ Public Class BrowseTests
         Dim key As String = MakeKey("Browse")
         Registry.CurrentUser.CreateSubKey(TestRoot & "\Browse\Child").Close()
         Dim f As MainForm = Open()
-        Dim tree As TreeView = Item(Of TreeView)(f, "KeyTreeView")
+        Dim tree As TreeView = Part(Of TreeView)(f, "KeyTreeView")
         Assert.Equal(New String() {"HKEY_CLASSES_ROOT", "HKEY_CURRENT_USER", "HKEY_LOCAL_MACHINE", "HKEY_USERS", "HKEY_CURRENT_CONFIG"},
                      tree.Nodes.Cast(Of TreeNode).Select(Function(n) n.Text).ToArray)
         Dim node As TreeNode = Reveal(f, key)

@@ -1,23 +1,12 @@
-Imports System.Reflection
 Imports Microsoft.Win32
 Imports jalnemex_regedit
 
 ''' <summary>
-''' Opening the editor on keys a test made, and reaching its designer items (bar items are not
-''' controls, so they are read by name).
+''' Opening the editor on keys a test made, and using its tree, its value list and its file dialogs.
 ''' </summary>
 Public Module Editor
 
     Public Const TestRoot As String = "Software\RegEdTest"
-
-    ''' <summary>The editor's designer item or dialog field named Name.</summary>
-    Public Function Item(Of T)(ByVal Owner As Object, ByVal Name As String) As T
-        Return CType(Owner.GetType().GetProperty(Name, BindingFlags.Public Or BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Owner), T)
-    End Function
-
-    Public Sub Click(ByVal Owner As Object, ByVal Name As String)
-        Item(Of DevExpress.XtraBars.BarItem)(Owner, Name).PerformClick()
-    End Sub
 
     ''' <summary>A fresh HKCU\Software\RegEdTest\Name with a string value; its full name.</summary>
     Public Function MakeKey(ByVal Name As String) As String
@@ -37,7 +26,7 @@ Public Module Editor
 
     ''' <summary>Expands the tree down to KeyName and selects that node, as clicks would.</summary>
     Public Function Reveal(ByVal f As MainForm, ByVal KeyName As String) As TreeNode
-        Dim tree As TreeView = Item(Of TreeView)(f, "KeyTreeView")
+        Dim tree As TreeView = Part(Of TreeView)(f, "KeyTreeView")
         Dim parts() As String = KeyName.Split("\"c)
         Dim name As String = parts(0)
         Dim node As TreeNode = tree.Nodes.Find(name, False)(0)
@@ -52,7 +41,7 @@ Public Module Editor
     End Function
 
     Public Function Values(ByVal f As MainForm) As ListView
-        Return Item(Of ListView)(f, "ValueListView")
+        Return Part(Of ListView)(f, "ValueListView")
     End Function
 
     ''' <summary>Selects the value row named Name (the focused row too) and focuses the list.</summary>
@@ -65,24 +54,6 @@ Public Module Editor
         Return row
     End Function
 
-    ''' <summary>
-    ''' When the next modal dialog of type T shows, runs Answer on it (which fills it in and closes it).
-    ''' </summary>
-    Public Sub WhenShown(Of T As Form)(ByVal Answer As Action(Of T))
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each open As Form In Application.OpenForms
-                                       If TypeOf open Is T AndAlso open.Modal Then
-                                           timer.Stop()
-                                           timer.Dispose()
-                                           Answer(CType(open, T))
-                                           Exit Sub
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-    End Sub
-
     ''' <summary>Types Text into the node's open label editor and ends the edit, as Enter does.</summary>
     Public Sub TypeLabel(ByVal Node As TreeNode, ByVal Text As String)
         Node.TreeView.Controls.OfType(Of TextBox).First(Function(b) b.Visible).Text = Text
@@ -92,7 +63,7 @@ Public Module Editor
     ''' <summary>A value row's label edit ends with Text: the list raises AfterLabelEdit (its editor
     ''' is not reachable from outside under Mono).</summary>
     Public Sub EndLabelEdit(ByVal List As ListView, ByVal Row As ListViewItem, ByVal Text As String)
-        GetType(ListView).GetMethod("OnAfterLabelEdit", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(List, New Object() {New LabelEditEventArgs(Row.Index, Text)})
+        Raise(List, "OnAfterLabelEdit", New LabelEditEventArgs(Row.Index, Text))
     End Sub
 
     ''' <summary>
@@ -101,11 +72,8 @@ Public Module Editor
     ''' </summary>
     Public Sub ChooseFile(ByVal Caption As String)
         WhenShown(Of Form)(Sub(d)
-                               Dim until As Date = Now.AddSeconds(1)
-                               Do While Now < until
-                                   Application.DoEvents()
-                                   Threading.Thread.Sleep(20)
-                               Loop
+                               Dim listed As Date = Now.AddSeconds(1)
+                               WaitFor(Function() Now > listed)
                                d.Controls.OfType(Of Button).First(Function(b) b.Text = Caption).PerformClick()
                            End Sub)
     End Sub

@@ -17,10 +17,10 @@ Public Class ExportTests
         Reveal(f, key)
         ' Export (the form the menu opens is filled with the selected key).
         WhenShown(Of RegistryExportForm)(Sub(d)
-                                              Assert.Equal(key, Item(Of ComboBoxEdit)(d, "FormatCombo").Text)
-                                              Item(Of ButtonEdit)(d, "PathEdit").Text = file
+                                              Assert.Equal(key, Part(Of ComboBoxEdit)(d, "FormatCombo").Text)
+                                              Part(Of ButtonEdit)(d, "PathEdit").Text = file
                                               AnswerNext("OK")
-                                              Item(Of SimpleButton)(d, "OkButton").PerformClick()
+                                              Part(Of SimpleButton)(d, "OkButton").PerformClick()
                                           End Sub)
         Click(f, "SixthButton")
         Dim text As String = IO.File.ReadAllText(file)
@@ -30,7 +30,7 @@ Public Class ExportTests
         Assert.Contains("""Lines""=hex(7):61,00,62,00,00", text)
         ' The Home menu's export writes the selected key as a version 5 file.
         Dim file5 As String = IO.Path.Combine(folder, "export5.reg")
-        Item(Of SaveFileDialog)(f, "SaveDialog").FileName = file5
+        Part(Of SaveFileDialog)(f, "SaveDialog").FileName = file5
         ChooseFile("Save")
         Click(f, "ScanButtonItem")
         Assert.StartsWith("Windows Registry Editor Version 5.00" & vbCrLf & vbCrLf & "[" & key & "]", IO.File.ReadAllText(file5))
@@ -38,7 +38,7 @@ Public Class ExportTests
         ' process's writes reach only keys this process has not read, so the file is pointed at a
         ' new key first.
         IO.File.WriteAllText(file, text.Replace(key, key & "\imported"))
-        Item(Of OpenFileDialog)(f, "OpenDialog").FileName = file
+        Part(Of OpenFileDialog)(f, "OpenDialog").FileName = file
         ChooseFile("Open")
         Click(f, "ToolButtonTwelve")
         Assert.Equal("needle Export", Fresh(key & "\imported").GetValue("Planted"))

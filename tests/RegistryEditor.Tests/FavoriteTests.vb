@@ -5,10 +5,10 @@ Imports DevExpress.XtraEditors
 Imports jalnemex_regedit
 
 Public Class FavoriteTests
-    Private Shared ReadOnly Favorites As String = BradeLor.VALDETIA.Registry.SevenFixRegistry(False) & "Favorites"
+    Private Shared ReadOnly Favorites As String = Suite & "\Favorites"
 
     Private Shared Function Links(ByVal f As MainForm) As String()
-        Return Item(Of BarSubItem)(f, "SecondSubMenu").ItemLinks.Select(Function(l) l.Caption).ToArray
+        Return Part(Of BarSubItem)(f, "SecondSubMenu").ItemLinks.Select(Function(l) l.Caption).ToArray
     End Function
 
     <Fact>
@@ -24,14 +24,14 @@ Public Class FavoriteTests
         Click(f, "NinthButton")
         Assert.Contains(key, Registry.CurrentUser.OpenSubKey(Favorites).GetValueNames)
         ' Open a favourite: the tree jumps to its key.
-        Item(Of BarSubItem)(f, "SecondSubMenu").ItemLinks.First(Function(l) l.Caption = other).Item.PerformClick()
-        Assert.Equal(other, Item(Of TreeView)(f, "KeyTreeView").SelectedNode.Name)
+        Part(Of BarSubItem)(f, "SecondSubMenu").ItemLinks.First(Function(l) l.Caption = other).Item.PerformClick()
+        Assert.Equal(other, Part(Of TreeView)(f, "KeyTreeView").SelectedNode.Name)
         ' Organize: the checked favourite goes from the menu and the registry.
         WhenShown(Of ManageFavoritesForm)(Sub(d)
-                                               Dim list As CheckedListBoxControl = Item(Of CheckedListBoxControl)(d, "ItemsList")
-                                               Assert.Equal("2 keys in favorites", Item(Of BarStaticItem)(d, "StatusLabel").Caption)
+                                               Dim list As CheckedListBoxControl = Part(Of CheckedListBoxControl)(d, "ItemsList")
+                                               Assert.Equal("2 keys in favorites", Part(Of BarStaticItem)(d, "StatusLabel").Caption)
                                                list.Items.First(Function(i) CStr(i.Value) = other).CheckState = CheckState.Checked
-                                               Item(Of SimpleButton)(d, "OkButton").PerformClick()
+                                               Part(Of SimpleButton)(d, "OkButton").PerformClick()
                                            End Sub)
         Click(f, "TenthButton")
         Assert.Equal(New String() {key}, Registry.CurrentUser.OpenSubKey(Favorites).GetValueNames)

@@ -9,14 +9,14 @@ Public Class JumpTests
         Dim f As MainForm = Open()
         AnswerNext("OK")
         WhenShown(Of RegistryKeyDialog)(Sub(d)
-                                            Item(Of TextEdit)(d, "KeyPathEdit").Text = "HKCU\Software\RegEdTest\NoSuchKey"
-                                            Item(Of SimpleButton)(d, "OkButton").PerformClick()
+                                            Part(Of TextEdit)(d, "KeyPathEdit").Text = "HKCU\Software\RegEdTest\NoSuchKey"
+                                            Part(Of SimpleButton)(d, "OkButton").PerformClick()
                                             Assert.True(d.Visible)
-                                            Item(Of TextEdit)(d, "KeyPathEdit").Text = "HKCU\Software\RegEdTest\Jump"
-                                            Item(Of SimpleButton)(d, "OkButton").PerformClick()
+                                            Part(Of TextEdit)(d, "KeyPathEdit").Text = "HKCU\Software\RegEdTest\Jump"
+                                            Part(Of SimpleButton)(d, "OkButton").PerformClick()
                                         End Sub)
         Click(f, "ButtonItemOne")
-        Dim tree As TreeView = Item(Of TreeView)(f, "KeyTreeView")
+        Dim tree As TreeView = Part(Of TreeView)(f, "KeyTreeView")
         Assert.Equal(key, tree.SelectedNode.Name)
         Assert.Equal("Planted", Values(f).Items(0).Text)
         f.Close()
@@ -27,7 +27,7 @@ Public Class JumpTests
         Dim key As String = MakeKey("Copy")
         Dim f As MainForm = Open()
         Reveal(f, key)
-        Item(Of ToolStripMenuItem)(f, "ListItemTwelfth").PerformClick()
+        Part(Of ToolStripMenuItem)(f, "ListItemTwelfth").PerformClick()
         Assert.Equal(key, Clipboard.GetText)
         SelectValue(f, "Planted")
         Click(f, "FifthButton")

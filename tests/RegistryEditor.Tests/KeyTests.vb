@@ -18,14 +18,14 @@ Public Class KeyTests
         ' Rename (F2 on the tree's menu): the key and its values move.
         keys.Close()
         Registry.CurrentUser.OpenSubKey(TestRoot & "\Keys\Named", True).SetValue("Kept", "yes")
-        Item(Of TreeView)(f, "KeyTreeView").SelectedNode = made
-        Item(Of ToolStripMenuItem)(f, "ListItemTenth").PerformClick()
+        Part(Of TreeView)(f, "KeyTreeView").SelectedNode = made
+        Part(Of ToolStripMenuItem)(f, "ListItemTenth").PerformClick()
         TypeLabel(made, "Moved")
         Assert.Equal(New String() {"moved"}, Fresh(key).GetSubKeyNames)
         Assert.Equal("yes", Fresh(key & "\moved").GetValue("Kept"))
         ' Delete asks first.
-        Item(Of TreeView)(f, "KeyTreeView").SelectedNode = made
-        f.ActiveControl = Item(Of TreeView)(f, "KeyTreeView")
+        Part(Of TreeView)(f, "KeyTreeView").SelectedNode = made
+        f.ActiveControl = Part(Of TreeView)(f, "KeyTreeView")
         AnswerNext("OK")
         Click(f, "SecondButton")
         Assert.Empty(Fresh(key).GetSubKeyNames)

@@ -51,37 +51,37 @@ Public Class ValueTests
 
         SelectValue(f, "Text")
         WhenShown(Of InputDialog)(Sub(d)
-                                      Assert.Equal("%TEMP%\old", Item(Of TextEdit)(d, "InputBox").Text)
-                                      Item(Of TextEdit)(d, "InputBox").Text = "%TEMP%\new"
-                                      Item(Of SimpleButton)(d, "OkButton").PerformClick()
+                                      Assert.Equal("%TEMP%\old", Part(Of TextEdit)(d, "InputBox").Text)
+                                      Part(Of TextEdit)(d, "InputBox").Text = "%TEMP%\new"
+                                      Part(Of SimpleButton)(d, "OkButton").PerformClick()
                                   End Sub)
         Click(f, "ToolButtonFourteen")
 
         SelectValue(f, "Lines")
         WhenShown(Of TextInputDialog)(Sub(d)
-                                          Assert.Equal("a" & vbCrLf & "b", Item(Of TextBox)(d, "ContentTextBox").Text)
-                                          Item(Of TextBox)(d, "ContentTextBox").Text = "x" & vbCrLf & "y" & vbCrLf & "z"
-                                          Item(Of SimpleButton)(d, "OkButton").PerformClick()
+                                          Assert.Equal("a" & vbCrLf & "b", Part(Of TextBox)(d, "ContentTextBox").Text)
+                                          Part(Of TextBox)(d, "ContentTextBox").Text = "x" & vbCrLf & "y" & vbCrLf & "z"
+                                          Part(Of SimpleButton)(d, "OkButton").PerformClick()
                                       End Sub)
         Click(f, "ToolButtonFourteen")
 
         ' The DWORD dialog is the number converter: hex "ff" reads 255 in decimal; 300 is kept.
         SelectValue(f, "Number")
         WhenShown(Of NumberConverterForm)(Sub(d)
-                                              Assert.Equal("Number", Item(Of TextEdit)(d, "ResultText").Text)
-                                              Item(Of RadioGroup)(d, "ModeRadio").SelectedIndex = 1
-                                              Assert.Equal("255", Item(Of TextEdit)(d, "InputText").Text)
-                                              Item(Of TextEdit)(d, "InputText").Text = "300"
-                                              Item(Of SimpleButton)(d, "OkButton").PerformClick()
+                                              Assert.Equal("Number", Part(Of TextEdit)(d, "ResultText").Text)
+                                              Part(Of RadioGroup)(d, "ModeRadio").SelectedIndex = 1
+                                              Assert.Equal("255", Part(Of TextEdit)(d, "InputText").Text)
+                                              Part(Of TextEdit)(d, "InputText").Text = "300"
+                                              Part(Of SimpleButton)(d, "OkButton").PerformClick()
                                           End Sub)
         Click(f, "ToolButtonFourteen")
 
         SelectValue(f, "Bytes")
         WhenShown(Of BinaryValueForm)(Sub(d)
-                                          Dim hex As TextBox = Item(Of Be.Windows.Forms.HexBox)(d, "HexEditor").Controls.OfType(Of TextBox).First
+                                          Dim hex As TextBox = Part(Of Be.Windows.Forms.HexBox)(d, "HexEditor").Controls.OfType(Of TextBox).First
                                           Assert.Equal("01 02", hex.Text)
                                           hex.Text = "0a ff 10"
-                                          Item(Of SimpleButton)(d, "OkButton").PerformClick()
+                                          Part(Of SimpleButton)(d, "OkButton").PerformClick()
                                       End Sub)
         Click(f, "ToolButtonFourteen")
 

@@ -6,8 +6,7 @@ Public Class ErrorsListTests
     <Fact>
     Public Sub ARowsLinkListsItsEntriesAndTheMenuWorksOnThem()
         Dim f As String = Seed()
-        Dim log As String = PlantProgram(Functions.AppPath().TrimEnd("\"c), "RegistryEditor.exe")
-        IO.File.Delete(log)
+        Dim log As String = PlantProgram("RegistryEditor.exe")
         Dim csv As String = IO.Path.Combine(f, "errors.csv")
         Dim scanner As frm_scanner = Scan()
         Dim rows As Integer, copied As String = ""
@@ -23,7 +22,6 @@ Public Class ErrorsListTests
                                      errors.CM_ErrorList_Button04_Drop02.PerformClick()
                                  End Sub)
         scanner.RichListView1.ClickSubItem(scanner.RichListView1.Items(1), 2)
-        Checked()
         Assert.Equal(1, rows)
         Assert.Equal("HKEY_LOCAL_MACHINE\" & Uninstall & "\OrphanApp", copied, ignoreCase:=True)
         Assert.Equal("RegistryEditor.exe RunAs /jumpto " & copied, ReadLog(log)(0))

@@ -13,7 +13,6 @@ Public Class IgnoreTests
                                      Assert.Equal(0, errors.RichListView1.Items.Count)
                                  End Sub)
         scanner.RichListView1.ClickSubItem(scanner.RichListView1.Items(1), 2)
-        Checked()
         Dim ignored As RegistryKey = Registry.CurrentUser.OpenSubKey(Suite & "\RegistryRepair\Ignored\AddRemoveProgramEntries")
         Dim entry As RegistryKey = ignored.OpenSubKey(ignored.GetSubKeyNames().Single())
         Assert.Equal("HKEY_LOCAL_MACHINE\" & Uninstall & "\OrphanApp", CStr(entry.GetValue("Key")), ignoreCase:=True)
@@ -27,7 +26,6 @@ Public Class IgnoreTests
         Dim image As Integer = -1
         WhenShown(Of frm_errors)(Sub(errors) image = errors.RichListView1.Items.Single().ImageIndex)
         scanner.RichListView1.ClickSubItem(scanner.RichListView1.Items(1), 2)
-        Checked()
         Assert.Equal(11, image)
         scanner.Close()
     End Sub

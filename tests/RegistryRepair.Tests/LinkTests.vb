@@ -11,7 +11,7 @@ Public Class LinkTests
         scanner.ExporttoFile.FileName = IO.Path.Combine(f, "results.csv")
         scanner.ExporttoFile.FilterIndex = 2
         AnswerNext("Save")
-        ClickLink(scanner.linklabel_export)
+        Click(scanner.linklabel_export)
         Assert.Contains(vbCrLf & "9,HKEY_LOCAL_MACHINE\" & Help & ",missing.hlp," & f & "/nohelp/,Help File:  missing.hlp  Points to the missing Help File  (" & f & "/nohelp/)" & vbCrLf, _
                         vbCrLf & IO.File.ReadAllText(IO.Path.Combine(f, "results.csv")))
         scanner.Close()
@@ -19,38 +19,29 @@ Public Class LinkTests
 
     <Fact>
     Public Sub LinksStartTheirProgramsAndPages()
-        Dim folder As String = Functions.AppPath().TrimEnd("\"c)
-        Dim log As String = PlantProgram(folder, "StartCenter.exe")
-        PlantProgram(folder, "RecoveryCenter.exe")
-        IO.File.Delete(log)
-        Dim scanner As frm_scanner = jalnemex5_regrepair.My.MyProject.Forms.frm_scanner
-        scanner.Show()
-        ClickLink(scanner.LinkLabel7)
-        ClickLink(scanner.LinkLabel4)
+        Dim log As String = PlantProgram("StartCenter.exe", "RecoveryCenter.exe")
+        Dim scanner As frm_scanner = OpenScanner()
+        Click(scanner.LinkLabel7)
+        Click(scanner.LinkLabel4)
         Assert.Equal({"RecoveryCenter.exe RunAs", "StartCenter.exe RunAs"}, ReadLog(log, 2).OrderBy(Function(l) l))
-        Dim pages As String = IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "xdg-open.log")
-        IO.File.Delete(pages)
-        ClickLink(scanner.LinkLabel2)
+        Dim pages As String = ClearedLog("xdg-open.log")
+        Click(scanner.LinkLabel2)
         Assert.Equal(Functions.Domain("support"), ReadLog(pages).Last())
         Dim shown As Boolean
         WhenShown(Of frm_about)(Sub(about) shown = True)
-        ClickLink(scanner.LinkLabel8)
-        Checked()
+        Click(scanner.LinkLabel8)
         Assert.True(shown)
         scanner.Close()
     End Sub
 
     <Fact>
     Public Sub TheWindowComesBackWhereItWasClosed()
-        Dim scanner As frm_scanner = jalnemex5_regrepair.My.MyProject.Forms.frm_scanner
-        scanner.Show()
+        Dim scanner As frm_scanner = OpenScanner()
         scanner.Close()
-        scanner = jalnemex5_regrepair.My.MyProject.Forms.frm_scanner
-        scanner.Show()
+        scanner = OpenScanner()
         scanner.SetBounds(123, 45, 900, 500)
         scanner.Close()
-        scanner = jalnemex5_regrepair.My.MyProject.Forms.frm_scanner
-        scanner.Show()
+        scanner = OpenScanner()
         Assert.Equal(New Rectangle(123, 45, 900, 500), scanner.Bounds)
         scanner.Close()
     End Sub

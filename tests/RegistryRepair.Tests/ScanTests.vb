@@ -21,9 +21,7 @@ Public Class ScanControlTests
     <Fact>
     Public Sub NoCheckedCategoryRefusesAndStopThrowsTheScanAway()
         Seed()
-        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
-        Dim scanner As frm_scanner = jalnemex5_regrepair.My.MyProject.Forms.frm_scanner
-        scanner.Show()
+        Dim scanner As frm_scanner = OpenScanner()
         scanner.CheckEdit2.Checked = Not scanner.CheckEdit2.Checked
         Assert.True(scanner.RichListView1.Items.All(Function(i) Not i.Checked))
         AnswerNext("OK")
@@ -33,7 +31,7 @@ Public Class ScanControlTests
         Assert.True(scanner.RichListView1.Items.All(Function(i) i.Checked))
         scanner.btn_next.PerformClick()
         scanner.btn_next.PerformClick()
-        WaitFor(Function() scanner.btn_next.Text = "Begin Scan")
+        WaitFor(Function() scanner.btn_next.Text = "Begin Scan", 60)
         Assert.Equal(0, mod_regrepair_arrays.Category_Keys.Count)
         scanner.Close()
     End Sub

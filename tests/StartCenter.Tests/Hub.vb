@@ -1,10 +1,8 @@
-Imports System.Reflection
 Imports BradeLor.VALDETIA
 Imports melmenix
 
 ''' <summary>
-''' Opens the hub (start) the way the program does and reaches its parts: the designer's items are
-''' Friend, so they are found by name.
+''' Opens the hub (start) the way the program does, over the suite's registry key emptied.
 ''' </summary>
 Public MustInherit Class HubTest
     Implements IDisposable
@@ -20,7 +18,7 @@ Public MustInherit Class HubTest
     End Sub
 
     Protected Sub New()
-        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(Registry.SevenFixRegistry(False).TrimEnd("\"c), False)
+        Microsoft.Win32.Registry.CurrentUser.DeleteSubKeyTree(Suite, False)
         Registry.RegIntegerWrite("Settings", "Confirm_Exit", 0)
     End Sub
 
@@ -30,64 +28,6 @@ Public MustInherit Class HubTest
         hub.Show()
         Application.DoEvents()
         Return hub
-    End Function
-
-    Protected Shared Function Part(Of T)(ByVal owner As Object, ByVal name As String) As T
-        Return CType(owner.GetType().GetProperty(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(owner, Nothing), T)
-    End Function
-
-    ''' <summary>
-    ''' Does what the user's click on the named bar item, tray item, link or picture does.
-    ''' </summary>
-    Protected Shared Sub Click(ByVal hub As start, ByVal ParamArray names As String())
-        For Each name As String In names
-            Dim target As Object = Part(Of Object)(hub, name)
-            If TypeOf target Is DevExpress.XtraBars.BarItem Then
-                CType(target, DevExpress.XtraBars.BarItem).PerformClick()
-            ElseIf TypeOf target Is ToolStripItem Then
-                CType(target, ToolStripItem).PerformClick()
-            ElseIf TypeOf target Is LinkLabel Then
-                Raise(target, "OnLinkClicked", New LinkLabelLinkClickedEventArgs(CType(target, LinkLabel).Links(0)))
-            Else
-                Raise(target, "OnClick", EventArgs.Empty)
-            End If
-        Next
-    End Sub
-
-    Protected Shared Sub Raise(ByVal control As Object, ByVal method As String, ByVal e As EventArgs)
-        control.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic, Nothing, New Type() {e.GetType()}, Nothing).Invoke(control, New Object() {e})
-    End Sub
-
-    ''' <summary>
-    ''' Runs Action on the next form of type T that opens (a modal dialog included).
-    ''' </summary>
-    Protected Shared Sub WhenShown(Of TForm As Form)(ByVal action As Action(Of TForm))
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If TypeOf f Is TForm AndAlso f.Visible Then
-                                           timer.Stop()
-                                           timer.Dispose()
-                                           action(CType(f, TForm))
-                                           Exit Sub
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-    End Sub
-
-    Protected Shared Function Planted(ByVal ParamArray programs As String()) As String
-        Dim folder As String = Functions.AppPath().TrimEnd("\"c)
-        Dim log As String = ""
-        For Each program As String In programs
-            log = PlantProgram(folder, program)
-        Next
-        If IO.File.Exists(log) Then IO.File.Delete(log)
-        Return log
-    End Function
-
-    Protected Shared Function Browsed() As String
-        Return IO.Path.Combine(Environment.GetEnvironmentVariable("HOME"), "xdg-open.log")
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose

@@ -44,7 +44,7 @@ End Class
 Public Class LaunchTests : Inherits HubTest
     <Fact>
     Public Sub EveryLaunchItemStartsItsSibling()
-        Dim log As String = Planted("RegistryRepair.exe", "StartupMgr.exe", "RegistryDefrag.exe", "RegistryEditor.exe", "RecoveryCenter.exe", "DiskDefrag.exe")
+        Dim log As String = PlantProgram("RegistryRepair.exe", "StartupMgr.exe", "RegistryDefrag.exe", "RegistryEditor.exe", "RecoveryCenter.exe", "DiskDefrag.exe")
         Click(Open(), "ToolStripMenuItem13", "BarButtonItem8", "LinkLabel1", "ToolStripMenuItem14", "BarButtonItem26",
               "ToolStripMenuItem15", "BarButtonItem32", "LinkLabel2", "ToolStripMenuItem16", "BarButtonItem33",
               "ToolStripMenuItem12", "BarButtonItem13", "BarButtonItem16", "LinkLabel12", "PictureBox5",
@@ -59,7 +59,7 @@ Public Class LaunchTests : Inherits HubTest
 
     <Fact>
     Public Sub OneClickLinksStartTheirToolInOneClickMode()
-        Dim log As String = Planted("RegistryRepair.exe", "RegistryDefrag.exe", "DiskDefrag.exe")
+        Dim log As String = PlantProgram("RegistryRepair.exe", "RegistryDefrag.exe", "DiskDefrag.exe")
         Click(Open(), "LinkLabel4", "LinkLabel6", "LinkLabel9")
         Assert.Equal({"DiskDefrag.exe /oneclick", "RegistryDefrag.exe /oneclick", "RegistryRepair.exe /oneclick"}, ReadLog(log, 3).OrderBy(Function(l) l, StringComparer.Ordinal))
     End Sub
@@ -76,7 +76,6 @@ Public Class RegistrationTests : Inherits HubTest
                                               AnswerNext("No")
                                               Find(Of Button)(about, "btn_activate").PerformClick()
                                               refused = about.DialogResult
-                                              about.Close()
                                           End Sub)
         Click(hub, "BarButtonItem9")
         Assert.Equal(DialogResult.Cancel, refused)
@@ -87,7 +86,7 @@ End Class
 Public Class UpdateTests : Inherits HubTest
     <Fact>
     Public Sub CheckForUpdatesStartsTheChecker()
-        Dim log As String = Planted("CheckUpdates.exe")
+        Dim log As String = PlantProgram("CheckUpdates.exe")
         Dim hub As start = Open()
         Click(hub, "BarButtonItem4", "ToolStripMenuItem6")
         Assert.Equal({"CheckUpdates.exe", "CheckUpdates.exe"}, ReadLog(log, 2))
@@ -96,7 +95,7 @@ Public Class UpdateTests : Inherits HubTest
 
     <Fact>
     Public Sub TheDailyCheckRunsOnLoadOnlyAfterMoreThan23HoursAndWhenOn()
-        Dim log As String = Planted("CheckUpdates.exe")
+        Dim log As String = PlantProgram("CheckUpdates.exe")
         Registry.RegIntegerWrite("updater", "interval", 1)
         Registry.RegIntegerWrite("updater", "lastcheck", Common.UNIX_Timestamp(Now.AddHours(-20)))
         Open()
@@ -215,17 +214,17 @@ End Class
 Public Class WebTests : Inherits HubTest
     <Fact>
     Public Sub WebLinksAskTheBrowserForTheSitePages()
-        If IO.File.Exists(Browsed()) Then IO.File.Delete(Browsed())
+        Dim log As String = ClearedLog("xdg-open.log")
         Click(Open(), "BarButtonItem2", "BarButtonItem6", "BarButtonItem12", "LinkLabel5", "PictureBox4", "LinkLabel15")
         Dim pages = {"", "support", "register", "compare", "/?refer=apptitle", "support"}.Select(Function(p) Declares.Website & p)
-        Assert.Equal(pages.OrderBy(Function(l) l, StringComparer.Ordinal), ReadLog(Browsed(), 6).OrderBy(Function(l) l, StringComparer.Ordinal))
+        Assert.Equal(pages.OrderBy(Function(l) l, StringComparer.Ordinal), ReadLog(log, 6).OrderBy(Function(l) l, StringComparer.Ordinal))
     End Sub
 
     <Fact>
     Public Sub HelpContentsOpensTheHelpFile()
-        If IO.File.Exists(Browsed()) Then IO.File.Delete(Browsed())
+        Dim log As String = ClearedLog("xdg-open.log")
         Click(Open(), "BarButtonItem3")
-        Assert.EndsWith("userguide.html", ReadLog(Browsed(), 1).Single())
+        Assert.EndsWith("userguide.html", ReadLog(log, 1).Single())
     End Sub
 End Class
 

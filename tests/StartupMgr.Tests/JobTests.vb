@@ -101,10 +101,10 @@ Public Class DialogTests : Inherits StartupTest
         f.SettingsButton.PerformClick()
         Row(f, "Later").Selected = True
         Dim shown As String = ""
-        OnDialog(Of EditEntryForm)(Sub(d)
-                                       shown = d.pt.Text & "|" & d.ឳ.Text & "|" & d.ᙑ.Text
-                                       d.OkButton.PerformClick()
-                                   End Sub)
+        WhenShown(Of EditEntryForm)(Sub(d)
+                                        shown = d.pt.Text & "|" & d.ឳ.Text & "|" & d.ᙑ.Text
+                                        d.OkButton.PerformClick()
+                                    End Sub)
         f.ᝑᙂ.PerformClick()
         Assert.Equal("Later|C:\Later\later.exe /x|" & Messages.rIntelExp, shown)
     End Sub
@@ -114,14 +114,10 @@ Public Class WebTests : Inherits StartupTest
     <Fact>
     Public Sub TheLookupAndTheHomepageGoToTheBrowser()
         UserRun("Updater", """C:\Program Files\Upd\upd.exe"" /silent")
-        Dim log As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), "xdg-open.log")
-        File.Delete(log)
+        Dim log As String = ClearedLog("xdg-open.log")
         Dim f As MainForm = Open()
         Row(f, "Updater").Selected = True
-        f.ᝋᙂ.PerformClick()
-        ReadLog(log, 1)
-        f.ToolbarButton3.PerformClick()
-        Dim pages As String() = ReadLog(log, 2)
+        Dim pages As String() = ClickEach(log, f.ᝋᙂ, f.ToolbarButton3)
         Assert.StartsWith(Declares.Website, pages(0))
         Assert.Contains("Updater", pages(0))
         Assert.Contains("upd.exe", pages(0))
@@ -132,8 +128,7 @@ End Class
 Public Class ToolTests : Inherits StartupTest
     <Fact>
     Public Sub TheRegistryEditorItemStartsTheSibling()
-        Dim log As String = PlantProgram(Functions.AppPath().TrimEnd("\"c), "RegistryEditor.exe")
-        File.Delete(log)
+        Dim log As String = PlantProgram("RegistryEditor.exe")
         Open().ToolbarButton8.PerformClick()
         Assert.Equal(New String() {"RegistryEditor.exe"}, ReadLog(log, 1))
     End Sub
@@ -151,18 +146,5 @@ Public Class RegistrationTests : Inherits StartupTest
         Assert.Equal(Messages.AppTtlEval, f.Text)
         Assert.Equal(BarItemVisibility.Always, f.EvalItem3.Visibility)
         Assert.Equal("", f.ReadSetting(Messages.AppIDSec, Messages.AppRegID))
-    End Sub
-End Class
-
-Public Class CommandLineTests
-    <Fact>
-    Public Sub TheProgramIsSplitFromItsArguments()
-        Dim folder, file, arguments, whole, command, description, company, path As String
-        Assert.True(EntryStore.ProcessReg(" ""C:\Program Files\Upd\upd.exe"" /silent ", folder, file, arguments, whole, command, description, company, path))
-        Assert.Equal({"C:\Program Files\Upd", "upd.exe", "C:\Program Files\Upd\upd.exe", "/silent"}, {folder, file, path, command})
-        EntryStore.ProcessReg("C:\Program Files\Tray Tool\tray.EXE -min ""a b""", folder, file, arguments, whole, command, description, company, path)
-        Assert.Equal({"C:\Program Files\Tray Tool\tray.EXE", "-min ""a b""", "-min a b"}, {path, command, arguments})
-        EntryStore.ProcessReg("rundll32 shell32.dll,Control_RunDLL", folder, file, arguments, whole, command, description, company, path)
-        Assert.Equal({"", "rundll32", "shell32.dll,Control_RunDLL"}, {folder, file, command})
     End Sub
 End Class

@@ -7,7 +7,8 @@ Imports LidorSystems.IntegralUI.Lists
 ''' <summary>
 ''' Opens the startup manager over Run values and a startup folder the test made (HKCU and the
 ''' folder live under the run's fresh HOME; HKLM values and keys it adds are removed after). The
-''' registration nag the window may show at random is answered with a wrong key.
+''' registration nag the window may show at random, like its registration item, is answered with a
+''' wrong key (Refusals counts them).
 ''' </summary>
 Public MustInherit Class StartupTest
     Implements IDisposable
@@ -20,28 +21,19 @@ Public MustInherit Class StartupTest
     ' The first part of the machine Run key missing before any test ran (Mono keeps opened keys per
     ' process, so this is looked up once).
     Private Shared ReadOnly createdMachineKey As String = FirstMissingMachineKey()
-    Private WithEvents NagAnswer As New Timer With {.Interval = 50, .Enabled = True}
-    Private answering As Boolean
 
     Protected Sub New()
         If Directory.Exists(Folder) Then Directory.Delete(Folder, True)
         Directory.CreateDirectory(Folder)
         File.Delete(DisabledFile)
         Registry.CurrentUser.DeleteSubKeyTree(EntryStore.RunKey, False)
-    End Sub
-
-    Private Sub NagAnswer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles NagAnswer.Tick
-        If answering Then Exit Sub
-        For Each about As frm_about In Application.OpenForms.OfType(Of frm_about)().ToArray()
-            If Not about.Modal Then Continue For
-            answering = True
-            Find(Of Control)(about, "text_orderid").Text = "someone@example.com"
-            Find(Of Control)(about, "text_registration").Text = "0000-1111-2222"
-            AnswerNext("No")
-            Find(Of Button)(about, "btn_activate").PerformClick()
-            Refusals += 1
-            answering = False
-        Next
+        WhenEverShown(Of frm_about)(Sub(about)
+                                        Find(Of Control)(about, "text_orderid").Text = "someone@example.com"
+                                        Find(Of Control)(about, "text_registration").Text = "0000-1111-2222"
+                                        AnswerNext("No")
+                                        Find(Of Button)(about, "btn_activate").PerformClick()
+                                        Refusals += 1
+                                    End Sub)
     End Sub
 
     Protected Function Open() As MainForm
@@ -84,7 +76,7 @@ Public MustInherit Class StartupTest
 
     ''' <summary>A shortcut Name.lnk in the user's startup folder to a program file the test made.</summary>
     Protected Function Link(ByVal name As String) As String
-        Dim target As String = Path.Combine(Environment.GetEnvironmentVariable("HOME"), name.ToLower & ".sh")
+        Dim target As String = Path.Combine(Home, name.ToLower & ".sh")
         File.WriteAllText(target, "")
         File.WriteAllLines(LinkFile(name), New String() {"TargetPath=" & target, "Arguments=--tray"})
         Return target
@@ -94,21 +86,7 @@ Public MustInherit Class StartupTest
         Return Folder & "\" & name & ".lnk"
     End Function
 
-    ''' <summary>Runs Action on the next modal T as soon as it shows.</summary>
-    Protected Shared Sub OnDialog(Of T As Form)(ByVal action As Action(Of T))
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim dialog As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(d) d.Modal)
-                                   If dialog Is Nothing Then Exit Sub
-                                   timer.Stop()
-                                   timer.Dispose()
-                                   action(dialog)
-                               End Sub
-        timer.Start()
-    End Sub
-
     Public Sub Dispose() Implements IDisposable.Dispose
-        NagAnswer.Dispose()
         For Each f As MainForm In opened
             f.Close()
         Next

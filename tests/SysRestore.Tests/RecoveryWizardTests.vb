@@ -5,57 +5,34 @@ Imports jalnemex_sysrestore
 
 ' Each test starts with an empty System Restore store ($HOME/.systemrestore, the stand-in's own).
 Public Class RecoveryWizardTests
-    Private ReadOnly home As String = Environment.GetFolderPath(Environment.SpecialFolder.UserProfile)
-    Private ReadOnly store As String = IO.Path.Combine(home, ".systemrestore")
+    Private ReadOnly store As String = IO.Path.Combine(Home, ".systemrestore")
 
     Public Sub New()
         If IO.Directory.Exists(store) Then IO.Directory.Delete(store, True)
     End Sub
 
-    ''' <summary>Runs Action on the next modal form of type T as soon as it shows.</summary>
-    Private Shared Sub OnNextModal(Of T As Form)(ByVal Action As Action(Of T))
-        Dim timer As New Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms
-                                       If TypeOf f Is T AndAlso f.Modal AndAlso f.Visible Then
-                                           timer.Stop()
-                                           timer.Dispose()
-                                           Action(CType(f, T))
-                                           Exit Sub
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-    End Sub
-
-    Private Shared Sub ClickLink(ByVal Form As Form, ByVal Name As String)
-        Dim link As LinkLabel = Find(Of LinkLabel)(Form, Name)
-        GetType(LinkLabel).GetMethod("OnLinkClicked", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(link, New Object() {New LinkLabelLinkClickedEventArgs(link.Links(0))})
-    End Sub
-
-    ''' <summary>Uses the menu item Caption under the main menu's Menu (captions without "&amp;").</summary>
-    Private Shared Sub ClickMenu(ByVal Form As Form, ByVal Menu As String, ByVal Caption As String)
-        Dim strip As MenuStrip = Form.MainMenuStrip
-        For Each top As ToolStripItem In strip.Items
+    ''' <summary>The menu item Caption under the main menu's Menu (captions without "&amp;").</summary>
+    Private Shared Function MenuItem(ByVal Form As Form, ByVal Menu As String, ByVal Caption As String) As ToolStripItem
+        For Each top As ToolStripItem In Form.MainMenuStrip.Items
             If top.Text.Replace("&", "") <> Menu Then Continue For
             For Each item As ToolStripItem In CType(top, ToolStripDropDownItem).DropDownItems
-                If item.Text.Replace("&", "") = Caption Then item.PerformClick() : Exit Sub
+                If item.Text.Replace("&", "") = Caption Then Return item
             Next
         Next
         Throw New ArgumentException(Menu & " > " & Caption)
-    End Sub
+    End Function
 
     Private Shared Function StatusText(ByVal Form As Form) As String
         Return String.Join("|", Find(Of StatusStrip)(Form, "Status bar").Items.Cast(Of ToolStripItem).Select(Function(i) i.Text))
     End Function
 
     Private Shared Sub CreateBackup(ByVal Form As frm_restore, ByVal Title As String)
-        OnNextModal(Of frm_add)(Sub(add)
-                                    Find(Of Control)(add, "txt_title").Text = Title
-                                    Find(Of Button)(add, "btn_create").PerformClick()
-                                End Sub)
+        WhenShown(Of frm_add)(Sub(add)
+                                  Find(Of Control)(add, "txt_title").Text = Title
+                                  Find(Of Button)(add, "btn_create").PerformClick()
+                              End Sub)
         AnswerNext("OK")
-        ClickLink(Form, "LinkLabel1")
+        Click(Form, "LinkLabel1")
     End Sub
 
     <Fact>
@@ -82,8 +59,7 @@ Public Class RecoveryWizardTests
 
     <Fact>
     Public Sub RestoringTheSelectedBackupAsksTheServiceAndRequestsARestart()
-        Dim shutdownLog As String = IO.Path.Combine(home, "shutdown.log")
-        If IO.File.Exists(shutdownLog) Then IO.File.Delete(shutdownLog)
+        Dim shutdownLog As String = ClearedLog("shutdown.log")
         Using form As New frm_restore
             form.Show()
             CreateBackup(form, "One")
@@ -106,29 +82,19 @@ Public Class RecoveryWizardTests
 
     <Fact>
     Public Sub OtherToolsStartTheSiblingPrograms()
-        Dim folder As String = Functions.AppPath().TrimEnd("\"c)
-        Dim log As String = PlantProgram(folder, "StartCenter.exe")
-        PlantProgram(folder, "RegistryEditor.exe")
-        If IO.File.Exists(log) Then IO.File.Delete(log)
+        Dim log As String = PlantProgram("StartCenter.exe", "RegistryEditor.exe")
         Using form As New frm_restore
             form.Show()
-            ClickMenu(form, "Other Tools", "Start Center")
-            ReadLog(log, 1)
-            ClickMenu(form, "Other Tools", "Registry Editor")
-            Assert.Equal({"StartCenter.exe", "RegistryEditor.exe"}, ReadLog(log, 2))
+            Assert.Equal({"StartCenter.exe", "RegistryEditor.exe"}, ClickEach(log, MenuItem(form, "Other Tools", "Start Center"), MenuItem(form, "Other Tools", "Registry Editor")))
         End Using
     End Sub
 
     <Fact>
     Public Sub WebPagesAndHelpGoToTheBrowser()
-        Dim log As String = IO.Path.Combine(home, "xdg-open.log")
-        If IO.File.Exists(log) Then IO.File.Delete(log)
+        Dim log As String = ClearedLog("xdg-open.log")
         Using form As New frm_restore
             form.Show()
-            ClickMenu(form, "Help", "Homepage")
-            ReadLog(log, 1)
-            ClickMenu(form, "Help", "Help Contents")
-            Dim lines As String() = ReadLog(log, 2)
+            Dim lines As String() = ClickEach(log, MenuItem(form, "Help", "Homepage"), MenuItem(form, "Help", "Help Contents"))
             Assert.StartsWith(Declares.Website, lines(0))
             Assert.EndsWith("userguide.html", lines(1))
         End Using
@@ -140,14 +106,14 @@ Public Class RecoveryWizardTests
         Using form As New frm_restore
             form.Show()
             Dim result As DialogResult = DialogResult.None
-            OnNextModal(Of BradeLor.frm_about)(Sub(about)
-                                                  Find(Of Control)(about, "text_orderid").Text = "someone@example.com"
-                                                  Find(Of Control)(about, "text_registration").Text = "1234-5678-9012"
-                                                  AnswerNext("No")
-                                                  Find(Of Button)(about, "btn_activate").PerformClick()
-                                                  result = about.DialogResult
-                                              End Sub)
-            ClickMenu(form, "File", "Enter Registration")
+            WhenShown(Of BradeLor.frm_about)(Sub(about)
+                                                 Find(Of Control)(about, "text_orderid").Text = "someone@example.com"
+                                                 Find(Of Control)(about, "text_registration").Text = "1234-5678-9012"
+                                                 AnswerNext("No")
+                                                 Find(Of Button)(about, "btn_activate").PerformClick()
+                                                 result = about.DialogResult
+                                             End Sub)
+            MenuItem(form, "File", "Enter Registration").PerformClick()
             Assert.Equal(DialogResult.Cancel, result)
             Assert.False(IO.File.Exists(settings) AndAlso IO.File.ReadAllText(settings).Contains("1234"))
         End Using
