@@ -6,12 +6,12 @@ Public Class MainForm
     ''' </summary>
     Private Sub MainForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' Any nonzero value keeps the form on top.
-        Me.TopMost = (BradeLor.VALDETIA.Registry.RegIntegerRead("Main", "AlwaysonTop", 0L) <> 0L)
+        Me.TopMost = (BradeLor.VALDETIA.Registry.RegIntegerRead(Resources2.ᙣᙂ, Resources2.ᙥᙂ, 0L) <> 0L)
     End Sub
 
     Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Icon = BradeLor.VALDETIA.Common.ReturnIcon(BradeLor.VALDETIA.Common.GetFileImage(Resources2.ᙧᙂ))
-        Me.TopMost = (BradeLor.VALDETIA.Registry.RegIntegerRead("Main", "AlwaysonTop", 0L) <> 0L)
+        Me.TopMost = (BradeLor.VALDETIA.Registry.RegIntegerRead(Resources2.ᙩᙂ, Resources2.ᙫᙂ, 0L) <> 0L)
     End Sub
 
     Private Sub PagesButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PagesButton.Click

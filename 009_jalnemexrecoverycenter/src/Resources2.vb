@@ -1,7 +1,7 @@
 ''' <summary>
 ''' The texts MainForm names only by hidden names (control names and captions, skins, a resource
-''' key, an image file name). Each is read from this part's resources under its own name; the
-''' resources ship no text for them.
+''' key, an image file name, the registry names of its top-most setting). Each is read from this
+''' part's resources under its own name; the resources ship no text for them.
 ''' </summary>
 Friend Module Resources2
 
@@ -112,9 +112,33 @@ Friend Module Resources2
         End Get
     End Property
 
+    Friend ReadOnly Property ᙣᙂ() As String
+        Get
+            Return ResourceManager.GetString("ᙣᙂ")
+        End Get
+    End Property
+
+    Friend ReadOnly Property ᙥᙂ() As String
+        Get
+            Return ResourceManager.GetString("ᙥᙂ")
+        End Get
+    End Property
+
     Friend ReadOnly Property ᙧᙂ() As String
         Get
             Return ResourceManager.GetString("ᙧᙂ")
+        End Get
+    End Property
+
+    Friend ReadOnly Property ᙩᙂ() As String
+        Get
+            Return ResourceManager.GetString("ᙩᙂ")
+        End Get
+    End Property
+
+    Friend ReadOnly Property ᙫᙂ() As String
+        Get
+            Return ResourceManager.GetString("ᙫᙂ")
         End Get
     End Property
 

@@ -205,7 +205,7 @@ Partial Public Class MainForm
 
     Private Sub HomepageItem_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolbarButton3.ItemClick
 
-        Browse(Domain(""), "")
+        Browse(Messages.ᣑᙂ, "")
 
     End Sub
 

@@ -113,6 +113,7 @@ Friend NotInheritable Class Messages
     Public Shared ReadOnly ᣋᙂ As String = Hidden("ᣋᙂ")
     Public Shared ReadOnly ᣍᙂ As String = Hidden("ᣍᙂ")
     Public Shared ReadOnly ᣏᙂ As String = Hidden("ᣏᙂ")
+    Public Shared ReadOnly ᣑᙂ As String = Hidden("ᣑᙂ")
     Public Shared ReadOnly ᣓᙂ As String = Hidden("ᣓᙂ")
     Public Shared ReadOnly ᣕᙂ As String = Hidden("ᣕᙂ")
     Public Shared ReadOnly ᣗᙂ As String = Hidden("ᣗᙂ")

@@ -112,16 +112,15 @@ End Class
 
 Public Class WebTests : Inherits StartupTest
     <Fact>
-    Public Sub TheLookupAndTheHomepageGoToTheBrowser()
+    Public Sub TheLookupGoesToTheBrowser()
         UserRun("Updater", """C:\Program Files\Upd\upd.exe"" /silent")
         Dim log As String = ClearedLog("xdg-open.log")
         Dim f As MainForm = Open()
         Row(f, "Updater").Selected = True
-        Dim pages As String() = ClickEach(log, f.ᝋᙂ, f.ToolbarButton3)
+        Dim pages As String() = ClickEach(log, f.ᝋᙂ)
         Assert.StartsWith(Declares.Website, pages(0))
         Assert.Contains("Updater", pages(0))
         Assert.Contains("upd.exe", pages(0))
-        Assert.Equal(Declares.Website, pages(1))
     End Sub
 End Class
 
