@@ -247,7 +247,7 @@ Partial Class MainForm
         '
         'ToolButtonOne
         '
-        Me.ToolButtonOne.Caption = "OPEN FILE"
+        Me.ToolButtonOne.Caption = "PARENT KEY"
         Me.ToolButtonOne.Glyph = Resources2.UpOneIcon
         Me.ToolButtonOne.Id = 11
         Me.ToolButtonOne.Name = "ToolButtonOne"
@@ -255,7 +255,7 @@ Partial Class MainForm
         '
         'ToolButtonTwo
         '
-        Me.ToolButtonTwo.Caption = "SAVE FILE"
+        Me.ToolButtonTwo.Caption = "FIND"
         Me.ToolButtonTwo.Glyph = Resources2.JumpToIcon16
         Me.ToolButtonTwo.Id = 12
         Me.ToolButtonTwo.Name = "ToolButtonTwo"
@@ -272,49 +272,49 @@ Partial Class MainForm
         '
         'ToolButtonThree
         '
-        Me.ToolButtonThree.Caption = "STRING VALUE"
+        Me.ToolButtonThree.Caption = "NEW KEY"
         Me.ToolButtonThree.Glyph = Resources2.FolderOpenIcon16
         Me.ToolButtonThree.Id = 21
         Me.ToolButtonThree.Name = "ToolButtonThree"
         '
         'ToolButtonFour
         '
-        Me.ToolButtonFour.Caption = "BINARY VALUE"
+        Me.ToolButtonFour.Caption = "STRING VALUE"
         Me.ToolButtonFour.Glyph = Resources2.StringValueIcon16
         Me.ToolButtonFour.Id = 22
         Me.ToolButtonFour.Name = "ToolButtonFour"
         '
         'ToolButtonFive
         '
-        Me.ToolButtonFive.Caption = "NUMERIC VALUE"
+        Me.ToolButtonFive.Caption = "BINARY VALUE"
         Me.ToolButtonFive.Glyph = Resources2.BinaryValueIcon16
         Me.ToolButtonFive.Id = 24
         Me.ToolButtonFive.Name = "ToolButtonFive"
         '
         'ToolButtonSix
         '
-        Me.ToolButtonSix.Caption = "NEW KEY"
+        Me.ToolButtonSix.Caption = "DWORD VALUE"
         Me.ToolButtonSix.Glyph = Resources2.DwordValueIcon16
         Me.ToolButtonSix.Id = 23
         Me.ToolButtonSix.Name = "ToolButtonSix"
         '
         'ToolButtonSeven
         '
-        Me.ToolButtonSeven.Caption = "DELETE"
+        Me.ToolButtonSeven.Caption = "MULTI-STRING VALUE"
         Me.ToolButtonSeven.Glyph = Resources2.MultiStringIcon16
         Me.ToolButtonSeven.Id = 25
         Me.ToolButtonSeven.Name = "ToolButtonSeven"
         '
         'ToolButtonEight
         '
-        Me.ToolButtonEight.Caption = "RENAME"
+        Me.ToolButtonEight.Caption = "EXPANDABLE STRING VALUE"
         Me.ToolButtonEight.Glyph = Resources2.ExpandableStringIcon16
         Me.ToolButtonEight.Id = 26
         Me.ToolButtonEight.Name = "ToolButtonEight"
         '
         'ToolButtonNine
         '
-        Me.ToolButtonNine.Caption = "UNDO"
+        Me.ToolButtonNine.Caption = "MODIFY"
         Me.ToolButtonNine.Enabled = False
         Me.ToolButtonNine.Glyph = Resources2.HighlightedIcon16
         Me.ToolButtonNine.Id = 18
@@ -323,7 +323,7 @@ Partial Class MainForm
         '
         'ToolButtonTen
         '
-        Me.ToolButtonTen.Caption = "REDO"
+        Me.ToolButtonTen.Caption = "REFRESH"
         Me.ToolButtonTen.Glyph = Resources2.Refresh
         Me.ToolButtonTen.Id = 17
         Me.ToolButtonTen.Name = "ToolButtonTen"
@@ -331,7 +331,7 @@ Partial Class MainForm
         '
         'ToolButtonEleven
         '
-        Me.ToolButtonEleven.Caption = "COPY"
+        Me.ToolButtonEleven.Caption = "DELETE"
         Me.ToolButtonEleven.Enabled = False
         Me.ToolButtonEleven.Glyph = Resources2.DeleteIcon16
         Me.ToolButtonEleven.Id = 16
@@ -359,7 +359,7 @@ Partial Class MainForm
         '
         'ToolButtonTwelve
         '
-        Me.ToolButtonTwelve.Caption = "Cut"
+        Me.ToolButtonTwelve.Caption = "Import"
         Me.ToolButtonTwelve.Glyph = Resources2.DbUpload
         Me.ToolButtonTwelve.Id = 36
         Me.ToolButtonTwelve.ItemShortcut = New DevExpress.XtraBars.BarShortcut(CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.I), System.Windows.Forms.Keys))
@@ -367,14 +367,14 @@ Partial Class MainForm
         '
         'ScanButtonItem
         '
-        Me.ScanButtonItem.Caption = "Copy"
+        Me.ScanButtonItem.Caption = "Export"
         Me.ScanButtonItem.Glyph = Resources2.DbDownload
         Me.ScanButtonItem.Id = 83
         Me.ScanButtonItem.Name = "ScanButtonItem"
         '
         'ToolButtonThirteen
         '
-        Me.ToolButtonThirteen.Caption = "Paste"
+        Me.ToolButtonThirteen.Caption = "Exit"
         Me.ToolButtonThirteen.Glyph = Resources2.CloseIcon16
         Me.ToolButtonThirteen.Id = 41
         Me.ToolButtonThirteen.ItemShortcut = New DevExpress.XtraBars.BarShortcut(CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.X), System.Windows.Forms.Keys))
@@ -382,14 +382,14 @@ Partial Class MainForm
         '
         'PopupContainerItem
         '
-        Me.PopupContainerItem.Caption = "&Open"
+        Me.PopupContainerItem.Caption = "&Edit"
         Me.PopupContainerItem.Id = 1
         Me.PopupContainerItem.LinksPersistInfo.AddRange(New DevExpress.XtraBars.LinkPersistInfo() {New DevExpress.XtraBars.LinkPersistInfo(Me.ToolButtonFourteen), New DevExpress.XtraBars.LinkPersistInfo(Me.SubMenuThree), New DevExpress.XtraBars.LinkPersistInfo(Me.SecondButton, True), New DevExpress.XtraBars.LinkPersistInfo(Me.ThirdButton), New DevExpress.XtraBars.LinkPersistInfo(Me.FourthButton, True), New DevExpress.XtraBars.LinkPersistInfo(Me.FifthButton)})
         Me.PopupContainerItem.Name = "PopupContainerItem"
         '
         'ToolButtonFourteen
         '
-        Me.ToolButtonFourteen.Caption = "Connect to Network Registry"
+        Me.ToolButtonFourteen.Caption = "Modify"
         Me.ToolButtonFourteen.Glyph = Resources2.HighlightedIcon16
         Me.ToolButtonFourteen.Id = 42
         Me.ToolButtonFourteen.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F1)
@@ -405,42 +405,42 @@ Partial Class MainForm
         '
         'ToolButtonFifteen
         '
-        Me.ToolButtonFifteen.Caption = "Registry Hex Dump (*.rhd)"
+        Me.ToolButtonFifteen.Caption = "New Key"
         Me.ToolButtonFifteen.Glyph = Resources2.FolderOpenIcon16
         Me.ToolButtonFifteen.Id = 44
         Me.ToolButtonFifteen.Name = "ToolButtonFifteen"
         '
         'ToolButtonSixteen
         '
-        Me.ToolButtonSixteen.Caption = "Registry File (*.reg)"
+        Me.ToolButtonSixteen.Caption = "String Value"
         Me.ToolButtonSixteen.Glyph = Resources2.StringValueIcon16
         Me.ToolButtonSixteen.Id = 45
         Me.ToolButtonSixteen.Name = "ToolButtonSixteen"
         '
         'ToolButtonSeventeen
         '
-        Me.ToolButtonSeventeen.Caption = "Text File (*.txt)"
+        Me.ToolButtonSeventeen.Caption = "Binary Value"
         Me.ToolButtonSeventeen.Glyph = Resources2.BinaryValueIcon16
         Me.ToolButtonSeventeen.Id = 46
         Me.ToolButtonSeventeen.Name = "ToolButtonSeventeen"
         '
         'ToolButtonEighteen
         '
-        Me.ToolButtonEighteen.Caption = "XML File (*.xml)"
+        Me.ToolButtonEighteen.Caption = "DWORD Value"
         Me.ToolButtonEighteen.Glyph = Resources2.DwordValueIcon16
         Me.ToolButtonEighteen.Id = 47
         Me.ToolButtonEighteen.Name = "ToolButtonEighteen"
         '
         'ToolButtonNineteen
         '
-        Me.ToolButtonNineteen.Caption = "HTML File (*.html)"
+        Me.ToolButtonNineteen.Caption = "Multi-String Value"
         Me.ToolButtonNineteen.Glyph = Resources2.MultiStringIcon16
         Me.ToolButtonNineteen.Id = 48
         Me.ToolButtonNineteen.Name = "ToolButtonNineteen"
         '
         'FirstButton
         '
-        Me.FirstButton.Caption = "CSV File (*.csv)"
+        Me.FirstButton.Caption = "Expandable String Value"
         Me.FirstButton.Glyph = Resources2.ExpandableStringIcon16
         Me.FirstButton.Id = 49
         Me.FirstButton.Name = "FirstButton"
@@ -462,13 +462,13 @@ Partial Class MainForm
         '
         'FourthButton
         '
-        Me.FourthButton.Caption = "Create Key"
+        Me.FourthButton.Caption = "Copy Path"
         Me.FourthButton.Id = 57
         Me.FourthButton.Name = "FourthButton"
         '
         'FifthButton
         '
-        Me.FifthButton.Caption = "View"
+        Me.FifthButton.Caption = "Copy Data"
         Me.FifthButton.Id = 58
         Me.FifthButton.Name = "FifthButton"
         '
@@ -481,49 +481,49 @@ Partial Class MainForm
         '
         'TwelfthButton
         '
-        Me.TwelfthButton.Caption = "Find"
+        Me.TwelfthButton.Caption = "Execute"
         Me.TwelfthButton.Glyph = Resources2.AppLogo16
         Me.TwelfthButton.Id = 74
         Me.TwelfthButton.Name = "TwelfthButton"
         '
         'NineteenthButton
         '
-        Me.NineteenthButton.Caption = "Path Backward"
+        Me.NineteenthButton.Caption = "Environment Variables"
         Me.NineteenthButton.Glyph = Resources2.OneClickIcon16
         Me.NineteenthButton.Id = 82
         Me.NineteenthButton.Name = "NineteenthButton"
         '
         'FourteenthButton
         '
-        Me.FourteenthButton.Caption = "Path Forward"
+        Me.FourteenthButton.Caption = "Registry Repair"
         Me.FourteenthButton.Glyph = Resources2.WinRepairIcon16
         Me.FourteenthButton.Id = 77
         Me.FourteenthButton.Name = "FourteenthButton"
         '
         'SixteenthButton
         '
-        Me.SixteenthButton.Caption = "Path Up One Level"
+        Me.SixteenthButton.Caption = "Task Manager"
         Me.SixteenthButton.Glyph = Resources2.RegOptIcon16
         Me.SixteenthButton.Id = 79
         Me.SixteenthButton.Name = "SixteenthButton"
         '
         'EighteenthButton
         '
-        Me.EighteenthButton.Caption = "Go"
+        Me.EighteenthButton.Caption = "Performance Monitor"
         Me.EighteenthButton.Glyph = Resources2.DefragIcon16
         Me.EighteenthButton.Id = 81
         Me.EighteenthButton.Name = "EighteenthButton"
         '
         'FifteenthButton
         '
-        Me.FifteenthButton.Caption = "Clear Address Path"
+        Me.FifteenthButton.Caption = "Configuration"
         Me.FifteenthButton.Glyph = Resources2.StartupMgrIcon16
         Me.FifteenthButton.Id = 78
         Me.FifteenthButton.Name = "FifteenthButton"
         '
         'SeventeenthButton
         '
-        Me.SeventeenthButton.Caption = "Forward to Branch"
+        Me.SeventeenthButton.Caption = "Registry Editor"
         Me.SeventeenthButton.Enabled = False
         Me.SeventeenthButton.Glyph = Resources2.RegeditIcon16
         Me.SeventeenthButton.Id = 80
@@ -531,7 +531,7 @@ Partial Class MainForm
         '
         'ExitItem
         '
-        Me.ExitItem.Caption = "Menu Search"
+        Me.ExitItem.Caption = "Registry Backup"
         Me.ExitItem.Glyph = Resources2.DiskRepairIcon16
         Me.ExitItem.Id = 89
         Me.ExitItem.Name = "ExitItem"
@@ -562,7 +562,7 @@ Partial Class MainForm
         '
         'EighthButton
         '
-        Me.EighthButton.Caption = "Password Management"
+        Me.EighthButton.Caption = "Clear Results"
         Me.EighthButton.Id = 28
         Me.EighthButton.Name = "EighthButton"
         '
@@ -577,7 +577,7 @@ Partial Class MainForm
         '
         'NinthButton
         '
-        Me.NinthButton.Caption = "Bookmark"
+        Me.NinthButton.Caption = "Add Favorite"
         Me.NinthButton.Glyph = Resources2.StarAddIcon16
         Me.NinthButton.Id = 31
         Me.NinthButton.ItemShortcut = New DevExpress.XtraBars.BarShortcut(CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.B), System.Windows.Forms.Keys))
@@ -585,7 +585,7 @@ Partial Class MainForm
         '
         'TenthButton
         '
-        Me.TenthButton.Caption = "Organize"
+        Me.TenthButton.Caption = "Manage Items"
         Me.TenthButton.Glyph = Resources2.StarDeleteIcon16
         Me.TenthButton.Id = 35
         Me.TenthButton.Name = "TenthButton"
@@ -606,7 +606,7 @@ Partial Class MainForm
         '
         'FirstCheckItem
         '
-        Me.FirstCheckItem.Caption = "Option Settings"
+        Me.FirstCheckItem.Caption = "Reset Settings"
         Me.FirstCheckItem.Id = 68
         Me.FirstCheckItem.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F6)
         Me.FirstCheckItem.Name = "FirstCheckItem"
@@ -619,7 +619,7 @@ Partial Class MainForm
         '
         'TwentiethButton
         '
-        Me.TwentiethButton.Caption = "Check for new Version"
+        Me.TwentiethButton.Caption = "Refresh"
         Me.TwentiethButton.Glyph = Resources2.Refresh
         Me.TwentiethButton.Id = 54
         Me.TwentiethButton.ItemShortcut = New DevExpress.XtraBars.BarShortcut(System.Windows.Forms.Keys.F5)
@@ -627,7 +627,7 @@ Partial Class MainForm
         '
         'TwentyFirstButton
         '
-        Me.TwentyFirstButton.Caption = "About SharpReg"
+        Me.TwentyFirstButton.Caption = "Parent Key"
         Me.TwentyFirstButton.Glyph = Resources2.UpOneIcon
         Me.TwentyFirstButton.Id = 59
         Me.TwentyFirstButton.ItemShortcut = New DevExpress.XtraBars.BarShortcut(CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.U), System.Windows.Forms.Keys))
@@ -635,7 +635,7 @@ Partial Class MainForm
         '
         'ButtonItemOne
         '
-        Me.ButtonItemOne.Caption = "System Information"
+        Me.ButtonItemOne.Caption = "Find"
         Me.ButtonItemOne.Glyph = Resources2.JumpToIcon16
         Me.ButtonItemOne.Id = 61
         Me.ButtonItemOne.ItemShortcut = New DevExpress.XtraBars.BarShortcut(CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.G), System.Windows.Forms.Keys))
@@ -650,33 +650,33 @@ Partial Class MainForm
         '
         'ButtonItemTwo
         '
-        Me.ButtonItemTwo.Caption = "My Computer"
+        Me.ButtonItemTwo.Caption = "Documentation"
         Me.ButtonItemTwo.Glyph = Resources2.HelpRoundIcon16
         Me.ButtonItemTwo.Id = 62
         Me.ButtonItemTwo.Name = "ButtonItemTwo"
         '
         'RefreshItem
         '
-        Me.RefreshItem.Caption = "HKEY_CLASSES_ROOT"
+        Me.RefreshItem.Caption = "CodeProject"
         Me.RefreshItem.Glyph = Resources2.GnomeKeyringManager
         Me.RefreshItem.Id = 88
         Me.RefreshItem.Name = "RefreshItem"
         '
         'CollapseItem
         '
-        Me.CollapseItem.Caption = "HKEY_CURRENT_USER"
+        Me.CollapseItem.Caption = "Company"
         Me.CollapseItem.Id = 85
         Me.CollapseItem.Name = "CollapseItem"
         '
         'ButtonItemThree
         '
-        Me.ButtonItemThree.Caption = "HKEY_LOCAL_MACHINE"
+        Me.ButtonItemThree.Caption = "Website"
         Me.ButtonItemThree.Id = 63
         Me.ButtonItemThree.Name = "ButtonItemThree"
         '
         'ButtonItemFour
         '
-        Me.ButtonItemFour.Caption = "HKEY_USERS"
+        Me.ButtonItemFour.Caption = "Website"
         Me.ButtonItemFour.Id = 64
         Me.ButtonItemFour.Name = "ButtonItemFour"
         '
@@ -688,7 +688,7 @@ Partial Class MainForm
         '
         'ButtonItemSix
         '
-        Me.ButtonItemSix.Caption = "HKEY_DYN_DATA"
+        Me.ButtonItemSix.Caption = "About"
         Me.ButtonItemSix.Glyph = Resources2.AppLogo16
         Me.ButtonItemSix.Id = 66
         Me.ButtonItemSix.Name = "ButtonItemSix"
@@ -696,7 +696,7 @@ Partial Class MainForm
         'ButtonItemSeven
         '
         Me.ButtonItemSeven.Alignment = DevExpress.XtraBars.BarItemLinkAlignment.Right
-        Me.ButtonItemSeven.Caption = "SharpReg"
+        Me.ButtonItemSeven.Caption = "About"
         Me.ButtonItemSeven.Id = 67
         Me.ButtonItemSeven.Name = "ButtonItemSeven"
         Me.ButtonItemSeven.PaintStyle = DevExpress.XtraBars.BarItemPaintStyle.CaptionGlyph
@@ -740,7 +740,7 @@ Partial Class MainForm
         '
         'StatusBarItem
         '
-        Me.StatusBarItem.Caption = "Rename Successful"
+        Me.StatusBarItem.Caption = "Status"
         Me.StatusBarItem.Id = 84
         Me.StatusBarItem.Name = "StatusBarItem"
         '
@@ -830,7 +830,7 @@ Partial Class MainForm
         Me.MenuItemTwo.Image = CType(resources.GetObject("MenuItemTwo.Image"), System.Drawing.Image)
         Me.MenuItemTwo.Name = "MenuItemTwo"
         Me.MenuItemTwo.Size = New System.Drawing.Size(190, 22)
-        Me.MenuItemTwo.Text = "ANSI Text"
+        Me.MenuItemTwo.Text = "String Value"
         '
         'MenuItemThree
         '
@@ -838,7 +838,7 @@ Partial Class MainForm
         Me.MenuItemThree.Image = CType(resources.GetObject("MenuItemThree.Image"), System.Drawing.Image)
         Me.MenuItemThree.Name = "MenuItemThree"
         Me.MenuItemThree.Size = New System.Drawing.Size(190, 22)
-        Me.MenuItemThree.Text = "Unicode Text"
+        Me.MenuItemThree.Text = "Expandable String Value"
         '
         'MainSeparator
         '
@@ -851,7 +851,7 @@ Partial Class MainForm
         Me.FileMenuItem.Image = CType(resources.GetObject("FileMenuItem.Image"), System.Drawing.Image)
         Me.FileMenuItem.Name = "FileMenuItem"
         Me.FileMenuItem.Size = New System.Drawing.Size(190, 22)
-        Me.FileMenuItem.Text = "OMR Code"
+        Me.FileMenuItem.Text = "DWORD Value"
         '
         'OpenMenuItem
         '
@@ -859,7 +859,7 @@ Partial Class MainForm
         Me.OpenMenuItem.Image = CType(resources.GetObject("OpenMenuItem.Image"), System.Drawing.Image)
         Me.OpenMenuItem.Name = "OpenMenuItem"
         Me.OpenMenuItem.Size = New System.Drawing.Size(190, 22)
-        Me.OpenMenuItem.Text = "Barcode Cypher"
+        Me.OpenMenuItem.Text = "Multi-String Value"
         '
         'ItemImages
         '
@@ -882,7 +882,7 @@ Partial Class MainForm
         Me.ContextFirstItem.Image = CType(resources.GetObject("ContextFirstItem.Image"), System.Drawing.Image)
         Me.ContextFirstItem.Name = "ContextFirstItem"
         Me.ContextFirstItem.Size = New System.Drawing.Size(189, 22)
-        Me.ContextFirstItem.Text = "Connect to network registry..."
+        Me.ContextFirstItem.Text = "Open in Tab"
         '
         'ContextFirstSeparator
         '
@@ -894,13 +894,13 @@ Partial Class MainForm
         Me.ContextSecondItem.Image = Resources2.DeleteIcon16
         Me.ContextSecondItem.Name = "ContextSecondItem"
         Me.ContextSecondItem.Size = New System.Drawing.Size(189, 22)
-        Me.ContextSecondItem.Text = "Restart as Administrator"
+        Me.ContextSecondItem.Text = "Delete"
         '
         'ContextThirdItem
         '
         Me.ContextThirdItem.Name = "ContextThirdItem"
         Me.ContextThirdItem.Size = New System.Drawing.Size(189, 22)
-        Me.ContextThirdItem.Text = "Apply Changes"
+        Me.ContextThirdItem.Text = "Clear"
         '
         'ContextSecondSeparator
         '
@@ -912,7 +912,7 @@ Partial Class MainForm
         Me.ContextFourthItem.Enabled = False
         Me.ContextFourthItem.Name = "ContextFourthItem"
         Me.ContextFourthItem.Size = New System.Drawing.Size(189, 22)
-        Me.ContextFourthItem.Text = "Exit"
+        Me.ContextFourthItem.Text = "Stop"
         '
         'ListContextMenu
         '
@@ -957,7 +957,7 @@ Partial Class MainForm
         Me.ListItemFourth.Image = CType(resources.GetObject("ListItemFourth.Image"), System.Drawing.Image)
         Me.ListItemFourth.Name = "ListItemFourth"
         Me.ListItemFourth.Size = New System.Drawing.Size(190, 22)
-        Me.ListItemFourth.Text = "Expanded String Value"
+        Me.ListItemFourth.Text = "Expandable String Value"
         '
         'ListItemFifth
         '
@@ -978,7 +978,7 @@ Partial Class MainForm
         Me.ListItemSixth.Image = CType(resources.GetObject("ListItemSixth.Image"), System.Drawing.Image)
         Me.ListItemSixth.Name = "ListItemSixth"
         Me.ListItemSixth.Size = New System.Drawing.Size(190, 22)
-        Me.ListItemSixth.Text = "Numeric Value"
+        Me.ListItemSixth.Text = "DWORD Value"
         '
         'ListItemSeventh
         '
@@ -986,7 +986,7 @@ Partial Class MainForm
         Me.ListItemSeventh.Image = CType(resources.GetObject("ListItemSeventh.Image"), System.Drawing.Image)
         Me.ListItemSeventh.Name = "ListItemSeventh"
         Me.ListItemSeventh.Size = New System.Drawing.Size(190, 22)
-        Me.ListItemSeventh.Text = "Multi-String"
+        Me.ListItemSeventh.Text = "Multi-String Value"
         '
         'ListItemEighth
         '
@@ -1025,13 +1025,13 @@ Partial Class MainForm
         Me.ListItemEleventh.Name = "ListItemEleventh"
         Me.ListItemEleventh.ShortcutKeys = CType((System.Windows.Forms.Keys.Control Or System.Windows.Forms.Keys.B), System.Windows.Forms.Keys)
         Me.ListItemEleventh.Size = New System.Drawing.Size(193, 22)
-        Me.ListItemEleventh.Text = "Bookmark"
+        Me.ListItemEleventh.Text = "Add Favorite"
         '
         'ListItemTwelfth
         '
         Me.ListItemTwelfth.Name = "ListItemTwelfth"
         Me.ListItemTwelfth.Size = New System.Drawing.Size(193, 22)
-        Me.ListItemTwelfth.Text = "Organize"
+        Me.ListItemTwelfth.Text = "Copy Key Name"
         '
         'TreeImages
         '
@@ -1051,7 +1051,7 @@ Partial Class MainForm
         Me.AccessRegistryItem.Name = "AccessRegistryItem"
         Me.AccessRegistryItem.ShortcutKeys = System.Windows.Forms.Keys.F1
         Me.AccessRegistryItem.Size = New System.Drawing.Size(175, 22)
-        Me.AccessRegistryItem.Text = "Access Registry Infrom"
+        Me.AccessRegistryItem.Text = "Modify"
         '
         'ValueMenuSeparatorOne
         '

@@ -90,12 +90,14 @@ Friend NotInheritable Class RegistryHelper
     End Function
 
     ''' <summary>
-    ''' Writes a string value; a multi-string's lines are split at UiStrings.MultiStringSeparator.
+    ''' Writes a string value; a multi-string's lines end at a line feed, with or without
+    ''' UiStrings.MultiStringSeparator's carriage return before it (Mono's text box ends a typed line
+    ''' with a line feed alone).
     ''' </summary>
     Public Shared Sub MakeRegString(ByVal RootKey As RegistryKey, ByVal KeyPath As String, ByVal ValueName As String, ByVal Data As String, ByVal Type As RegValueType)
         Using Key As RegistryKey = RootKey.CreateSubKey(KeyPath.Trim("\"c))
             If Type = RegValueType.REG_MULTI_SZ Then
-                Key.SetValue(ValueName, If(Data = "", New String() {}, Split(Data, UiStrings.MultiStringSeparator)), RegistryValueKind.MultiString)
+                Key.SetValue(ValueName, If(Data = "", New String() {}, Split(Replace(Data, UiStrings.MultiStringSeparator, vbLf), vbLf)), RegistryValueKind.MultiString)
             Else
                 Key.SetValue(ValueName, Data, CType(Type, RegistryValueKind))
             End If
@@ -110,21 +112,25 @@ Friend NotInheritable Class RegistryHelper
 
     ''' <summary>
     ''' Gives a value a new name: the data and kind are written under NewName, then OldName goes.
+    ''' Mono reads an empty expandable string back as Nothing; it moves as an empty string.
     ''' </summary>
     Public Shared Sub RenameValue(ByVal RootKey As RegistryKey, ByVal KeyPath As String, ByVal OldName As String, ByVal NewName As String)
         Using Key As RegistryKey = RootKey.OpenSubKey(KeyPath, True)
-            Key.SetValue(NewName, Key.GetValue(OldName, Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames), Key.GetValueKind(OldName))
+            Key.SetValue(NewName, If(Key.GetValue(OldName, Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames), ""), Key.GetValueKind(OldName))
             Key.DeleteValue(OldName)
         End Using
     End Sub
 
     ''' <summary>
     ''' Moves the subkey OldName of ParentKey, with its values and subkeys, to NewName. Names that
-    ''' differ only in case are the same key, so nothing is moved then.
+    ''' differ only in case are the same key, so nothing is moved then. The keys opened for the copy
+    ''' are closed, which writes the copy to the store before the old key goes.
     ''' </summary>
     Public Shared Sub RenameKey(ByVal ParentKey As RegistryKey, ByVal OldName As String, ByVal NewName As String)
         If String.Compare(OldName, NewName, True) = 0 Then Exit Sub
-        CopyKey(ParentKey.OpenSubKey(OldName), ParentKey.CreateSubKey(NewName))
+        Using Source As RegistryKey = ParentKey.OpenSubKey(OldName), Target As RegistryKey = ParentKey.CreateSubKey(NewName)
+            CopyKey(Source, Target)
+        End Using
         ParentKey.DeleteSubKeyTree(OldName)
     End Sub
 
@@ -133,7 +139,9 @@ Friend NotInheritable Class RegistryHelper
             Target.SetValue(Name, Source.GetValue(Name, Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames), Source.GetValueKind(Name))
         Next
         For Each Name As String In Source.GetSubKeyNames
-            CopyKey(Source.OpenSubKey(Name), Target.CreateSubKey(Name))
+            Using SubSource As RegistryKey = Source.OpenSubKey(Name), SubTarget As RegistryKey = Target.CreateSubKey(Name)
+                CopyKey(SubSource, SubTarget)
+            End Using
         Next
     End Sub
 

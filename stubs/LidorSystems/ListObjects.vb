@@ -358,10 +358,12 @@ Namespace LidorSystems.IntegralUI.Lists
             Return item
         End Function
 
-        ''' <summary>Adds an item without sub-items whose Text shows in the first column.</summary>
+        ''' <summary>Adds an item whose Text shows in the first column: its first sub-item holds
+        ''' the text, so sub-items added to it after that fill the next columns.</summary>
         Public Function Add(ByVal text As String) As ListViewItem
             Dim item As New ListViewItem
             item.Text = text
+            item.SubItems.Add(text)
             Return Add(item)
         End Function
 

@@ -26,7 +26,7 @@ Public Class FavoriteTests
         ' Open a favourite: the tree jumps to its key.
         Part(Of BarSubItem)(f, "SecondSubMenu").ItemLinks.First(Function(l) l.Caption = other).Item.PerformClick()
         Assert.Equal(other, Part(Of TreeView)(f, "KeyTreeView").SelectedNode.Name)
-        ' Organize: the checked favourite goes from the menu and the registry.
+        ' Manage Items: the checked favourite goes from the menu and the registry.
         WhenShown(Of ManageFavoritesForm)(Sub(d)
                                                Dim list As CheckedListBoxControl = Part(Of CheckedListBoxControl)(d, "ItemsList")
                                                Assert.Equal("2 keys in favorites", Part(Of BarStaticItem)(d, "StatusLabel").Caption)

@@ -15,14 +15,17 @@ Public Class KeyTests
         Dim keys As RegistryKey = Fresh(key)
         Assert.Equal(New String() {"named"}, keys.GetSubKeyNames)
         Assert.Equal("", keys.OpenSubKey("named").GetValue(""))
-        ' Rename (F2 on the tree's menu): the key and its values move.
+        ' Rename (F2 on the tree's menu) right after a value's rename: the key and its values move.
         keys.Close()
         Registry.CurrentUser.OpenSubKey(TestRoot & "\Keys\Named", True).SetValue("Kept", "yes")
         Part(Of TreeView)(f, "KeyTreeView").SelectedNode = made
+        EndLabelEdit(Values(f), Values(f).Items("Kept"), "Held")
         Part(Of ToolStripMenuItem)(f, "ListItemTenth").PerformClick()
         TypeLabel(made, "Moved")
         Assert.Equal(New String() {"moved"}, Fresh(key).GetSubKeyNames)
-        Assert.Equal("yes", Fresh(key & "\moved").GetValue("Kept"))
+        Assert.Equal("yes", Fresh(key & "\moved").GetValue("Held"))
+        ' The keys the move opened are closed, so Mono's store on disk has the moved value already.
+        Assert.Contains("Held", IO.File.ReadAllText(Environ("HOME") & "/.mono/registry/CurrentUser/software/regedtest/keys/moved/values.xml"))
         ' Delete asks first.
         Part(Of TreeView)(f, "KeyTreeView").SelectedNode = made
         f.ActiveControl = Part(Of TreeView)(f, "KeyTreeView")

@@ -10,7 +10,8 @@ Public Class ValueTests
         Dim f As MainForm = Open()
         Reveal(f, key)
         ' String, DWORD, Multi-String, Expandable, Binary, from the toolbar's New menu. (Mono keeps
-        ' an empty binary value only until the key is read again from its file, so it comes last.)
+        ' an empty binary value only until the key is read again from its file, so it comes last and
+        ' is not renamed; a filled one is, in the next test.)
         For Each button As String In {"ToolButtonFour", "ToolButtonSix", "ToolButtonSeven", "ToolButtonEight", "ToolButtonFive"}
             Click(f, button)
         Next
@@ -25,15 +26,19 @@ Public Class ValueTests
         Assert.True(Values(f).LabelEdit)
         EndLabelEdit(Values(f), Values(f).Items("New Value #2"), "Count")
         EndLabelEdit(Values(f), Values(f).Items("New Value #1"), "Count")
+        EndLabelEdit(Values(f), Values(f).Items("New Value #3"), "Lines")
+        EndLabelEdit(Values(f), Values(f).Items("New Value #4"), "Path")
         k = Fresh(key)
         Assert.Equal(RegistryValueKind.DWord, k.GetValueKind("Count"))
         Assert.Equal(RegistryValueKind.String, k.GetValueKind("Count #2"))
+        Assert.Equal(RegistryValueKind.MultiString, k.GetValueKind("Lines"))
+        Assert.Equal(RegistryValueKind.ExpandString, k.GetValueKind("Path"))
         Assert.Equal("Count #2", Values(f).Items("Count #2").Text)
         ' Delete the selected values (Del in the Edit menu) while the list has the focus.
         SelectValue(f, "Count")
         Values(f).Items("Count #2").Selected = True
         Click(f, "SecondButton")
-        Assert.Equal(New String() {"New Value #3", "New Value #4", "Planted"}, Fresh(key).GetValueNames.Where(Function(n) Not n.StartsWith("New Value #5")).OrderBy(Function(n) n).ToArray)
+        Assert.Equal(New String() {"Lines", "Path", "Planted"}, Fresh(key).GetValueNames.Where(Function(n) Not n.StartsWith("New Value #5")).OrderBy(Function(n) n).ToArray)
         f.Close()
     End Sub
 
@@ -60,7 +65,7 @@ Public Class ValueTests
         SelectValue(f, "Lines")
         WhenShown(Of TextInputDialog)(Sub(d)
                                           Assert.Equal("a" & vbCrLf & "b", Part(Of TextBox)(d, "ContentTextBox").Text)
-                                          Part(Of TextBox)(d, "ContentTextBox").Text = "x" & vbCrLf & "y" & vbCrLf & "z"
+                                          Part(Of TextBox)(d, "ContentTextBox").Text = "x" & vbLf & "y" & vbLf & "z"
                                           Part(Of SimpleButton)(d, "OkButton").PerformClick()
                                       End Sub)
         Click(f, "ToolButtonFourteen")
@@ -85,13 +90,19 @@ Public Class ValueTests
                                       End Sub)
         Click(f, "ToolButtonFourteen")
 
-        Dim k2 As RegistryKey = Fresh(key)
-        Assert.Equal("%TEMP%\new", k2.GetValue("Text", Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames))
-        Assert.Equal(RegistryValueKind.ExpandString, k2.GetValueKind("Text"))
-        Assert.Equal(New String() {"x", "y", "z"}, k2.GetValue("Lines"))
-        Assert.Equal(300, k2.GetValue("Number"))
-        Assert.Equal(New Byte() {10, 255, 16}, k2.GetValue("Bytes"))
         Assert.Equal("0x0000012c (300)", Values(f).Items("Number").SubItems(2).Text)
+        ' Each kind, filled, keeps its data and kind under a new name.
+        For Each name As String In {"Planted", "Text", "Lines", "Number", "Bytes"}
+            EndLabelEdit(Values(f), Values(f).Items(name), "My " & name)
+        Next
+        Dim k2 As RegistryKey = Fresh(key)
+        Assert.Equal({"My Bytes", "My Lines", "My Number", "My Planted", "My Text"}, k2.GetValueNames.OrderBy(Function(n) n).ToArray)
+        Assert.Equal("needle Modify", k2.GetValue("My Planted"))
+        Assert.Equal("%TEMP%\new", k2.GetValue("My Text", Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames))
+        Assert.Equal(RegistryValueKind.ExpandString, k2.GetValueKind("My Text"))
+        Assert.Equal(New String() {"x", "y", "z"}, k2.GetValue("My Lines"))
+        Assert.Equal(300, k2.GetValue("My Number"))
+        Assert.Equal(New Byte() {10, 255, 16}, k2.GetValue("My Bytes"))
         f.Close()
     End Sub
 End Class
