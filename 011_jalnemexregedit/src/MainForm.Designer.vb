@@ -1503,6 +1503,7 @@ Partial Class MainForm
         Me.Controls.Add(Me.RightDock)
         Me.Controls.Add(Me.BottomDock)
         Me.Controls.Add(Me.TopDock)
+        Me.DataBindings.Add(New System.Windows.Forms.Binding("SkinName", My.MySettings.Default, "ᣳᙂ", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Location = My.MySettings.Default.Position
         Me.Name = "MainForm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

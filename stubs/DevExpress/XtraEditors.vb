@@ -22,6 +22,16 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property Appearance As AppearanceObject
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
 
+        ''' <summary>The skin name of the form's look-and-feel (011 binds it to a setting).</summary>
+        Public Property SkinName As String
+            Get
+                Return LookAndFeel.SkinName
+            End Get
+            Set(ByVal value As String)
+                LookAndFeel.SkinName = value
+            End Set
+        End Property
+
         ' Mono raises Load again each time it recreates the window's handle (a taskbar setting, for
         ' example); the real form raises it only when the form is shown.
         Protected Overrides Sub OnLoad(ByVal e As EventArgs)

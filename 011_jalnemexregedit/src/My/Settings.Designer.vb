@@ -54,6 +54,18 @@ Namespace My
                 Me("Position") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("")>  _
+        Public Property ᣳᙂ() As String
+            Get
+                Return CType(Me("ᣳᙂ"),String)
+            End Get
+            Set
+                Me("ᣳᙂ") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
