@@ -643,12 +643,8 @@ Namespace DevExpress.XtraBars
             Strip.Name = BarName
             Strip.Text = Text
             Strip.Dock = ToDock(DockStyle)
-            If Appearance.Options.UseBackColor Then
-                Try
-                    Strip.BackColor = Appearance.BackColor
-                Catch ex As ArgumentException
-                End Try
-            End If
+            ' A back colour the strip can't show (alpha below 255, which Mono paints black) leaves its own.
+            If Appearance.Options.UseBackColor AndAlso Appearance.BackColor.A = 255 Then Strip.BackColor = Appearance.BackColor
             Strip.Visible = _visible
             _views.AddTarget(Strip.Items, place)
             host.Controls.Add(Strip)

@@ -93,10 +93,11 @@ Public Class BackupTests
     End Sub
 
     <Fact>
-    Public Sub DeleteWithNothingSelectedSaysSoAndDeletesNothing()
+    Public Sub DeleteWithNothingSelectedAfterARefreshSaysSoAndDeletesNothing()
         Clean()
         WriteBackup("1600000000", {Help, "a.hlp", "C:\a\", "HelpFiles"})
-        Using form As backup = Open()
+        Using form As backup = Open(0)
+            form.BarButtonItem5.PerformClick()
             AnswerNext("Delete")
             Dim title As Func(Of String) = AnswerNext("OK")
             form.BarButtonItem4.PerformClick()
