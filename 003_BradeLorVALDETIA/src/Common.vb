@@ -68,14 +68,19 @@ Public Class Common
         End Try
     End Function
 
+    ' One generator for every thread: Rnd keeps its seed per thread and Randomize takes it from the
+    ' clock, so scan workers starting on fresh threads in one clock tick drew the same numbers.
+    Private Shared ReadOnly Generator As New Random
+
     Public Shared Function RndNum() As Integer
         Dim Num As Integer
         Dim ln As Integer
         Dim uN As Integer
         ln = 10 : uN = 10000000
-        Randomize()
-        ' Rnd is in [0, 1) and CInt rounds, so the result runs from 10 to 10000000 inclusive.
-        Num = CInt(ln + (Rnd() * (uN - ln)))
+        ' Next's upper bound is exclusive, so the result runs from 10 to 10000000 inclusive.
+        SyncLock Generator
+            Num = Generator.Next(ln, uN + 1)
+        End SyncLock
         Return Num
     End Function
 

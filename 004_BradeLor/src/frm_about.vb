@@ -102,7 +102,7 @@ Public Class frm_about
 
         ' The order email is lowercased before the code is generated, so email case does not
         ' matter. The key comparison is still case-sensitive.
-        If register.GenerateRegCode(LCase(orderid), LCase(VALDETIA.Functions.MD5(register.SecretPro()))) = regkey Then
+        If register.isREGISTEREDFull(orderid, regkey) Then
             SaveINISetting(registration, registration_orderid, orderid)
             SaveINISetting(registration, registration_key, regkey)
             ' The file is written before the success message, so the saved pair survives the close

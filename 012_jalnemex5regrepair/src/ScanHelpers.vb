@@ -707,9 +707,9 @@ strPath As String, ByRef strValue As String) As Byte()
                         'the replace function is used to write the
                         'registry format correctly.
                         Out = Out & Chr(34) & _
-                            Replace(My.Computer.Registry.GetValue _
+                            Replace(Replace(My.Computer.Registry.GetValue _
                             (hkey.ToString & "\" & _
-                            Key, value, Nothing), "\", "\\") & Chr(34)
+                            Key, value, Nothing), "\", "\\"), Chr(34), "\" & Chr(34)) & Chr(34)
 
                     Case 2
                         Out = Out & "hex(2):" & _

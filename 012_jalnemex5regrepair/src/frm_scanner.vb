@@ -439,12 +439,11 @@ NextIgnoredLoop:
         Next
 
         Try
-            ' Only the exact lowercase argument "/oneclick" matches. It starts a one-click scan and
-            ' repair and then minimizes, and any exception here is ignored.
+            ' Only the exact lowercase argument "/oneclick" matches. It starts the scan and then
+            ' minimizes, and any exception here is ignored.
             For Each a As String In Environment.GetCommandLineArgs()
                 Select Case a
                     Case "/oneclick"
-                        OneClick = True
                         btn_next.PerformClick()
                         Me.WindowState = FormWindowState.Minimized
                 End Select

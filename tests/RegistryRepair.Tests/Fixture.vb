@@ -13,6 +13,8 @@ Public Module Fixture
     Public Const Help As String = "Software\Microsoft\Windows\Help"
     ''' <summary>The errors each row of the scanner finds in the seeded registry, in row order.</summary>
     Public ReadOnly Expected As Integer() = {1, 1, 1, 1, 2, 0, 0, 1, 0, 1, 0}
+    ''' <summary>The windir the run was given, where the regedit stand-in is (Seed points windir at the store).</summary>
+    Public Windir As String
 
     Private Sub Put(ByVal hive As RegistryKey, ByVal path As String, ByVal name As String, ByVal value As Object)
         Using key As RegistryKey = hive.CreateSubKey(path)
@@ -30,6 +32,7 @@ Public Module Fixture
         Dim f As String = IO.Path.Combine(OwnStore(), Guid.NewGuid.ToString("N"))
         IO.Directory.CreateDirectory(IO.Path.Combine(f, "Recent"))
         IO.Directory.CreateDirectory(IO.Path.Combine(OwnStore(), "system32"))
+        If Windir Is Nothing Then Windir = Environment.GetEnvironmentVariable("windir")
         Environment.SetEnvironmentVariable("windir", OwnStore())
         For Each k As String In {Clsid, Uninstall, SharedDlls, AppPaths, Help}
             Registry.LocalMachine.DeleteSubKeyTree(k, False)
