@@ -112,11 +112,10 @@ Friend NotInheritable Class RegistryHelper
 
     ''' <summary>
     ''' Gives a value a new name: the data and kind are written under NewName, then OldName goes.
-    ''' Mono reads an empty expandable string back as Nothing; it moves as an empty string.
     ''' </summary>
     Public Shared Sub RenameValue(ByVal RootKey As RegistryKey, ByVal KeyPath As String, ByVal OldName As String, ByVal NewName As String)
         Using Key As RegistryKey = RootKey.OpenSubKey(KeyPath, True)
-            Key.SetValue(NewName, If(Key.GetValue(OldName, Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames), ""), Key.GetValueKind(OldName))
+            Key.SetValue(NewName, StoredData(Key, OldName), Key.GetValueKind(OldName))
             Key.DeleteValue(OldName)
         End Using
     End Sub
@@ -134,9 +133,17 @@ Friend NotInheritable Class RegistryHelper
         ParentKey.DeleteSubKeyTree(OldName)
     End Sub
 
+    ''' <summary>
+    ''' A value's data as stored, to be written under another name or key. Mono reads an empty
+    ''' expandable string back as Nothing; it is an empty string.
+    ''' </summary>
+    Private Shared Function StoredData(ByVal Key As RegistryKey, ByVal Name As String) As Object
+        Return If(Key.GetValue(Name, Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames), "")
+    End Function
+
     Private Shared Sub CopyKey(ByVal Source As RegistryKey, ByVal Target As RegistryKey)
         For Each Name As String In Source.GetValueNames
-            Target.SetValue(Name, Source.GetValue(Name, Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames), Source.GetValueKind(Name))
+            Target.SetValue(Name, StoredData(Source, Name), Source.GetValueKind(Name))
         Next
         For Each Name As String In Source.GetSubKeyNames
             Using SubSource As RegistryKey = Source.OpenSubKey(Name), SubTarget As RegistryKey = Target.CreateSubKey(Name)

@@ -18,12 +18,14 @@ Public Class KeyTests
         ' Rename (F2 on the tree's menu) right after a value's rename: the key and its values move.
         keys.Close()
         Registry.CurrentUser.OpenSubKey(TestRoot & "\Keys\Named", True).SetValue("Kept", "yes")
+        Registry.CurrentUser.OpenSubKey(TestRoot & "\Keys\Named", True).SetValue("Empty", "", RegistryValueKind.ExpandString)
         Part(Of TreeView)(f, "KeyTreeView").SelectedNode = made
         EndLabelEdit(Values(f), Values(f).Items("Kept"), "Held")
         Part(Of ToolStripMenuItem)(f, "ListItemTenth").PerformClick()
         TypeLabel(made, "Moved")
         Assert.Equal(New String() {"moved"}, Fresh(key).GetSubKeyNames)
         Assert.Equal("yes", Fresh(key & "\moved").GetValue("Held"))
+        Assert.Equal(RegistryValueKind.ExpandString, Fresh(key & "\moved").GetValueKind("Empty"))
         ' The keys the move opened are closed, so Mono's store on disk has the moved value already.
         Assert.Contains("Held", IO.File.ReadAllText(Environ("HOME") & "/.mono/registry/CurrentUser/software/regedtest/keys/moved/values.xml"))
         ' Delete asks first.
