@@ -34,7 +34,11 @@ Namespace CrackSoft.RegExplore.Registry
             For Each name As String In key.GetValueNames
                 Dim value As RegValue
                 Try
-                    value = New RegValue(name, key.GetValueKind(name), key.GetValue(name, Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames))
+                    Dim kind As RegistryValueKind = key.GetValueKind(name)
+                    Dim data As Object = key.GetValue(name, Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames)
+                    ' Mono reads an empty expandable string back as Nothing; it is an empty string.
+                    If data Is Nothing AndAlso kind = RegistryValueKind.ExpandString Then data = ""
+                    value = New RegValue(name, kind, data)
                 Catch ex As NullReferenceException
                     ' Mono reads an empty expandable string back from its file as a value it cannot
                     ' read; it is listed with no kind and no data.

@@ -105,4 +105,26 @@ Public Class ValueTests
         Assert.Equal(New Byte() {10, 255, 16}, k2.GetValue("My Bytes"))
         f.Close()
     End Sub
+
+    <Fact>
+    Public Sub AnEmptyExpandableValueReadAgainOpensEmptyAndKeepsItsKind()
+        Dim key As String = MakeKey("EmptyExpandable")
+        Dim f As MainForm = Open()
+        Reveal(f, key)
+        Click(f, "ToolButtonEight")
+        ' Another key and back: the value list is read again from the store.
+        Reveal(f, key.Substring(0, key.LastIndexOf("\"c)))
+        Reveal(f, key)
+        SelectValue(f, "New Value #1")
+        WhenShown(Of InputDialog)(Sub(d)
+                                      Assert.Equal("", Part(Of TextEdit)(d, "InputBox").Text)
+                                      Part(Of TextEdit)(d, "InputBox").Text = "%TEMP%\typed"
+                                      Part(Of SimpleButton)(d, "OkButton").PerformClick()
+                                  End Sub)
+        Click(f, "ToolButtonFourteen")
+        Dim k As RegistryKey = Fresh(key)
+        Assert.Equal("%TEMP%\typed", k.GetValue("New Value #1", Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames))
+        Assert.Equal(RegistryValueKind.ExpandString, k.GetValueKind("New Value #1"))
+        f.Close()
+    End Sub
 End Class
