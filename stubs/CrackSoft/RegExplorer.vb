@@ -40,8 +40,7 @@ Namespace CrackSoft.RegExplore.Registry
                     If data Is Nothing AndAlso kind = RegistryValueKind.ExpandString Then data = ""
                     value = New RegValue(name, kind, data)
                 Catch ex As NullReferenceException
-                    ' Mono reads an empty expandable string back from its file as a value it cannot
-                    ' read; it is listed with no kind and no data.
+                    ' A value that Mono cannot read at all is listed with no kind and no data.
                     value = New RegValue(name, RegistryValueKind.Unknown, Nothing)
                 End Try
                 If name = "" Then result.Insert(0, value) Else result.Add(value)
