@@ -498,8 +498,13 @@ namespace udefrag_wrapper
 			udefrag_progress_callback callback,
 			udefrag_terminate_callback terminator, IntPtr p);
 
-		[DllImport("udefrag")]
-		private static extern string udefrag_get_error_description(int error_code);
+		[DllImport("udefrag", EntryPoint = "udefrag_get_error_description")]
+		private static extern IntPtr udefrag_get_error_description_ptr(int error_code);
+
+		private static string udefrag_get_error_description(int error_code)
+		{
+			return Marshal.PtrToStringAnsi(udefrag_get_error_description_ptr(error_code));
+		}
 
 		[DllImport("udefrag")]
 		private static extern int udefrag_validate_volume(char volume_letter, int skip_removable);

@@ -31,7 +31,7 @@
  * file was analysed, reports files = 0 (the wrapper's AnalyzeVolume then throws "Invalid
  * number of files found: 0").
  * Errors: validate/start_job return a negative code; get_error_description returns a
- * malloc'ed text (the marshaller frees it).
+ * static text that the caller must not free.
  */
 #define _GNU_SOURCE
 #include <errno.h>
@@ -287,7 +287,7 @@ int udefrag_start_job(char letter, int job_type, int flags, int cluster_map_size
 
 char *udefrag_get_error_description(int code)
 {
-    char buf[4400];
+    static char buf[4400];
     switch (code) {
     case 0: snprintf(buf, sizeof buf, "Success"); break;
     case UDEFRAG_E_NOT_FOUND:
@@ -302,5 +302,5 @@ char *udefrag_get_error_description(int code)
     case UDEFRAG_E_JOB: snprintf(buf, sizeof buf, "This job type is not supported"); break;
     default: snprintf(buf, sizeof buf, "Unknown error %d", code); break;
     }
-    return strdup(buf);
+    return buf;
 }

@@ -198,4 +198,15 @@ Public Class MainFormTests
         Assert.Equal("Invalid number of files found: 0", form.CountLabel.Text)
         Assert.False(form.DeleteItem.Enabled)
     End Sub
+
+    <Fact>
+    Public Sub AVolumeThatCannotBeOpenedGivesTheEnginesErrorDescription()
+        IO.Directory.Delete(Volume, True)
+        Dim form As MainForm = Open()
+        form.ConfirmButton.PerformClick()
+        WaitForRun(form)
+        Assert.StartsWith("The volume or folder " & Volume & " cannot be opened", form.CountLabel.Text)
+        Assert.False(form.DeleteItem.Enabled)
+        IO.Directory.CreateDirectory(Volume)
+    End Sub
 End Class
