@@ -1,5 +1,5 @@
 ' Stand-in for Be.Windows.Forms (the HexBox control and its byte providers), written from the suite's
-' callers (011's binary value dialog): a HexBox shows the bytes of its ByteProvider as hex pairs in a
+' callers (RegistryEditor's binary value dialog): a HexBox shows the bytes of its ByteProvider as hex pairs in a
 ' text box and writes what the user types back into the provider; DynamicByteProvider holds the bytes
 ' in a list that grows and shrinks with the edits.
 Imports System.Text

@@ -1,4 +1,4 @@
-' Stand-in for ComponentOwl.BetterListView, written from the suite's caller (007 frm_restore): a
+' Stand-in for ComponentOwl.BetterListView, written from the suite's caller (SysRestore frm_restore): a
 ' Windows Forms ListView in Details view whose columns, groups and items are BetterListView's own
 ' types. A group is shown through a Windows Forms group with its Header; its Font, Image and image
 ' alignment are recorded only, and so are GroupItemCheck and ShowDefaultGroupHeader.

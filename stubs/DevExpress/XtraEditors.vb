@@ -22,7 +22,7 @@ Namespace DevExpress.XtraEditors
         Public ReadOnly Property Appearance As AppearanceObject
         Public ReadOnly Property LookAndFeel As New UserLookAndFeel
 
-        ''' <summary>The skin name of the form's look-and-feel (011 binds it to a setting).</summary>
+        ''' <summary>The skin name of the form's look-and-feel (RegistryEditor binds it to a setting).</summary>
         Public Property SkinName As String
             Get
                 Return LookAndFeel.SkinName

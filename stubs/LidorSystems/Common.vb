@@ -1,5 +1,5 @@
 ' Stands in for LidorSystems.IntegralUI (base objects and event arguments), written from the
-' suite's callers (005, 009, 011, 012, 014): only the members they use.
+' suite's callers (DiskDefrag, RecoveryCenter, RegistryEditor, RegistryRepair, StartupMgr): only the members they use.
 
 Namespace LidorSystems.IntegralUI
 

@@ -1,5 +1,5 @@
 ' Stands in for LidorSystems.IntegralUI.Lists columns, items, sub-items, groups and their
-' collections, written from the suite's callers (005, 009, 011, 012, 014): only the members they use.
+' collections, written from the suite's callers (DiskDefrag, RecoveryCenter, RegistryEditor, RegistryRepair, StartupMgr): only the members they use.
 ' Each object passes its changes on to the ListView that shows it (ListView.vb).
 
 Imports System.Collections.ObjectModel
@@ -8,7 +8,7 @@ Imports LidorSystems.IntegralUI.Lists.Style
 Namespace LidorSystems.IntegralUI.Lists
 
     ''' <summary>What a column's cells show. Only ProgressBar changes the display (the sub-item's
-    ''' Value as a percentage); the others show the sub-item's text or content. 012's frm_errors
+    ''' Value as a percentage); the others show the sub-item's text or content. RegistryRepair's frm_errors
     ''' designer sets the values 3 and 5 as numbers, which show text.</summary>
     Public Enum ColumnContentType
         [Default] = 0
@@ -407,7 +407,7 @@ Namespace LidorSystems.IntegralUI.Lists
             _item.OnChanged()
         End Sub
 
-        ''' <summary>Adds a sub-item showing Text (011's search results add theirs by late binding).</summary>
+        ''' <summary>Adds a sub-item showing Text (RegistryEditor's search results add theirs by late binding).</summary>
         Public Sub Add(ByVal text As String)
             Add(New ListViewSubItem With {.Text = text})
         End Sub

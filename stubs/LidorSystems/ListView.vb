@@ -1,5 +1,5 @@
-' Stands in for LidorSystems.IntegralUI.Lists.ListView, written from the suite's callers (005, 009,
-' 011, 012, 014): only the members they use. It is a control holding a Windows Forms ListView in
+' Stands in for LidorSystems.IntegralUI.Lists.ListView, written from the suite's callers (DiskDefrag,
+' RecoveryCenter, RegistryEditor, RegistryRepair, StartupMgr): only the members they use. It is a control holding a Windows Forms ListView in
 ' Details view inside ContentPanel; the IntegralUI columns, items, sub-items and groups
 ' (ListObjects.vb) are shown through Windows Forms twins. Style properties are recorded only.
 
@@ -171,7 +171,7 @@ Namespace LidorSystems.IntegralUI.Lists
         ' ------------------------------------------------------------ layout
 
         ''' <summary>Holds the row drawing until ResumeLayout, so long fills stay quick. Not counted:
-        ''' one ResumeLayout ends any number of SuspendLayout calls (005's StatisticsForm calls
+        ''' one ResumeLayout ends any number of SuspendLayout calls (DiskDefrag's StatisticsForm calls
         ''' SuspendLayout once per group and ResumeLayout once).</summary>
         Public Overloads Sub SuspendLayout()
             If _batching Then Return

@@ -1,5 +1,5 @@
 ' Stands in for LidorSystems.IntegralUI style classes, written from the suite's callers (the
-' designers of 005, 009, 011, 012). Styles are recorded only; the list draws as Windows Forms does.
+' designers of DiskDefrag, RecoveryCenter, RegistryEditor, RegistryRepair). Styles are recorded only; the list draws as Windows Forms does.
 
 Namespace LidorSystems.IntegralUI.Style
 

@@ -1,4 +1,4 @@
-' Stand-in for Microsoft.VisualBasic.PowerPacks' shapes, written from the suite's caller (007 frm_add):
+' Stand-in for Microsoft.VisualBasic.PowerPacks' shapes, written from the suite's caller (SysRestore frm_add):
 ' a ShapeContainer is a control that paints the shapes it holds; a LineShape is a line from (X1, Y1)
 ' to (X2, Y2) in the container's coordinates, drawn in its BorderColor.
 Imports System.Drawing

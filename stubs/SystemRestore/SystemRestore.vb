@@ -1,5 +1,5 @@
-' Stand-in for Windows System Restore as WMI hands it out, written from the suite's callers (003
-' Functions.CreateRestorePoint, 007 frm_restore, 009 backup): GetObject("winmgmts:\\.\root\default")
+' Stand-in for Windows System Restore as WMI hands it out, written from the suite's callers (BradeLor.VALDETIA
+' Functions.CreateRestorePoint, SysRestore frm_restore, RecoveryCenter backup): GetObject("winmgmts:\\.\root\default")
 ' gives the service (InstancesOf("SystemRestore") lists the restore points), and
 ' GetObject("winmgmts:\\.\root\default:SystemRestore") gives the SystemRestore class with its methods
 ' CreateRestorePoint, Enable and Restore. VB's own GetObject can't bind these monikers under Mono; this

@@ -1,12 +1,12 @@
 /*
  * Stand-in for the few Windows DLL functions (kernel32, shell32) the suite's Declares call:
- * 005 DiskApi.vb (GetDiskFreeSpaceA, GetDiskFreeSpaceExA), 005 ShellApi.vb (SHGetFileInfoA,
- * SHEmptyRecycleBinA) and 003 SHELL32.vb (SHGetFileInfoA). Built by gcc as libwinapi.so
+ * DiskDefrag DiskApi.vb (GetDiskFreeSpaceA, GetDiskFreeSpaceExA), DiskDefrag ShellApi.vb (SHGetFileInfoA,
+ * SHEmptyRecycleBinA) and BradeLor.VALDETIA SHELL32.vb (SHGetFileInfoA). Built by gcc as libwinapi.so
  * (winapi.targets); Mono's dllmap in DiskDefrag.exe.config and BradeLor.VALDETIA.dll.config
  * sends "kernel32"/"shell32.dll" there, so the Declares stay as they are.
  *
  * GetDiskFreeSpaceA/ExA: statvfs on the given root (any folder works; NULL = current folder).
- *   The 005 Declares pass ByRef Long, so every output is written as 8 bytes. Clusters are
+ *   The DiskDefrag Declares pass ByRef Long, so every output is written as 8 bytes. Clusters are
  *   f_frsize blocks: bytes per sector 512, sectors per cluster f_frsize / 512; free clusters
  *   and free bytes for the caller are f_bavail, total free bytes f_bfree. 1 = done, 0 = failed.
  * SHGetFileInfoA: for an existing path, SHGFI_TYPENAME (0x400) gives "TXT File" from the
@@ -15,8 +15,8 @@
  *   (a plain page, or a folder; 16x16 with SHGFI_SMALLICON, else 32x32). The icon handle is
  *   what Mono's System.Drawing uses as an HICON: a libgdiplus image (GdipCreateHICONFromBitmap),
  *   made only when libgdiplus is already loaded in the process, else 0. cbFileInfo tells the
- *   layout: 352 = the 4-byte handle layout 005 declares (the handle is written only if it fits
- *   in 31 bits, else 0), 356 or more = the 64-bit SHFILEINFOA (003). Returns 1, or 0 when the
+ *   layout: 352 = the 4-byte handle layout DiskDefrag declares (the handle is written only if it fits
+ *   in 31 bits, else 0), 356 or more = the 64-bit SHFILEINFOA (BradeLor.VALDETIA). Returns 1, or 0 when the
  *   path does not exist or the size is neither.
  * SHEmptyRecycleBinA: empties the user's trash, $HOME/.local/share/Trash/files and info (and
  *   its directorysizes cache), without following links; the root argument is ignored. Returns
@@ -108,7 +108,7 @@ uintptr_t SHGetFileInfoA(const char *path, uint32_t attributes, unsigned char *p
 {
     (void)attributes;
     struct stat st;
-    int narrow = cb == 352; /* hIcon As Integer (005) */
+    int narrow = cb == 352; /* hIcon As Integer (DiskDefrag) */
     if (!path || !psfi || (!narrow && cb < 356) || stat(path, &st) != 0) return 0;
     size_t name_at = narrow ? 12 : 16, type_at = name_at + 260;
     int folder = S_ISDIR(st.st_mode);

@@ -34,7 +34,7 @@ Public Class MainFormTests
     End Sub
 
     ''' <summary>
-    ''' The main window as the program starts it. An unregistered start may show 004's nag (again
+    ''' The main window as the program starts it. An unregistered start may show BradeLor's nag (again
     ''' when Mono makes the window anew): Nag answers it, else "Decide later" does.
     ''' </summary>
     Private Function Open(Optional ByVal Nag As Action(Of BradeLor.frm_about) = Nothing) As MainForm

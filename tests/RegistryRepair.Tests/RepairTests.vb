@@ -34,7 +34,7 @@ Public Class RepairTests
         Assert.Null(Registry.ClassesRoot.OpenSubKey(".brk"))
         Assert.Null(Registry.ClassesRoot.OpenSubKey("brk.obj"))
         Assert.Equal({"ok.lnk"}, IO.Directory.GetFiles(f & "/Recent").Select(Function(p) IO.Path.GetFileName(p)))
-        ' One multi-string per entry: key, value, data and the category by the name 009's restore reads.
+        ' One multi-string per entry: key, value, data and the category by the name RecoveryCenter's restore reads.
         Dim backups As RegistryKey = Registry.CurrentUser.OpenSubKey(Suite & "\RegistryRepair\Backup")
         Dim backup As RegistryKey = backups.OpenSubKey(backups.GetSubKeyNames().Single())
         Dim entries = backup.GetValueNames().Select(Function(n) DirectCast(backup.GetValue(n), String())).ToArray()
