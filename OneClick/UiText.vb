@@ -103,7 +103,7 @@ Public Module UiText
 #Region "Process names, without the extension"
     ' Nothing starts while the last step runs; the second and third steps wait for the step before.
     ' Under Mono a managed program's process bears Mono's name, so these waits find none there and
-    ' the steps start one per tick (the host's difference; the wait stays as written).
+    ' the steps start one per tick.
     Public Const USetupClient As String = "DiskDefrag"
     Public Const outlook As String = "RegistryRepair"
     Public Const Quickbooks As String = "RegistryDefrag"

@@ -2,7 +2,7 @@
  * Stand-in for the udefrag engine (udefrag.dll) that udefrag_wrapper calls through
  * [DllImport("udefrag")]; built by gcc as libudefrag.so next to udefrag_wrapper.dll
  * (udefrag.targets, imported by udefrag_wrapper/udefragwrapper.csproj).
- * Only the three functions the wrapper imports exist. Contract: /work/shared/notes/E.md 4.2.
+ * Only the three functions the wrapper imports exist.
  *
  * Which folder a job works over (the wrapper passes only path[0], and sets UD_IN_FILTER to the
  * whole path when the path is longer than 3 characters):
