@@ -645,8 +645,7 @@ Public Class MainForm
 
                     If DDX.Registry.RegIntegerRead(UiText.DriveCheckKey, UiText.DriveCheckMarkValue, 0) = 1 Then
                         ' A drive with no saved choice is checked, as on a first run.
-                        Dim ChkSetting As Integer = CInt(DDX.Registry.RegIntegerRead(UiText.DriveCheckboxKey, sub_lvw.Text, 1))
-                        lvw.Checked = ChkSetting <> 0
+                        lvw.Checked = DDX.Registry.RegIntegerRead(UiText.DriveCheckboxKey, sub_lvw.Text, 1) <> 0
                     Else
                         lvw.Checked = True
                     End If

@@ -82,11 +82,11 @@ Partial Public Class MainForm
                     ' XXXXXXXXXXXXXXXXXXX Delete Branches XXXXXXXXXXXXXXXXXXXX
                     ' XXXXXXXXXXXXXXXXXXX Delete Branches XXXXXXXXXXXXXXXXXXXX
                     If entryKind = Messages._DELETE_TYPE_HKLM Then
-                        RegUtility.DeleteValue(EntryStore.RUN_MACHINE & EntryStore.SectionList.Item(index), CType(EntryStore.ValueNameList.Item(index), String))
+                        RegUtility.DeleteValue(EntryStore.RUN_MACHINE & EntryStore.SectionList.Item(index), EntryStore.ValueNameList.Item(index))
                     ElseIf entryKind = Messages._DELETE_TYPE_HKLM_WOW Then
-                        RegUtility.DeleteValue(EntryStore.RUN_MACHINE_WOW & EntryStore.SectionList.Item(index), CType(EntryStore.ValueNameList.Item(index), String))
+                        RegUtility.DeleteValue(EntryStore.RUN_MACHINE_WOW & EntryStore.SectionList.Item(index), EntryStore.ValueNameList.Item(index))
                     ElseIf entryKind = Messages._TYPE_HKCU Then
-                        RegUtility.DeleteValue(EntryStore.RUN_USER & EntryStore.SectionList.Item(index), CType(EntryStore.ValueNameList.Item(index), String))
+                        RegUtility.DeleteValue(EntryStore.RUN_USER & EntryStore.SectionList.Item(index), EntryStore.ValueNameList.Item(index))
                     ElseIf entryKind = Messages._TYPE_FOLDER Then
                         My.Computer.FileSystem.DeleteFile(EntryStore.SectionList.Item(index) & Messages._DELETE_PATH_SEPARATOR & EntryStore.ValueNameList.Item(index) & Messages._LINK_SUFFIX)
                     End If
@@ -304,7 +304,7 @@ Partial Public Class MainForm
 
         ' The lookup query is built from the name, the bare file name and the publisher, all at
         ' the selected row's index.
-        Browse(Domain("") & Messages.ᣛᙂ & EntryStore.NameList.Item(index) & Messages.ᣝᙂ & GetFileNameFromPath(CType(EntryStore.nDataList.Item(index), String)) & Messages.ᣟᙂ & EntryStore.ItemPathList.Item(index), "")
+        Browse(Domain("") & Messages.ᣛᙂ & EntryStore.NameList.Item(index) & Messages.ᣝᙂ & GetFileNameFromPath(EntryStore.nDataList.Item(index)) & Messages.ᣟᙂ & EntryStore.ItemPathList.Item(index), "")
 
     End Sub
 
