@@ -43,27 +43,27 @@ Partial Public Class start : Inherits DevExpress.XtraEditors.XtraForm
     End Sub
 
     Private Sub ToolStripMenuItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem12.Click
-        Registry.Execute(5, "RunAs")
+        Registry.Execute(Declares.Executable.RecoveryCenter, "RunAs")
     End Sub
 
     Private Sub ToolStripMenuItem13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem13.Click
-        Registry.Execute(1, "RunAs")
+        Registry.Execute(Declares.Executable.RegRepair, "RunAs")
     End Sub
 
     Private Sub ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem14.Click
-        Registry.Execute(2, "RunAs")
+        Registry.Execute(Declares.Executable.StartupMgr, "RunAs")
     End Sub
 
     Private Sub ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem15.Click
-        Registry.Execute(3, "RunAs")
+        Registry.Execute(Declares.Executable.RegOptimize, "RunAs")
     End Sub
 
     Private Sub ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem16.Click
-        Registry.Execute(4, "RunAs")
+        Registry.Execute(Declares.Executable.RegEditor, "RunAs")
     End Sub
 
     Private Sub ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem17.Click
-        Registry.Execute(6, "RunAs")
+        Registry.Execute(Declares.Executable.DiskDefrag, "RunAs")
     End Sub
 
     Private Sub ToolStripMenuItem18_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -219,19 +219,19 @@ Partial Public Class start : Inherits DevExpress.XtraEditors.XtraForm
     End Sub
 
     Private Sub LinkLabel4_LinkClicked(ByVal sender As System.Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel4.LinkClicked
-        BradeLor.VALDETIA.Registry.Execute(1, "/oneclick")
+        BradeLor.VALDETIA.Registry.Execute(Declares.Executable.RegRepair, "/oneclick")
     End Sub
 
     Private Sub LinkLabel6_LinkClicked(ByVal sender As System.Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel6.LinkClicked
-        BradeLor.VALDETIA.Registry.Execute(3, "/oneclick")
+        BradeLor.VALDETIA.Registry.Execute(Declares.Executable.RegOptimize, "/oneclick")
     End Sub
 
     Private Sub LinkLabel10_LinkClicked(ByVal sender As System.Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel10.LinkClicked
-        BradeLor.VALDETIA.Registry.Execute(6, "RunAs")
+        BradeLor.VALDETIA.Registry.Execute(Declares.Executable.DiskDefrag, "RunAs")
     End Sub
 
     Private Sub LinkLabel9_LinkClicked(ByVal sender As System.Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel9.LinkClicked
-        BradeLor.VALDETIA.Registry.Execute(6, "/oneclick")
+        BradeLor.VALDETIA.Registry.Execute(Declares.Executable.DiskDefrag, "/oneclick")
     End Sub
 
     Private Sub BarCheckItem1_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarCheckItem1.ItemClick, BarButtonItem17.ItemClick
@@ -316,7 +316,7 @@ Partial Public Class start : Inherits DevExpress.XtraEditors.XtraForm
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Registry.Execute(1, "RunAs")
+        Registry.Execute(Declares.Executable.RegRepair, "RunAs")
     End Sub
 
     Private Sub LinkLabel7_LinkClicked_1(ByVal sender As System.Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel7.LinkClicked
@@ -328,39 +328,39 @@ Partial Public Class start : Inherits DevExpress.XtraEditors.XtraForm
     End Sub
 
     Private Sub LinkLabel2_LinkClicked(ByVal sender As System.Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel2.LinkClicked
-        Registry.Execute(3, "RunAs")
+        Registry.Execute(Declares.Executable.RegOptimize, "RunAs")
     End Sub
 
     Private Sub LinkLabel12_LinkClicked(ByVal sender As System.Object, ByVal e As LinkLabelLinkClickedEventArgs) Handles LinkLabel12.LinkClicked
-        Registry.Execute(5, "RunAs")
+        Registry.Execute(Declares.Executable.RecoveryCenter, "RunAs")
     End Sub
 
     Private Sub BarButtonItem16_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem16.ItemClick
-        Registry.Execute(5, "RunAs")
+        Registry.Execute(Declares.Executable.RecoveryCenter, "RunAs")
     End Sub
 
     Private Sub BarButtonItem13_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem13.ItemClick
-        Registry.Execute(5, "RunAs")
+        Registry.Execute(Declares.Executable.RecoveryCenter, "RunAs")
     End Sub
 
     Private Sub BarButtonItem8_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem8.ItemClick
-        Registry.Execute(1, "RunAs")
+        Registry.Execute(Declares.Executable.RegRepair, "RunAs")
     End Sub
 
     Private Sub BarButtonItem26_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem26.ItemClick
-        Registry.Execute(2, "RunAs")
+        Registry.Execute(Declares.Executable.StartupMgr, "RunAs")
     End Sub
 
     Private Sub BarButtonItem27_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem27.ItemClick
-        Registry.Execute(3, "RunAs")
+        Registry.Execute(Declares.Executable.RegOptimize, "RunAs")
     End Sub
 
     Private Sub BarButtonItem30_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem30.ItemClick
-        Registry.Execute(4, "RunAs")
+        Registry.Execute(Declares.Executable.RegEditor, "RunAs")
     End Sub
 
     Private Sub BarButtonItem29_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem29.ItemClick
-        Registry.Execute(6, "RunAs")
+        Registry.Execute(Declares.Executable.DiskDefrag, "RunAs")
     End Sub
 
     Private Sub PictureBox4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox4.Click
@@ -368,15 +368,15 @@ Partial Public Class start : Inherits DevExpress.XtraEditors.XtraForm
     End Sub
 
     Private Sub PictureBox5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox5.Click
-        Registry.Execute(5, "RunAs")
+        Registry.Execute(Declares.Executable.RecoveryCenter, "RunAs")
     End Sub
 
     Private Sub BarButtonItem32_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem32.ItemClick
-        Registry.Execute(3, "RunAs")
+        Registry.Execute(Declares.Executable.RegOptimize, "RunAs")
     End Sub
 
     Private Sub BarButtonItem33_ItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles BarButtonItem33.ItemClick
-        Registry.Execute(4, "RunAs")
+        Registry.Execute(Declares.Executable.RegEditor, "RunAs")
     End Sub
 
 End Class

@@ -132,7 +132,7 @@ Module Program
             key.SetValue(name, BitConverter.ToInt32(BitConverter.GetBytes(n), 0), RegistryValueKind.DWord)
         ElseIf data.StartsWith("hex", StringComparison.OrdinalIgnoreCase) Then
             Dim colon As Integer = data.IndexOf(":"c)
-            Dim kind As Integer = 3 ' hex: is REG_BINARY
+            Dim kind As Integer = RegistryValueKind.Binary ' hex: with no type
             If data.Substring(3, colon - 3).Trim <> "" Then kind = Convert.ToInt32(data.Substring(3, colon - 3).Trim("("c, ")"c, " "c), 16)
             Dim bytes As New List(Of Byte)
             For Each part As String In data.Substring(colon + 1).Split(","c)
@@ -141,13 +141,13 @@ Module Program
             Dim raw As Byte() = bytes.ToArray
             Dim chars As Encoding = If(unicode, Encoding.Unicode, Encoding.Default)
             Select Case kind
-                Case 1 : key.SetValue(name, chars.GetString(raw).TrimEnd(ChrW(0)), RegistryValueKind.String)
-                Case 2 : key.SetValue(name, chars.GetString(raw).TrimEnd(ChrW(0)), RegistryValueKind.ExpandString)
-                Case 4 : key.SetValue(name, BitConverter.ToInt32(raw, 0), RegistryValueKind.DWord)
-                Case 7
+                Case RegistryValueKind.String : key.SetValue(name, chars.GetString(raw).TrimEnd(ChrW(0)), RegistryValueKind.String)
+                Case RegistryValueKind.ExpandString : key.SetValue(name, chars.GetString(raw).TrimEnd(ChrW(0)), RegistryValueKind.ExpandString)
+                Case RegistryValueKind.DWord : key.SetValue(name, BitConverter.ToInt32(raw, 0), RegistryValueKind.DWord)
+                Case RegistryValueKind.MultiString
                     Dim all As String = chars.GetString(raw).TrimEnd(ChrW(0))
                     key.SetValue(name, If(all = "", New String() {}, all.Split(ChrW(0))), RegistryValueKind.MultiString)
-                Case &HB : key.SetValue(name, BitConverter.ToInt64(raw, 0), RegistryValueKind.QWord)
+                Case RegistryValueKind.QWord : key.SetValue(name, BitConverter.ToInt64(raw, 0), RegistryValueKind.QWord)
                 Case Else : key.SetValue(name, raw, RegistryValueKind.Binary)
             End Select
         Else

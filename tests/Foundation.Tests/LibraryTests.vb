@@ -20,11 +20,11 @@ Public Class ExecuteTests
     <Fact>
     Public Sub LaunchCodesAndAliasesStartTheSiblingProgramWithItsArgument()
         Dim log As String = PlantProgram("RegistryRepair.exe", "DiskDefrag.exe", "RecoveryCenter.exe")
-        Registry.Execute(1, "/oneclick")
+        Registry.Execute(Declares.Executable.RegRepair, "/oneclick")
         ReadLog(log, 1)
         Functions.Execute(Declares.Executable.cleanmgr, "RunAs")
         ReadLog(log, 2)
-        Registry.Execute(5, "")
+        Registry.Execute(Declares.Executable.RecoveryCenter, "")
         Assert.Equal(New String() {"RegistryRepair.exe /oneclick", "DiskDefrag.exe RunAs", "RecoveryCenter.exe"}, ReadLog(log, 3))
     End Sub
 End Class
@@ -36,7 +36,7 @@ Public Class FormattingTests
         Assert.Equal("0", Common.CommaInteger(0, 2))
         Assert.Equal("2 KB (1,536 bytes)", Functions.ConvertSize(1536))
         Assert.Equal("1.5 MB", Functions.ConvertSizeShort(1572864))
-        Assert.Equal("1.50 MB", Common.ConvertBytes(1572864, 2, True))
+        Assert.Equal("1.50 MB", Common.ConvertBytes(1572864, Declares.convTo.MB, True))
         Assert.Equal(-1, Functions.ConvertBytes(1, CType(9, Declares.convTo)))
     End Sub
 
