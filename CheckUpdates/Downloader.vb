@@ -4,7 +4,7 @@
 ''' </summary>
 Public Class Downloader
     Public Event FileDownloadSizeObtained(ByVal iFileSize As Long)
-    Public Event AmountDownloadedChanged(ByVal iNewProgressPercentage As Integer)
+    Public Event AmountDownloadedChanged(ByVal iBytesReceived As Integer)
     Public Event FileDownloadComplete()
     Public Event FileDownloadFailed(ByVal ex As Exception)
     Private WithEvents client As New Net.WebClient

@@ -246,9 +246,9 @@ Public Class UpdateForm
         ProgressBar1.Visible = False
         MsgBox("Error: " & ex.Message, MsgBoxStyle.Critical, "Update Manager")
     End Sub
-    Private Sub downloader_AmountDownloadedChanged(ByVal iNewProgressPercentage As Integer) Handles downloader.AmountDownloadedChanged
-        ProgressBar1.Value = iNewProgressPercentage
-        ProgressInfoLabel.Text = BradeLor.VALDETIA.Functions.ConvertSizeShort(iNewProgressPercentage) & " of " & BradeLor.VALDETIA.Functions.ConvertSizeShort(ProgressBar1.Maximum) & " downloaded..."
+    Private Sub downloader_AmountDownloadedChanged(ByVal iBytesReceived As Integer) Handles downloader.AmountDownloadedChanged
+        ProgressBar1.Value = iBytesReceived
+        ProgressInfoLabel.Text = BradeLor.VALDETIA.Functions.ConvertSizeShort(iBytesReceived) & " of " & BradeLor.VALDETIA.Functions.ConvertSizeShort(ProgressBar1.Maximum) & " downloaded..."
         Application.DoEvents()
     End Sub
 #End Region

@@ -17,7 +17,7 @@ Partial Public Class MainForm
 
     ' Application.Exit raises FormClosing (under Mono not FormClosed); an icon left showing a balloon
     ' fails the exit there.
-    Private Sub BalloonFormClosed(ByVal sender As Object, ByVal e As EventArgs) Handles Me.FormClosing
+    Private Sub BalloonFormClosing(ByVal sender As Object, ByVal e As EventArgs) Handles Me.FormClosing
         TrayIcon.Visible = False  'Hide
     End Sub
 

@@ -104,7 +104,7 @@ Public Class frm_errors
     ''' it under RegistryRepair\Ignored, removes its row and lowers the error totals.
     ''' </summary>
     Public Sub IgnoreSelectedItem()
-        Dim index As Integer, KeyIndex As String, CategoryNumber As String, CategoryNameIndex As Integer
+        Dim index As Integer, KeyIndex As String, CategoryName As String, CategoryNameIndex As Integer
         Try
             ' With no selection the Index access throws, and the method returns without changing
             ' anything.
@@ -116,7 +116,7 @@ Public Class frm_errors
 
         KeyIndex = RichListView1.Items(index).Tag
 
-        CategoryNumber = ReturnCategoryStringFromIndex(frm_scanner.RichListView1.SelectedItem.Index)
+        CategoryName = ReturnCategoryStringFromIndex(frm_scanner.RichListView1.SelectedItem.Index)
 
         Dim p As Integer
         ' If the same hash appears more than once, the last match wins.
@@ -130,7 +130,7 @@ Public Class frm_errors
         ' Slots 1 to 11 are the scan categories and slot 0 holds the overall total. If no short
         ' name matches, CategoryNameIndex stays 0.
         For tc = 1 To 11
-            If CategoryNumber = ScanCategory(tc).CategoryShortName Then
+            If CategoryName = ScanCategory(tc).CategoryShortName Then
 
                 CategoryNameIndex = tc
             End If
@@ -144,7 +144,7 @@ Public Class frm_errors
         Category_Ignored_Description.Add(Category_Description(index))
         Category_Ignored_Threat.Add(Category_Threat(index))
         Category_Ignored_Status.Add(Category_Status(index))
-        Category_Ignored_Category.Add(CategoryNumber)
+        Category_Ignored_Category.Add(CategoryName)
         Category_Ignored_Hash.Add(Category_Hash(index))
 
         ' Remove at one index in every list so all lists stay aligned.
@@ -159,13 +159,13 @@ Public Class frm_errors
         Dim ActualLoc As String
         ' If a key with this hash already exists, draw random numbers until an unused one is
         ' found. Then update the hash just added, so memory and registry agree.
-        If DDX.Registry.IsKey(Registry.CurrentUser, DDX.Common.SevenFixRegistry(False) & "RegistryRepair\Ignored\" & CategoryNumber & "\" & KeyIndex) Then
+        If DDX.Registry.IsKey(Registry.CurrentUser, DDX.Common.SevenFixRegistry(False) & "RegistryRepair\Ignored\" & CategoryName & "\" & KeyIndex) Then
             Do
                 KeyIndex = DDX.Common.RndNum()
-            Loop While DDX.Registry.IsKey(Registry.CurrentUser, DDX.Common.SevenFixRegistry(False) & "RegistryRepair\Ignored\" & CategoryNumber & "\" & KeyIndex)
+            Loop While DDX.Registry.IsKey(Registry.CurrentUser, DDX.Common.SevenFixRegistry(False) & "RegistryRepair\Ignored\" & CategoryName & "\" & KeyIndex)
             Category_Ignored_Hash(Category_Ignored_Hash.Count - 1) = KeyIndex
         End If
-        ActualLoc = DDX.Common.SevenFixRegistry(True) & "RegistryRepair\Ignored\" & CategoryNumber & "\" & KeyIndex
+        ActualLoc = DDX.Common.SevenFixRegistry(True) & "RegistryRepair\Ignored\" & CategoryName & "\" & KeyIndex
         ' The entry's fields are the ones just moved to the end of the ignored lists.
         Dim last As Integer = Category_Ignored_Hash.Count - 1
 
@@ -178,7 +178,7 @@ Public Class frm_errors
         ' The status is always stored as "Ignored", whatever it was before.
         My.Computer.Registry.SetValue(ActualLoc, "Status", "Ignored", RegistryValueKind.String)
         My.Computer.Registry.SetValue(ActualLoc, "Description", CStr(Category_Ignored_Description(last)), RegistryValueKind.String)
-        My.Computer.Registry.SetValue(ActualLoc, "Location", CategoryNumber, RegistryValueKind.String)
+        My.Computer.Registry.SetValue(ActualLoc, "Location", CategoryName, RegistryValueKind.String)
 
         RichListView1.Items.RemoveAt(RichListView1.SelectedItem.Index)
         ' Both the overall total and the category's own total drop by one.
