@@ -60,166 +60,166 @@ Partial Class MainForm
         'TrayMenu
         '
         Me.TrayMenu.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.StopAllItem, Me.SeparatorTop, Me.HelpMenu, Me.ToolsMenu, Me.SeparatorBottom, Me.ExitItem})
-        Me.TrayMenu.Name = UiText.ContextMenu
+        Me.TrayMenu.Name = UiText.TrayMenuName
         Me.TrayMenu.Size = New System.Drawing.Size(183, 126)
         '
         'StopAllItem
         '
-        Me.StopAllItem.Name = UiText.AboutLogo
+        Me.StopAllItem.Name = UiText.StopAllName
         Me.StopAllItem.Size = New System.Drawing.Size(182, 22)
-        Me.StopAllItem.Text = UiText.About_Text
+        Me.StopAllItem.Text = UiText.StopAll_Text
         '
         'SeparatorTop
         '
-        Me.SeparatorTop.Name = UiText.SchedulerSeparator1
+        Me.SeparatorTop.Name = UiText.SeparatorTopName
         Me.SeparatorTop.Size = New System.Drawing.Size(179, 6)
         '
         'HelpMenu
         '
         Me.HelpMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ManualItem, Me.SeparatorHelpOne, Me.AboutItem, Me.WebsiteItem, Me.SeparatorHelpTwo, Me.SupportItem, Me.ForumItem, Me.SeparatorHelpThree, Me.ContactItem})
-        Me.HelpMenu.Name = UiText.SchedulerLabel
+        Me.HelpMenu.Name = UiText.HelpMenuName
         Me.HelpMenu.Size = New System.Drawing.Size(182, 22)
-        Me.HelpMenu.Text = UiText.Scheduler_Text
+        Me.HelpMenu.Text = UiText.HelpMenu_Text
         '
         'ManualItem
         '
         Me.ManualItem.Image = AppImages.taskbar_time
-        Me.ManualItem.Name = UiText.SchedulerView
+        Me.ManualItem.Name = UiText.ManualName
         Me.ManualItem.Size = New System.Drawing.Size(181, 22)
-        Me.ManualItem.Text = UiText.ViewScheduler_Text
+        Me.ManualItem.Text = UiText.Manual_Text
         '
         'SeparatorHelpOne
         '
-        Me.SeparatorHelpOne.Name = UiText.SchedulerSeparator2
+        Me.SeparatorHelpOne.Name = UiText.SeparatorHelpOneName
         Me.SeparatorHelpOne.Size = New System.Drawing.Size(178, 6)
         '
         'AboutItem
         '
         Me.AboutItem.Image = AppImages.taskbar_add
-        Me.AboutItem.Name = UiText.SchedulerAdd
+        Me.AboutItem.Name = UiText.AboutName
         Me.AboutItem.Size = New System.Drawing.Size(181, 22)
-        Me.AboutItem.Text = UiText.AddEditDevices_Text
+        Me.AboutItem.Text = UiText.About_Text
         '
         'WebsiteItem
         '
-        Me.WebsiteItem.Name = UiText.SchedulerEdit
+        Me.WebsiteItem.Name = UiText.WebsiteName
         Me.WebsiteItem.Size = New System.Drawing.Size(181, 22)
-        Me.WebsiteItem.Text = UiText.AddEditWebsites_Text
+        Me.WebsiteItem.Text = UiText.Website_Text
         '
         'SeparatorHelpTwo
         '
-        Me.SeparatorHelpTwo.Name = UiText.SchedulerSeparator3
+        Me.SeparatorHelpTwo.Name = UiText.SeparatorHelpTwoName
         Me.SeparatorHelpTwo.Size = New System.Drawing.Size(178, 6)
         '
         'SupportItem
         '
-        Me.SupportItem.Name = UiText.SchedulerOpenDashboard
+        Me.SupportItem.Name = UiText.SupportName
         Me.SupportItem.Size = New System.Drawing.Size(181, 22)
-        Me.SupportItem.Text = UiText.AddEditDashboard_Text
+        Me.SupportItem.Text = UiText.Support_Text
         '
         'ForumItem
         '
-        Me.ForumItem.Name = UiText.SchedulerOpenFolder
+        Me.ForumItem.Name = UiText.ForumName
         Me.ForumItem.Size = New System.Drawing.Size(181, 22)
-        Me.ForumItem.Text = UiText.OpenSchedulerFolder_Text
+        Me.ForumItem.Text = UiText.Forum_Text
         '
         'SeparatorHelpThree
         '
-        Me.SeparatorHelpThree.Name = UiText.SchedulerSeparator4
+        Me.SeparatorHelpThree.Name = UiText.SeparatorHelpThreeName
         Me.SeparatorHelpThree.Size = New System.Drawing.Size(178, 6)
         '
         'ContactItem
         '
         Me.ContactItem.Image = AppImages.taskbar_help
-        Me.ContactItem.Name = UiText.SchedulerHelp
+        Me.ContactItem.Name = UiText.ContactName
         Me.ContactItem.Size = New System.Drawing.Size(181, 22)
-        Me.ContactItem.Text = UiText.SchedulerHelp_Text
+        Me.ContactItem.Text = UiText.Contact_Text
         '
         'ToolsMenu
         '
         Me.ToolsMenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FirstToolItem, Me.DisabledToolItem, Me.SeparatorToolsOne, Me.SecondToolItem, Me.ThirdToolItem, Me.FourthToolItem, Me.HiddenToolItem, Me.SeparatorToolsTwo, Me.SeventhToolItem, Me.EighthToolItem})
-        Me.ToolsMenu.Name = UiText.SynchronizeID
+        Me.ToolsMenu.Name = UiText.ToolsMenuName
         Me.ToolsMenu.Size = New System.Drawing.Size(182, 22)
-        Me.ToolsMenu.Text = UiText.Synchronizer_Text
+        Me.ToolsMenu.Text = UiText.ToolsMenu_Text
         '
         'FirstToolItem
         '
         Me.FirstToolItem.Image = AppImages.taskbar_help
-        Me.FirstToolItem.Name = UiText.ExchangeParames
+        Me.FirstToolItem.Name = UiText.FirstToolName
         Me.FirstToolItem.Size = New System.Drawing.Size(222, 22)
-        Me.FirstToolItem.Text = UiText.SychronizeExchange_Text
+        Me.FirstToolItem.Text = UiText.StartCenter_Text
         '
         'DisabledToolItem
         '
         Me.DisabledToolItem.Enabled = False
         Me.DisabledToolItem.Image = AppImages.taskbar_sched
-        Me.DisabledToolItem.Name = UiText.AutoSync_SwitchID
+        Me.DisabledToolItem.Name = UiText.DisabledToolName
         Me.DisabledToolItem.Size = New System.Drawing.Size(222, 22)
-        Me.DisabledToolItem.Text = UiText.AutoSync_Text
+        Me.DisabledToolItem.Text = UiText.OneClick_Text
         '
         'SeparatorToolsOne
         '
-        Me.SeparatorToolsOne.Name = UiText.SynchronizeSeparator1
+        Me.SeparatorToolsOne.Name = UiText.SeparatorToolsOneName
         Me.SeparatorToolsOne.Size = New System.Drawing.Size(219, 6)
         '
         'SecondToolItem
         '
         Me.SecondToolItem.Image = AppImages.taskbar_sqlstatus
-        Me.SecondToolItem.Name = UiText.SQLAzure_ON
+        Me.SecondToolItem.Name = UiText.SecondToolName
         Me.SecondToolItem.Size = New System.Drawing.Size(222, 22)
-        Me.SecondToolItem.Text = UiText.SQLAzure_Text
+        Me.SecondToolItem.Text = UiText.RegistryRepair_Text
         '
         'ThirdToolItem
         '
         Me.ThirdToolItem.Image = AppImages.taskbar_sqllocal
-        Me.ThirdToolItem.Name = UiText.SQLExpress_OFF
+        Me.ThirdToolItem.Name = UiText.ThirdToolName
         Me.ThirdToolItem.Size = New System.Drawing.Size(222, 22)
-        Me.ThirdToolItem.Text = UiText.SQLLocal_Text
+        Me.ThirdToolItem.Text = UiText.RegistryDefrag_Text
         '
         'FourthToolItem
         '
         Me.FourthToolItem.Image = AppImages.taskbar_sqlupgrade
-        Me.FourthToolItem.Name = UiText.SQLUpgrade
+        Me.FourthToolItem.Name = UiText.FourthToolName
         Me.FourthToolItem.Size = New System.Drawing.Size(222, 22)
-        Me.FourthToolItem.Text = UiText.SQLUpgrade_Text
+        Me.FourthToolItem.Text = UiText.DiskDefrag_Text
         '
         'HiddenToolItem
         '
         Me.HiddenToolItem.Image = AppImages.taskbar_skype
-        Me.HiddenToolItem.Name = UiText.AutoSync_TruckGPS
+        Me.HiddenToolItem.Name = UiText.HiddenToolName
         Me.HiddenToolItem.Size = New System.Drawing.Size(222, 22)
-        Me.HiddenToolItem.Text = UiText.TruckGPS_Text
+        Me.HiddenToolItem.Text = UiText.StartupMgr_Text
         Me.HiddenToolItem.Visible = False
         '
         'SeparatorToolsTwo
         '
-        Me.SeparatorToolsTwo.Name = UiText.SynchronizeSeparator2
+        Me.SeparatorToolsTwo.Name = UiText.SeparatorToolsTwoName
         Me.SeparatorToolsTwo.Size = New System.Drawing.Size(219, 6)
         '
         'SeventhToolItem
         '
         Me.SeventhToolItem.Image = AppImages.taskbar_dbupdate
-        Me.SeventhToolItem.Name = UiText.SchedulerSyncScript
+        Me.SeventhToolItem.Name = UiText.SeventhToolName
         Me.SeventhToolItem.Size = New System.Drawing.Size(222, 22)
-        Me.SeventhToolItem.Text = UiText.SyncScript_Text
+        Me.SeventhToolItem.Text = UiText.RegistryEditor_Text
         '
         'EighthToolItem
         '
         Me.EighthToolItem.Image = AppImages.taskbar_sms
-        Me.EighthToolItem.Name = UiText.SyncSMSDevice
+        Me.EighthToolItem.Name = UiText.EighthToolName
         Me.EighthToolItem.Size = New System.Drawing.Size(222, 22)
-        Me.EighthToolItem.Text = UiText.SMS_Text
+        Me.EighthToolItem.Text = UiText.RecoveryWizard_Text
         '
         'SeparatorBottom
         '
-        Me.SeparatorBottom.Name = UiText.SupportSeparator1
+        Me.SeparatorBottom.Name = UiText.SeparatorBottomName
         Me.SeparatorBottom.Size = New System.Drawing.Size(179, 6)
         '
         'ExitItem
         '
-        Me.ExitItem.Name = UiText.Support
+        Me.ExitItem.Name = UiText.ExitName
         Me.ExitItem.Size = New System.Drawing.Size(182, 22)
-        Me.ExitItem.Text = UiText.Support_Text
+        Me.ExitItem.Text = UiText.Exit_Text
         '
         'ServiceTimer
         '
@@ -231,7 +231,7 @@ Partial Class MainForm
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(408, 369)
-        Me.Name = UiText.Form_Tray
+        Me.Name = UiText.FormName
         Me.ShowIcon = False
         Me.ShowInTaskbar = False
         Me.Text = UiText.ProgramName

@@ -7,10 +7,10 @@ Partial Public Class MainForm
 
 #Region "Declarations"
 
-    Dim Scheduler_Started As Boolean
-    Dim GPPS_SQLPS_Started As Boolean
-    Dim GPPS_SQLES_Started As Boolean
-    Dim GPPS_QB_Started As Boolean
+    Dim ScheduledRun As Boolean
+    Dim RegistryRepairPending As Boolean
+    Dim RegistryDefragPending As Boolean
+    Dim DiskDefragPending As Boolean
     Dim exit_manual As Boolean
 #End Region
 
@@ -21,7 +21,7 @@ Partial Public Class MainForm
         TrayIcon.Visible = False  'Hide
     End Sub
 
-    Private Sub Form3_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Icon = AppImages.InfoIcon
         TrayIcon.Icon = Me.Icon
@@ -30,17 +30,17 @@ Partial Public Class MainForm
         Me.BeginInvoke(New MethodInvoker(AddressOf Me.Hide))
 
         ' Must run before the ReadSetting calls below, which read through the same Ini.
-        Ini.Load(BradeLor.VALDETIA.Functions.AppPath() & UiText.USM, False)
+        Ini.Load(BradeLor.VALDETIA.Functions.AppPath() & UiText.SettingsFile, False)
 
 
         ' A flag is only set when the stored value equals 1. Any other value, or a missing key,
         ' leaves it False.
-        If ReadSetting(UiText.KiTSM, UiText.KiTSMRunStatus) = 1 Then Scheduler_Started = True
-        If ReadSetting(UiText.PSQ, UiText.PSQRunStatus) = 1 Then GPPS_SQLPS_Started = True
-        If ReadSetting(UiText.ESQ, UiText.ESQRunStatus) = 1 Then GPPS_SQLES_Started = True
-        If ReadSetting(UiText.QB, UiText.QBRunStatus) = 1 Then GPPS_QB_Started = True
+        If ReadSetting(UiText.SchedulerSection, UiText.SchedulerRunKey) = 1 Then ScheduledRun = True
+        If ReadSetting(UiText.RegistryRepairSection, UiText.RegistryRepairRunKey) = 1 Then RegistryRepairPending = True
+        If ReadSetting(UiText.RegistryDefragSection, UiText.RegistryDefragRunKey) = 1 Then RegistryDefragPending = True
+        If ReadSetting(UiText.DiskDefragSection, UiText.DiskDefragRunKey) = 1 Then DiskDefragPending = True
 
-        If Scheduler_Started = False Then TrayIcon.ShowBalloonTip(2500, UiText.Scheduler_Title, UiText.Scheduler_Body, ToolTipIcon.Info)
+        If ScheduledRun = False Then TrayIcon.ShowBalloonTip(2500, UiText.Startup_Title, UiText.Startup_Body, ToolTipIcon.Info)
 
 
     End Sub
@@ -117,29 +117,29 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' Runs every 3000 ms. Each tick starts at most one program and clears its flag, so each
-    ''' flagged program starts once. Nothing happens while a UiText.USetupClient process is running.
+    ''' flagged program starts once. Nothing happens while a UiText.LastStepProcess process is running.
     ''' </summary>
-    Private Sub tmr_GPPS_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles ServiceTimer.Tick
+    Private Sub ServiceTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles ServiceTimer.Tick
 
         ' Set by StopAllItem. Only the first process found for each name is killed. The Try blocks
         ' absorb the index error when none is running, so one missing process does not stop the
         ' rest or the exit.
         If exit_manual = True Then
             Try
-                Dim sqlPServices1() As Process = Process.GetProcessesByName(UiText.SQLProcess)
-                sqlPServices1(0).Kill()
+                Dim registryRepairProcesses() As Process = Process.GetProcessesByName(UiText.StopRegistryRepairProcess)
+                registryRepairProcesses(0).Kill()
             Catch ex As Exception
             End Try
 
             Try
-                Dim sqlPServices2() As Process = Process.GetProcessesByName(UiText.KiTSMProcess)
-                sqlPServices2(0).Kill()
+                Dim registryDefragProcesses() As Process = Process.GetProcessesByName(UiText.StopRegistryDefragProcess)
+                registryDefragProcesses(0).Kill()
             Catch ex As Exception
             End Try
 
             Try
-                Dim sqlPServices3() As Process = Process.GetProcessesByName(UiText.DS_Desktop)
-                sqlPServices3(0).Kill()
+                Dim diskDefragProcesses() As Process = Process.GetProcessesByName(UiText.StopDiskDefragProcess)
+                diskDefragProcesses(0).Kill()
             Catch ex As Exception
             End Try
 
@@ -148,43 +148,43 @@ Partial Public Class MainForm
             Exit Sub
         End If
 
-        If Process.GetProcessesByName(UiText.USetupClient).Length = 0 Then
+        If Process.GetProcessesByName(UiText.LastStepProcess).Length = 0 Then
 
             ' This program starts without checking for blocking applications. The next two wait
-            ' until no UiText.outlook process exists, and the last also waits for
-            ' UiText.Quickbooks.
-            If GPPS_SQLPS_Started = True Then
+            ' until no UiText.FirstStepProcess process exists, and the last also waits for
+            ' UiText.SecondStepProcess.
+            If RegistryRepairPending = True Then
 
                 ' The 100 ms timeout keeps these tips brief. Like the startup tip, they only show
                 ' when the scheduler flag is off.
-                If Scheduler_Started = False Then TrayIcon.ShowBalloonTip(100, UiText.PlatformServer_Title, UiText.PlatformServer_Body, ToolTipIcon.Info)
+                If ScheduledRun = False Then TrayIcon.ShowBalloonTip(100, UiText.RegistryRepair_Title, UiText.RegistryRepair_Body, ToolTipIcon.Info)
 
                 ' LaunchProcess swallows start failures. A missing program still clears its flag,
                 ' and the sequence moves on.
-                LaunchProcess(BradeLor.VALDETIA.Functions.AppPath() & UiText.RunPSQ, UiText.Silent)
+                LaunchProcess(BradeLor.VALDETIA.Functions.AppPath() & UiText.RegistryRepairProgram, UiText.RegistryRepairArgument)
 
-                GPPS_SQLPS_Started = False
+                RegistryRepairPending = False
 
 
-            ElseIf Process.GetProcessesByName(UiText.outlook).Length = 0 Then
+            ElseIf Process.GetProcessesByName(UiText.FirstStepProcess).Length = 0 Then
 
-                If GPPS_SQLES_Started = True Then
+                If RegistryDefragPending = True Then
 
-                    If Scheduler_Started = False Then TrayIcon.ShowBalloonTip(100, UiText.EnterpriseServer_Title, UiText.EnterpriseServer_Body, ToolTipIcon.Info)
+                    If ScheduledRun = False Then TrayIcon.ShowBalloonTip(100, UiText.RegistryDefrag_Title, UiText.RegistryDefrag_Body, ToolTipIcon.Info)
 
-                    LaunchProcess(BradeLor.VALDETIA.Functions.AppPath() & UiText.RunESQ, UiText.EES)
+                    LaunchProcess(BradeLor.VALDETIA.Functions.AppPath() & UiText.RegistryDefragProgram, UiText.RegistryDefragArgument)
 
-                    GPPS_SQLES_Started = False
+                    RegistryDefragPending = False
 
-                ElseIf Process.GetProcessesByName(UiText.Quickbooks).Length = 0 Then
+                ElseIf Process.GetProcessesByName(UiText.SecondStepProcess).Length = 0 Then
 
-                    If GPPS_QB_Started = True Then
+                    If DiskDefragPending = True Then
 
-                        If Scheduler_Started = False Then TrayIcon.ShowBalloonTip(100, UiText.QBConnector_Title, UiText.QBConnector_Body, ToolTipIcon.Info)
+                        If ScheduledRun = False Then TrayIcon.ShowBalloonTip(100, UiText.DiskDefrag_Title, UiText.DiskDefrag_Body, ToolTipIcon.Info)
 
-                        LaunchProcess(BradeLor.VALDETIA.Functions.AppPath() & UiText.RunQB, UiText.QBES)
+                        LaunchProcess(BradeLor.VALDETIA.Functions.AppPath() & UiText.DiskDefragProgram, UiText.DiskDefragArgument)
 
-                        GPPS_QB_Started = False
+                        DiskDefragPending = False
 
                     Else
 
@@ -213,76 +213,76 @@ Partial Public Class MainForm
     ''' <summary>
     ''' The Help item opens the same about box as AboutItem.
     ''' </summary>
-    Private Sub tmi_HelpClick(ByVal sender As Object, ByVal e As EventArgs) Handles ContactItem.Click
+    Private Sub ContactItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ContactItem.Click
 
         tsi_about_Clicked()
 
     End Sub
 
-    Private Sub tmi_OnlineSupportClick(ByVal sender As Object, ByVal e As EventArgs) Handles ForumItem.Click
+    Private Sub ForumItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ForumItem.Click
 
         'Launches browser and opens the web page.
-        BradeLor.VALDETIA.Functions.Browse(BradeLor.VALDETIA.Functions.Domain("") & UiText.bv, "")
+        BradeLor.VALDETIA.Functions.Browse(BradeLor.VALDETIA.Functions.Domain("") & UiText.ForumPage, "")
 
     End Sub
 
-    Private Sub tsi_viewscheduler_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SupportItem.Click
+    Private Sub SupportItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SupportItem.Click
 
-        BradeLor.VALDETIA.Functions.Browse(BradeLor.VALDETIA.Functions.Domain("") & UiText.sv, "")
-
-    End Sub
-
-
-    Private Sub tsi_AddEdit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WebsiteItem.Click
-
-        BradeLor.VALDETIA.Functions.Browse(BradeLor.VALDETIA.Functions.Domain("") & UiText.sp, "")
+        BradeLor.VALDETIA.Functions.Browse(BradeLor.VALDETIA.Functions.Domain("") & UiText.SupportPage, "")
 
     End Sub
 
 
-    Private Sub tsi_OpenSchedulerFolder_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FirstToolItem.Click
+    Private Sub WebsiteItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles WebsiteItem.Click
+
+        BradeLor.VALDETIA.Functions.Browse(BradeLor.VALDETIA.Functions.Domain("") & UiText.HomePage, "")
+
+    End Sub
+
+
+    Private Sub FirstToolItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FirstToolItem.Click
 
         BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.bv_, "")
 
     End Sub
 
-    Private Sub tsi_SynchronizeMicrosoftExchange_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SecondToolItem.Click
+    Private Sub SecondToolItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SecondToolItem.Click
 
         BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.setup, "")
 
     End Sub
 
-    Private Sub tsi_SynchronizeMicrosoftDynamicsCRM_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ThirdToolItem.Click
+    Private Sub ThirdToolItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ThirdToolItem.Click
 
         BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.w_, "")
 
     End Sub
 
-    Private Sub tsi_SynchronizeOutlookTSODB_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FourthToolItem.Click
+    Private Sub FourthToolItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FourthToolItem.Click
 
         BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.wizard, "")
 
     End Sub
 
-    Private Sub tsi_synchronizenow_Click(ByVal sender As Object, ByVal e As EventArgs) Handles HiddenToolItem.Click
+    Private Sub HiddenToolItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles HiddenToolItem.Click
 
         BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.si, "")
 
     End Sub
 
-    Private Sub tsi_AutoSyncExchange_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SeventhToolItem.Click
+    Private Sub SeventhToolItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SeventhToolItem.Click
 
         BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.silent, "")
 
     End Sub
 
-    Private Sub tsi_SynchronizeMicrosoftSQLAzure_Click(ByVal sender As Object, ByVal e As EventArgs) Handles EighthToolItem.Click
+    Private Sub EighthToolItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles EighthToolItem.Click
 
         BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.ī, "")
 
     End Sub
 
-    Private Sub tsi_exit_Click(ByVal sender As Object, ByVal e As EventArgs) Handles StopAllItem.Click
+    Private Sub StopAllItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles StopAllItem.Click
 
         exit_manual = True
 

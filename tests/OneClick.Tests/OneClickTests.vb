@@ -18,7 +18,7 @@ Public Class OneClickTests
 
     ''' <summary>Turns on the named flags (sections of oneclick.ini, Run=1) and opens the window.</summary>
     Private Function Open(ByVal ParamArray flagsOn As String()) As MainForm
-        File.WriteAllLines(Path.Combine(folder, UiText.USM), flagsOn.SelectMany(Function(s) {"[" & s & "]", "Run=1"}))
+        File.WriteAllLines(Path.Combine(folder, UiText.SettingsFile), flagsOn.SelectMany(Function(s) {"[" & s & "]", "Run=1"}))
         Dim f As New MainForm
         opened.Add(f)
         Part(Of Timer)(f, "ServiceTimer").Interval = 300
@@ -45,7 +45,7 @@ Public Class OneClickTests
         Assert.False(f.Visible)
         Assert.True(f.TrayIcon.Visible)
         Assert.Equal(UiText.Tray_Text, f.TrayIcon.Text)
-        Assert.Contains(UiText.Scheduler_Body, Balloons())
+        Assert.Contains(UiText.Startup_Body, Balloons())
         f.Close()
 
         Open("Scheduler")
