@@ -27,11 +27,11 @@ Friend Module Constants
     Public Const SupportUri As String = "support.html"
 
     ' The run: the analyse button's caption, the results, and what follows a defrag.
-    Public Const StatusHoverStorm As String = "Analyze"
+    Public Const AnalyzeCaption As String = "Analyze"
     Public Const AnalysisDoneText As String = "Analysis complete: {0:0.#}% of the files are fragmented"
-    Public Const DefragNowStop As String = "Defragmentation complete"
+    Public Const DefragDoneText As String = "Defragmentation complete"
     Public Const NoticeTitle As String = "Drive Management"
     Public Const NoticeShortText As String = "The system volumes have been defragmented."
-    Public Const RebootSafeUrl As String = "shutdown"
-    Public Const RebootSafeArguments As String = "-r -t 60"
+    Public Const RebootCommand As String = "shutdown"
+    Public Const RebootArguments As String = "-r -t 60"
 End Module

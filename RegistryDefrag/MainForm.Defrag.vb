@@ -29,7 +29,7 @@ Partial Public Class MainForm
     ''' from an empty view.
     ''' </summary>
     Private Sub ResetViewCore(ByVal Defragging As Boolean)
-        StatusItem.Caption = Constants.DefragNowStop
+        StatusItem.Caption = Constants.DefragDoneText
         pendingList.Clear()
 
         DetailLabel.Visible = False
@@ -49,9 +49,9 @@ Partial Public Class MainForm
         ' run. The process starts only if the reboot preference is checked.
         If Defragging Then
             TrayIcon.ShowBalloonTip(25000, Constants.NoticeTitle, Constants.NoticeShortText, ToolTipIcon.Info)
-            If AutoSaveCheck.Checked Then Process.Start(Constants.RebootSafeUrl, Constants.RebootSafeArguments)
+            If AutoSaveCheck.Checked Then Process.Start(Constants.RebootCommand, Constants.RebootArguments)
         End If
-        ConfirmButton.Text = Constants.StatusHoverStorm
+        ConfirmButton.Text = Constants.AnalyzeCaption
         ConfirmButton.ForeColor = Color.MidnightBlue
 
     End Sub

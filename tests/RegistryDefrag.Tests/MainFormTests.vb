@@ -167,7 +167,7 @@ Public Class MainFormTests
 
         form.DeleteItem.PerformClick()
         WaitForRun(form)
-        Assert.Equal(Constants.DefragNowStop, form.StatusItem.Caption)
+        Assert.Equal(Constants.DefragDoneText, form.StatusItem.Caption)
     End Sub
 
     <Fact>
@@ -176,15 +176,15 @@ Public Class MainFormTests
         form.CancelButton.PerformClick()
         WaitForRun(form)
         Assert.Equal("6", form.TitleLabel3.Text)
-        Assert.Equal(Constants.DefragNowStop, form.StatusItem.Caption)
-        Assert.Equal(Constants.StatusHoverStorm, form.ConfirmButton.Text)
+        Assert.Equal(Constants.DefragDoneText, form.StatusItem.Caption)
+        Assert.Equal(Constants.AnalyzeCaption, form.ConfirmButton.Text)
         Assert.False(form.SubProgressBar.Visible)
         Assert.False(IO.File.Exists(Restarts))
 
         form.AutoSaveCheck.PerformClick()
         form.AboutMenuItem2.PerformClick()
         WaitForRun(form)
-        Assert.Equal({Constants.RebootSafeArguments}, ReadLog(Restarts))
+        Assert.Equal({Constants.RebootArguments}, ReadLog(Restarts))
     End Sub
 
     <Fact>
