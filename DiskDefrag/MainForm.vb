@@ -246,9 +246,9 @@ Public Class MainForm
         Dim subDirectories() As System.IO.DirectoryInfo
         For i As Integer = 0 To files.Length - 1
             Dim isSystemTemp As Boolean = False
-            ' UpdateTimer_Tick shows TextValue1 in the status bar, so it always holds the
+            ' UpdateTimer_Tick shows CurrentFolder in the status bar, so it always holds the
             ' directory being walked.
-            ShellApi.TextValue1 = directory.FullName
+            ShellApi.CurrentFolder = directory.FullName
             'Imports temp files if found
             Select Case DDX.Common.GetOSVersion()
                 Case UiText.OsVersion1, UiText.OsVersion2, UiText.OsVersion3
@@ -256,14 +256,14 @@ Public Class MainForm
                     ' path, so subfolders of that folder match too.
                     If InStr(directory.FullName, DDX.Common.SystemDrive() & UiText.WindowsTempPath1) <> 0 Then
                         If files(i).Name <> UiText.ExcludedFile1 AndAlso files(i).Name <> UiText.ExcludedFile2 Then
-                            ShellApi.ItemList32.Add(files(i).Name.ToString())
-                            ShellApi.ItemList33.Add(directory.FullName)
-                            ShellApi.ItemList34.Add(ShellApi.GetShellDisplayName(files(i).FullName))
+                            ShellApi.SystemTempFileNames.Add(files(i).Name.ToString())
+                            ShellApi.SystemTempFileFolders.Add(directory.FullName)
+                            ShellApi.SystemTempFileTypes.Add(ShellApi.GetShellDisplayName(files(i).FullName))
                             ' The five lists of each category are parallel: name, folder, shell
                             ' display name, flag "1", length. DeleteButton_Click and the summary
                             ' index them together, so every add must go to all five.
-                            ShellApi.ItemList35.Add("1")
-                            ShellApi.ItemList36.Add(files(i).Length)
+                            ShellApi.SystemTempFileFlags.Add("1")
+                            ShellApi.SystemTempFileSizes.Add(files(i).Length)
                         End If
                         ' This is set even for excluded names, so files in the system temp folder
                         ' never fall through to the extension rules below.
@@ -273,11 +273,11 @@ Public Class MainForm
                 Case UiText.OsVersion4, UiText.OsVersion5, UiText.OsVersion6
                     If InStr(directory.FullName, DDX.Common.SystemDrive() & UiText.WindowsTempPath2) <> 0 Then
                         If files(i).Name <> UiText.ExcludedFile3 AndAlso files(i).Name <> UiText.ExcludedFile4 Then
-                            ShellApi.ItemList32.Add(files(i).Name.ToString())
-                            ShellApi.ItemList33.Add(directory.FullName)
-                            ShellApi.ItemList34.Add(ShellApi.GetShellDisplayName(files(i).FullName))
-                            ShellApi.ItemList35.Add("1")
-                            ShellApi.ItemList36.Add(files(i).Length)
+                            ShellApi.SystemTempFileNames.Add(files(i).Name.ToString())
+                            ShellApi.SystemTempFileFolders.Add(directory.FullName)
+                            ShellApi.SystemTempFileTypes.Add(ShellApi.GetShellDisplayName(files(i).FullName))
+                            ShellApi.SystemTempFileFlags.Add("1")
+                            ShellApi.SystemTempFileSizes.Add(files(i).Length)
                         End If
                         isSystemTemp = True
                     End If
@@ -285,11 +285,11 @@ Public Class MainForm
                 Case Else
                     If InStr(directory.FullName, DDX.Common.SystemDrive() & UiText.WindowsTempPath3) <> 0 Then
                         If files(i).Name <> UiText.ExcludedFile5 AndAlso files(i).Name <> UiText.ExcludedFile6 Then
-                            ShellApi.ItemList32.Add(files(i).Name.ToString())
-                            ShellApi.ItemList33.Add(directory.FullName)
-                            ShellApi.ItemList34.Add(ShellApi.GetShellDisplayName(files(i).FullName))
-                            ShellApi.ItemList35.Add("1")
-                            ShellApi.ItemList36.Add(files(i).Length)
+                            ShellApi.SystemTempFileNames.Add(files(i).Name.ToString())
+                            ShellApi.SystemTempFileFolders.Add(directory.FullName)
+                            ShellApi.SystemTempFileTypes.Add(ShellApi.GetShellDisplayName(files(i).FullName))
+                            ShellApi.SystemTempFileFlags.Add("1")
+                            ShellApi.SystemTempFileSizes.Add(files(i).Length)
                         End If
                         isSystemTemp = True
                     End If
@@ -297,54 +297,54 @@ Public Class MainForm
             If Not isSystemTemp Then
                 'Imports recyclebin files if found
                 If directory.FullName = My.Computer.FileSystem.SpecialDirectories.Temp Then
-                    ShellApi.ItemList27.Add(files(i).Name.ToString())
-                    ShellApi.ItemList28.Add(directory.FullName)
-                    ShellApi.ItemList29.Add(ShellApi.GetShellDisplayName(files(i).FullName))
-                    ShellApi.ItemList30.Add("1")
-                    ShellApi.ItemList31.Add(files(i).Length)
+                    ShellApi.LeftoverFileNames.Add(files(i).Name.ToString())
+                    ShellApi.LeftoverFileFolders.Add(directory.FullName)
+                    ShellApi.LeftoverFileTypes.Add(ShellApi.GetShellDisplayName(files(i).FullName))
+                    ShellApi.LeftoverFileFlags.Add("1")
+                    ShellApi.LeftoverFileSizes.Add(files(i).Length)
                 Else
                     'Imports User temp Files if found
                     Select Case LCase(files(i).Extension)
                         Case UiText.TempExtension1, UiText.TempExtension2, UiText.TempExtension3
-                            ShellApi.ItemList07.Add(files(i).Name.ToString())
-                            ShellApi.ItemList08.Add(directory.FullName)
-                            ShellApi.ItemList09.Add(ShellApi.GetShellDisplayName(files(i).FullName))
-                            ShellApi.ItemList10.Add("1")
-                            ShellApi.ItemList11.Add(files(i).Length)
-                        Case "~", UiText.TempDotExtension
+                            ShellApi.TempFileNames.Add(files(i).Name.ToString())
+                            ShellApi.TempFileFolders.Add(directory.FullName)
+                            ShellApi.TempFileTypes.Add(ShellApi.GetShellDisplayName(files(i).FullName))
+                            ShellApi.TempFileFlags.Add("1")
+                            ShellApi.TempFileSizes.Add(files(i).Length)
+                        Case "~", UiText.BackupExtension
                             ' A file is skipped if its name is listed in TextValue3, contains "~$"
                             ' or "~temp", or lies under a Temporary Internet Files folder.
                             If InStr(ShellApi.TextValue3, LCase(files(i).Name)) = 0 Then
                                 If InStr(files(i).Name, "~$") = 0 Then
                                     If InStr(LCase(files(i).Name), "~temp") = 0 Then
                                         If InStr(LCase(files(i).FullName), "\temporary internet files\") = 0 Then
-                                            ShellApi.ItemList12.Add(files(i).Name.ToString())
-                                            ShellApi.ItemList13.Add(directory.FullName)
-                                            ShellApi.ItemList14.Add(ShellApi.GetShellDisplayName(files(i).FullName))
-                                            ShellApi.ItemList15.Add("1")
-                                            ShellApi.ItemList16.Add(files(i).Length)
+                                            ShellApi.BackupFileNames.Add(files(i).Name.ToString())
+                                            ShellApi.BackupFileFolders.Add(directory.FullName)
+                                            ShellApi.BackupFileTypes.Add(ShellApi.GetShellDisplayName(files(i).FullName))
+                                            ShellApi.BackupFileFlags.Add("1")
+                                            ShellApi.BackupFileSizes.Add(files(i).Length)
                                         End If
                                     End If
                                 End If
                             End If
                         Case UiText.LogExtension
-                            ShellApi.ItemList17.Add(files(i).Name.ToString())
-                            ShellApi.ItemList18.Add(directory.FullName)
-                            ShellApi.ItemList19.Add(ShellApi.GetShellDisplayName(files(i).FullName))
-                            ShellApi.ItemList20.Add("1")
-                            ShellApi.ItemList21.Add(files(i).Length)
+                            ShellApi.LogFileNames.Add(files(i).Name.ToString())
+                            ShellApi.LogFileFolders.Add(directory.FullName)
+                            ShellApi.LogFileTypes.Add(ShellApi.GetShellDisplayName(files(i).FullName))
+                            ShellApi.LogFileFlags.Add("1")
+                            ShellApi.LogFileSizes.Add(files(i).Length)
                         Case UiText.OldExtension
-                            ShellApi.ItemList22.Add(files(i).Name.ToString())
-                            ShellApi.ItemList23.Add(directory.FullName)
-                            ShellApi.ItemList24.Add(ShellApi.GetShellDisplayName(files(i).FullName))
-                            ShellApi.ItemList25.Add("1")
-                            ShellApi.ItemList26.Add(files(i).Length)
-                        Case UiText.RecycleExtension1, UiText.RecycleExtension2, UiText.RecycleExtension3
-                            ShellApi.ItemList27.Add(files(i).Name.ToString())
-                            ShellApi.ItemList28.Add(directory.FullName)
-                            ShellApi.ItemList29.Add(ShellApi.GetShellDisplayName(files(i).FullName))
-                            ShellApi.ItemList30.Add("1")
-                            ShellApi.ItemList31.Add(files(i).Length)
+                            ShellApi.OldFileNames.Add(files(i).Name.ToString())
+                            ShellApi.OldFileFolders.Add(directory.FullName)
+                            ShellApi.OldFileTypes.Add(ShellApi.GetShellDisplayName(files(i).FullName))
+                            ShellApi.OldFileFlags.Add("1")
+                            ShellApi.OldFileSizes.Add(files(i).Length)
+                        Case UiText.LeftoverExtension1, UiText.LeftoverExtension2, UiText.LeftoverExtension3
+                            ShellApi.LeftoverFileNames.Add(files(i).Name.ToString())
+                            ShellApi.LeftoverFileFolders.Add(directory.FullName)
+                            ShellApi.LeftoverFileTypes.Add(ShellApi.GetShellDisplayName(files(i).FullName))
+                            ShellApi.LeftoverFileFlags.Add("1")
+                            ShellApi.LeftoverFileSizes.Add(files(i).Length)
                     End Select
                 End If
             End If
@@ -373,16 +373,16 @@ Public Class MainForm
             Select Case TempStatus
                 Case False
                 Case True
-                    StatusItem.Caption = ShellApi.TextValue1
+                    StatusItem.Caption = ShellApi.CurrentFolder
                     If Not _AbortProgress Then
-                        ' StatusCode is the index of the path being scanned, and DoWork advances
+                        ' CurrentPathIndex is the index of the path being scanned, and DoWork advances
                         ' it after each path. At 0 only the first row is marked. Later values mark
                         ' the previous row done and the current one active.
-                        If ShellApi.StatusCode = 0 Then
-                            ResultsListView.Items(ShellApi.StatusCode).SubItems(1).Text = UiText.ScanStatusFirst
+                        If ShellApi.CurrentPathIndex = 0 Then
+                            ResultsListView.Items(ShellApi.CurrentPathIndex).SubItems(1).Text = UiText.ScanStatusFirst
                         Else
-                            ResultsListView.Items(ShellApi.StatusCode - 1).SubItems(1).Text = UiText.ScanStatusDone
-                            ResultsListView.Items(ShellApi.StatusCode).SubItems(1).Text = UiText.ScanStatusCurrent
+                            ResultsListView.Items(ShellApi.CurrentPathIndex - 1).SubItems(1).Text = UiText.ScanStatusDone
+                            ResultsListView.Items(ShellApi.CurrentPathIndex).SubItems(1).Text = UiText.ScanStatusCurrent
                         End If
                         ' The total shown is clusters times sectors per cluster. For example,
                         ' 1,000,000 clusters times 8 gives 8,000,000.
@@ -428,9 +428,9 @@ Public Class MainForm
             ' reports progress throughout.
             TempStatus = True
             ScanDirectory(New System.IO.DirectoryInfo(Temp_Folder))
-            ' UpdateTimer_Tick uses StatusCode as the ResultsListView row index, so it must
+            ' UpdateTimer_Tick uses CurrentPathIndex as the ResultsListView row index, so it must
             ' advance once per path and in pathList order.
-            ShellApi.StatusCode += 1
+            ShellApi.CurrentPathIndex += 1
 
             If _AbortProgress Then
                 Exit Sub
@@ -487,21 +487,21 @@ Public Class MainForm
             ' fileCount adds the name lists of the six categories, and the loop below adds their
             ' parallel size lists. Three files of 1024, 2048 and 4096 bytes give a count of 3 and
             ' 7168 bytes.
-            Dim fileCount As Long = ShellApi.ItemList07.Count + ShellApi.ItemList12.Count + ShellApi.ItemList17.Count + ShellApi.ItemList27.Count + ShellApi.ItemList22.Count + ShellApi.ItemList32.Count
+            Dim fileCount As Long = ShellApi.TempFileNames.Count + ShellApi.BackupFileNames.Count + ShellApi.LogFileNames.Count + ShellApi.LeftoverFileNames.Count + ShellApi.OldFileNames.Count + ShellApi.SystemTempFileNames.Count
             For category As Integer = 0 To 5
                 Select Case category
                     Case 0
-                        sizes = ShellApi.ItemList11
+                        sizes = ShellApi.TempFileSizes
                     Case 1
-                        sizes = ShellApi.ItemList16
+                        sizes = ShellApi.BackupFileSizes
                     Case 2
-                        sizes = ShellApi.ItemList21
+                        sizes = ShellApi.LogFileSizes
                     Case 3
-                        sizes = ShellApi.ItemList31
+                        sizes = ShellApi.LeftoverFileSizes
                     Case 4
-                        sizes = ShellApi.ItemList26
+                        sizes = ShellApi.OldFileSizes
                     Case 5
-                        sizes = ShellApi.ItemList36
+                        sizes = ShellApi.SystemTempFileSizes
                 End Select
                 For i As Integer = 0 To sizes.Count - 1
                     totalSize = CLng(totalSize + sizes(i))
@@ -693,7 +693,7 @@ Public Class MainForm
 #Region "Arrays"
     ''' <summary>
     ''' This must run before the lists are refilled. It clears the parallel lists and resets
-    ''' StatusCode so row indexes start again at 0.
+    ''' CurrentPathIndex so row indexes start again at 0.
     ''' </summary>
     Private Sub ResetScan()
         _AbortProgress = False
@@ -705,7 +705,7 @@ Public Class MainForm
         ResultsListView.Items.Clear()
         analysisResults.Clear()
         displaySizes.Clear()
-        ShellApi.StatusCode = 0
+        ShellApi.CurrentPathIndex = 0
     End Sub
 #End Region
 
@@ -1048,70 +1048,70 @@ Public Class MainForm
             For get_selected As Integer = 0 To SummaryListView.CheckedItems.Count - 1
                 Dim get_group As String = SummaryListView.CheckedItems(get_selected).Group.HeaderText
                 If get_group = UiText.CleanupGroupHeader Then
-                    ShellApi.ByteCount3 = 0
-                    ShellApi.ByteCount4 = 0
+                    ShellApi.PendingFileCount = 0
+                    ShellApi.PendingByteCount = 0
                     For getCheckedOne As Integer = 0 To 5
                         Select Case getCheckedOne
                             Case 0
-                                scan_Names = ShellApi.ItemList07
-                                scan_Location = ShellApi.ItemList08
-                                scan_LocationSize = ShellApi.ItemList11
-                                scan_FileType = ShellApi.ItemList09
-                                scan_Flags = ShellApi.ItemList10
+                                scan_Names = ShellApi.TempFileNames
+                                scan_Location = ShellApi.TempFileFolders
+                                scan_LocationSize = ShellApi.TempFileSizes
+                                scan_FileType = ShellApi.TempFileTypes
+                                scan_Flags = ShellApi.TempFileFlags
                             Case 1
-                                scan_Names = ShellApi.ItemList12
-                                scan_Location = ShellApi.ItemList13
-                                scan_LocationSize = ShellApi.ItemList16
-                                scan_FileType = ShellApi.ItemList14
-                                scan_Flags = ShellApi.ItemList15
+                                scan_Names = ShellApi.BackupFileNames
+                                scan_Location = ShellApi.BackupFileFolders
+                                scan_LocationSize = ShellApi.BackupFileSizes
+                                scan_FileType = ShellApi.BackupFileTypes
+                                scan_Flags = ShellApi.BackupFileFlags
                             Case 2
-                                scan_Names = ShellApi.ItemList17
-                                scan_Location = ShellApi.ItemList18
-                                scan_LocationSize = ShellApi.ItemList21
-                                scan_FileType = ShellApi.ItemList19
-                                scan_Flags = ShellApi.ItemList20
+                                scan_Names = ShellApi.LogFileNames
+                                scan_Location = ShellApi.LogFileFolders
+                                scan_LocationSize = ShellApi.LogFileSizes
+                                scan_FileType = ShellApi.LogFileTypes
+                                scan_Flags = ShellApi.LogFileFlags
                             Case 3
-                                scan_Names = ShellApi.ItemList27
-                                scan_Location = ShellApi.ItemList28
-                                scan_LocationSize = ShellApi.ItemList31
-                                scan_FileType = ShellApi.ItemList29
-                                scan_Flags = ShellApi.ItemList30
+                                scan_Names = ShellApi.LeftoverFileNames
+                                scan_Location = ShellApi.LeftoverFileFolders
+                                scan_LocationSize = ShellApi.LeftoverFileSizes
+                                scan_FileType = ShellApi.LeftoverFileTypes
+                                scan_Flags = ShellApi.LeftoverFileFlags
                             Case 4
-                                scan_Names = ShellApi.ItemList22
-                                scan_Location = ShellApi.ItemList23
-                                scan_LocationSize = ShellApi.ItemList26
-                                scan_FileType = ShellApi.ItemList24
-                                scan_Flags = ShellApi.ItemList25
+                                scan_Names = ShellApi.OldFileNames
+                                scan_Location = ShellApi.OldFileFolders
+                                scan_LocationSize = ShellApi.OldFileSizes
+                                scan_FileType = ShellApi.OldFileTypes
+                                scan_Flags = ShellApi.OldFileFlags
                             ' Case 5 empties the recycle bin and deletes the Windows temp files.
                             Case 5
                                 ShellApi.EmptyRecycleBin()
-                                scan_Names = ShellApi.ItemList32
-                                scan_Location = ShellApi.ItemList33
-                                scan_LocationSize = ShellApi.ItemList36
-                                scan_FileType = ShellApi.ItemList34
-                                scan_Flags = ShellApi.ItemList35
+                                scan_Names = ShellApi.SystemTempFileNames
+                                scan_Location = ShellApi.SystemTempFileFolders
+                                scan_LocationSize = ShellApi.SystemTempFileSizes
+                                scan_FileType = ShellApi.SystemTempFileTypes
+                                scan_Flags = ShellApi.SystemTempFileFlags
                         End Select
                         For getCheckedOnes As Integer = 0 To scan_Names.Count - 1
                             Try
                                 ' Kill failures are absorbed. The existence check in Finally
                                 ' decides the outcome: files still present are counted in
-                                ' ByteCount3 and ByteCount4 and listed, while removed files add to
-                                ' ByteCount1 and ByteCount2.
+                                ' PendingFileCount and PendingByteCount and listed, while removed files add to
+                                ' RemovedFileCount and RemovedByteCount.
                                 Kill(CStr(scan_Location(getCheckedOnes) & "\" & scan_Names(getCheckedOnes)))
                             Catch ex As Exception
                             Finally
                                 System.Windows.Forms.Application.DoEvents()
                                 System.Windows.Forms.Application.DoEvents()
                                 If DDX.Common.FileExists(CStr(scan_Location(getCheckedOnes) & "\" & scan_Names(getCheckedOnes))) Then
-                                    ShellApi.ByteCount3 += 1
-                                    ShellApi.ByteCount4 = CLng(ShellApi.ByteCount4 + scan_LocationSize(getCheckedOnes))
-                                    ShellApi.ItemList02.Add(scan_Names(getCheckedOnes))
-                                    ShellApi.ItemList03.Add(scan_Location(getCheckedOnes))
-                                    ShellApi.ItemList06.Add(scan_LocationSize(getCheckedOnes))
-                                    ShellApi.ItemList04.Add(scan_FileType(getCheckedOnes))
+                                    ShellApi.PendingFileCount += 1
+                                    ShellApi.PendingByteCount = CLng(ShellApi.PendingByteCount + scan_LocationSize(getCheckedOnes))
+                                    ShellApi.PendingFileNames.Add(scan_Names(getCheckedOnes))
+                                    ShellApi.PendingFileFolders.Add(scan_Location(getCheckedOnes))
+                                    ShellApi.PendingFileSizes.Add(scan_LocationSize(getCheckedOnes))
+                                    ShellApi.PendingFileTypes.Add(scan_FileType(getCheckedOnes))
                                 Else
-                                    ShellApi.ByteCount1 += 1
-                                    ShellApi.ByteCount2 = CLng(ShellApi.ByteCount2 + scan_LocationSize(getCheckedOnes))
+                                    ShellApi.RemovedFileCount += 1
+                                    ShellApi.RemovedByteCount = CLng(ShellApi.RemovedByteCount + scan_LocationSize(getCheckedOnes))
                                 End If
                             End Try
                         Next getCheckedOnes

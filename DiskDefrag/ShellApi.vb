@@ -43,54 +43,54 @@ Module ShellApi
     Public Const RecycleBinNoSound As Long = 4
 
     ''' <summary>
-    ''' ClearLists empties ItemList02 to ItemList36 only, so ItemList01 keeps its contents across
+    ''' ClearLists empties every list but ItemList01, so ItemList01 keeps its contents across
     ''' calls.
     ''' </summary>
     Public ItemList01 As ArrayList = New ArrayList
-    Public ItemList02 As ArrayList = New ArrayList
-    Public ItemList03 As ArrayList = New ArrayList
-    Public ItemList04 As ArrayList = New ArrayList
-    Public ItemList05 As ArrayList = New ArrayList
-    Public ItemList06 As ArrayList = New ArrayList
-    Public ItemList07 As ArrayList = New ArrayList
-    Public ItemList08 As ArrayList = New ArrayList
-    Public ItemList09 As ArrayList = New ArrayList
-    Public ItemList10 As ArrayList = New ArrayList
-    Public ItemList11 As ArrayList = New ArrayList
-    Public ItemList12 As ArrayList = New ArrayList
-    Public ItemList13 As ArrayList = New ArrayList
-    Public ItemList14 As ArrayList = New ArrayList
-    Public ItemList15 As ArrayList = New ArrayList
-    Public ItemList16 As ArrayList = New ArrayList
-    Public ItemList17 As ArrayList = New ArrayList
-    Public ItemList18 As ArrayList = New ArrayList
-    Public ItemList19 As ArrayList = New ArrayList
-    Public ItemList20 As ArrayList = New ArrayList
-    Public ItemList21 As ArrayList = New ArrayList
-    Public ItemList22 As ArrayList = New ArrayList
-    Public ItemList23 As ArrayList = New ArrayList
-    Public ItemList24 As ArrayList = New ArrayList
-    Public ItemList25 As ArrayList = New ArrayList
-    Public ItemList26 As ArrayList = New ArrayList
-    Public ItemList27 As ArrayList = New ArrayList
-    Public ItemList28 As ArrayList = New ArrayList
-    Public ItemList29 As ArrayList = New ArrayList
-    Public ItemList30 As ArrayList = New ArrayList
-    Public ItemList31 As ArrayList = New ArrayList
-    Public ItemList32 As ArrayList = New ArrayList
-    Public ItemList33 As ArrayList = New ArrayList
-    Public ItemList34 As ArrayList = New ArrayList
-    Public ItemList35 As ArrayList = New ArrayList
-    Public ItemList36 As ArrayList = New ArrayList
+    Public PendingFileNames As ArrayList = New ArrayList
+    Public PendingFileFolders As ArrayList = New ArrayList
+    Public PendingFileTypes As ArrayList = New ArrayList
+    Public PendingFileFlags As ArrayList = New ArrayList
+    Public PendingFileSizes As ArrayList = New ArrayList
+    Public TempFileNames As ArrayList = New ArrayList
+    Public TempFileFolders As ArrayList = New ArrayList
+    Public TempFileTypes As ArrayList = New ArrayList
+    Public TempFileFlags As ArrayList = New ArrayList
+    Public TempFileSizes As ArrayList = New ArrayList
+    Public BackupFileNames As ArrayList = New ArrayList
+    Public BackupFileFolders As ArrayList = New ArrayList
+    Public BackupFileTypes As ArrayList = New ArrayList
+    Public BackupFileFlags As ArrayList = New ArrayList
+    Public BackupFileSizes As ArrayList = New ArrayList
+    Public LogFileNames As ArrayList = New ArrayList
+    Public LogFileFolders As ArrayList = New ArrayList
+    Public LogFileTypes As ArrayList = New ArrayList
+    Public LogFileFlags As ArrayList = New ArrayList
+    Public LogFileSizes As ArrayList = New ArrayList
+    Public OldFileNames As ArrayList = New ArrayList
+    Public OldFileFolders As ArrayList = New ArrayList
+    Public OldFileTypes As ArrayList = New ArrayList
+    Public OldFileFlags As ArrayList = New ArrayList
+    Public OldFileSizes As ArrayList = New ArrayList
+    Public LeftoverFileNames As ArrayList = New ArrayList
+    Public LeftoverFileFolders As ArrayList = New ArrayList
+    Public LeftoverFileTypes As ArrayList = New ArrayList
+    Public LeftoverFileFlags As ArrayList = New ArrayList
+    Public LeftoverFileSizes As ArrayList = New ArrayList
+    Public SystemTempFileNames As ArrayList = New ArrayList
+    Public SystemTempFileFolders As ArrayList = New ArrayList
+    Public SystemTempFileTypes As ArrayList = New ArrayList
+    Public SystemTempFileFlags As ArrayList = New ArrayList
+    Public SystemTempFileSizes As ArrayList = New ArrayList
 
-    Public ByteCount1 As Int64
-    Public ByteCount2 As Int64
-    Public ByteCount3 As Int64
-    Public ByteCount4 As Int64
+    Public RemovedFileCount As Int64
+    Public RemovedByteCount As Int64
+    Public PendingFileCount As Int64
+    Public PendingByteCount As Int64
 
-    Public StatusCode As Integer
+    Public CurrentPathIndex As Integer
 
-    Public TextValue1 As String
+    Public CurrentFolder As String
     Public TextValue2 As String = UiText.ShellShortcut_Target_XP
     Public TextValue3 As String = UiText.ShellShortcut_Target_Vista
 
@@ -153,41 +153,41 @@ Module ShellApi
     Public Sub ClearLists()
 
         ' ItemList01 is left out on purpose, as noted at its declaration.
-        ItemList07.Clear()
-        ItemList08.Clear()
-        ItemList09.Clear()
-        ItemList10.Clear()
-        ItemList11.Clear()
-        ItemList12.Clear()
-        ItemList13.Clear()
-        ItemList14.Clear()
-        ItemList15.Clear()
-        ItemList16.Clear()
-        ItemList17.Clear()
-        ItemList18.Clear()
-        ItemList19.Clear()
-        ItemList20.Clear()
-        ItemList21.Clear()
-        ItemList22.Clear()
-        ItemList23.Clear()
-        ItemList24.Clear()
-        ItemList25.Clear()
-        ItemList26.Clear()
-        ItemList27.Clear()
-        ItemList28.Clear()
-        ItemList29.Clear()
-        ItemList30.Clear()
-        ItemList31.Clear()
-        ItemList32.Clear()
-        ItemList33.Clear()
-        ItemList34.Clear()
-        ItemList35.Clear()
-        ItemList36.Clear()
-        ItemList02.Clear()
-        ItemList03.Clear()
-        ItemList04.Clear()
-        ItemList05.Clear()
-        ItemList06.Clear()
+        TempFileNames.Clear()
+        TempFileFolders.Clear()
+        TempFileTypes.Clear()
+        TempFileFlags.Clear()
+        TempFileSizes.Clear()
+        BackupFileNames.Clear()
+        BackupFileFolders.Clear()
+        BackupFileTypes.Clear()
+        BackupFileFlags.Clear()
+        BackupFileSizes.Clear()
+        LogFileNames.Clear()
+        LogFileFolders.Clear()
+        LogFileTypes.Clear()
+        LogFileFlags.Clear()
+        LogFileSizes.Clear()
+        OldFileNames.Clear()
+        OldFileFolders.Clear()
+        OldFileTypes.Clear()
+        OldFileFlags.Clear()
+        OldFileSizes.Clear()
+        LeftoverFileNames.Clear()
+        LeftoverFileFolders.Clear()
+        LeftoverFileTypes.Clear()
+        LeftoverFileFlags.Clear()
+        LeftoverFileSizes.Clear()
+        SystemTempFileNames.Clear()
+        SystemTempFileFolders.Clear()
+        SystemTempFileTypes.Clear()
+        SystemTempFileFlags.Clear()
+        SystemTempFileSizes.Clear()
+        PendingFileNames.Clear()
+        PendingFileFolders.Clear()
+        PendingFileTypes.Clear()
+        PendingFileFlags.Clear()
+        PendingFileSizes.Clear()
 
     End Sub
 

@@ -46,41 +46,41 @@ Public Class StatisticsForm
 
             Select Case groupIndex
                 Case 0
-                    fileNames = ShellApi.ItemList07
-                    folders = ShellApi.ItemList08
-                    sizes = ShellApi.ItemList11
-                    details = ShellApi.ItemList09
-                    extraValues = ShellApi.ItemList10
+                    fileNames = ShellApi.TempFileNames
+                    folders = ShellApi.TempFileFolders
+                    sizes = ShellApi.TempFileSizes
+                    details = ShellApi.TempFileTypes
+                    extraValues = ShellApi.TempFileFlags
                 Case 1
-                    fileNames = ShellApi.ItemList12
-                    folders = ShellApi.ItemList13
-                    sizes = ShellApi.ItemList16
-                    details = ShellApi.ItemList14
-                    extraValues = ShellApi.ItemList15
+                    fileNames = ShellApi.BackupFileNames
+                    folders = ShellApi.BackupFileFolders
+                    sizes = ShellApi.BackupFileSizes
+                    details = ShellApi.BackupFileTypes
+                    extraValues = ShellApi.BackupFileFlags
                 Case 2
-                    fileNames = ShellApi.ItemList17
-                    folders = ShellApi.ItemList18
-                    sizes = ShellApi.ItemList21
-                    details = ShellApi.ItemList19
-                    extraValues = ShellApi.ItemList20
+                    fileNames = ShellApi.LogFileNames
+                    folders = ShellApi.LogFileFolders
+                    sizes = ShellApi.LogFileSizes
+                    details = ShellApi.LogFileTypes
+                    extraValues = ShellApi.LogFileFlags
                 Case 3
-                    fileNames = ShellApi.ItemList27
-                    folders = ShellApi.ItemList28
-                    sizes = ShellApi.ItemList31
-                    details = ShellApi.ItemList29
-                    extraValues = ShellApi.ItemList30
+                    fileNames = ShellApi.LeftoverFileNames
+                    folders = ShellApi.LeftoverFileFolders
+                    sizes = ShellApi.LeftoverFileSizes
+                    details = ShellApi.LeftoverFileTypes
+                    extraValues = ShellApi.LeftoverFileFlags
                 Case 4
-                    fileNames = ShellApi.ItemList22
-                    folders = ShellApi.ItemList23
-                    sizes = ShellApi.ItemList26
-                    details = ShellApi.ItemList24
-                    extraValues = ShellApi.ItemList25
+                    fileNames = ShellApi.OldFileNames
+                    folders = ShellApi.OldFileFolders
+                    sizes = ShellApi.OldFileSizes
+                    details = ShellApi.OldFileTypes
+                    extraValues = ShellApi.OldFileFlags
                 Case 5
-                    fileNames = ShellApi.ItemList32
-                    folders = ShellApi.ItemList33
-                    sizes = ShellApi.ItemList36
-                    details = ShellApi.ItemList34
-                    extraValues = ShellApi.ItemList35
+                    fileNames = ShellApi.SystemTempFileNames
+                    folders = ShellApi.SystemTempFileFolders
+                    sizes = ShellApi.SystemTempFileSizes
+                    details = ShellApi.SystemTempFileTypes
+                    extraValues = ShellApi.SystemTempFileFlags
             End Select
 
             FileList.SuspendLayout()
