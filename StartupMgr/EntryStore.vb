@@ -16,7 +16,7 @@ Friend NotInheritable Class StartupEntries
 
     Public Const RunKey As String = "Software\Microsoft\Windows\CurrentVersion\Run"
     ' The Run key 32-bit programs use on 64-bit Windows.
-    Public Const RunOrganizeKey As String = "Software\Wow6432Node\Microsoft\Windows\CurrentVersion\Run"
+    Public Const RunWow6432Key As String = "Software\Wow6432Node\Microsoft\Windows\CurrentVersion\Run"
     Public Const RUN_USER As String = "HKEY_CURRENT_USER\"
     Public Const RUN_MACHINE As String = "HKEY_LOCAL_MACHINE\"
     ' The 32-bit programs' key is in the machine hive too; its section names it.

@@ -166,20 +166,20 @@ Partial Public Class MainForm
                 Case 2
                     ScanRegistryKey(Microsoft.Win32.Registry.LocalMachine, EntryStore.RunKey)
                 Case 4
-                    ScanRegistryKey(Microsoft.Win32.Registry.LocalMachine, EntryStore.RunOrganizeKey, True)
+                    ScanRegistryKey(Microsoft.Win32.Registry.LocalMachine, EntryStore.RunWow6432Key, True)
             End Select
             ftr = ftr + 1
         Loop Until ftr = 5
     End Sub
 
-    Private Sub ScanRegistryKey(ByVal sHKCRHKCUHKLM As Microsoft.Win32.RegistryKey, ByVal rKey_Origin As String, Optional ByVal rKey_Org As Boolean = False)
+    Private Sub ScanRegistryKey(ByVal hive As Microsoft.Win32.RegistryKey, ByVal keyPath As String, Optional ByVal isWowKey As Boolean = False)
         Dim folder, fileName, arguments, longCommand, command, description, linkPath, filePath As String
 
-        Dim subkey As String = rKey_Origin   '<- SubKeyName
+        Dim subkey As String = keyPath   '<- SubKeyName
 
         Dim colReg As List(Of CrackSoft.RegExplore.Registry.RegValue)
         Try
-            colReg = CrackSoft.RegExplore.Registry.RegExplorer.GetSubKeyValues(sHKCRHKCUHKLM, rKey_Origin)
+            colReg = CrackSoft.RegExplore.Registry.RegExplorer.GetSubKeyValues(hive, keyPath)
         Catch ex As Exception
         End Try
 
@@ -189,13 +189,13 @@ Partial Public Class MainForm
                 If colReg(n).ToString <> "" Then   '<- verification if exist data Value
                     ' The full key path is the hive name, a separator and the subkey, as GetValue
                     ' expects; a missing value reads as "".
-                    Dim colValue As String = My.Computer.Registry.GetValue(sHKCRHKCUHKLM.Name & Messages.AppPathSub & subkey, colReg(n).Name, "")
+                    Dim colValue As String = My.Computer.Registry.GetValue(hive.Name & Messages.AppPathSub & subkey, colReg(n).Name, "")
 
                     EntryStore.ProcessReg(colValue, folder, fileName, arguments, longCommand, command, description, linkPath, filePath)
 
                     Dim pth As String = colValue
-                    Dim sd As String = EntryStore.GetHiveName(sHKCRHKCUHKLM)
-                    Dim srk As String = subkey
+                    Dim hiveName As String = EntryStore.GetHiveName(hive)
+                    Dim subKeyPath As String = subkey
                     Dim lbl As String
                     ' When the value has no description, the registry value name becomes the
                     ' label.
@@ -218,15 +218,15 @@ Partial Public Class MainForm
                     ' The entry key is the MD5 of the parsed file path.
                     Dim svc As String = MD5File(registry_type)
                     Dim entryType As String = Messages.AppCMDReg
-                    If rKey_Org Then entryType = Messages._TYPE_HKLM_WOW
-                    If sHKCRHKCUHKLM Is Microsoft.Win32.Registry.CurrentUser Then entryType = Messages._TYPE_HKCU
+                    If isWowKey Then entryType = Messages._TYPE_HKLM_WOW
+                    If hive Is Microsoft.Win32.Registry.CurrentUser Then entryType = Messages._TYPE_HKCU
                     Dim paths As String = ""
                     Dim extSize As String = ""
                     Dim extLnk As String = colReg(n).Name
 
 
                     '====FILL DATA
-                    AddEntry(fileName, registry_type, pth, s1, registry_desc, extPort, lbl, sd, srk, CStr(fileIDI), extSize, extLnk, 1, entryType, paths, svc)
+                    AddEntry(fileName, registry_type, pth, s1, registry_desc, extPort, lbl, hiveName, subKeyPath, CStr(fileIDI), extSize, extLnk, 1, entryType, paths, svc)
 
                 End If
             Next n
@@ -257,7 +257,7 @@ Partial Public Class MainForm
                             Dim objWSHShell = CreateObject(Messages.AppShell, "")
                             Dim target = CallByName(CallByName(objWSHShell, Messages.LinkMethodA, CallType.Get, File), Messages.LinkPropertyA, CallType.Get)
                             Dim pth As String = target & " " & CallByName(CallByName(objWSHShell, Messages.LinkMethodB, CallType.Get, File), Messages.LinkPropertyB, CallType.Get)
-                            Dim un1 As String = IO.Path.GetFileNameWithoutExtension(File)
+                            Dim linkName As String = IO.Path.GetFileNameWithoutExtension(File)
                             Dim lnkTarget As String = CStr(target)
                             Dim args As String = CStr(CallByName(CallByName(objWSHShell, Messages.LinkMethodC, CallType.Get, File), Messages.LinkPropertyC, CallType.Get))
                             Dim v_Section As String = strPfad
@@ -271,7 +271,7 @@ Partial Public Class MainForm
                             Else
                                 EntryStore.ProcessReg(lnkTarget, folder, fileName, arguments, longCommand, command, description, linkPath, filePath)
                             End If
-                            Dim lbl As String = If(description <> "", description, un1)
+                            Dim lbl As String = If(description <> "", description, linkName)
                             Dim fileIDI As Integer = Extract(SmallImageList, lnkTarget)
                             Extract(LargeImageList, lnkTarget)
 
@@ -288,7 +288,7 @@ Partial Public Class MainForm
                             Dim registry_desc As String = ""
                             Dim registry_res As String = ""
 
-                            AddEntry(fileName, lnkTarget, pth, args, type1, extSize, lbl, extLnk, v_Section, CStr(fileIDI), registry_res, un1, 1, entryType, registry_desc, svc)
+                            AddEntry(fileName, lnkTarget, pth, args, type1, extSize, lbl, extLnk, v_Section, CStr(fileIDI), registry_res, linkName, 1, entryType, registry_desc, svc)
 
                         End If
                     Catch ignore As Exception
@@ -343,21 +343,21 @@ Partial Public Class MainForm
         ' When intel is False the AMD text is used, otherwise the Intel text; expert then picks
         ' the lite or expert image and description.
         If Not intel Then
-            sVend = Messages.rAMD
+            sVend = Messages.SecondaryLocationText
             If expert = False Then
-                sDesc = Messages.rAmdLite
+                sDesc = Messages.CommonShortcutText
                 img = ImageResources.AmdLiteImage
             ElseIf expert = True Then
-                sDesc = Messages.rAmdExp
+                sDesc = Messages.RunValue32Text
                 img = ImageResources.AmdExpertImage
             End If
         ElseIf intel = iniciado Then
-            sVend = Messages.rIntel
+            sVend = Messages.PrimaryLocationText
             If expert = False Then
-                sDesc = Messages.rIntelLite
+                sDesc = Messages.UserShortcutText
                 img = ImageResources.IntelLiteImage
             ElseIf expert = True Then
-                sDesc = Messages.rIntelExp
+                sDesc = Messages.RunValueText
                 img = ImageResources.IntelExpertImage
             End If
         End If

@@ -91,12 +91,12 @@ Friend NotInheritable Class Messages
     Public Const _GREP_INFO_MGR_ENABLE_ALL_ENTRIES As String = "Enable every startup entry?"
 
     ' The banner: primary (Run key, user folder) or not, Run value or shortcut.
-    Public Const rIntel As String = "Primary startup location"
-    Public Const rAMD As String = "Secondary startup location"
-    Public Const rIntelExp As String = "Run value in the registry"
-    Public Const rAmdExp As String = "Run value for 32-bit programs"
-    Public Const rIntelLite As String = "Shortcut in your startup folder"
-    Public Const rAmdLite As String = "Shortcut in the common startup folder"
+    Public Const PrimaryLocationText As String = "Primary startup location"
+    Public Const SecondaryLocationText As String = "Secondary startup location"
+    Public Const RunValueText As String = "Run value in the registry"
+    Public Const RunValue32Text As String = "Run value for 32-bit programs"
+    Public Const UserShortcutText As String = "Shortcut in your startup folder"
+    Public Const CommonShortcutText As String = "Shortcut in the common startup folder"
 
     ' The bad-app list: each entry's fields split on _SYMBOL_AT, each field after its prefix.
     Public Const _SYMBOL_AT As String = "@"

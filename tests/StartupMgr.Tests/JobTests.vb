@@ -25,10 +25,10 @@ Public Class ListTests : Inherits StartupTest
         Assert.Equal(Messages._LOCATION_UNKNOW, f.StatusLabel2.Text)
         Assert.Equal(Messages._LOCATION_ENABLED, f.HelpLink.Text)
         Assert.Equal(Messages._MAIN_CONTEXT_DETAILS & "C:\Agent\agent.exe -bg", f.StatusItem1.Caption)
-        Assert.Equal(Messages.rIntelExp, f.StatusLabel.Text)
+        Assert.Equal(Messages.RunValueText, f.StatusLabel.Text)
         Row(f, "Tool").Selected = True
-        Assert.Equal(Messages.rIntelLite, f.StatusLabel.Text)
-        Assert.Equal(Messages.rIntel, f.DetailLabel.Text)
+        Assert.Equal(Messages.UserShortcutText, f.StatusLabel.Text)
+        Assert.Equal(Messages.PrimaryLocationText, f.DetailLabel.Text)
         Assert.NotNull(f.imgIcon.Image)
     End Sub
 End Class
@@ -106,7 +106,7 @@ Public Class DialogTests : Inherits StartupTest
                                         d.OkButton.PerformClick()
                                     End Sub)
         f.ᝑᙂ.PerformClick()
-        Assert.Equal("Later|C:\Later\later.exe /x|" & Messages.rIntelExp, shown)
+        Assert.Equal("Later|C:\Later\later.exe /x|" & Messages.RunValueText, shown)
     End Sub
 End Class
 
