@@ -139,13 +139,13 @@ Module Program
                 If part.Trim <> "" Then bytes.Add(Convert.ToByte(part.Trim, 16))
             Next
             Dim raw As Byte() = bytes.ToArray
-            Dim chars As Encoding = If(unicode, Encoding.Unicode, Encoding.Default)
+            Dim textEncoding As Encoding = If(unicode, Encoding.Unicode, Encoding.Default)
             Select Case kind
-                Case RegistryValueKind.String : key.SetValue(name, chars.GetString(raw).TrimEnd(ChrW(0)), RegistryValueKind.String)
-                Case RegistryValueKind.ExpandString : key.SetValue(name, chars.GetString(raw).TrimEnd(ChrW(0)), RegistryValueKind.ExpandString)
+                Case RegistryValueKind.String : key.SetValue(name, textEncoding.GetString(raw).TrimEnd(ChrW(0)), RegistryValueKind.String)
+                Case RegistryValueKind.ExpandString : key.SetValue(name, textEncoding.GetString(raw).TrimEnd(ChrW(0)), RegistryValueKind.ExpandString)
                 Case RegistryValueKind.DWord : key.SetValue(name, BitConverter.ToInt32(raw, 0), RegistryValueKind.DWord)
                 Case RegistryValueKind.MultiString
-                    Dim all As String = chars.GetString(raw).TrimEnd(ChrW(0))
+                    Dim all As String = textEncoding.GetString(raw).TrimEnd(ChrW(0))
                     key.SetValue(name, If(all = "", New String() {}, all.Split(ChrW(0))), RegistryValueKind.MultiString)
                 Case RegistryValueKind.QWord : key.SetValue(name, BitConverter.ToInt64(raw, 0), RegistryValueKind.QWord)
                 Case Else : key.SetValue(name, raw, RegistryValueKind.Binary)

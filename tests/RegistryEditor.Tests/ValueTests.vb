@@ -95,14 +95,14 @@ Public Class ValueTests
         For Each name As String In {"Planted", "Text", "Lines", "Number", "Bytes"}
             EndLabelEdit(Values(f), Values(f).Items(name), "My " & name)
         Next
-        Dim k2 As RegistryKey = Fresh(key)
-        Assert.Equal({"My Bytes", "My Lines", "My Number", "My Planted", "My Text"}, k2.GetValueNames.OrderBy(Function(n) n).ToArray)
-        Assert.Equal("needle Modify", k2.GetValue("My Planted"))
-        Assert.Equal("%TEMP%\new", k2.GetValue("My Text", Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames))
-        Assert.Equal(RegistryValueKind.ExpandString, k2.GetValueKind("My Text"))
-        Assert.Equal(New String() {"x", "y", "z"}, k2.GetValue("My Lines"))
-        Assert.Equal(300, k2.GetValue("My Number"))
-        Assert.Equal(New Byte() {10, 255, 16}, k2.GetValue("My Bytes"))
+        Dim renamed As RegistryKey = Fresh(key)
+        Assert.Equal({"My Bytes", "My Lines", "My Number", "My Planted", "My Text"}, renamed.GetValueNames.OrderBy(Function(n) n).ToArray)
+        Assert.Equal("needle Modify", renamed.GetValue("My Planted"))
+        Assert.Equal("%TEMP%\new", renamed.GetValue("My Text", Nothing, RegistryValueOptions.DoNotExpandEnvironmentNames))
+        Assert.Equal(RegistryValueKind.ExpandString, renamed.GetValueKind("My Text"))
+        Assert.Equal(New String() {"x", "y", "z"}, renamed.GetValue("My Lines"))
+        Assert.Equal(300, renamed.GetValue("My Number"))
+        Assert.Equal(New Byte() {10, 255, 16}, renamed.GetValue("My Bytes"))
         f.Close()
     End Sub
 
