@@ -103,12 +103,6 @@ Public Module Declares
         Configuration = Settings
         Registry = RegRepair
         ' OneClick's tool items.
-        bv_ = StartCenter
-        setup = RegRepair
-        w_ = RegOptimize
-        wizard = DiskDefrag
-        si = StartupMgr
-        silent = RegEditor
         ī = RecoveryWizard
     End Enum
 

@@ -242,37 +242,37 @@ Partial Public Class MainForm
 
     Private Sub FirstToolItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FirstToolItem.Click
 
-        BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.bv_, "")
+        BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.StartCenter, "")
 
     End Sub
 
     Private Sub SecondToolItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SecondToolItem.Click
 
-        BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.setup, "")
+        BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.RegRepair, "")
 
     End Sub
 
     Private Sub ThirdToolItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles ThirdToolItem.Click
 
-        BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.w_, "")
+        BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.RegOptimize, "")
 
     End Sub
 
     Private Sub FourthToolItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles FourthToolItem.Click
 
-        BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.wizard, "")
+        BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.DiskDefrag, "")
 
     End Sub
 
     Private Sub HiddenToolItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles HiddenToolItem.Click
 
-        BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.si, "")
+        BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.StartupMgr, "")
 
     End Sub
 
     Private Sub SeventhToolItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SeventhToolItem.Click
 
-        BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.silent, "")
+        BradeLor.VALDETIA.Functions.Execute(BradeLor.VALDETIA.Declares.Executable.RegEditor, "")
 
     End Sub
 
