@@ -4,20 +4,20 @@ Public Class InputDialog
         TopMost = True
         ' Runs only on the first activation per showing, so returning to the dialog keeps the
         ' user's caret and selection.
-        If Not Focused Then
+        If Not _textSelected Then
             InputBox.Select()
             InputBox.SelectAll()
             InputBox.Focus()
-            Focused = True
+            _textSelected = True
         End If
     End Sub
 
-    Private Focused As Boolean
+    Private _textSelected As Boolean
     ''' <summary>
     ''' Reset so a reused dialog selects the text again when next shown.
     ''' </summary>
     Private Sub InputDialog_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
-        Focused = False
+        _textSelected = False
     End Sub
 
     Private Sub InputDialog_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load

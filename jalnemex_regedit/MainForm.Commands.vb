@@ -42,7 +42,7 @@ Partial Public Class MainForm
         Clipboard.SetText(path)
     End Sub
 
-    Private Sub ResetResultsClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FifthButton.ItemClick
+    Private Sub CopyDataClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles FifthButton.ItemClick
         CopyValueDataToClipboard()
     End Sub
 
@@ -114,11 +114,11 @@ Partial Public Class MainForm
             FifthButton.Enabled = False
         End Try
     End Sub
-    Private Sub OnItemMenuClosing(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ListContextMenu.Opening
+    Private Sub OnItemMenuOpening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles ListContextMenu.Opening
 
     End Sub
 
-    Private Sub ResetState(ByVal sender As Object, ByVal e As EventArgs) Handles ListItemSecond.Click
+    Private Sub OnNewKeyClick(ByVal sender As Object, ByVal e As EventArgs) Handles ListItemSecond.Click
         CreateNewKey()
     End Sub
     Private Sub NewStringValue(ByVal sender As Object, ByVal e As EventArgs) Handles ListItemFifth.Click
@@ -177,14 +177,14 @@ Partial Public Class MainForm
 
         Return String.Empty
     End Function
-    Private Sub ShowFindDialog()
+    Private Sub ShowExportDialog()
         Dim keyname As String = GetSelectedName()
-        Dim frm_search As New RegistryExportForm()
-        frm_search.FormatCombo.Text = keyname
-        frm_search.ShowDialog(Me)
+        Dim exportForm As New RegistryExportForm()
+        exportForm.FormatCombo.Text = keyname
+        exportForm.ShowDialog(Me)
     End Sub
-    Private Sub FindClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SixthButton.ItemClick
-        ShowFindDialog()
+    Private Sub ExportClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SixthButton.ItemClick
+        ShowExportDialog()
     End Sub
 
     Private Sub OnSearchMenuClosing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs)
@@ -193,9 +193,9 @@ Partial Public Class MainForm
 
     Private Sub UpdateSearchBoxState(ByVal sender As Object, ByVal e As EventArgs) Handles RootKeyCombo.SelectedIndexChanged
 
-        ' The str_name choice takes no start subkey. The box is cleared as well as disabled, so
+        ' The s_all_root_keys choice takes no start subkey. The box is cleared as well as disabled, so
         ' older text cannot narrow a later search.
-        If RootKeyCombo.Text = UiStrings.str_name Then
+        If RootKeyCombo.Text = UiStrings.s_all_root_keys Then
             SearchTextBox.Text = String.Empty
             SearchTextBox.Enabled = False
         Else

@@ -18,7 +18,7 @@ Partial Public Class MainForm
     ''' Exports the key behind the current tree node to the chosen file. Any failure is swallowed by
     ''' the empty Catch.
     ''' </summary>
-    Private Sub ImportFileIntoSelectedKey(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ScanButtonItem.ItemClick
+    Private Sub ExportSelectedKeyClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ScanButtonItem.ItemClick
 
 32:
         Dim RootKey As Microsoft.Win32.RegistryKey
@@ -47,7 +47,7 @@ Partial Public Class MainForm
 158:
     End Sub
 
-    Private Sub ImportFileIntoRootKey(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
+    Private Sub ExportValueClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)
 
 176:
         Dim RootKey As Microsoft.Win32.RegistryKey
@@ -144,10 +144,10 @@ Partial Public Class MainForm
 660:
     End Sub
 
-    Private Sub OnDispatchFocusedActionEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteValueMenuItem.Click
+    Private Sub OnDeleteValueMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteValueMenuItem.Click
 
 676:
-        DispatchFocusedAction()
+        DeleteFocusedSelection()
 677:
     End Sub
 
@@ -159,16 +159,16 @@ Partial Public Class MainForm
     ''' Routes the action by which control has focus. With neither the tree nor the list focused,
     ''' nothing happens.
     ''' </summary>
-    Private Sub DispatchFocusedAction()
+    Private Sub DeleteFocusedSelection()
 
 692:
         If Me.ActiveControl Is KeyTreeView Then
 694:
-            TreeFocusedAction()
+            DeleteTreeSelection()
 695:
         ElseIf Me.ActiveControl Is ValueListView Then
 697:
-            ListFocusedAction()
+            DeleteListSelection()
         End If
 703:
     End Sub
@@ -200,19 +200,19 @@ Partial Public Class MainForm
 754:
     End Function
 
-    Private Sub ListFocusedAction()
+    Private Sub DeleteListSelection()
 
         DeleteSelectedValues()
     End Sub
 
-    Private Sub TreeFocusedAction()
+    Private Sub DeleteTreeSelection()
 
         DeleteSelectedKey()
     End Sub
 
-    Private Sub ActivateFocusedAction()
+    Private Sub DeleteSelection()
 
-        DispatchFocusedAction()
+        DeleteFocusedSelection()
     End Sub
 
     ''' <summary>
@@ -354,7 +354,7 @@ Partial Public Class MainForm
                         RegistryHelper.MakeRegString(RootKey, SubKeyPath, Value.Name, My.Forms.InputDialog.InputBox.Text, CType(Value.Kind, RegistryHelper.RegValueType))
                     End If
             End Select
-            OnFindRefresh()
+            ReloadSelectedKeyValues()
         End If
     End Sub
 
@@ -363,9 +363,9 @@ Partial Public Class MainForm
         EditSelectedValue()
     End Sub
 
-    Private Sub OnActivateFocusedActionItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonEleven.ItemClick
+    Private Sub OnDeleteItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonEleven.ItemClick
 
-        ActivateFocusedAction()
+        DeleteSelection()
     End Sub
 
     Private Sub OnOpenFocusedItemEvent(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -671,20 +671,20 @@ Partial Public Class MainForm
         CreateNewKey()
     End Sub
 
-    Private Sub OnSecondaryActionEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextMenuItemOne.Click
+    Private Sub OnRefreshMenuClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContextMenuItemOne.Click
 1582:
-        OnFindRefresh()
+        ReloadSelectedKeyValues()
 1583:
     End Sub
 
-    Private Sub OnSecondaryActionItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonTen.ItemClick
+    Private Sub OnRefreshItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonTen.ItemClick
 
-        OnFindRefresh()
+        ReloadSelectedKeyValues()
     End Sub
 
-    Private Sub OnActivateFocusedActionAltItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SecondButton.ItemClick
+    Private Sub OnDeleteMenuItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SecondButton.ItemClick
 
-        ActivateFocusedAction()
+        DeleteSelection()
     End Sub
 
 

@@ -35,7 +35,7 @@ Partial Public Class MainForm
         My.Forms.ManageFavoritesForm.ItemsList.Items.Clear()
         Dim i, j As Integer
         ' If the read fails, the list stays empty and the status shows 0.
-        If BradeLor.VALDETIA.Registry.GetAllValues(Microsoft.Win32.Registry.CurrentUser, BradeLor.VALDETIA.Registry.SevenFixRegistry(False) & UiStrings.SearchKey, values) Then
+        If BradeLor.VALDETIA.Registry.GetAllValues(Microsoft.Win32.Registry.CurrentUser, BradeLor.VALDETIA.Registry.SevenFixRegistry(False) & UiStrings.FavoritesKey, values) Then
             For i = 0 To values.GetUpperBound(0)
                 My.Forms.ManageFavoritesForm.ItemsList.Items.Add(values(i))
             Next
@@ -73,14 +73,14 @@ Partial Public Class MainForm
         CopyAndShowKey(ResultsList.FocusedItem.Text)
     End Sub
 
-    Private Sub ReloadClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ButtonItemSeven.ItemClick
+    Private Sub AboutItemClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ButtonItemSeven.ItemClick
         AppContext.TraceState.LastResult = ResultKind.None
         ShowAboutDialog()
     End Sub
 
     Private Sub BrowseWebsiteClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ButtonItemFour.ItemClick
         AppContext.TraceState.LastResult = ResultKind.None
-        DDX.Functions.Browse(DDX.Functions.Domain("") + UiStrings.GoToKey, "")
+        DDX.Functions.Browse(DDX.Functions.Domain("") + UiStrings.s_website_page, "")
     End Sub
 
     Private Sub RunExecutableSevenClick(ByVal sender As System.Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs)

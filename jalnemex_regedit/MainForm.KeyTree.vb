@@ -44,14 +44,14 @@ Partial Public Class MainForm
             Next
         End If
 
-        ' The argument right after s_RegUtil is treated as a key path. Only the first such path is
+        ' The argument right after JumpToArgument is treated as a key path. Only the first such path is
         ' handled. If the marker is the last argument, nothing happens.
         For Each arg As String In Environment.GetCommandLineArgs
             If OpenKeyArg Then
                 CopyAndShowKey(arg)
                 Exit Sub
             End If
-            If arg = UiStrings.s_RegUtil Then OpenKeyArg = True
+            If arg = UiStrings.JumpToArgument Then OpenKeyArg = True
         Next
     End Sub
 
@@ -243,8 +243,8 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OnRefreshClick(ByVal sender As Object, ByVal e As EventArgs) Handles ListItemNinth.Click
-        DispatchFocusedAction()
+    Private Sub OnDeleteClick(ByVal sender As Object, ByVal e As EventArgs) Handles ListItemNinth.Click
+        DeleteFocusedSelection()
     End Sub
 
     Public Sub DeleteSelectedKey()
@@ -261,12 +261,12 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub OnRenameClick(ByVal sender As Object, ByVal e As EventArgs) Handles ListItemTenth.Click
-        ' Keys directly under the s_MyComputer node, and the s_MyDocs node, are not renamed; nor are
+        ' The s_MyComputer node and the keys directly under it are not renamed; nor are
         ' the hives, which have no parent node.
         If _currentNode.Parent Is Nothing OrElse _currentNode.Parent.Text = UiStrings.s_MyComputer Then
             Exit Sub
         End If
-        If _currentNode.Text = UiStrings.s_MyDocs Then
+        If _currentNode.Text = UiStrings.s_MyComputer Then
             Exit Sub
         End If
         KeyTreeView.LabelEdit = True
@@ -308,7 +308,7 @@ Partial Public Class MainForm
         End Try
     End Sub
 
-    Private Sub OnRefreshItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonFourteen.ItemClick
+    Private Sub OnModifyItemClick(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ToolButtonFourteen.ItemClick
         EditSelectedValue()
     End Sub
 
@@ -388,7 +388,7 @@ Partial Public Class MainForm
 
                 KeyTreeView.SelectedNode = FoundNodes(0)
                 ' The same node stays selected when it was expanded, so its values are reloaded here.
-                OnFindRefresh()
+                ReloadSelectedKeyValues()
                 SelectListItem(strValue)
             End If
         End If
@@ -466,7 +466,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub OnFindRefresh()
+    Private Sub ReloadSelectedKeyValues()
         Dim e As New TreeViewEventArgs(KeyTreeView.SelectedNode)
         On Error Resume Next
         OnNodeSelected(Me, e)

@@ -4,7 +4,7 @@ Imports Microsoft.Win32
 
 Public Class RegistryKeyDialog
 
-    Private Sub SimpleButton1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
+    Private Sub OkButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OkButton.Click
 
         ' Selecting the text first leaves a rejected path ready to retype.
         KeyPathEdit.Focus()
@@ -35,7 +35,7 @@ Public Class RegistryKeyDialog
 
     End Sub
 
-    Private Sub SimpleButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
+    Private Sub CancelButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton.Click
 
         KeyPathEdit.Focus()
 
@@ -43,10 +43,10 @@ Public Class RegistryKeyDialog
 
     End Sub
 
-    Private Sub TextEdit1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles KeyPathEdit.KeyDown
+    Private Sub KeyPathEdit_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles KeyPathEdit.KeyDown
         ' Enter runs the same check as Open, so a bad path keeps the dialog open.
         If e.KeyCode = Keys.Enter Then
-            SimpleButton1_Click(Me, e)
+            OkButton_Click(Me, e)
         End If
     End Sub
 

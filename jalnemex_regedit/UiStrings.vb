@@ -7,9 +7,8 @@ Friend NotInheritable Class UiStrings
     ' Registry: where favourites are kept (under SevenFixRegistry), the jump-to argument and the
     ' import command that follows the Windows folder.
     Friend Const s_Favorites As String = "Favorites"
-    Friend Const SearchKey As String = s_Favorites
     Friend Const FavoritesKey As String = s_Favorites
-    Friend Const s_RegUtil As String = "/jumpto"
+    Friend Const JumpToArgument As String = "/jumpto"
     Friend Const s_RegImportCommand As String = "\regedit.exe /S "
 
     ' The root node text of the tree the guards look for, and path separators.
@@ -18,7 +17,6 @@ Friend NotInheritable Class UiStrings
     Friend Const s_RootKeyText As String = s_MyComputer
     Friend Const s_rename_root_parent As String = s_MyComputer
     Friend Const s_rename_root_node As String = s_MyComputer
-    Friend Const s_MyDocs As String = s_MyComputer
     Friend Const s_ChrSemiColon2 As String = ";"
     Friend Const s_path_separator As String = s_ChrSemiColon2
     Friend Const s_RootSeparator As String = "\"
@@ -53,7 +51,6 @@ Friend NotInheritable Class UiStrings
 
     ' Search.
     Friend Const s_all_root_keys As String = ""
-    Friend Const str_name As String = s_all_root_keys
     Friend Const s_button_search As String = "SEARCH"
     Friend Const str_search As String = s_button_search
     Friend Const s_button_stop As String = "STOP"
@@ -74,7 +71,6 @@ Friend NotInheritable Class UiStrings
     Friend Const s_help_file As String = "userguide.html"
     Friend Const s_help_full As String = "Registry Editor"
     Friend Const s_website_page As String = ""
-    Friend Const GoToKey As String = s_website_page
     Friend Const s_software_page As String = "software"
     Friend Const str_codeproject As String = "codeproject"
 
