@@ -33,9 +33,9 @@ Friend NotInheritable Class StartupEntries
     Public ReadOnly NameList As New List(Of String)
     Public ReadOnly ImageList As New List(Of String)
     Public ReadOnly CheckList As New List(Of String)
-    Public ReadOnly ItemPathList As New List(Of String)
-    Public ReadOnly nDataList As New List(Of String)
-    Public ReadOnly cDataList As New List(Of String)
+    Public ReadOnly PublisherList As New List(Of String)
+    Public ReadOnly FilePathList As New List(Of String)
+    Public ReadOnly CommandList As New List(Of String)
     Public ReadOnly TypeList As New List(Of String)
     Public ReadOnly SectionList As New List(Of String)
     Public ReadOnly ValueNameList As New List(Of String)
@@ -49,7 +49,7 @@ Friend NotInheritable Class StartupEntries
     Public ReadOnly FileNames As New List(Of String)
 
     Public Sub Reset()
-        For Each list As List(Of String) In New List(Of String)() {EntryList, NameList, ImageList, CheckList, ItemPathList, nDataList, cDataList, TypeList, SectionList, ValueNameList, appUsersList, Argument, Sources, Details, Comments, FileNames}
+        For Each list As List(Of String) In New List(Of String)() {EntryList, NameList, ImageList, CheckList, PublisherList, FilePathList, CommandList, TypeList, SectionList, ValueNameList, appUsersList, Argument, Sources, Details, Comments, FileNames}
             list.Clear()
         Next
     End Sub

@@ -51,7 +51,7 @@ Partial Public Class MainForm
                     If EntryStore.CheckList.Item(i) = 0 Then
                         ' One line per kept entry, fields in a fixed order, ending in CR LF.
                         ' Concatenating onto the unassigned string starts from an empty string.
-                        entryLines += EntryStore.TypeList.Item(i) & Messages._ENABLED_REPORT_SEP_1 & EntryStore.SectionList.Item(i) & Messages._ENABLED_REPORT_SEP_2 & EntryStore.ValueNameList.Item(i) & Messages._ENABLED_REPORT_SEP_3 & EntryStore.cDataList.Item(i) & Messages._ENABLED_REPORT_SEP_4 & EntryStore.nDataList.Item(i) & Messages._ENABLED_REPORT_SEP_5 & EntryStore.ItemPathList.Item(i) & ControlChars.Cr & ControlChars.Lf
+                        entryLines += EntryStore.TypeList.Item(i) & Messages._ENABLED_REPORT_SEP_1 & EntryStore.SectionList.Item(i) & Messages._ENABLED_REPORT_SEP_2 & EntryStore.ValueNameList.Item(i) & Messages._ENABLED_REPORT_SEP_3 & EntryStore.CommandList.Item(i) & Messages._ENABLED_REPORT_SEP_4 & EntryStore.FilePathList.Item(i) & Messages._ENABLED_REPORT_SEP_5 & EntryStore.PublisherList.Item(i) & ControlChars.Cr & ControlChars.Lf
                     End If
                 Next
 
@@ -67,7 +67,7 @@ Partial Public Class MainForm
                 Me.Cursor = Cursors.AppStarting
                 Application.DoEvents()
 
-                LoadPackageList()
+                LoadEntries()
 
                 Me.Cursor = Cursors.Arrow
 
@@ -102,7 +102,7 @@ Partial Public Class MainForm
                 Me.Cursor = Cursors.AppStarting
                 Application.DoEvents()
 
-                LoadPackageList()
+                LoadEntries()
 
                 Me.Cursor = Cursors.Arrow
 
@@ -304,7 +304,7 @@ Partial Public Class MainForm
 
         ' The lookup query is built from the name, the bare file name and the publisher, all at
         ' the selected row's index.
-        Browse(Domain("") & Messages.ᣛᙂ & EntryStore.NameList.Item(index) & Messages.ᣝᙂ & GetFileNameFromPath(EntryStore.nDataList.Item(index)) & Messages.ᣟᙂ & EntryStore.ItemPathList.Item(index), "")
+        Browse(Domain("") & Messages.ᣛᙂ & EntryStore.NameList.Item(index) & Messages.ᣝᙂ & GetFileNameFromPath(EntryStore.FilePathList.Item(index)) & Messages.ᣟᙂ & EntryStore.PublisherList.Item(index), "")
 
     End Sub
 

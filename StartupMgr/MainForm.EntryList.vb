@@ -41,7 +41,7 @@ Partial Public Class MainForm
             nItem.SubItems.Add(nSubItem)
 
             nSubItem = New LidorSystems.IntegralUI.Lists.ListViewSubItem
-            nSubItem.Text = EntryStore.ItemPathList(Loop1)
+            nSubItem.Text = EntryStore.PublisherList(Loop1)
             nItem.SubItems.Add(nSubItem)
 
             nSubItem = New LidorSystems.IntegralUI.Lists.ListViewSubItem
@@ -49,7 +49,7 @@ Partial Public Class MainForm
             nItem.SubItems.Add(nSubItem)
 
             nSubItem = New LidorSystems.IntegralUI.Lists.ListViewSubItem
-            nSubItem.Text = EntryStore.nDataList.Item(Loop1)
+            nSubItem.Text = EntryStore.FilePathList.Item(Loop1)
             nItem.SubItems.Add(nSubItem)
 
             nSubItem = New LidorSystems.IntegralUI.Lists.ListViewSubItem
@@ -90,21 +90,21 @@ Partial Public Class MainForm
             Case True
                 Select Case EntryStore.TypeList.Item(nIndex)
                     Case Messages._TYPE_HKCU
-                        Registry.SetValue(EntryStore.RUN_USER & EntryStore.SectionList.Item(nIndex), EntryStore.ValueNameList.Item(nIndex), EntryStore.cDataList.Item(nIndex))
+                        Registry.SetValue(EntryStore.RUN_USER & EntryStore.SectionList.Item(nIndex), EntryStore.ValueNameList.Item(nIndex), EntryStore.CommandList.Item(nIndex))
                     Case Messages._TYPE_HKLM
                         ' Recreates the run value from cData, the command kept when the entry was
                         ' loaded.
-                        Registry.SetValue(EntryStore.RUN_MACHINE & EntryStore.SectionList.Item(nIndex), EntryStore.ValueNameList.Item(nIndex), EntryStore.cDataList.Item(nIndex))
+                        Registry.SetValue(EntryStore.RUN_MACHINE & EntryStore.SectionList.Item(nIndex), EntryStore.ValueNameList.Item(nIndex), EntryStore.CommandList.Item(nIndex))
                     Case Messages._TYPE_HKLM_WOW
-                        Registry.SetValue(EntryStore.RUN_MACHINE_WOW & EntryStore.SectionList.Item(nIndex), EntryStore.ValueNameList.Item(nIndex), EntryStore.cDataList.Item(nIndex))
+                        Registry.SetValue(EntryStore.RUN_MACHINE_WOW & EntryStore.SectionList.Item(nIndex), EntryStore.ValueNameList.Item(nIndex), EntryStore.CommandList.Item(nIndex))
                     Case Messages._TYPE_FOLDER
-                        EntryStore.AddStartupLink(EntryStore.SectionList.Item(nIndex) & Messages._LINK_PATH_SEPARATOR & EntryStore.ValueNameList.Item(nIndex), EntryStore.nDataList.Item(nIndex), EntryStore.nDataList.Item(nIndex), "")
+                        EntryStore.AddStartupLink(EntryStore.SectionList.Item(nIndex) & Messages._LINK_PATH_SEPARATOR & EntryStore.ValueNameList.Item(nIndex), EntryStore.FilePathList.Item(nIndex), EntryStore.FilePathList.Item(nIndex), "")
                 End Select
                 ' CheckList uses 1 for enabled and 0 for disabled. PopulateList reads it back to
                 ' set the check boxes.
                 EntryStore.CheckList.Item(nIndex) = 1
 
-                Dim FileLoc As String = BradeLor.VALDETIA.Functions.AppPath & Messages._LOCATION_STARTUP_ENABLED
+                Dim FileLoc As String = BradeLor.VALDETIA.Functions.AppPath & Messages._LOCATION_APPMGR_DISABLED
                 Dim AppMgrLoop As Integer
                 Dim NewReportText As String
 
@@ -112,7 +112,7 @@ Partial Public Class MainForm
                 ' each enable it lists exactly the entries that remain disabled.
                 For AppMgrLoop = 0 To EntryStore.NameList.Count - 1
                     If EntryStore.CheckList(AppMgrLoop) = 0 Then
-                        NewReportText = NewReportText + (EntryStore.TypeList.Item(AppMgrLoop) & Messages._ENABLED_REPORT_SEP_1 & EntryStore.SectionList.Item(AppMgrLoop) & Messages._ENABLED_REPORT_SEP_2 & EntryStore.ValueNameList.Item(AppMgrLoop) & Messages._ENABLED_REPORT_SEP_3 & EntryStore.cDataList.Item(AppMgrLoop) & Messages._ENABLED_REPORT_SEP_4 & EntryStore.nDataList.Item(AppMgrLoop) & Messages._ENABLED_REPORT_SEP_5 & EntryStore.ItemPathList.Item(AppMgrLoop) & Chr(13) & Chr(10))
+                        NewReportText = NewReportText + (EntryStore.TypeList.Item(AppMgrLoop) & Messages._ENABLED_REPORT_SEP_1 & EntryStore.SectionList.Item(AppMgrLoop) & Messages._ENABLED_REPORT_SEP_2 & EntryStore.ValueNameList.Item(AppMgrLoop) & Messages._ENABLED_REPORT_SEP_3 & EntryStore.CommandList.Item(AppMgrLoop) & Messages._ENABLED_REPORT_SEP_4 & EntryStore.FilePathList.Item(AppMgrLoop) & Messages._ENABLED_REPORT_SEP_5 & EntryStore.PublisherList.Item(AppMgrLoop) & Chr(13) & Chr(10))
                     End If
                 Next
 
@@ -131,7 +131,7 @@ Partial Public Class MainForm
                         'OK, it means we are enabling the one we selected on the toolbar.  Toggle the buttons
                         ToolbarButton11.Glyph = ImageResources.ToggleEnabledImage
                         ToolbarButton11.Caption = Messages._PAGE_OPTIONS_STARTUP_CONTEXT_ENABLED
-                        HelpLink.Text = Messages._LOCATION_ENABLED
+                        HelpLink.Text = Messages._STATUS_ENABLED
                     End If
                 Catch ex As Exception
                 End Try
@@ -141,7 +141,7 @@ Partial Public Class MainForm
                 ' cData and nData, which enabling later needs to recreate the entry.
                 EntryStore.CheckList.Item(nIndex) = 0
                 Dim FileLoc As String = BradeLor.VALDETIA.Functions.AppPath & Messages._LOCATION_APPMGR_DISABLED
-                Dim nText As String = EntryStore.TypeList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_1 & EntryStore.SectionList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_2 & EntryStore.ValueNameList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_3 & EntryStore.cDataList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_5 & EntryStore.nDataList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_6 & EntryStore.ItemPathList.Item(nIndex) & Chr(13) & Chr(10)
+                Dim nText As String = EntryStore.TypeList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_1 & EntryStore.SectionList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_2 & EntryStore.ValueNameList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_3 & EntryStore.CommandList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_5 & EntryStore.FilePathList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_6 & EntryStore.PublisherList.Item(nIndex) & Chr(13) & Chr(10)
 
                 Try
                     ' Appended, one line per disable, so disabling the same entry twice writes two
@@ -173,7 +173,7 @@ Partial Public Class MainForm
                         'OK, it means we are disabling the one we selected on the toolbar.  Toggle the buttons
                         ToolbarButton11.Glyph = ImageResources.ToggleDisabledImage
                         ToolbarButton11.Caption = Messages._PAGE_OPTIONS_STARTUP_CONTEXT_DISABLED
-                        HelpLink.Text = Messages._LOCATION_DISABLED
+                        HelpLink.Text = Messages._STATUS_DISABLED
                     End If
                 Catch ex As Exception
                 End Try
@@ -202,17 +202,17 @@ Partial Public Class MainForm
             ImageCheck = EntryStore.ImageList.Item(nSelect)
 
             StatusLabel1.Text = EntryStore.NameList.Item(nSelect)
-            If EntryStore.ItemPathList.Item(nSelect) = Messages._LOCATION_EMPTY Then
-                StatusLabel2.Text = Messages._LOCATION_UNKNOW
+            If EntryStore.PublisherList.Item(nSelect) = Messages._LOCATION_EMPTY Then
+                StatusLabel2.Text = Messages._PUBLISHER_UNKNOWN
             Else
-                StatusLabel2.Text = EntryStore.ItemPathList.Item(nSelect)
+                StatusLabel2.Text = EntryStore.PublisherList.Item(nSelect)
             End If
 
             If ItemList.Items.Item(nSelect).Checked = True Then
-                HelpLink.Text = Messages._SELECT_LOCATION_ENABLED
+                HelpLink.Text = Messages._STATUS_ENABLED
                 ToolbarButton11.Caption = Messages._SELECT_CONTEXT_ENABLED
             Else
-                HelpLink.Text = Messages._SELECT_LOCATION_DISABLED
+                HelpLink.Text = Messages._STATUS_DISABLED
                 ToolbarButton11.Caption = Messages._SELECT_CONTEXT_DISABLED
             End If
 
@@ -221,7 +221,7 @@ Partial Public Class MainForm
 
             imgIcon.Image = SmallImageList.Images(ImageCheck)
 
-            StatusItem1.Caption = Messages._MAIN_CONTEXT_DETAILS & EntryStore.cDataList.Item(nSelect)
+            StatusItem1.Caption = Messages._MAIN_CONTEXT_DETAILS & EntryStore.CommandList.Item(nSelect)
 
             Select Case EntryStore.TypeList.Item(nSelect)
                 Case Messages._KEY_HKLM, Messages._TYPE_HKCU
@@ -261,7 +261,7 @@ Partial Public Class MainForm
 
                 If temp1 = EntryStore.NameList.Item(nSelect) Then
                     Dim temp2 As String = Replace(_entryFields(2), Messages._PREFIX_ITEM, "")
-                    If temp2 = EntryStore.ItemPathList.Item(nSelect) Then
+                    If temp2 = EntryStore.PublisherList.Item(nSelect) Then
                         ' Written back into appUsersList so the value stays with the entry on
                         ' later selections.
                         EntryStore.appUsersList.Item(nSelect) = Replace(_entryFields(3), Messages._PREFIX_USERS, "")
@@ -337,7 +337,7 @@ Partial Public Class MainForm
         If dlg = Windows.Forms.DialogResult.OK Then
             Me.Cursor = Cursors.AppStarting
             Application.DoEvents()
-            LoadPackageList()
+            LoadEntries()
             Me.Cursor = Cursors.Arrow
         End If
     End Sub

@@ -27,7 +27,7 @@ Partial Public Class MainForm
 
 #Region "case programming"
 
-    Private Sub LoadPackageList()
+    Private Sub LoadEntries()
         ' Any failing line is skipped rather than ending the load, so a missing saved list still
         ' leaves the registry and folder entries in place.
         On Error Resume Next
@@ -39,7 +39,7 @@ Partial Public Class MainForm
         ScanDirectories()
 
         Dim df() As String
-        Dim sText As String = AppPath() & Messages.AppName
+        Dim sText As String = AppPath() & Messages._LOCATION_APPMGR_DISABLED
         ' Each line of the saved list is split into fields: 0 type, 1 section, 2 entry name, 3
         ' path, 4 file, 5 location.
         Dim lines() As String = Split(My.Computer.FileSystem.ReadAllText(sText), Messages.AppEnter, , CompareMethod.Binary)
@@ -56,10 +56,10 @@ Partial Public Class MainForm
 
             With EntryStore
 
-                .nDataList.Add(df(4))
-                .cDataList.Add(df(3))
+                .FilePathList.Add(df(4))
+                .CommandList.Add(df(3))
                 .Argument.Add("")
-                .ItemPathList.Add(df(5))
+                .PublisherList.Add(df(5))
                 .appUsersList.Add("")
 
                 ' A missing file throws here; the name must not stay from the line before.
@@ -99,7 +99,7 @@ Partial Public Class MainForm
         ' still loading.
         Me.Show()
         Application.DoEvents()
-        LoadPackageList()
+        LoadEntries()
 
         Me.Cursor = Cursors.Arrow
         Try
@@ -315,11 +315,11 @@ Partial Public Class MainForm
     ''' Every list gets one item per call, so an entry's fields share one index across all lists;
     ''' callers pass values by position, not by matching names.
     ''' </summary>
-    Private Sub AddEntry(ByVal fileName As String, ByVal filePath As String, ByVal path As String, ByVal argument As String, ByVal location As String, ByVal description As String, ByVal label As String, ByVal source As String, ByVal section As String, ByVal iconIndex As String, ByVal detail As String, ByVal entryName As String, ByVal pid As Integer, ByVal entryType As String, ByVal comment As String, ByVal key As String)
-        EntryStore.cDataList.Add(path)
-        EntryStore.nDataList.Add(filePath)
-        EntryStore.appUsersList.Add(description)
-        EntryStore.ItemPathList.Add(location)
+    Private Sub AddEntry(ByVal fileName As String, ByVal filePath As String, ByVal command As String, ByVal argument As String, ByVal publisher As String, ByVal users As String, ByVal label As String, ByVal source As String, ByVal section As String, ByVal iconIndex As String, ByVal detail As String, ByVal entryName As String, ByVal enabled As Integer, ByVal entryType As String, ByVal comment As String, ByVal key As String)
+        EntryStore.CommandList.Add(command)
+        EntryStore.FilePathList.Add(filePath)
+        EntryStore.appUsersList.Add(users)
+        EntryStore.PublisherList.Add(publisher)
         EntryStore.NameList.Add(label)
         EntryStore.Sources.Add(source)
         EntryStore.SectionList.Add(section)
@@ -327,7 +327,7 @@ Partial Public Class MainForm
         EntryStore.ImageList.Add(iconIndex)
         EntryStore.Details.Add(detail)
         EntryStore.ValueNameList.Add(entryName)
-        EntryStore.CheckList.Add(pid)
+        EntryStore.CheckList.Add(enabled)
         EntryStore.TypeList.Add(entryType)
         EntryStore.Comments.Add(comment)
         EntryStore.EntryList.Add(key)
@@ -335,35 +335,35 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub UpdateBanner(ByVal expert As Boolean, ByVal intel As Boolean)
+    Private Sub UpdateBanner(ByVal isKey As Boolean, ByVal isPrimary As Boolean)
         Dim iniciado = True
         Dim img As Image
         Dim sDesc As String
-        Dim sVend As String
-        ' When intel is False the AMD text is used, otherwise the Intel text; expert then picks
-        ' the lite or expert image and description.
-        If Not intel Then
-            sVend = Messages.SecondaryLocationText
-            If expert = False Then
+        Dim locationText As String
+        ' A secondary location's entry gets the secondary texts, a primary one the primary texts;
+        ' isKey then picks the shortcut or the Run value's image and description.
+        If Not isPrimary Then
+            locationText = Messages.SecondaryLocationText
+            If isKey = False Then
                 sDesc = Messages.CommonShortcutText
                 img = ImageResources.AmdLiteImage
-            ElseIf expert = True Then
+            ElseIf isKey = True Then
                 sDesc = Messages.RunValue32Text
                 img = ImageResources.AmdExpertImage
             End If
-        ElseIf intel = iniciado Then
-            sVend = Messages.PrimaryLocationText
-            If expert = False Then
+        ElseIf isPrimary = iniciado Then
+            locationText = Messages.PrimaryLocationText
+            If isKey = False Then
                 sDesc = Messages.UserShortcutText
                 img = ImageResources.IntelLiteImage
-            ElseIf expert = True Then
+            ElseIf isKey = True Then
                 sDesc = Messages.RunValueText
                 img = ImageResources.IntelExpertImage
             End If
         End If
         StatusPicture.Image = img
         StatusLabel.Text = sDesc
-        DetailLabel.Text = sVend
+        DetailLabel.Text = locationText
     End Sub
 
 #End Region

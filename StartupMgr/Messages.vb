@@ -18,8 +18,6 @@ Friend NotInheritable Class Messages
 
     ' The disabled entries, one record a line: type, section, value name, command, file, publisher.
     Public Const _LOCATION_APPMGR_DISABLED As String = "StartupMgr.disabled"
-    Public Const _LOCATION_STARTUP_ENABLED As String = _LOCATION_APPMGR_DISABLED
-    Public Const AppName As String = _LOCATION_APPMGR_DISABLED
     Public Const AppEnter As String = vbCrLf
     Public Const AppSep As String = "|"
     Public Const _ENABLED_REPORT_SEP_1 As String = AppSep
@@ -73,13 +71,11 @@ Friend NotInheritable Class Messages
     Public Const _LIST_TYPE_SEPARATOR As String = " | "
     Public Const _LOCATION_NO_CONTEXT As String = "None"
     Public Const _LOCATION_EMPTY As String = ""
-    Public Const _LOCATION_UNKNOW As String = "Unknown publisher"
+    Public Const _PUBLISHER_UNKNOWN As String = "Unknown publisher"
     ' Ten characters: the details dialog shows the command after them.
     Public Const _MAIN_CONTEXT_DETAILS As String = "Command:  "
-    Public Const _LOCATION_ENABLED As String = "This entry starts with Windows."
-    Public Const _SELECT_LOCATION_ENABLED As String = _LOCATION_ENABLED
-    Public Const _LOCATION_DISABLED As String = "This entry is disabled and does not start with Windows."
-    Public Const _SELECT_LOCATION_DISABLED As String = _LOCATION_DISABLED
+    Public Const _STATUS_ENABLED As String = "This entry starts with Windows."
+    Public Const _STATUS_DISABLED As String = "This entry is disabled and does not start with Windows."
     Public Const _TOGGLE_CONTEXT_ENABLED As String = "Disable"
     Public Const _SELECT_CONTEXT_ENABLED As String = _TOGGLE_CONTEXT_ENABLED
     Public Const _PAGE_OPTIONS_STARTUP_CONTEXT_ENABLED As String = _TOGGLE_CONTEXT_ENABLED

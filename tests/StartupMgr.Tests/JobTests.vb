@@ -22,8 +22,8 @@ Public Class ListTests : Inherits StartupTest
 
         Row(f, "Agent").Selected = True
         Assert.Equal("Agent", f.StatusLabel1.Text)
-        Assert.Equal(Messages._LOCATION_UNKNOW, f.StatusLabel2.Text)
-        Assert.Equal(Messages._LOCATION_ENABLED, f.HelpLink.Text)
+        Assert.Equal(Messages._PUBLISHER_UNKNOWN, f.StatusLabel2.Text)
+        Assert.Equal(Messages._STATUS_ENABLED, f.HelpLink.Text)
         Assert.Equal(Messages._MAIN_CONTEXT_DETAILS & "C:\Agent\agent.exe -bg", f.StatusItem1.Caption)
         Assert.Equal(Messages.RunValueText, f.StatusLabel.Text)
         Row(f, "Tool").Selected = True
