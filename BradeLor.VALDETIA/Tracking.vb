@@ -25,12 +25,12 @@ Namespace Platform
         ''' characters ("&lt;/") before their finish markers, the notes address right before its own.
         ''' </summary>
         Public Class StringQuery
-            Public Const StartMajor As String = "<latest>"
-            Public Const FinishMajor As String = "latest>"
-            Public Const StartMinor As String = "<dl>"
-            Public Const FinishMinor As String = "dl>"
-            Public Const StartLocation As String = "<notes>"
-            Public Const FinishLocation As String = "</notes>"
+            Public Const StartVersion As String = "<latest>"
+            Public Const FinishVersion As String = "latest>"
+            Public Const StartDownload As String = "<dl>"
+            Public Const FinishDownload As String = "dl>"
+            Public Const StartNotes As String = "<notes>"
+            Public Const FinishNotes As String = "</notes>"
         End Class
 
         Public Class Content

@@ -7,8 +7,8 @@ Public Class UpdateForm
     Public _config As New IniFile
     Public _latestVersion As String
     Public _downloadLink As String
-    Public _installerUrl As String
-    Private UpdaterIsAlreadyThere As Boolean
+    Public _notesUrl As String
+    Private UpdateAvailable As Boolean
     Private silentRun As Boolean
     Dim WithEvents downloader As Downloader
     Dim WithEvents ManifestClient As New Net.WebClient
@@ -79,11 +79,11 @@ Public Class UpdateForm
 
     Private Sub ManifestClient_DownloadStringCompleted(ByVal sender As Object, ByVal e As System.Net.DownloadStringCompletedEventArgs) Handles ManifestClient.DownloadStringCompleted
         Try
-            UpdaterIsAlreadyThere = ParseXMLData(e.Result, _latestVersion, _downloadLink, _installerUrl)
-            If UpdaterIsAlreadyThere = True Then
+            UpdateAvailable = ParseXMLData(e.Result, _latestVersion, _downloadLink, _notesUrl)
+            If UpdateAvailable = True Then
                 DownloadButton.Enabled = True
                 MessageLabel.Text = "Release Notes" & ControlChars.NewLine & ControlChars.NewLine & _latestVersion & vbNewLine & "Current Version: " & BradeLor.VALDETIA.Functions.AppVersion()
-                NotesBrowser.Navigate(_installerUrl)
+                NotesBrowser.Navigate(_notesUrl)
                 NeverAskButton.Enabled = True
 
                 If ReadSetting(BradeLor.VALDETIA.Platform.Tracking.Content.updates.ignored, BradeLor.VALDETIA.Platform.Tracking.Content.updates.ignored & _latestVersion) = "1" Then
@@ -113,17 +113,17 @@ Public Class UpdateForm
 
         End Try
     End Sub
-    Private Function ParseXMLData(ByVal data As String, ByRef major As String, ByRef minor As String, ByRef filelink As String) As Boolean
+    Private Function ParseXMLData(ByVal data As String, ByRef latestVersion As String, ByRef downloadLink As String, ByRef notesUrl As String) As Boolean
         Try
             Dim codehold As String = data
-            codehold = Microsoft.VisualBasic.Mid(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.StartMajor) + 8)
-            major = Microsoft.VisualBasic.Left(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.FinishMajor) - 3)
-            codehold = Microsoft.VisualBasic.Mid(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.StartMinor) + 4)
-            minor = Microsoft.VisualBasic.Left(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.FinishMinor) - 3)
-            codehold = Microsoft.VisualBasic.Mid(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.StartLocation) + 7)
-            filelink = Microsoft.VisualBasic.Left(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.FinishLocation) - 1)
-            Me.DownloadButton.Tag = minor
-            If NeedsUpdating(major) = True Then
+            codehold = Microsoft.VisualBasic.Mid(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.StartVersion) + 8)
+            latestVersion = Microsoft.VisualBasic.Left(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.FinishVersion) - 3)
+            codehold = Microsoft.VisualBasic.Mid(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.StartDownload) + 4)
+            downloadLink = Microsoft.VisualBasic.Left(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.FinishDownload) - 3)
+            codehold = Microsoft.VisualBasic.Mid(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.StartNotes) + 7)
+            notesUrl = Microsoft.VisualBasic.Left(codehold, InStr(codehold, BradeLor.VALDETIA.Platform.Tracking.StringQuery.FinishNotes) - 1)
+            Me.DownloadButton.Tag = downloadLink
+            If NeedsUpdating(latestVersion) = True Then
                 Return True
             Else
                 Return False

@@ -9,7 +9,7 @@ Public Class CheckTests : Inherits UpdateTest
         Dim f As UpdateForm = OpenNewer()
         Assert.True(f.NeverAskButton.Enabled)
         Assert.Contains(Newer & vbNewLine & "Current Version: " & Functions.AppVersion(), f.MessageLabel.Text)
-        Assert.Equal(Site & "update/notes.html", f._installerUrl)
+        Assert.Equal(Site & "update/notes.html", f._notesUrl)
         Assert.Equal(Site & "update/suite-update-1.1.0.zip", f.DownloadButton.Tag)
     End Sub
 
