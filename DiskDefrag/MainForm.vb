@@ -33,8 +33,8 @@ Public Class MainForm
 #End Region
 
 #Region "Paths/File Information"
-    Private TempStatus As Boolean
-    Private ClickButton As Boolean
+    Private ShowScanProgress As Boolean
+    Private SkipDriveAnalysis As Boolean
     Private Temp_Folder As String
     Private Temp_SectorsPerCluster As Long
     Private Temp_BytesPerSector As Long
@@ -43,7 +43,7 @@ Public Class MainForm
     Private Temp_FreeBytesAvailableToCaller As Long
     Private Temp_TotalNumberOfBytes As Long
     Private Temp_TotalNumberOfFreeBytes As Long
-    Private Temp_FreeMegaBytes As Long
+    Private Temp_BytesPerCluster As Long
     Private Temp_LoopFolders As Long
     Public currentIndex As Integer
     Public processedCount As Integer
@@ -312,9 +312,9 @@ Public Class MainForm
                             ShellApi.TempFileFlags.Add("1")
                             ShellApi.TempFileSizes.Add(files(i).Length)
                         Case "~", UiText.BackupExtension
-                            ' A file is skipped if its name is listed in TextValue3, contains "~$"
+                            ' A file is skipped if its name is listed in BackupSkipNames, contains "~$"
                             ' or "~temp", or lies under a Temporary Internet Files folder.
-                            If InStr(ShellApi.TextValue3, LCase(files(i).Name)) = 0 Then
+                            If InStr(ShellApi.BackupSkipNames, LCase(files(i).Name)) = 0 Then
                                 If InStr(files(i).Name, "~$") = 0 Then
                                     If InStr(LCase(files(i).Name), "~temp") = 0 Then
                                         If InStr(LCase(files(i).FullName), "\temporary internet files\") = 0 Then
@@ -370,7 +370,7 @@ Public Class MainForm
         ' The maximum follows the cluster count written by the worker's last disk query.
         ProgressBar.Properties.Maximum = CInt(Temp_TotalNumberOfClusters)
         Try
-            Select Case TempStatus
+            Select Case ShowScanProgress
                 Case False
                 Case True
                     StatusItem.Caption = ShellApi.CurrentFolder
@@ -397,11 +397,11 @@ Public Class MainForm
 #Region "ASync Scan"
     Private Sub AnalysisWorker_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles AnalysisWorker.DoWork
         For i As Integer = 0 To pathList.Count - 1
-            ' Mode 1 sets ClickButton so the completed handler skips the per-drive analysis and
+            ' Mode 1 sets SkipDriveAnalysis so the completed handler skips the per-drive analysis and
             ' drive rows. Mode 2 leaves without scanning anything.
             Select Case ScanModeCombo.SelectedIndex
                 Case 1
-                    ClickButton = True
+                    SkipDriveAnalysis = True
                 Case 2
                     Exit Sub
             End Select
@@ -412,21 +412,21 @@ Public Class MainForm
             ' UiText.NetworkDriveValue and LocalDriveValue must equal NetworkDriveTag and
             ' LocalDriveTag for these branches to match.
             If get_value = UiText.NetworkDriveValue Then
-                TempStatus = True
+                ShowScanProgress = True
             ElseIf get_value = UiText.LocalDriveValue Then
-                TempStatus = False
+                ShowScanProgress = False
                 DiskApi.GetDiskFreeSpace(Temp_Folder, Temp_SectorsPerCluster, Temp_BytesPerSector, Temp_NumberOfFreeClusters, Temp_TotalNumberOfClusters)
                 DiskApi.GetDiskFreeSpaceEx(Temp_Folder, Temp_FreeBytesAvailableToCaller, Temp_TotalNumberOfBytes, Temp_TotalNumberOfFreeBytes)
                 ' Total bytes divided by total clusters gives bytes per cluster: 4,096,000,000 /
                 ' 1,000,000 = 4096. If the disk query leaves the cluster count at 0, the division
                 ' gives infinity and CLng throws.
-                Temp_FreeMegaBytes = CLng(Temp_TotalNumberOfBytes / Temp_TotalNumberOfClusters)
-                For Temp_LoopFolders = 0 To Temp_FreeMegaBytes
+                Temp_BytesPerCluster = CLng(Temp_TotalNumberOfBytes / Temp_TotalNumberOfClusters)
+                For Temp_LoopFolders = 0 To Temp_BytesPerCluster
                 Next
             End If
-            ' TempStatus is set True for every path, whatever ScanButton_Click chose, so the timer
+            ' ShowScanProgress is set True for every path, whatever ScanButton_Click chose, so the timer
             ' reports progress throughout.
-            TempStatus = True
+            ShowScanProgress = True
             ScanDirectory(New System.IO.DirectoryInfo(Temp_Folder))
             ' UpdateTimer_Tick uses CurrentPathIndex as the ResultsListView row index, so it must
             ' advance once per path and in pathList order.
@@ -459,7 +459,7 @@ Public Class MainForm
         System.Windows.Forms.Application.DoEvents()
         ' AnalyzeAll runs here on the UI thread, pumping messages while each drive is analysed; an
         ' aborted scan is not analysed.
-        If Not ClickButton AndAlso Not _AbortProgress Then
+        If Not SkipDriveAnalysis AndAlso Not _AbortProgress Then
             UpdateTimer.Enabled = False
             MarqueeBar.Visible = False
             ProgressBar.Visible = True
@@ -529,7 +529,7 @@ Public Class MainForm
                 SummaryListView.Items.Add(item)
             End If
 
-            If Not ClickButton Then
+            If Not SkipDriveAnalysis Then
                 UpdateTimer.Enabled = False
                 System.Windows.Forms.Application.DoEvents()
                 ' displaySizes(i) and analysisResults(i) are read in step with pathList(i).
@@ -697,7 +697,7 @@ Public Class MainForm
     ''' </summary>
     Private Sub ResetScan()
         _AbortProgress = False
-        ClickButton = False
+        SkipDriveAnalysis = False
         ShellApi.ClearLists()
         pathList.Clear()
         selectedTags.Clear()
@@ -712,7 +712,7 @@ Public Class MainForm
 #Region "Scan"
     Private Sub ScanButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScanButton.Click
         If FolderListView.CheckedItems.Count < 1 Then
-            ddxMsg.DisplayLocal(UiText.NoSelectionMessage, UiText.NoSelectionTitle, ddxMsg.DDXButtons.OK, DDX.Common.GetFileImage(UiText.NoSelectionIcon), MessageBoxDefaultButton.Button1, UiText.NoSelectionButton, UiText.NoSelectionIconName, UiText.NoSelectionKey)
+            ddxMsg.DisplayLocal(UiText.NoSelectionMessage, UiText.NoSelectionTitle, ddxMsg.DDXButtons.OK, DDX.Common.GetFileImage(UiText.NoSelectionIcon), MessageBoxDefaultButton.Button1, UiText.NoSelectionButton, UiText.NoSelectionNoButton, UiText.NoSelectionCancelButton)
             Exit Sub
         End If
         ResetScan()
@@ -753,13 +753,13 @@ Public Class MainForm
         Select Case ScanModeCombo.SelectedIndex
             Case 0
                 MarqueeBar.Visible = True
-                TempStatus = True
+                ShowScanProgress = True
             Case 1
                 MarqueeBar.Visible = True
-                TempStatus = True
+                ShowScanProgress = True
             Case 2
                 ProgressBar.Visible = True
-                TempStatus = False
+                ShowScanProgress = False
         End Select
         UpdateTimer.Enabled = True
         ' RunWorkerAsync throws if the worker is still running. MainPanel is moved off-screen
@@ -815,7 +815,7 @@ Public Class MainForm
     Private Sub StopButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StopButton.Click
         ' Asks only while no abort is already under way.
         If Not _AbortProgress Then
-            Dim result As DialogResult = ddxMsg.DisplayLocal(UiText.StopMessage, UiText.StopTitle, ddxMsg.DDXButtons.YesNo, DDX.Common.GetFileImage(UiText.StopIcon), MessageBoxDefaultButton.Button2, UiText.StopButtonText, UiText.StopIconName, UiText.StopKey)
+            Dim result As DialogResult = ddxMsg.DisplayLocal(UiText.StopMessage, UiText.StopTitle, ddxMsg.DDXButtons.YesNo, DDX.Common.GetFileImage(UiText.StopIcon), MessageBoxDefaultButton.Button2, UiText.StopButtonText, UiText.StopNoButton, UiText.StopCancelButton)
             If result = DialogResult.Yes Then
                 _AbortProgress = True
                 Me.Close()
@@ -828,7 +828,7 @@ Public Class MainForm
     End Sub
 
     Private Sub CleanupButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CleanupButton.Click
-        Dim result As DialogResult = ddxMsg.DisplayLocal(UiText.CleanupMessage, UiText.CleanupTitle, ddxMsg.DDXButtons.YesNo, DDX.Common.GetFileImage(UiText.CleanupIcon), MessageBoxDefaultButton.Button2, UiText.CleanupButtonText, UiText.CleanupIconName, UiText.CleanupKey)
+        Dim result As DialogResult = ddxMsg.DisplayLocal(UiText.CleanupMessage, UiText.CleanupTitle, ddxMsg.DDXButtons.YesNo, DDX.Common.GetFileImage(UiText.CleanupIcon), MessageBoxDefaultButton.Button2, UiText.CleanupButtonText, UiText.CleanupNoButton, UiText.CleanupCancelButton)
         If result = DialogResult.Yes Then
             ShellApi.ClearLists()
             SummaryPanel.Left = 30000
@@ -1014,7 +1014,7 @@ Public Class MainForm
             Else
                 TempName = SummaryListView.SelectedItem.SubItems(0).Text
                 FilePath = SummaryListView.SelectedItem.SubItems(1).Text
-                ddxMsg.DisplayLocal(UiText.DetailsPrefix & TempName & " located at [" & FilePath, "Disk Cleanup Removal Result", ddxMsg.DDXButtons.OK, DDX.Common.GetFileImage(UiText.DetailsIcon), MessageBoxDefaultButton.Button1, "Close", UiText.DetailsIconName, UiText.DetailsKey)
+                ddxMsg.DisplayLocal(UiText.DetailsPrefix & TempName & " located at [" & FilePath, "Disk Cleanup Removal Result", ddxMsg.DDXButtons.OK, DDX.Common.GetFileImage(UiText.DetailsIcon), MessageBoxDefaultButton.Button1, "Close", UiText.DetailsNoButton, UiText.DetailsCancelButton)
             End If
         Catch ex As Exception
             MsgBox(UiText.DetailsErrorMessage, MsgBoxStyle.Information, UiText.DetailsErrorTitle)

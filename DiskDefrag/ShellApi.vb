@@ -92,7 +92,7 @@ Module ShellApi
 
     Public CurrentFolder As String
     Public TextValue2 As String = UiText.ShellShortcut_Target_XP
-    Public TextValue3 As String = UiText.ShellShortcut_Target_Vista
+    Public BackupSkipNames As String = UiText.BackupSkipNames
 
     ''' <summary>
     ''' The ANSI entry points fit the ANSI string marshalling of Declare and the ByValTStr fields of
