@@ -117,12 +117,12 @@ Partial Public Class MainForm
         ' to the switch is enough.
         For sa_counter As Integer = 0 To StartupArgs.Length - 1
             If StartupArgs(sa_counter) = Constants.CommandLineSwitchMinimize Then
-                isClosing = True
+                oneClickRun = True
             End If
         Next
         ' With the minimize switch, only the start action runs before hiding. The licence check,
         ' icons, tray icon and saved preferences below are not applied in this branch.
-        If isClosing Then
+        If oneClickRun Then
             ConfirmButton.PerformClick()
             Me.ShowInTaskbar = False
             Me.WindowState = FormWindowState.Minimized
@@ -213,7 +213,7 @@ Partial Public Class MainForm
     ''' Wired to a double-click. It toggles only between Minimized and Normal, so a maximized window
     ''' is left as it is.
     ''' </summary>
-    Private Sub OnTrayIconMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TrayIcon.MouseDoubleClick
+    Private Sub OnTrayIconMouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TrayIcon.MouseDoubleClick
         If Me.WindowState = FormWindowState.Minimized Then
             LogMenuItem.Text = Constants.HideText
             Me.WindowState = FormWindowState.Normal
@@ -252,11 +252,11 @@ Partial Public Class MainForm
     ''' Panel is late bound and must expose BackgroundImage. False clears the image. True sets the
     ''' hover image, because the second test compares against a constant True.
     ''' </summary>
-    Public Sub SetPanelBackground(ByVal InOut As Boolean, ByVal Panel As Object)
+    Public Sub SetPanelBackground(ByVal Hovering As Boolean, ByVal Panel As Object)
         Dim EnableControlBypass As Boolean = True
-        If InOut = False Then
+        If Hovering = False Then
             Panel.BackgroundImage = Nothing
-        ElseIf InOut = EnableControlBypass Then
+        ElseIf Hovering = EnableControlBypass Then
             Panel.BackgroundImage = ImageResources.PanelHover
         End If
     End Sub
@@ -333,17 +333,17 @@ Partial Public Class MainForm
     Private Sub OnPanelTwoHideFourth(ByVal sender As Object, ByVal e As System.EventArgs) Handles BannerImage.MouseLeave
         SetPanelBackground(False, FooterPanel)
     End Sub
-    Private Sub OnBrowseFirstClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintButton.ItemClick
+    Private Sub OnPrivacyPageClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles PrintButton.ItemClick
         ' Each page address is the Domain("") base followed by the page constant.
         DDX.Functions.Browse(DDX.Functions.Domain("") & Constants.PrivacyInfoUri, "")
     End Sub
-    Private Sub OnBrowseSecondClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AboutItem.ItemClick
+    Private Sub OnSoftwarePageClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles AboutItem.ItemClick
         DDX.Functions.Browse(DDX.Functions.Domain("") & Constants.SoftwareInfoUri, "")
     End Sub
-    Private Sub OnBrowseThirdClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshButton.ItemClick
+    Private Sub OnProductPageClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles RefreshButton.ItemClick
         DDX.Functions.Browse(DDX.Functions.Domain("") & Constants.ProductInfoUri, "")
     End Sub
-    Private Sub OnBrowseFourthClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveButton.ItemClick
+    Private Sub OnSupportPageClicked(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles SaveButton.ItemClick
         DDX.Functions.Browse(DDX.Functions.Domain("") & Constants.SupportUri, "")
     End Sub
     Private Sub OnAutoAnalyzeChanged(ByVal sender As Object, ByVal e As DevExpress.XtraBars.ItemClickEventArgs) Handles ShowToolbarItem.CheckedChanged
@@ -441,7 +441,7 @@ Partial Public Class MainForm
             SetCaption(String.Format(Constants.AnalysisDoneText, e.Result))
             DeleteItem.Enabled = True
         End If
-        If isClosing Then Me.Close()
+        If oneClickRun Then Me.Close()
     End Sub
 #End Region
 

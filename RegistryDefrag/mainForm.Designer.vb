@@ -70,7 +70,7 @@ Partial Class MainForm
     Private _fileCount As Integer
     Private _fragmentCount As Integer
     Private iniFile As New BradeLor.IniFile
-    Private isClosing As Boolean
+    Private oneClickRun As Boolean
     Private pendingList As New System.Collections.ArrayList
     Public IsActive As Boolean
     Private lastState As Integer
