@@ -114,7 +114,7 @@ Partial Public Class start
             End If
         End If
     End Sub
-    Private Sub Form1_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub start_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' A failing registry write is skipped so the form still closes.
         On Error Resume Next
@@ -167,7 +167,7 @@ Partial Public Class start
         DDX.Registry.RegIntegerWrite("Main", "Y", Me.Top)
 
     End Sub
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub start_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The free licence is checked first. If neither licence check is true, the designer
         ' captions stay as they are.
         If register.isREGISTEREDFree = True Then
@@ -393,7 +393,7 @@ Partial Public Class start
     Private Sub start_LocationChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.LocationChanged
 
     End Sub
-    Private Sub Form1_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub start_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         If Me.WindowState = FormWindowState.Minimized Then
 
             ' The tray menu caption follows the window state, matching what TrayMenu_01_Click will
