@@ -466,7 +466,7 @@ Public Module mod_regrepair
     ''' RootKeyList is keyed by hive name. Under On Error Resume Next, a second call skips the
     ''' duplicate-key errors from Collection.Add and keeps the existing entries.
     ''' </summary>
-    Public Sub PopulateHiveColumns()
+    Public Sub PopulateRootKeyList()
         On Error Resume Next
         If DDX.Registry.IsKey(Registry.ClassesRoot, "") Then
             RootKeyList.Add(Registry.ClassesRoot, "HKEY_CLASSES_ROOT")

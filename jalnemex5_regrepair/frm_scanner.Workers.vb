@@ -246,7 +246,7 @@ Partial Public Class frm_scanner
     Private Sub Scan_DeepAnalysis_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles Scan_DeepAnalysis.DoWork
         ScanCategory(ActiveCategory).TotalErrors = 0
         ScanCategory(ActiveCategory).TotalNodes = 0
-        PopulateHiveColumns()
+        PopulateRootKeyList()
 
         ' RootKeyList is indexed from 1. HKEY_USERS is skipped.
         For i As Integer = 1 To RootKeyList.Count

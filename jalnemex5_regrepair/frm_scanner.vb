@@ -62,7 +62,7 @@ Partial Public Class frm_scanner
         Me.DefaultLookAndFeel1.LookAndFeel.SetSkinStyle(ddx.Registry.regstringread("Main", "Skin", "iMaginary"))
 
     End Sub
-    Private Sub SetCheckupFormSizePosition2()
+    Private Sub RestoreWindowPlacement()
         If ddx.Registry.regintegerread("RegistryRepair", "firstloadsize", 0) = 1 Then
             ' set size/location of form
             Me.Width = ddx.Registry.regintegerread("RegistryRepair", "width", Me.Width)
@@ -408,7 +408,7 @@ Partial Public Class frm_scanner
             RichListView1.Items.Item(i).SubItems.Item(1).Visible = False
         Next
 
-        SetCheckupFormSizePosition2()
+        RestoreWindowPlacement()
         Me.DefaultLookAndFeel1.LookAndFeel.SetSkinStyle(ddx.Registry.regstringread("Main", "Skin", "iMaginary"))
 
         ' The ignored lists are cleared first so reloading the form does not duplicate entries.

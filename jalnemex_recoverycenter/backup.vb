@@ -121,9 +121,9 @@ Public Class backup
     NavBarControl1.RestoreFromRegistry(DDX.Common.SevenFixRegistry(True) & "\Recovery")
     BarManager1.RestoreLayoutFromRegistry(DDX.Common.SevenFixRegistry(True) & "\Recovery")
     '// set size & position of form
-    SetCheckupFormSizePosition()
+    RestoreWindowPlacement()
   End Sub
-  Private Sub SetCheckupFormSizePosition()
+  Private Sub RestoreWindowPlacement()
     ' Firstloadsize is 0 only before the first load. That first load centers the window and sets
     ' the flag, so later loads use the saved bounds.
     If reg.RegIntegerRead("Recovery", "Firstloadsize", 0) = 1 Then
@@ -227,13 +227,13 @@ Public Class backup
   End Sub
   Public Function CreatePoint(ByVal name As String) As Boolean
     Dim lResult As Object
-    Dim objSH As Object
-    objSH = GetObject("winmgmts:\\.\root\default:Systemrestore")
-    If (Not objSH Is Nothing) Then
+    Dim objRestore As Object
+    objRestore = GetObject("winmgmts:\\.\root\default:Systemrestore")
+    If (Not objRestore Is Nothing) Then
       ' This calls the WMI SystemRestore CreateRestorePoint method with type 12 (MODIFY_SETTINGS)
-      ' and event 100 (BEGIN_SYSTEM_CHANGE). A return of 0 means success. If objSH is Nothing, the
+      ' and event 100 (BEGIN_SYSTEM_CHANGE). A return of 0 means success. If objRestore is Nothing, the
       ' function returns its default of False.
-      lResult = objSH.CreateRestorePoint(name, 12, 100)
+      lResult = objRestore.CreateRestorePoint(name, 12, 100)
       If lResult = 0 Then
         CreatePoint = True
       Else
@@ -297,8 +297,8 @@ Public Class backup
   Public Sub RestoreSelected()
     Dim sKeyDetails() As String = {"", "", "", ""}
     Dim sBackups() As String
-    Dim sMSGBox As String
-    Dim sAdditionalInfo, sLocation, sItemChanged, sRegNameKey As String
+    Dim sRegText As String
+    Dim sAdditionalInfo, sLocation, sCategory, sRegNameKey As String
     ' With no backup selected there is nothing to restore.
     If RichListView1.FocusedItem Is Nothing Then Exit Sub
     Try
@@ -312,7 +312,7 @@ Public Class backup
     Catch ex As Exception
       Exit Sub
     End Try
-    sMSGBox = "REGEDIT4" & vbCrLf
+    sRegText = "REGEDIT4" & vbCrLf
     DDX.Registry.GetAllValues(Registry.CurrentUser, DDX.Common.SevenFixRegistry(False) & "RegistryRepair\Backup\" & RichListView1.FocusedItem.Tag, sBackups)
     For x = 0 To sBackups.Length - 1
       ' The True form of SevenFixRegistry is used here because GetValue needs a full key name that
@@ -324,14 +324,14 @@ Public Class backup
       sLocation = Mid$(sKeyDetails(0), InStr(sKeyDetails(0), ":") + 2)
       sRegNameKey = Mid$(sKeyDetails(1), InStr(sKeyDetails(1), ":") + 2)
       sAdditionalInfo = Mid$(sKeyDetails(2), InStr(sKeyDetails(2), ":") + 2)
-      sItemChanged = Mid$(sKeyDetails(3), InStr(sKeyDetails(3), ":") + 2)
+      sCategory = Mid$(sKeyDetails(3), InStr(sKeyDetails(3), ":") + 2)
       ' An empty value name addresses the key's default value.
       If sRegNameKey = "(Default)" Then sRegNameKey = ""
-      Select Case sItemChanged
+      Select Case sCategory
         ' For these three categories the stored additional info is already in .reg text form and
         ' is appended verbatim, not written through the registry API.
         Case "AddRemoveProgramEntries", "FileTypesReferences", "ApplicationPaths"
-          sMSGBox = sMSGBox & sAdditionalInfo & vbCrLf
+          sRegText = sRegText & sAdditionalInfo & vbCrLf
           GoTo NextLine
         Case "RecentlyUsedShortcuts"
           ' Recent-shortcut entries are not written to the registry. They are passed to
@@ -354,18 +354,18 @@ NextLine:
     Next
     ' If no entry added a .reg line, the buffer still holds only the header, so the file and
     ' regedit steps are skipped.
-    If sMSGBox = "REGEDIT4" & vbCrLf Then GoTo restore_complete
+    If sRegText = "REGEDIT4" & vbCrLf Then GoTo restore_complete
     ' The restored lines go to a uniquely numbered temporary .reg file under the application
     ' folder, written as Unicode. Regedit's /S switch imports it silently, and Shell waits until
     ' regedit exits before the temporary file is dealt with further.
-    Dim strFNAm As String = DDX.Common.AppPath & "\temp" & DDX.Common.RndNum & ".reg"
-    My.Computer.FileSystem.WriteAllText(strFNAm, sMSGBox, False, System.Text.Encoding.Unicode)
+    Dim sRegFile As String = DDX.Common.AppPath & "\temp" & DDX.Common.RndNum & ".reg"
+    My.Computer.FileSystem.WriteAllText(sRegFile, sRegText, False, System.Text.Encoding.Unicode)
     Application.DoEvents()
-    If DDX.Common.FileExists(strFNAm) = True Then
+    If DDX.Common.FileExists(sRegFile) = True Then
       Try
         ' The path goes on the command line unquoted. A failure to launch regedit is swallowed,
         ' and the completion dialog follows either way.
-        Shell(DDX.Common.GetWinDir & "\regedit.exe /S " & GetShortPath(strFNAm), vbHide, True)
+        Shell(DDX.Common.GetWinDir & "\regedit.exe /S " & GetShortPath(sRegFile), vbHide, True)
       Catch ex As Exception
       Finally
         System.Windows.Forms.Application.DoEvents()
