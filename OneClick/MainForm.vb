@@ -117,7 +117,7 @@ Partial Public Class MainForm
 
     ''' <summary>
     ''' Runs every 3000 ms. Each tick starts at most one program and clears its flag, so each
-    ''' flagged program starts once. Nothing happens while a UiText.LastStepProcess process is running.
+    ''' flagged program starts once. Nothing happens while a UiText.DiskDefragProcess process is running.
     ''' </summary>
     Private Sub ServiceTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles ServiceTimer.Tick
 
@@ -126,19 +126,19 @@ Partial Public Class MainForm
         ' rest or the exit.
         If exit_manual = True Then
             Try
-                Dim registryRepairProcesses() As Process = Process.GetProcessesByName(UiText.StopRegistryRepairProcess)
+                Dim registryRepairProcesses() As Process = Process.GetProcessesByName(UiText.RegistryRepairProcess)
                 registryRepairProcesses(0).Kill()
             Catch ex As Exception
             End Try
 
             Try
-                Dim registryDefragProcesses() As Process = Process.GetProcessesByName(UiText.StopRegistryDefragProcess)
+                Dim registryDefragProcesses() As Process = Process.GetProcessesByName(UiText.RegistryDefragProcess)
                 registryDefragProcesses(0).Kill()
             Catch ex As Exception
             End Try
 
             Try
-                Dim diskDefragProcesses() As Process = Process.GetProcessesByName(UiText.StopDiskDefragProcess)
+                Dim diskDefragProcesses() As Process = Process.GetProcessesByName(UiText.DiskDefragProcess)
                 diskDefragProcesses(0).Kill()
             Catch ex As Exception
             End Try
@@ -148,11 +148,11 @@ Partial Public Class MainForm
             Exit Sub
         End If
 
-        If Process.GetProcessesByName(UiText.LastStepProcess).Length = 0 Then
+        If Process.GetProcessesByName(UiText.DiskDefragProcess).Length = 0 Then
 
             ' This program starts without checking for blocking applications. The next two wait
-            ' until no UiText.FirstStepProcess process exists, and the last also waits for
-            ' UiText.SecondStepProcess.
+            ' until no UiText.RegistryRepairProcess process exists, and the last also waits for
+            ' UiText.RegistryDefragProcess.
             If RegistryRepairPending = True Then
 
                 ' The 100 ms timeout keeps these tips brief. Like the startup tip, they only show
@@ -161,28 +161,28 @@ Partial Public Class MainForm
 
                 ' LaunchProcess swallows start failures. A missing program still clears its flag,
                 ' and the sequence moves on.
-                LaunchProcess(BradeLor.VALDETIA.Functions.AppPath() & UiText.RegistryRepairProgram, UiText.RegistryRepairArgument)
+                LaunchProcess(BradeLor.VALDETIA.Functions.AppPath() & UiText.RegistryRepairProgram, UiText.OneClickArgument)
 
                 RegistryRepairPending = False
 
 
-            ElseIf Process.GetProcessesByName(UiText.FirstStepProcess).Length = 0 Then
+            ElseIf Process.GetProcessesByName(UiText.RegistryRepairProcess).Length = 0 Then
 
                 If RegistryDefragPending = True Then
 
                     If ScheduledRun = False Then TrayIcon.ShowBalloonTip(100, UiText.RegistryDefrag_Title, UiText.RegistryDefrag_Body, ToolTipIcon.Info)
 
-                    LaunchProcess(BradeLor.VALDETIA.Functions.AppPath() & UiText.RegistryDefragProgram, UiText.RegistryDefragArgument)
+                    LaunchProcess(BradeLor.VALDETIA.Functions.AppPath() & UiText.RegistryDefragProgram, UiText.OneClickArgument)
 
                     RegistryDefragPending = False
 
-                ElseIf Process.GetProcessesByName(UiText.SecondStepProcess).Length = 0 Then
+                ElseIf Process.GetProcessesByName(UiText.RegistryDefragProcess).Length = 0 Then
 
                     If DiskDefragPending = True Then
 
                         If ScheduledRun = False Then TrayIcon.ShowBalloonTip(100, UiText.DiskDefrag_Title, UiText.DiskDefrag_Body, ToolTipIcon.Info)
 
-                        LaunchProcess(BradeLor.VALDETIA.Functions.AppPath() & UiText.DiskDefragProgram, UiText.DiskDefragArgument)
+                        LaunchProcess(BradeLor.VALDETIA.Functions.AppPath() & UiText.DiskDefragProgram, UiText.OneClickArgument)
 
                         DiskDefragPending = False
 

@@ -85,11 +85,9 @@ Public Module UiText
 
 #Region "Steps: program, argument, balloon"
     Public Const RegistryRepairProgram As String = "RegistryRepair.exe"
-    Public Const RegistryRepairArgument As String = "/oneclick"
+    Public Const OneClickArgument As String = "/oneclick"
     Public Const RegistryDefragProgram As String = "RegistryDefrag.exe"
-    Public Const RegistryDefragArgument As String = "/oneclick"
     Public Const DiskDefragProgram As String = "DiskDefrag.exe"
-    Public Const DiskDefragArgument As String = "/oneclick"
     Public Const Startup_Title As String = "One-Click Maintenance"
     Public Const Startup_Body As String = "One-Click Maintenance runs its steps one after another. Right-click this icon to stop them."
     Public Const RegistryRepair_Title As String = "System and Registry Repair"
@@ -101,16 +99,12 @@ Public Module UiText
 #End Region
 
 #Region "Process names, without the extension"
-    ' Nothing starts while the last step runs; the second and third steps wait for the step before.
-    ' Under Mono a managed program's process bears Mono's name, so these waits find none there and
-    ' the steps start one per tick.
-    Public Const LastStepProcess As String = "DiskDefrag"
-    Public Const FirstStepProcess As String = "RegistryRepair"
-    Public Const SecondStepProcess As String = "RegistryDefrag"
-    ' Stop All ends the three steps.
-    Public Const StopRegistryRepairProcess As String = "RegistryRepair"
-    Public Const StopRegistryDefragProcess As String = "RegistryDefrag"
-    Public Const StopDiskDefragProcess As String = "DiskDefrag"
+    ' The waits: nothing starts while the last step runs, and the second and third steps wait for
+    ' the step before. Stop All ends the three. Under Mono a managed program's process bears Mono's
+    ' name, so the waits find none there and the steps start one per tick.
+    Public Const RegistryRepairProcess As String = "RegistryRepair"
+    Public Const RegistryDefragProcess As String = "RegistryDefrag"
+    Public Const DiskDefragProcess As String = "DiskDefrag"
 #End Region
 
 End Module
