@@ -102,7 +102,7 @@ Public Module Declares
         JALNEMEX6_OneClick = OneClick
         Configuration = Settings
         Registry = RegRepair
-        ' OneClick's tool items.
+        ' OneClick's last tool item.
         ī = RecoveryWizard
     End Enum
 
