@@ -106,7 +106,7 @@ Partial Public Class MainForm
             ClientRect.Width += SystemInformation.FrameBorderSize.Width - widthAdjustment
             ClientRect.Height += SystemInformation.FrameBorderSize.Height + SystemInformation.CaptionHeight
 
-            workingScreen = Screen.GetWorkingArea(clientForm.ClientRectangle)
+            workingScreen = Screen.GetWorkingArea(ClientRect)
 
             ' form is up against the left screen
             If msg.Width >= workingScreen.X - AutoHideDelay AndAlso msg.Width <= workingScreen.X + AutoHideDelay Then
@@ -120,7 +120,7 @@ Partial Public Class MainForm
             Dim difference As Integer = TotalScreen.Height - workingScreen.Height
 
             ' form is up against the top screen
-            If msg.Height >= 0 - AutoHideDelay AndAlso workingScreen.Y > 0 AndAlso msg.Height <= difference + AutoHideDelay OrElse workingScreen.Y <= 0 AndAlso (msg.Height <= AutoHideDelay) Then
+            If msg.Height >= 0 - AutoHideDelay AndAlso workingScreen.Y > 0 AndAlso msg.Height <= difference + AutoHideDelay OrElse workingScreen.Y <= 0 AndAlso (msg.Height >= 0 - AutoHideDelay AndAlso msg.Height <= AutoHideDelay) Then
                 ' With no reserved height the top snaps to 0 instead of the working area's Y.
                 If difference > 0 Then
                     msg.Height = workingScreen.Y
