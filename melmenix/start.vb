@@ -37,7 +37,7 @@ Partial Public Class start
             rf.Height += (SystemInformation.FrameBorderSize.Height + SystemInformation.CaptionHeight)
 
             ' This returns the working area of the screen that contains the given rectangle.
-            Dim r As Rectangle = Screen.GetWorkingArea(clientForm.ClientRectangle)
+            Dim r As Rectangle = Screen.GetWorkingArea(rf)
 
             If lParamClone.x >= r.X - mSnapOffset AndAlso lParamClone.x <= r.X + mSnapOffset Then
                 lParamClone.x = r.X
@@ -49,7 +49,7 @@ Partial Public Class start
             Dim taskBarHeight As Integer = taskBarBounds.Height - r.Height
             ' When the working area starts below 0, the top snap zone reaches down past the
             ' taskbar height; otherwise y must be within mSnapOffset of 0.
-            If (lParamClone.y >= 0 - mSnapOffset AndAlso r.Y > 0 AndAlso lParamClone.y <= taskBarHeight + mSnapOffset) OrElse (r.Y <= 0 AndAlso lParamClone.y <= mSnapOffset) Then
+            If (lParamClone.y >= 0 - mSnapOffset AndAlso r.Y > 0 AndAlso lParamClone.y <= taskBarHeight + mSnapOffset) OrElse (r.Y <= 0 AndAlso lParamClone.y >= 0 - mSnapOffset AndAlso lParamClone.y <= mSnapOffset) Then
                 If taskBarHeight > 0 Then
                     lParamClone.y = r.Y
                 Else
