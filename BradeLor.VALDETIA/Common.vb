@@ -57,12 +57,20 @@ Public Class Common
             Return mPath
         End If
     End Function
+    Private Declare Function DestroyIcon Lib "user32" (ByVal hIcon As IntPtr) As Boolean
     'Returns Icon of an Image.
     Public Shared Function ReturnIcon(ByVal Img As Image) As Icon
         Try
-            Dim bmp As Bitmap
-            bmp = New Bitmap(Img)
-            Return Icon.FromHandle(bmp.GetHicon)
+            Using bmp As New Bitmap(Img)
+                Dim hIcon As IntPtr = bmp.GetHicon
+                Try
+                    Using tmp As Icon = Icon.FromHandle(hIcon)
+                        Return CType(tmp.Clone(), Icon)
+                    End Using
+                Finally
+                    DestroyIcon(hIcon)
+                End Try
+            End Using
         Catch ex As Exception
             Return Nothing
         End Try

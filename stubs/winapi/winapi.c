@@ -1,9 +1,10 @@
 /*
- * Stand-in for the few Windows DLL functions (kernel32, shell32) the suite's Declares call:
+ * Stand-in for the few Windows DLL functions (kernel32, shell32, user32) the suite's Declares call:
  * DiskDefrag DiskApi.vb (GetDiskFreeSpaceA, GetDiskFreeSpaceExA), DiskDefrag ShellApi.vb (SHGetFileInfoA,
- * SHEmptyRecycleBinA) and BradeLor.VALDETIA SHELL32.vb (SHGetFileInfoA). Built by gcc as libwinapi.so
- * (winapi.targets); Mono's dllmap in DiskDefrag.exe.config and BradeLor.VALDETIA.dll.config
- * sends "kernel32"/"shell32.dll" there, so the Declares stay as they are.
+ * SHEmptyRecycleBinA, DestroyIcon) and BradeLor.VALDETIA SHELL32.vb (SHGetFileInfoA), Common.vb and
+ * Functions.vb (DestroyIcon). Built by gcc as libwinapi.so (winapi.targets); Mono's dllmap in
+ * DiskDefrag.exe.config and BradeLor.VALDETIA.dll.config sends "kernel32"/"shell32.dll"/"user32.dll"
+ * there, so the Declares stay as they are.
  *
  * GetDiskFreeSpaceA/ExA: statvfs on the given root (any folder works; NULL = current folder).
  *   The DiskDefrag Declares pass ByRef Long, so every output is written as 8 bytes. Clusters are
@@ -18,6 +19,9 @@
  *   layout: 352 = the 4-byte handle layout DiskDefrag declares (the handle is written only if it fits
  *   in 31 bits, else 0), 356 or more = the 64-bit SHFILEINFOA (BradeLor.VALDETIA). Returns 1, or 0 when the
  *   path does not exist or the size is neither.
+ * DestroyIcon: frees an HICON, which here is a libgdiplus image (GdipDisposeImage); Mono's
+ *   Icon.FromHandle and Bitmap.GetHicon copy the image, so icons made from the handle stay usable.
+ *   1 = done, 0 = failed.
  * SHEmptyRecycleBinA: empties the user's trash, $HOME/.local/share/Trash/files and info (and
  *   its directorysizes cache), without following links; the root argument is ignored. Returns
  *   0 (S_OK), or E_FAIL when something could not be removed or HOME is not set.
@@ -66,11 +70,24 @@ typedef int (*set_pixel_fn)(void *, int, int, uint32_t);
 typedef int (*hicon_from_bitmap_fn)(void *, void **);
 typedef int (*dispose_image_fn)(void *);
 
+/* libgdiplus as the process has already loaded it, or NULL. */
+static void *gdiplus(void)
+{
+    void *lib = dlopen("libgdiplus.so.0", RTLD_LAZY | RTLD_NOLOAD);
+    return lib ? lib : dlopen("libgdiplus.so", RTLD_LAZY | RTLD_NOLOAD);
+}
+
+int32_t DestroyIcon(void *icon)
+{
+    void *lib = gdiplus();
+    dispose_image_fn dispose = lib ? (dispose_image_fn)dlsym(lib, "GdipDisposeImage") : NULL;
+    return icon && dispose && dispose(icon) == 0;
+}
+
 /* Draws a page (or a folder) into a new libgdiplus bitmap and returns it as an HICON, or NULL. */
 static void *make_icon(int size, int folder)
 {
-    void *lib = dlopen("libgdiplus.so.0", RTLD_LAZY | RTLD_NOLOAD);
-    if (!lib) lib = dlopen("libgdiplus.so", RTLD_LAZY | RTLD_NOLOAD);
+    void *lib = gdiplus();
     if (!lib) return NULL;
     bitmap_from_scan0_fn create = (bitmap_from_scan0_fn)dlsym(lib, "GdipCreateBitmapFromScan0");
     set_pixel_fn set_pixel = (set_pixel_fn)dlsym(lib, "GdipBitmapSetPixel");
