@@ -87,9 +87,11 @@ Public Class Functions
         Catch ex As Exception : End Try
     End Sub
 
+    Private Shared sharedRnd As New Random
+
     Public Shared Function GetRandom() As Integer
         ' The upper bound of Next is exclusive, so the result is 1 to 7.
-        Dim myRnd As New Random : Return myRnd.Next(1, 8)
+        SyncLock sharedRnd : Return sharedRnd.Next(1, 8) : End SyncLock
     End Function
 
     Public Shared Sub LaunchRestoreTool()
@@ -220,10 +222,10 @@ Public Class Functions
 
     Public Shared Function GetExtensionFromPath(ByVal path As String) As String
         Try
-            ' The dot is searched in the whole path, not just the file name, and the returned
+            ' Only a dot after the last backslash counts, and the returned
             ' extension keeps the dot, e.g. "C:\a\b.txt" gives ".txt".
             Dim extensionINdex As Integer = path.LastIndexOf(".")
-            If extensionINdex <> -1 Then
+            If extensionINdex <> -1 AndAlso extensionINdex > path.LastIndexOf("\") Then
                 Return path.Substring(extensionINdex)
             Else
                 Return ""
@@ -276,6 +278,9 @@ Public Class Functions
         Return My.Application.Info.DirectoryPath & "\"
     End Function
 
+    <DllImport("user32.dll")> Private Shared Function DestroyIcon(ByVal hIcon As IntPtr) As Boolean
+    End Function
+
     ' Extracts an icon for a given file
     Public Shared Function Extract(ByVal ImgList As ImageList, ByVal Path As String) As Integer
 
@@ -316,6 +321,8 @@ Public Class Functions
                 ImgList.Images.Add(Path, img16)
             End Try
 
+            If fiShell.hIcon <> IntPtr.Zero Then DestroyIcon(fiShell.hIcon)
+
             Return ImgList.Images.Count - 1
         End If
     End Function
@@ -342,7 +349,6 @@ Public Class Functions
     ''' </summary>
     Public Shared Function ConvertSize(ByVal fileSize As Long) As String
 
-        Dim trimCharacters() As Char = {"0"c, "."c}
         Dim Kilo As Long = 1024, Mega As Long = 1048576, Giga As Long = 1073741824
         Dim Tera As Long = 1099511627776, Peta As Long = 1125899906842624
         Dim conversion As Double
@@ -353,9 +359,8 @@ Public Class Functions
             If conversion = -1 Then
                 Return Nothing
             Else
-                ' The "Standard" format adds the culture's group separator and two decimals, which
-                ' TrimEnd then strips.
-                Dim text As String = Format(fileSize, "Standard").TrimEnd(trimCharacters)
+                ' The "#,##0" format adds the culture's group separator and no decimals.
+                Dim text As String = Format(fileSize, "#,##0")
                 Return Math.Round(conversion) & " bytes" & " (" & text & " bytes)"
             End If
 
@@ -365,7 +370,7 @@ Public Class Functions
             If conversion = -1 Then
                 Return Nothing
             Else
-                Dim text As String = Format(fileSize, "Standard").TrimEnd(trimCharacters)
+                Dim text As String = Format(fileSize, "#,##0")
                 Return Math.Round(conversion) & " KB" & " (" & text & " bytes)"
             End If
 
@@ -375,7 +380,7 @@ Public Class Functions
             If conversion = -1 Then
                 Return Nothing
             Else
-                Dim text As String = Format(fileSize, "Standard").TrimEnd(trimCharacters)
+                Dim text As String = Format(fileSize, "#,##0")
                 Return Math.Round(conversion, 1) & " MB" & " (" & text & " bytes)"
             End If
 
@@ -385,7 +390,7 @@ Public Class Functions
             If conversion = -1 Then
                 Return Nothing
             Else
-                Dim text As String = Format(fileSize, "Standard").TrimEnd(trimCharacters)
+                Dim text As String = Format(fileSize, "#,##0")
                 Return Math.Round(conversion, 1) & " GB" & " (" & text & " bytes)"
             End If
 
@@ -395,7 +400,7 @@ Public Class Functions
             If conversion = -1 Then
                 Return Nothing
             Else
-                Dim text As String = Format(fileSize, "Standard").TrimEnd(trimCharacters)
+                Dim text As String = Format(fileSize, "#,##0")
                 Return Math.Round(conversion, 1) & " TB" & " (" & text & " bytes)"
             End If
 

@@ -35,6 +35,7 @@ Public Class FormattingTests
         Assert.Equal("1,234,567", Common.CommaInteger(1234567))
         Assert.Equal("0", Common.CommaInteger(0, 2))
         Assert.Equal("2 KB (1,536 bytes)", Functions.ConvertSize(1536))
+        Assert.Equal("100 bytes (100 bytes)", Functions.ConvertSize(100))
         Assert.Equal("1.5 MB", Functions.ConvertSizeShort(1572864))
         Assert.Equal("1.50 MB", Common.ConvertBytes(1572864, Declares.convTo.MB, True))
         Assert.Equal(-1, Functions.ConvertBytes(1, CType(9, Declares.convTo)))
@@ -46,6 +47,7 @@ Public Class FormattingTests
         Assert.Equal("b.txt", Functions.GetFileNameFromPath("C:\a\b.txt"))
         Assert.Equal("arch.tar", Functions.GetFileNameWithoutExtFromPath("C:\a\arch.tar.gz"))
         Assert.Equal(".txt", Functions.GetExtensionFromPath("C:\a\b.txt"))
+        Assert.Equal("", Functions.GetExtensionFromPath("C:\a.b\c"))
         Assert.Equal("a\", Common.RemoveBackSlash("a\\"))
     End Sub
 
