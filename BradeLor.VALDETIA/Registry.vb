@@ -66,7 +66,7 @@ Public Class Registry
                 lResult = RegCloseKey(keyhand)
             Else
                 Dim key As RegistryKey
-                key = hKey.OpenSubKey(strPath, True)
+                key = hKey.OpenSubKey(strPath)
                 If Not key Is Nothing Then
                     Try
                         GetSettingString = CStr(key.GetValue(strValue, ""))
@@ -90,10 +90,12 @@ Public Class Registry
        ByVal KeyName As String) As Boolean
         Try
             Dim reg As CrackSoft.RegExplore.Registry.RegKey
-            ' The target key is found from the hive's full name plus strPath. Any failure is
-            ' swallowed.
+            ' The target key is found from the hive's full name plus strPath. Any failure returns
+            ' False.
             reg = CrackSoft.RegExplore.Registry.RegKey.Parse(hKey.Name & "\" & strPath, True)
-            reg.Key.CreateSubKey(KeyName)
+            reg.Key.CreateSubKey(KeyName).Close()
+            reg.Key.Close()
+            CreateKey = True
         Catch
         End Try
     End Function
@@ -129,8 +131,10 @@ Public Class Registry
             Case "HKLM", "HKEY_LOCAL_MACHINE" : Return Microsoft.Win32.Registry.LocalMachine
             Case "HKCU", "HKEY_CURRENT_USER" : Return Microsoft.Win32.Registry.CurrentUser
             Case "HKEY_CLASSES_ROOT" : Return Microsoft.Win32.Registry.ClassesRoot
+            Case "HKU", "HKEY_USERS" : Return Microsoft.Win32.Registry.Users
+            Case "HKCC", "HKEY_CURRENT_CONFIG" : Return Microsoft.Win32.Registry.CurrentConfig
         End Select
-        ' Any unrecognised name, including HKU and HKCC, falls back to ClassesRoot.
+        ' Any unrecognised name falls back to ClassesRoot.
         Return Microsoft.Win32.Registry.ClassesRoot
     End Function
 
@@ -244,9 +248,9 @@ L1:
     Public Shared Function HasSubKeys(ByVal hKey As RegistryKey, ByVal strPath As String) As Boolean
         Dim key As RegistryKey
         On Error Resume Next
-        key = hKey.OpenSubKey(strPath, True)
+        key = hKey.OpenSubKey(strPath)
         If Not key Is Nothing Then
-            ' Returns False when the key is missing or cannot be opened for writing.
+            ' Returns False when the key is missing or cannot be opened.
             HasSubKeys = key.SubKeyCount <> 0
             key.Close()
         End If
