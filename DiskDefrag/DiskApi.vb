@@ -18,13 +18,13 @@ Public Class DiskApi
     ' MÉTODOS DECLARADOS PARA EL USO DE API
     ' ********************************************************************************************************** 
 
-    Public Declare Function CreateDirectory Lib "kernel32" Alias "CreateDirectoryA" (ByVal lpPathName As String, ByVal lpSecurityAttributes As ClusterInfo) As Boolean
-    Public Declare Function GetDiskFreeSpace Lib "kernel32" Alias "GetDiskFreeSpaceA" (ByVal lpRootPathName As String, ByRef lpSectorsPerCluster As Long, ByRef lpBytesPerSector As Long, ByRef lpNumberOfFreeClusters As Long, ByRef lpTotalNumberOfClusters As Long) As Long
+    Public Declare Function CreateDirectory Lib "kernel32" Alias "CreateDirectoryA" (ByVal lpPathName As String, ByRef lpSecurityAttributes As ClusterInfo) As Boolean
+    Public Declare Function GetDiskFreeSpace Lib "kernel32" Alias "GetDiskFreeSpaceA" (ByVal lpRootPathName As String, ByRef lpSectorsPerCluster As Integer, ByRef lpBytesPerSector As Integer, ByRef lpNumberOfFreeClusters As Integer, ByRef lpTotalNumberOfClusters As Integer) As Integer
     ''' <summary>
     ''' VB Long is 64-bit, which fits the byte counts this call writes; a nonzero result means
     ''' success.
     ''' </summary>
-    Public Declare Function GetDiskFreeSpaceEx Lib "kernel32" Alias "GetDiskFreeSpaceExA" (ByVal lpRootPathName As String, ByRef lpFreeBytesAvailableToCaller As Long, ByRef lpTotalNumberOfBytes As Long, ByRef lpTotalNumberOfFreeBytes As Long) As Long
+    Public Declare Function GetDiskFreeSpaceEx Lib "kernel32" Alias "GetDiskFreeSpaceExA" (ByVal lpRootPathName As String, ByRef lpFreeBytesAvailableToCaller As Long, ByRef lpTotalNumberOfBytes As Long, ByRef lpTotalNumberOfFreeBytes As Long) As Integer
     Public Declare Function GetDriveType Lib "kernel32" Alias "GetDriveTypeA" (ByVal nDrive As String) As Integer
 
     Public Delegate Function WindowEnumProc(ByVal hWnd As Integer, ByVal lParam As Integer) As Boolean
@@ -51,7 +51,7 @@ Public Class DiskApi
     End Structure
 
     ''' <summary>
-    ''' Passed by value as the lpSecurityAttributes argument of CreateDirectory; it holds three
+    ''' Passed by reference as the lpSecurityAttributes argument of CreateDirectory; it holds three
     ''' 32-bit fields, 12 bytes in all.
     ''' </summary>
     Public Structure ClusterInfo

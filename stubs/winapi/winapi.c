@@ -7,7 +7,7 @@
  * there, so the Declares stay as they are.
  *
  * GetDiskFreeSpaceA/ExA: statvfs on the given root (any folder works; NULL = current folder).
- *   The DiskDefrag Declares pass ByRef Long, so every output is written as 8 bytes. Clusters are
+ *   GetDiskFreeSpaceA writes 32-bit counts (DWORD), GetDiskFreeSpaceExA 64-bit byte counts. Clusters are
  *   f_frsize blocks: bytes per sector 512, sectors per cluster f_frsize / 512; free clusters
  *   and free bytes for the caller are f_bavail, total free bytes f_bfree. 1 = done, 0 = failed.
  * SHGetFileInfoA: for an existing path, SHGFI_TYPENAME (0x400) gives "TXT File" from the
@@ -38,21 +38,21 @@
 #include <sys/statvfs.h>
 #include <unistd.h>
 
-int64_t GetDiskFreeSpaceA(const char *root, int64_t *sectors_per_cluster, int64_t *bytes_per_sector,
-                          int64_t *free_clusters, int64_t *total_clusters)
+int32_t GetDiskFreeSpaceA(const char *root, uint32_t *sectors_per_cluster, uint32_t *bytes_per_sector,
+                          uint32_t *free_clusters, uint32_t *total_clusters)
 {
     struct statvfs v;
     if (statvfs(root ? root : ".", &v) != 0) return 0;
     uint64_t frsize = v.f_frsize ? v.f_frsize : v.f_bsize;
-    int64_t bps = frsize >= 512 && frsize % 512 == 0 ? 512 : (int64_t)frsize;
-    if (sectors_per_cluster) *sectors_per_cluster = (int64_t)frsize / bps;
+    uint32_t bps = frsize >= 512 && frsize % 512 == 0 ? 512 : (uint32_t)frsize;
+    if (sectors_per_cluster) *sectors_per_cluster = (uint32_t)(frsize / bps);
     if (bytes_per_sector) *bytes_per_sector = bps;
-    if (free_clusters) *free_clusters = (int64_t)v.f_bavail;
-    if (total_clusters) *total_clusters = (int64_t)v.f_blocks;
+    if (free_clusters) *free_clusters = (uint32_t)v.f_bavail;
+    if (total_clusters) *total_clusters = (uint32_t)v.f_blocks;
     return 1;
 }
 
-int64_t GetDiskFreeSpaceExA(const char *root, int64_t *free_to_caller, int64_t *total_bytes,
+int32_t GetDiskFreeSpaceExA(const char *root, int64_t *free_to_caller, int64_t *total_bytes,
                             int64_t *total_free_bytes)
 {
     struct statvfs v;
