@@ -100,6 +100,7 @@ Module ShellApi
     ''' </summary>
     Public Declare Function SHGetFileInfo Lib "shell32.dll" Alias "SHGetFileInfoA" (ByVal pszPath As String, ByVal dwFileAttributes As Integer, ByRef psfi As ShFileInfo, ByVal cbFileInfo As Integer, ByVal uFlags As Integer) As Integer
     Public Declare Function SHEmptyRecycleBin Lib "shell32.dll" Alias "SHEmptyRecycleBinA" (ByVal hWnd As Integer, ByVal pszRootPath As String, ByVal dwFlags As Integer) As Integer
+    Private Declare Function DestroyIcon Lib "user32.dll" (ByVal hIcon As IntPtr) As Boolean
 
 #Region " FUNCIONES DLL "
 
@@ -246,6 +247,7 @@ Module ShellApi
 
                     Dim imgIcon As Icon = System.Drawing.Icon.FromHandle(New IntPtr(fi.IconHandle))
                     GetFileIcon = imgIcon.ToBitmap
+                    imgIcon.Dispose()
 
                 Case BradeLor.VALDETIA.Declares.PixelDimension.ThirtyTwo
 
@@ -253,11 +255,16 @@ Module ShellApi
 
                     Dim imgIcon As Icon = System.Drawing.Icon.FromHandle(New IntPtr(fi.IconHandle))
                     GetFileIcon = imgIcon.ToBitmap
+                    imgIcon.Dispose()
             End Select
 
         Catch Err
 
             GetFileIcon = Nothing
+
+        Finally
+
+            If fi.IconHandle <> 0 Then DestroyIcon(New IntPtr(fi.IconHandle))
 
         End Try
 
