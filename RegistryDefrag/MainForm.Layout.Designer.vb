@@ -1120,7 +1120,7 @@ Partial Class MainForm
         Me.MinimumSize = New System.Drawing.Size(627, 502)
         Me.Name = "jalnemex_gui_main"
         Me.SizeGripStyle = System.Windows.Forms.SizeGripStyle.Show
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "zaldeTec™ Drive Management"
         Me.ContentPanel.ResumeLayout(False)
         Me.ContentPanel.PerformLayout()
