@@ -1,7 +1,7 @@
 Public Class TextInputDialog
   Private _activated As Boolean
 
-  Private Sub TextInputDialog_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+  Private Sub TextInputDialog_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
     Me.TopMost = True
     ' Runs once per showing, so later activations keep the caret where the user left it.
     If Not Me._activated Then
@@ -12,7 +12,7 @@ Public Class TextInputDialog
     End If
   End Sub
 
-  Private Sub TextInputDialog_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+  Private Sub TextInputDialog_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
     ' Cleared so the next showing of this instance moves the caret to the end again.
     Me._activated = False
   End Sub
