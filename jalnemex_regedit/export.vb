@@ -63,7 +63,7 @@ Public Class export
 
         Dim outFile As Stream
         Try
-            outFile = File.OpenWrite(txtFile.Text)
+            outFile = File.Create(txtFile.Text)
         Catch
             ' A file that cannot be opened also ends the click without a message.
             Exit Sub
