@@ -215,6 +215,7 @@ CheckPath:
         End If
         ' Returning from DoWork raises RunWorkerCompleted, whose handler advances to the next scan
         ' step.
+        If baseKey IsNot Nothing Then baseKey.Close()
         InstalledSoftwareWorker.CancelAsync()
         Exit Sub
     End Sub
@@ -349,7 +350,7 @@ CheckPath:
             ' GetAllValues fills valueNames by reference. When it returns False nothing is counted
             ' and the loop never runs.
             If DDX.Registry.GetAllValues(rootKey, keyName, valueNames) = True Then
-                ScanHelpers.Categories(ScanHelpers.PendingCount).NodeCount = valueNames.GetUpperBound(0)
+                ScanHelpers.Categories(ScanHelpers.PendingCount).NodeCount = valueNames.Length
                 ScanHelpers.Categories(0).NodeCount += ScanHelpers.Categories(ScanHelpers.PendingCount).NodeCount
                 For index As Integer = 0 To valueNames.GetUpperBound(0)
                     ThirdBarPosition = index
