@@ -50,6 +50,7 @@ Partial Public Class MainForm
 			lblScanProgress.Text = CipherStrings.NoProblemsProgress
 			lblScanResult.Text = CipherStrings.NoProblemsResult
 			rbg_ScanType.Caption = CipherStrings.NoProblemsCaption
+			NotifyIcon1.Visible = True
 			NotifyIcon1.ShowBalloonTip(5000, CipherStrings.NoProblemsBalloonText, CipherStrings.NoProblemsBalloonTitle, ToolTipIcon.Info)
 
 		End If
@@ -314,6 +315,7 @@ Partial Public Class MainForm
 		Dim Validat As Object
 		Dim oShortcut As Object
 		Dim iC_Results As Integer
+		Dim iFileIndex As Integer
 		Dim outputdesc As String
 
 		Try
@@ -373,12 +375,14 @@ Partial Public Class MainForm
 
 					End If
 
-					ScanHelpers.Categories(ScanHelpers.PendingCount).SelectedCount += ScanHelpers.Categories(ScanHelpers.PendingCount).SelectedCount
+					ScanHelpers.Categories(ScanHelpers.PendingCount).SelectedCount = iFileIndex
 
 					ScanHelpers.Categories(ScanHelpers.PendingCount).SearchText = switem
 
 				Catch ex As Exception
 				End Try
+
+				iFileIndex += 1
 
 			Next switem
 
@@ -441,6 +445,8 @@ Partial Public Class MainForm
 				For iC_Results As Integer = 0 To sKey.GetUpperBound(0)
 
 					If CancelRequested = True Then Exit For
+
+					Try
 
 					sSoftKey = CipherStrings.LocalMachinePrefix + sAppPathsKey + sKey(iC_Results)
 
@@ -508,6 +514,10 @@ Partial Public Class MainForm
 						End If
 
 					End If
+
+					Catch ex As Exception
+
+					End Try
 
 					ScanHelpers.Categories(ScanHelpers.PendingCount).SelectedCount = iC_Results
 					ScanHelpers.Categories(ScanHelpers.PendingCount).SearchText = sKey(iC_Results)
