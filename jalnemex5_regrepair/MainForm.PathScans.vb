@@ -25,7 +25,7 @@ Partial Public Class MainForm
             If DDX.Registry.GetAllValues(hive, keyPath, valueNames) Then
                 ' Category 0 holds the running total across all categories, so each scan adds its
                 ' own count to it. Category 0 is never reset here.
-                ScanHelpers.Categories(ScanHelpers.PendingCount).NodeCount = valueNames.GetUpperBound(0)
+                ScanHelpers.Categories(ScanHelpers.PendingCount).NodeCount = valueNames.Length
                 ScanHelpers.Categories(0).NodeCount += ScanHelpers.Categories(ScanHelpers.PendingCount).NodeCount
                 For i As Integer = 0 To valueNames.GetUpperBound(0)
                     ' Cancelling jumps to Stop_scan. That label is also reached when the loop ends
@@ -96,7 +96,7 @@ Stop_scan:
         Dim valueNames() As String
         Try
             If DDX.Registry.GetAllValues(hive, keyPath, valueNames) Then
-                ScanHelpers.Categories(ScanHelpers.PendingCount).NodeCount = valueNames.GetUpperBound(0)
+                ScanHelpers.Categories(ScanHelpers.PendingCount).NodeCount = valueNames.Length
                 ScanHelpers.Categories(0).NodeCount += ScanHelpers.Categories(ScanHelpers.PendingCount).NodeCount
                 For i As Integer = 0 To valueNames.GetUpperBound(0)
                     If CancelRequested Then GoTo Stop_scan
@@ -296,7 +296,11 @@ exit_loop2:
             ScanHelpers.Categories(ScanHelpers.PendingCount).NodeCount += 1
             ScanHelpers.Categories(ScanHelpers.PendingCount).SearchText = prefix
             Dim subKey As Microsoft.Win32.RegistryKey = hive.OpenSubKey(keyPath)
-            subKeys = CrackSoft.RegExplore.Registry.RegExplorer.GetSubKeys(subKey)
+            Try
+                subKeys = CrackSoft.RegExplore.Registry.RegExplorer.GetSubKeys(subKey)
+            Finally
+                If subKey IsNot Nothing Then subKey.Close()
+            End Try
             ' No subkeys, or a failure in this block, ends recursion for this key.
             If subKeys Is Nothing Then Return
             If CallByName(subKeys, CipherStrings.EmptyCheckMember, CallType.Get) = 0 Then Return
