@@ -133,7 +133,10 @@ Partial Public Class frm_scanner
         ' Only the 32-bit CLSID view under Wow6432Node is scanned.
         Dim _SubKey = keyPath.OpenSubKey("SOFTWARE\Wow6432Node\Classes\CLSID")
         Dim SubKeys = CrackSoft.RegExplore.Registry.RegExplorer.GetSubKeys(_SubKey)
-        If SubKeys.count = 0 Then Exit Sub
+        If SubKeys.count = 0 Then
+            If _SubKey IsNot Nothing Then _SubKey.Close()
+            Exit Sub
+        End If
 
 
         ScanCategory(ActiveCategory).TotalNodes = SubKeys.count
@@ -199,6 +202,7 @@ Partial Public Class frm_scanner
             Catch ex As Exception
             End Try
         Next
+        If _SubKey IsNot Nothing Then _SubKey.Close()
         Me.Scan_ActiveXDLLCOM.CancelAsync()
     End Sub
 
