@@ -39,7 +39,7 @@ Partial Public Class frm_scanner
 
         Try
             If DDX.Registry.GetAllValues(keyHive, keyName, keyValues) = True Then
-                ScanCategory(ActiveCategory).TotalNodes = keyValues.GetUpperBound(0)
+                ScanCategory(ActiveCategory).TotalNodes = keyValues.Length
                 ScanCategory(0).TotalNodes += ScanCategory(ActiveCategory).TotalNodes
                 Dim i As Integer
                 For i = 0 To keyValues.GetUpperBound(0)
@@ -289,6 +289,7 @@ shortcircuit:
             If theKeys.Length > 0 Then
                 For q As Integer = 0 To theKeys.GetUpperBound(0)
                     If StopScanning Then Exit For
+                    Try
                     keyName = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths\" & theKeys(q)
                     regData = My.Computer.Registry.GetValue(keyName, "", "")
                     ' When the first character is a quote, the first and last characters are both
@@ -325,6 +326,9 @@ shortcircuit:
                     End If
                     ScanCategory(ActiveCategory).CurrentNode = q
                     ScanCategory(ActiveCategory).CurrentKey = theKeys(q)
+                    Catch ex As Exception
+
+                    End Try
                 Next
             End If
         Catch ex As Exception
@@ -354,7 +358,7 @@ shortcircuit:
 
         Try
             If DDX.Registry.GetAllValues(keyHive, keyName, keyValues) = True Then
-                ScanCategory(ActiveCategory).TotalNodes = keyValues.GetUpperBound(0)
+                ScanCategory(ActiveCategory).TotalNodes = keyValues.Length
                 ScanCategory(0).TotalNodes += ScanCategory(ActiveCategory).TotalNodes
                 Dim i As Integer
                 For i = 0 To keyValues.GetUpperBound(0)
