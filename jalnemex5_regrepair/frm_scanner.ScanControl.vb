@@ -38,7 +38,7 @@ Partial Public Class frm_scanner
 
             If DDX.Registry.GetAllValues(hklmKey, strKey, strValues) Then
 
-                ScanCategory(ActiveCategory).TotalNodes = strValues.GetUpperBound(0)
+                ScanCategory(ActiveCategory).TotalNodes = strValues.Length
                 ScanCategory(0).TotalNodes = ScanCategory(0).TotalNodes + ScanCategory(ActiveCategory).TotalNodes
 
                 For i = 0 To strValues.GetUpperBound(0)
@@ -53,9 +53,9 @@ Partial Public Class frm_scanner
                         ' e.g. a value "x.hlp" with no data checks "<windir>\system32\x.hlp".
                         If strValue = "" Then strValue = DDX.Common.GetWinDir & "\system32\"
 
-                        ' The path is data and name joined as they are, so the data must end in a
-                        ' backslash: "C:\Help\" & "x.hlp" gives "C:\Help\x.hlp".
-                        If DDX.Common.FileExists(strValue & strValues(i)) = False Then
+                        ' The path is data and name joined with a backslash added when missing:
+                        ' "C:\Help" & "x.hlp" gives "C:\Help\x.hlp".
+                        If DDX.Common.FileExists(EnsureTrailingBackslash(strValue) & strValues(i)) = False Then
 
                             If isIgnored(ActiveCategory, strValues(i), strValue, "HKEY_LOCAL_MACHINE\" & strKey) = False Then
                                 ScanCategory(ActiveCategory).TotalErrors += 1
@@ -106,9 +106,9 @@ Partial Public Class frm_scanner
                     Try
                         strValue = My.Computer.Registry.GetValue("HKEY_LOCAL_MACHINE\" & strKey, strValues(i2), "")
 
-                        ' Unlike the first key, empty data is not replaced here, so the check uses
-                        ' the value name alone.
-                        If DDX.Common.FileExists(strValue & strValues(i2)) = False Then
+                        ' As with the first key, empty data means the Windows system32 folder.
+                        If strValue = "" Then strValue = DDX.Common.GetWinDir & "\system32\"
+                        If DDX.Common.FileExists(EnsureTrailingBackslash(strValue) & strValues(i2)) = False Then
 
                             If isIgnored(ActiveCategory, strValues(i2), strValue, "HKEY_LOCAL_MACHINE\" & strKey) = False Then
                                 ScanCategory(ActiveCategory).TotalErrors += 1
@@ -279,8 +279,9 @@ nxt_i2:
         ' stays Nothing and the loop's error is swallowed.
         Dim subkeys
 
+        Dim regKey As RegistryKey = Nothing
+
         Try
-            Dim regKey As RegistryKey
 
             ' Each key visited counts as one node, whether or not it has values.
             ScanCategory(ActiveCategory).TotalNodes += 1
@@ -298,6 +299,8 @@ nxt_i2:
 
         Catch ex As Exception
 
+        Finally
+            If regKey IsNot Nothing Then regKey.Close()
         End Try
 
         Try

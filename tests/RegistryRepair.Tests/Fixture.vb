@@ -55,6 +55,7 @@ Public Module Fixture
         Put(lm, AppPaths & "\ok.exe", "", "ok.exe")
         Put(lm, Help, "missing.hlp", f & "/nohelp/")
         Put(lm, Help, "ok.hlp", f & "/")
+        Put(lm, Help, "exists.dll", f) ' a folder without its closing separator
         Put(Registry.ClassesRoot, ".brk", "", "brkfile")
         Put(Registry.ClassesRoot, ".okx", "", "okxfile")
         Put(Registry.ClassesRoot, "okxfile", Nothing, Nothing)

@@ -29,7 +29,7 @@ Public Class RepairTests
         Assert.Equal(Sorted({"GoodApp"}), Sorted(lm.OpenSubKey(Uninstall).GetSubKeyNames()))
         Assert.Equal(Sorted({"ok.exe"}), Sorted(lm.OpenSubKey(AppPaths).GetSubKeyNames()))
         Assert.Equal({f & "/exists.dll"}, lm.OpenSubKey(SharedDlls).GetValueNames())
-        Assert.Equal({"ok.hlp"}, lm.OpenSubKey(Help).GetValueNames())
+        Assert.Equal({"ok.hlp", "exists.dll"}, lm.OpenSubKey(Help).GetValueNames())
         Assert.Empty(lm.OpenSubKey(Clsid & "\{BAD0}\InProcServer32").GetValueNames())
         Assert.Null(Registry.ClassesRoot.OpenSubKey(".brk"))
         Assert.Null(Registry.ClassesRoot.OpenSubKey("brk.obj"))
