@@ -352,7 +352,10 @@ Partial Public Class frm_scanner
             ElseIf DeleteFile = True Then
                 ' WE ARE DELETING A FILE
                 DeleteKeyOnly = DeleteKeyOnly
-                Kill(Category_Keys.Item(i) & "\" & Category_Values.Item(i))
+                Try
+                    Kill(Category_Keys.Item(i) & "\" & Category_Values.Item(i))
+                Catch ex As Exception
+                End Try
             End If
         Next i
 
