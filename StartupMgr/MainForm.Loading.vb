@@ -183,7 +183,7 @@ Partial Public Class MainForm
         Catch ex As Exception
         End Try
 
-        If colReg.Count <> 0 Then
+        If colReg IsNot Nothing AndAlso colReg.Count <> 0 Then
             Dim pcd As String
             For n As Integer = 0 To colReg.Count - 1
                 If colReg(n).ToString <> "" Then   '<- verification if exist data Value
