@@ -139,7 +139,6 @@ Partial Public Class MainForm
                 ' The disable record is appended before the registry value or link is removed. If
                 ' the write fails, the method exits and the entry stays in place. The record keeps
                 ' cData and nData, which enabling later needs to recreate the entry.
-                EntryStore.CheckList.Item(nIndex) = 0
                 Dim FileLoc As String = BradeLor.VALDETIA.Functions.AppPath & Messages._LOCATION_APPMGR_DISABLED
                 Dim nText As String = EntryStore.TypeList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_1 & EntryStore.SectionList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_2 & EntryStore.ValueNameList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_3 & EntryStore.CommandList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_5 & EntryStore.FilePathList.Item(nIndex) & Messages._DISABLED_REPORT_SEP_6 & EntryStore.PublisherList.Item(nIndex) & Chr(13) & Chr(10)
 
@@ -149,8 +148,10 @@ Partial Public Class MainForm
                     My.Computer.FileSystem.WriteAllText(FileLoc, nText, True)
                 Catch ex As Exception
                     MsgBox(ex.Message)
+                    ItemList.Items.Item(nIndex).Checked = True
                     Exit Sub
                 End Try
+                EntryStore.CheckList.Item(nIndex) = 0
 
                 Try
                     Select Case EntryStore.TypeList.Item(nIndex)
