@@ -4,13 +4,13 @@ Public Class NumberConverterForm
 
     Private blnOk As Boolean
 
-    Private Sub NumberConverterForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumberConverterForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         Me.TopMost = True
     End Sub
-    Private Sub NumberConverterForm_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs)
+    Private Sub NumberConverterForm_Closing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         blnOk = False
     End Sub
-    Private Sub NumberConverterForm_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub NumberConverterForm_GotFocus(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.GotFocus
         InputText.Focus()
         Me.TopMost = True
     End Sub
