@@ -57,7 +57,6 @@ Public Class Common
             Return mPath
         End If
     End Function
-    Private Declare Function DestroyIcon Lib "user32" (ByVal hIcon As IntPtr) As Boolean
     'Returns Icon of an Image.
     Public Shared Function ReturnIcon(ByVal Img As Image) As Icon
         Try

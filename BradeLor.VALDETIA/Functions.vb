@@ -278,7 +278,7 @@ Public Class Functions
         Return My.Application.Info.DirectoryPath & "\"
     End Function
 
-    <DllImport("user32.dll")> Private Shared Function DestroyIcon(ByVal hIcon As IntPtr) As Boolean
+    <DllImport("user32.dll")> Protected Shared Function DestroyIcon(ByVal hIcon As IntPtr) As Boolean
     End Function
 
     ' Extracts an icon for a given file

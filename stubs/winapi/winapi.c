@@ -1,8 +1,8 @@
 /*
  * Stand-in for the few Windows DLL functions (kernel32, shell32, user32) the suite's Declares call:
  * DiskDefrag DiskApi.vb (GetDiskFreeSpaceA, GetDiskFreeSpaceExA), DiskDefrag ShellApi.vb (SHGetFileInfoA,
- * SHEmptyRecycleBinA, DestroyIcon) and BradeLor.VALDETIA SHELL32.vb (SHGetFileInfoA), Common.vb and
- * Functions.vb (DestroyIcon). Built by gcc as libwinapi.so (winapi.targets); Mono's dllmap in
+ * SHEmptyRecycleBinA, DestroyIcon) and BradeLor.VALDETIA SHELL32.vb (SHGetFileInfoA) and Functions.vb
+ * (DestroyIcon, which Common.vb uses too). Built by gcc as libwinapi.so (winapi.targets); Mono's dllmap in
  * DiskDefrag.exe.config and BradeLor.VALDETIA.dll.config sends "kernel32"/"shell32.dll"/"user32.dll"
  * there, so the Declares stay as they are.
  *
