@@ -102,11 +102,11 @@ Stop_scan:
                     If CancelRequested Then GoTo Stop_scan
                     Try
                         folderPath = CStr(My.Computer.Registry.GetValue(CipherStrings.SharedPathsRoot + keyPath, valueNames(i), ""))
-                        ' The value name is the file name and the data is its folder. The folder
-                        ' must end in a separator for the concatenation to form a path. Empty data
-                        ' falls back to a folder under the Windows directory.
+                        ' The value name is the file name and the data is its folder; a separator
+                        ' is added when the folder lacks one. Empty data falls back to a folder
+                        ' under the Windows directory.
                         If folderPath = "" Then folderPath = DDX.Functions.GetWinDir & CipherStrings.SharedDefaultFolder
-                        If Not DDX.Functions.FileExists(folderPath + valueNames(i)) Then
+                        If Not DDX.Functions.FileExists(ScanHelpers.EnsureTrailingBackslash(folderPath) + valueNames(i)) Then
                             ' Ignored entries jump past the recording, but progress below is still
                             ' updated.
                             If IsIgnored(ScanHelpers.PendingCount, valueNames(i), folderPath, CipherStrings.SharedMissingIgnoreRoot + keyPath) Then GoTo skip
@@ -121,7 +121,7 @@ Stop_scan:
                             ItemLists.SixthList.Add(CipherStrings.SharedMissingNote)
                             ItemLists.EighthList.Add(ScanHelpers.PendingCount)
                         Else
-                            If My.Computer.FileSystem.GetFileInfo(folderPath + valueNames(i)).Length = 0 Then
+                            If My.Computer.FileSystem.GetFileInfo(ScanHelpers.EnsureTrailingBackslash(folderPath) + valueNames(i)).Length = 0 Then
                                 If Not IsIgnored(ScanHelpers.PendingCount, valueNames(i), folderPath, CipherStrings.SharedEmptyIgnoreRoot + keyPath) Then
                                     ScanHelpers.Categories(ScanHelpers.PendingCount).ErrorCount += 1
                                     ScanHelpers.Categories(0).ErrorCount += 1
@@ -153,7 +153,7 @@ skip:
                     Try
                         folderPath = CStr(My.Computer.Registry.GetValue(CipherStrings.SecondPathsRoot + keyPath, valueNames(i), ""))
                         If folderPath = "" Then folderPath = DDX.Functions.GetWinDir & CipherStrings.SecondDefaultFolder
-                        If Not DDX.Functions.FileExists(folderPath + valueNames(i)) Then
+                        If Not DDX.Functions.FileExists(ScanHelpers.EnsureTrailingBackslash(folderPath) + valueNames(i)) Then
                             If IsIgnored(ScanHelpers.PendingCount, valueNames(i), folderPath, CipherStrings.SecondMissingIgnoreRoot + keyPath) Then GoTo skip2
                             ScanHelpers.Categories(ScanHelpers.PendingCount).ErrorCount += 1
                             ScanHelpers.Categories(0).ErrorCount += 1
@@ -166,7 +166,7 @@ skip:
                             ItemLists.SixthList.Add(CipherStrings.SecondMissingNote)
                             ItemLists.EighthList.Add(ScanHelpers.PendingCount)
                         Else
-                            If My.Computer.FileSystem.GetFileInfo(folderPath + valueNames(i)).Length = 0 Then
+                            If My.Computer.FileSystem.GetFileInfo(ScanHelpers.EnsureTrailingBackslash(folderPath) + valueNames(i)).Length = 0 Then
                                 If Not IsIgnored(ScanHelpers.PendingCount, valueNames(i), folderPath, CipherStrings.SecondEmptyIgnoreRoot + keyPath) Then
                                     ScanHelpers.Categories(ScanHelpers.PendingCount).ErrorCount += 1
                                     ScanHelpers.Categories(0).ErrorCount += 1
