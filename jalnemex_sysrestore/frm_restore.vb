@@ -117,6 +117,12 @@ Public Class frm_restore
                 ' Rolls the system back to the point whose sequence number was stored in the
                 ' item's Tag by RefreshBackups.
                 mReturn = objRestore.Restore(restoreTo.Tag)
+                ' A result other than 0 is the service's error code: nothing was restored, so the
+                ' machine is not restarted.
+                If mReturn <> 0 Then
+                    MsgBox("The backup could not be restored (error " & mReturn & ").  No changes have been made to your system.", MsgBoxStyle.Critical, "Recovery Failed")
+                    Exit Sub
+                End If
 
                 MsgBox("The changes have been applied.  Your computer will now restart to finish making these changes." & vbNewLine & vbNewLine & _
                        "Save any open files and click OK to restart your computer.", MsgBoxStyle.Exclamation, "Restart to Complete")
@@ -124,7 +130,7 @@ Public Class frm_restore
                 ' clicking OK.
                 Process.Start("shutdown.exe", "-r -t 15")
             Catch ex As Exception
-
+                MsgBox("The recovery could not be completed:  " & ex.Message, MsgBoxStyle.Critical, "Recovery Failed")
             End Try
         Else
             MsgBox("No changes have been made to your system.", MsgBoxStyle.Exclamation, "Recovery Cancelled.")

@@ -69,8 +69,25 @@ Public Class RecoveryWizardTests
             Find(Of Button)(form, "SimpleButton2").PerformClick()
             Assert.False(IO.File.Exists(IO.Path.Combine(store, "restore.log")))
 
+            ' The service refuses a point that is gone, or fails: the wizard says so and does not restart.
+            Dim points As String = IO.Path.Combine(store, "points.txt")
+            IO.File.WriteAllLines(points, IO.File.ReadAllLines(points).Skip(1).ToArray())
+            Dim first As ListViewItem = Find(Of BetterListView)(form, "ListView1").Items(0)
+            first.Selected = True
+            AnswerNext("Yes")
+            Dim failed As Func(Of String) = AnswerNext("OK")
+            Find(Of Button)(form, "SimpleButton2").PerformClick()
+            Assert.Equal("Recovery Failed", failed())
+            IO.Directory.CreateDirectory(IO.Path.Combine(store, "restore.log"))
+            first.Selected = False
             Dim second As ListViewItem = Find(Of BetterListView)(form, "ListView1").Items(1)
             second.Selected = True
+            AnswerNext("Yes")
+            failed = AnswerNext("OK")
+            Find(Of Button)(form, "SimpleButton2").PerformClick()
+            Assert.Equal("Recovery Failed", failed())
+            IO.Directory.Delete(IO.Path.Combine(store, "restore.log"))
+
             AnswerNext("Yes")
             AnswerNext("OK")
             Find(Of Button)(form, "SimpleButton2").PerformClick()
