@@ -313,7 +313,8 @@ Public Class backup
       Exit Sub
     End Try
     sRegText = "REGEDIT4" & vbCrLf
-    DDX.Registry.GetAllValues(Registry.CurrentUser, DDX.Common.SevenFixRegistry(False) & "RegistryRepair\Backup\" & RichListView1.FocusedItem.Tag, sBackups)
+    ' A backup deleted since the list was filled has nothing to restore.
+    If Not DDX.Registry.GetAllValues(Registry.CurrentUser, DDX.Common.SevenFixRegistry(False) & "RegistryRepair\Backup\" & RichListView1.FocusedItem.Tag, sBackups) Then Exit Sub
     For x = 0 To sBackups.Length - 1
       ' The True form of SevenFixRegistry is used here because GetValue needs a full key name that
       ' begins with the hive. The False form is relative to Registry.CurrentUser.
@@ -363,10 +364,12 @@ NextLine:
     Application.DoEvents()
     If DDX.Common.FileExists(sRegFile) = True Then
       Try
-        ' The path goes on the command line unquoted. A failure to launch regedit is swallowed,
-        ' and the completion dialog follows either way.
+        ' The path goes on the command line unquoted. When regedit cannot be started, the user is
+        ' told so instead of the completion dialog.
         Shell(DDX.Common.GetWinDir & "\regedit.exe /S " & GetShortPath(sRegFile), vbHide, True)
       Catch ex As Exception
+        ddxMsg.DisplayLocal("The registry entries could not be imported:  " & ex.Message, "Recovery Failed", ddxMsg.DDXButtons.OK, DDX.Common.GetFileImage("res_32x32_critical"), MessageBoxDefaultButton.Button1, "OK", "OK", "OK")
+        Exit Sub
       Finally
         System.Windows.Forms.Application.DoEvents()
       End Try

@@ -50,6 +50,20 @@ Public Class BackupTests
         WriteBackup("1600000000", {sharedDlls, f & "/gone.dll", "3", "SharedFilesAssemblies"}, {Help, "gone.hlp", f & "/help/", "HelpFiles"}, _
                     {"HKEY_LOCAL_MACHINE\" & orphan, "(Default)", reg, "AddRemoveProgramEntries"}, _
                     {(f & "/Recent").Replace("/", "\"), "gone.lnk", f & "/gone.txt", "RecentlyUsedShortcuts"})
+        ' When regedit cannot be started, the wizard says so, not that all was recovered.
+        Dim windir As String = Environment.GetEnvironmentVariable("windir")
+        Environment.SetEnvironmentVariable("windir", f)
+        Try
+            Using form As backup = Open(0)
+                AnswerNext("Restore")
+                Dim failed As Func(Of String) = AnswerNext("OK")
+                Click(form.LinkLabel1)
+                Assert.Equal("Recovery Failed", failed())
+                form.Close()
+            End Using
+        Finally
+            Environment.SetEnvironmentVariable("windir", windir)
+        End Try
         Dim restarts As String = ClearedLog("shutdown.log")
         Using form As backup = Open(0)
             AnswerNext("Restore")
@@ -68,10 +82,14 @@ Public Class BackupTests
     End Sub
 
     <Fact>
-    Public Sub RestoreWithNothingSelectedDoesNothing()
+    Public Sub RestoreWithNothingSelectedOrOfABackupGoneDoesNothing()
         Clean()
         WriteBackup("1600000000", {Help, "a.hlp", "C:\a\", "HelpFiles"})
         Using form As backup = Open()
+            form.BarButtonItem2.PerformClick()
+            form.RichListView1.Items(0).Selected = True
+            Registry.CurrentUser.DeleteSubKeyTree(Backups)
+            AnswerNext("Restore")
             form.BarButtonItem2.PerformClick()
         End Using
         Assert.Null(Registry.GetValue(Help, "a.hlp", Nothing))
