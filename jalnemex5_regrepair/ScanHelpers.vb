@@ -757,7 +757,7 @@ strPath As String, ByRef strValue As String) As Byte()
                                 Key, value, Nothing))
                         str2 = String.Format("{0:x12}", intConvertedValue)
 
-                        Out = Out & "hex(b):" & Hex(intConvertedValue)
+                        Out = Out & "hex(b):" & FormatHexBytes(BitConverter.GetBytes(intConvertedValue), Len(value) + IndexTen)
 
                 End Select
             Next

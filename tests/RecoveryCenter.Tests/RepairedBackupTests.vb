@@ -6,10 +6,11 @@ Imports jalnemex_recoverycenter
 ''' <summary>A backup that the registry repair wrote, restored here.</summary>
 Public Class RepairedBackupTests
     <Fact>
-    Public Sub AQuotedTextValueRepairedAndRestoredComesBackWhole()
+    Public Sub AQuotedTextAndA64BitValueRepairedAndRestoredComeBackWhole()
         Clean()
         Dim key As String = "HKEY_LOCAL_MACHINE\SOFTWARE\Microsoft\Windows\CurrentVersion\App Paths\gone" & Guid.NewGuid.ToString("N") & ".exe"
         Registry.SetValue(key, "", """C:\gone\gone.exe""")
+        Registry.SetValue(key, "Size", 5000000000L, RegistryValueKind.QWord)
         ' The registry repair scans its Application Paths row alone and repairs behind the licence check.
         Dim scanner As New frm_scanner
         scanner.Show()
@@ -31,5 +32,6 @@ Public Class RepairedBackupTests
             Click(form.LinkLabel1)
         End Using
         Assert.Equal("""C:\gone\gone.exe""", Registry.GetValue(key, "", Nothing))
+        Assert.Equal(5000000000L, Registry.GetValue(key, "Size", Nothing))
     End Sub
 End Class
