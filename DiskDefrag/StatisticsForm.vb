@@ -41,6 +41,8 @@ Public Class StatisticsForm
         Dim details As ArrayList
         Dim extraValues As ArrayList
 
+        FileList.SuspendLayout()
+
         ' The groups are shown in this order, which takes the lists 27 to 31 before 22 to 26.
         For groupIndex As Integer = 0 To 5
 
@@ -82,8 +84,6 @@ Public Class StatisticsForm
                     details = ShellApi.SystemTempFileTypes
                     extraValues = ShellApi.SystemTempFileFlags
             End Select
-
-            FileList.SuspendLayout()
 
             ' The four lists are matched by index and fileNames sets the count, so the others must
             ' be at least as long; an empty group adds no rows.

@@ -171,8 +171,7 @@ Namespace LidorSystems.IntegralUI.Lists
         ' ------------------------------------------------------------ layout
 
         ''' <summary>Holds the row drawing until ResumeLayout, so long fills stay quick. Not counted:
-        ''' one ResumeLayout ends any number of SuspendLayout calls (DiskDefrag's StatisticsForm calls
-        ''' SuspendLayout once per group and ResumeLayout once).</summary>
+        ''' one ResumeLayout ends any number of SuspendLayout calls.</summary>
         Public Overloads Sub SuspendLayout()
             If _batching Then Return
             _list.BeginUpdate()
