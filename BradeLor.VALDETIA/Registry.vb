@@ -34,7 +34,8 @@ Public Class Registry
             ' Types above 2 (past REG_SZ and REG_EXPAND_SZ) and DontExpand reads go through the
             ' API, because RegistryKey.GetValue expands environment variables in REG_EXPAND_SZ
             ' data. A REG_DWORD (4) is read below, as its number; the API would give its raw bytes.
-            If (DontExpand Or GetValueType(hKey, strPath, strValue) > 2) And GetValueType(hKey, strPath, strValue) <> 4 Then
+            datatype = GetValueType(hKey, strPath, strValue)
+            If (DontExpand Or datatype > 2) And datatype <> 4 Then
                 ' Map the .NET hive to its predefined Win32 handle, e.g. HKEY_LOCAL_MACHINE is
                 ' &H80000002. A hive not listed leaves hKeyr at 0.
                 If hKey Is Microsoft.Win32.Registry.ClassesRoot Then
